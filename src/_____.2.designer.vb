@@ -1,0 +1,51 @@
+Partial Class 基本データ一覧表
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtリ5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtチ9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtト2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtヘ3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtホ5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtニ5 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,285 @@
+Imports System.Data
+Imports System.Data.OleDb
+Partial Public Class 賞与一覧表
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Recalculates row 9 on every change to its gross pay. Fill opens and closes the connection
+    ''' itself, so no Open or Close call is needed.
+    ''' </summary>
+    Private Sub txt総支給額9_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額9.TextChanged
+
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        ' Blank, zero, negative or non-numeric gross pay clears both results instead of showing 0.
+        If Val(txt総支給額9.Text) > 0 Then
+
+            ' Rates are percentages and /2 takes half. Dividing by 10, adding 0.05 and rounding to
+            ' one place rounds the half-share to whole units, with halves going up: a half-share
+            ' of 12,387.5 becomes 1,238.8, then 12,388.
+            txt健康保険料9.Text = Int(Math.Round(Int(txt総支給額9.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            ' Not rounded, so fractions can show: 250,001 at 18.3 gives about 22,875.09.
+            txt厚生年金保険料9.Text = Val(txt総支給額9.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+
+        Else
+            txt健康保険料9.Text = ""
+            txt厚生年金保険料9.Text = ""
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same calculation as row 9, for row 10.
+    ''' </summary>
+    Private Sub txt総支給額10_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額10.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額10.Text) > 0 Then
+            txt健康保険料10.Text = Int(Math.Round(Int(txt総支給額10.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料10.Text = Val(txt総支給額10.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料10.Text = ""
+            txt厚生年金保険料10.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' All tables are filled on every key press in the row 2 bonus field. Only Enter fills in the
+    ''' row.
+    ''' </summary>
+    Private Sub txt賞与額2_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額2.KeyDown
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        ' Year(Now) - 1988 counts Heisei years, and the month is always 07, so a count of 30 gives
+        ' "H30.07". Years are not zero-padded, so the stored 支給年月 text must be in exactly this
+        ' form.
+        Dim 賞与月 As String
+        賞与月 = "H" & Year(Now) - 1988 & ".07"
+
+        'データベース「給与」を設定
+        Dim KyuyoAdapter1 As OleDbDataAdapter
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        Dim KyuyoTable1 As New DataTable
+        KyuyoAdapter1.Fill(KyuyoTable1)
+
+        'データベース「基本データ」を設定
+        Dim KihonAdapter As OleDbDataAdapter
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        Dim KihonTable As New DataTable
+        KihonAdapter.Fill(KihonTable)
+
+        'データベース「賞与」を設定
+        Dim BonusAdapter As OleDbDataAdapter
+        ' The inner join keeps only bonus rows whose WoID matches a 整理番号 in サービス実施者.
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        Dim BonusTable As New DataTable
+        BonusAdapter.Fill(BonusTable)
+
+        If e.KeyCode = Keys.Enter Then
+            txt賞与及び諸手当の合計2.Text = txt賞与額2.Text
+            ' Only the first bonus row of the month is read, whichever employee it belongs to.
+            ' With no row for the month there is nothing to read, and this line fails.
+            txtその他の非課税分2.Text = BonusTable(0).Item("その他の非課税分").ToString
+            txt健康保険料2.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
+            txt介護保険料2.Text = BonusTable(0).Item("介護保険料").ToString
+            ' Replaces the raw copy made above with Val's number, so "12,000" becomes 12 and blank
+            ' becomes 0.
+            txt賞与及び諸手当の合計2.Text = Val(txt賞与額2.Text)
+            ' Gross includes the non-taxable part, but the taxable amount below leaves it out.
+            txt総支給額2.Text = Val(txt賞与及び諸手当の合計2.Text) + Val(txtその他の非課税分2.Text)
+            ' This one check box decides employment insurance for rows 2 to 4 alike.
+            If chk雇用保険に加入1.Checked = True Then
+                ' 6 per 1,000 of gross, truncated: 123,457 gives 740.742, shown as 740.
+                txt雇用保険料2.Text = Int(Val(txt総支給額2.Text) * 6 / 1000)
+            Else
+                txt雇用保険料2.Text = 0
+            End If
+            txt社会保険料調整額2.Text = 0
+            ' Pension is taken from its field as it stands. Nothing in this handler fills it, and
+            ' blank counts as 0.
+            txt社会保険料控除額の合計2.Text = Val(txt健康保険料2.Text) + Val(txt介護保険料2.Text) + Val(txt厚生年金保険料2.Text) + Val(txt雇用保険料2.Text)
+            ' Example: a bonus of 300,000 less 45,000 insurance gives 255,000 taxable.
+            txt課税対象額2.Text = Val(txt賞与及び諸手当の合計2.Text) - Val(txt社会保険料控除額の合計2.Text)
+            If IsDBNull(txt課税対象額に対する所得税率2.Text) = False Then
+                ' A rate ending in "%" is a percentage, so "10.21%" on 255,000 gives 26,035.5. Any
+                ' other text is a fraction such as 0.1021. A blank rate takes the other branch and
+                ' gives 0. The result is not rounded.
+                If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率2.Text, 1) = "%" Then
+                    txt源泉所得税2.Text = Val(txt課税対象額2.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率2.Text, Len(txt課税対象額に対する所得税率2.Text) - 1)) / 100
+                Else
+                    txt源泉所得税2.Text = Val(txt課税対象額2.Text) * Val(txt課税対象額に対する所得税率2.Text)
+                End If
+            End If
+            ' Resident tax, refund and year-end shortfall are always 0 for bonus rows, so total
+            ' tax equals withholding tax.
+            txt住民税2.Text = 0
+            txt税金等控除額の合計2.Text = Val(txt源泉所得税2.Text) + Val(txt住民税2.Text)
+            txt総控除額2.Text = Val(txt社会保険料控除額の合計2.Text) + Val(txt税金等控除額の合計2.Text)
+            txt税還付2.Text = 0
+            txt年末調整不足額2.Text = 0
+            ' Example: gross of 305,000 less deductions of 45,000 and 26,035.5 leaves 233,964.5.
+            txt差引支給額2.Text = Val(txt総支給額2.Text) - Val(txt総控除額2.Text)
+
+            表示()
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as row 2, for row 3.
+    ''' </summary>
+    Private Sub txt賞与額3_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額3.KeyDown
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        Dim 賞与月 As String
+        賞与月 = "H" & Year(Now) - 1988 & ".07"
+
+        'データベース「給与」を設定
+        Dim KyuyoAdapter1 As OleDbDataAdapter
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        Dim KyuyoTable1 As New DataTable
+        KyuyoAdapter1.Fill(KyuyoTable1)
+
+        'データベース「基本データ」を設定
+        Dim KihonAdapter As OleDbDataAdapter
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        Dim KihonTable As New DataTable
+        KihonAdapter.Fill(KihonTable)
+
+        'データベース「賞与」を設定
+        Dim BonusAdapter As OleDbDataAdapter
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        Dim BonusTable As New DataTable
+        BonusAdapter.Fill(BonusTable)
+
+        If e.KeyCode = Keys.Enter Then
+            txt賞与及び諸手当の合計3.Text = txt賞与額3.Text
+            txtその他の非課税分3.Text = BonusTable(0).Item("その他の非課税分").ToString
+            txt健康保険料3.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
+            txt介護保険料3.Text = BonusTable(0).Item("介護保険料").ToString
+            txt賞与及び諸手当の合計3.Text = Val(txt賞与額3.Text)
+            txt総支給額3.Text = Val(txt賞与及び諸手当の合計3.Text) + Val(txtその他の非課税分3.Text)
+            If chk雇用保険に加入1.Checked = True Then
+                txt雇用保険料3.Text = Int(Val(txt総支給額3.Text) * 6 / 1000)
+            Else
+                txt雇用保険料3.Text = 0
+            End If
+            txt社会保険料調整額3.Text = 0
+            txt社会保険料控除額の合計3.Text = Val(txt健康保険料3.Text) + Val(txt介護保険料3.Text) + Val(txt厚生年金保険料3.Text) + Val(txt雇用保険料3.Text)
+            txt課税対象額3.Text = Val(txt賞与及び諸手当の合計3.Text) - Val(txt社会保険料控除額の合計3.Text)
+            If IsDBNull(txt課税対象額に対する所得税率3.Text) = False Then
+                If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率3.Text, 1) = "%" Then
+                    txt源泉所得税3.Text = Val(txt課税対象額3.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率3.Text, Len(txt課税対象額に対する所得税率3.Text) - 1)) / 100
+                Else
+                    txt源泉所得税3.Text = Val(txt課税対象額3.Text) * Val(txt課税対象額に対する所得税率3.Text)
+                End If
+            End If
+            txt住民税3.Text = 0
+            txt税金等控除額の合計3.Text = Val(txt源泉所得税3.Text) + Val(txt住民税3.Text)
+            txt総控除額3.Text = Val(txt社会保険料控除額の合計3.Text) + Val(txt税金等控除額の合計3.Text)
+            txt税還付3.Text = 0
+            txt年末調整不足額3.Text = 0
+            txt差引支給額3.Text = Val(txt総支給額3.Text) - Val(txt総控除額3.Text)
+
+            表示()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same steps as row 2, for row 4.
+    ''' </summary>
+    Private Sub txt賞与額4_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額4.KeyDown
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        Dim 賞与月 As String
+        賞与月 = "H" & Year(Now) - 1988 & ".07"
+
+        'データベース「給与」を設定
+        Dim KyuyoAdapter1 As OleDbDataAdapter
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        Dim KyuyoTable1 As New DataTable
+        KyuyoAdapter1.Fill(KyuyoTable1)
+
+        'データベース「基本データ」を設定
+        Dim KihonAdapter As OleDbDataAdapter
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        Dim KihonTable As New DataTable
+        KihonAdapter.Fill(KihonTable)
+
+        'データベース「賞与」を設定
+        Dim BonusAdapter As OleDbDataAdapter
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        Dim BonusTable As New DataTable
+        BonusAdapter.Fill(BonusTable)
+
+        If e.KeyCode = Keys.Enter Then
+            txt賞与及び諸手当の合計4.Text = txt賞与額4.Text
+            txtその他の非課税分4.Text = BonusTable(0).Item("その他の非課税分").ToString
+            txt健康保険料4.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
+            txt介護保険料4.Text = BonusTable(0).Item("介護保険料").ToString
+            txt賞与及び諸手当の合計4.Text = Val(txt賞与額4.Text)
+            txt総支給額4.Text = Val(txt賞与及び諸手当の合計4.Text) + Val(txtその他の非課税分4.Text)
+            If chk雇用保険に加入1.Checked = True Then
+                txt雇用保険料4.Text = Int(Val(txt総支給額4.Text) * 6 / 1000)
+            Else
+                txt雇用保険料4.Text = 0
+            End If
+            txt社会保険料調整額4.Text = 0
+            txt社会保険料控除額の合計4.Text = Val(txt健康保険料4.Text) + Val(txt介護保険料4.Text) + Val(txt厚生年金保険料4.Text) + Val(txt雇用保険料4.Text)
+            txt課税対象額4.Text = Val(txt賞与及び諸手当の合計4.Text) - Val(txt社会保険料控除額の合計4.Text)
+            If IsDBNull(txt課税対象額に対する所得税率4.Text) = False Then
+                If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率4.Text, 1) = "%" Then
+                    txt源泉所得税4.Text = Val(txt課税対象額4.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率4.Text, Len(txt課税対象額に対する所得税率4.Text) - 1)) / 100
+                Else
+                    txt源泉所得税4.Text = Val(txt課税対象額4.Text) * Val(txt課税対象額に対する所得税率4.Text)
+                End If
+            End If
+            txt住民税4.Text = 0
+            txt税金等控除額の合計4.Text = Val(txt源泉所得税4.Text) + Val(txt住民税4.Text)
+            txt総控除額4.Text = Val(txt社会保険料控除額の合計4.Text) + Val(txt税金等控除額の合計4.Text)
+            txt税還付4.Text = 0
+            txt年末調整不足額4.Text = 0
+            txt差引支給額4.Text = Val(txt総支給額4.Text) - Val(txt総控除額4.Text)
+
+            表示()
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,185 @@
+Imports System.Data.OleDb
+
+Partial Public Class 過不足金額一覧
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Shows rows 81–90 of the employee list. Rows come back ordered by 整理番号, so DataTable row 80
+    ''' is the 81st employee in that order.
+    ''' </summary>
+    Private Sub RadioButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click
+        Dim Connection As New _
+        OleDbConnection( _
+        "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim DataAdapter As New _
+        OleDbDataAdapter( _
+        "SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", Connection)
+        Dim DataTable As New DataTable
+        Dim DataAdapter2 As OleDbDataAdapter
+
+        ' Fill opens the closed connection itself and closes it again afterwards, so no explicit
+        ' Open or Close is needed around it.
+        DataAdapter.Fill(DataTable)
+        源泉徴収簿一覧.Show()
+        源泉徴収簿一覧.Hide()
+
+        DataAdapter2 = New OleDbDataAdapter( _
+                       "SELECT * FROM 給与", Connection)
+        Dim DataTable2 As New DataTable
+        DataAdapter2.Fill(DataTable2)
+
+        Dim I As Integer
+        ' The order of each array, not the order of the field declarations, decides which row a
+        ' box belongs to. Index 0 is the box numbered 1.
+        Dim tb1() As TextBox = _
+            {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, _
+            txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
+        Dim tb1_2() As TextBox = _
+            {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, _
+             txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, _
+             txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
+        Dim tb1_3() As TextBox = _
+            {源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_2, 源泉徴収簿一覧.txt_20_3, 源泉徴収簿一覧.txt_20_4, _
+             源泉徴収簿一覧.txt_20_5, 源泉徴収簿一覧.txt_20_6, 源泉徴収簿一覧.txt_20_7, 源泉徴収簿一覧.txt_20_8, 源泉徴収簿一覧.txt_20_9, 源泉徴収簿一覧.txt_20_10}
+        Dim tb2() As TextBox = _
+            {txt本年度最後の給与から徴収する税額に充当する金額1, txt本年度最後の給与から徴収する税額に充当する金額2, txt本年度最後の給与から徴収する税額に充当する金額3, txt本年度最後の給与から徴収する税額に充当する金額4, txt本年度最後の給与から徴収する税額に充当する金額5,
+             txt本年度最後の給与から徴収する税額に充当する金額6, txt本年度最後の給与から徴収する税額に充当する金額7, txt本年度最後の給与から徴収する税額に充当する金額8, txt本年度最後の給与から徴収する税額に充当する金額9, txt本年度最後の給与から徴収する税額に充当する金額10}
+        Dim tb3() As TextBox = _
+            {txt未払い給与に関わる未徴収の税額に充当する金額1, txt未払い給与に関わる未徴収の税額に充当する金額2, txt未払い給与に関わる未徴収の税額に充当する金額3, txt未払い給与に関わる未徴収の税額に充当する金額4, txt未払い給与に関わる未徴収の税額に充当する金額5, _
+             txt未払い給与に関わる未徴収の税額に充当する金額6, txt未払い給与に関わる未徴収の税額に充当する金額7, txt未払い給与に関わる未徴収の税額に充当する金額8, txt未払い給与に関わる未徴収の税額に充当する金額9, txt未払い給与に関わる未徴収の税額に充当する金額10}
+        Dim tb4() As TextBox = _
+             {txt差引還付する金額1, txt差引還付する金額2, txt差引還付する金額3, txt差引還付する金額4, txt差引還付する金額5,
+              txt差引還付する金額6, txt差引還付する金額7, txt差引還付する金額8, txt差引還付する金額9, txt差引還付する金額10}
+        Dim tb5() As TextBox = _
+             {txt本年度最後の給与から徴収する金額1, txt本年度最後の給与から徴収する金額2, txt本年度最後の給与から徴収する金額3, txt本年度最後の給与から徴収する金額4, txt本年度最後の給与から徴収する金額5,
+              txt本年度最後の給与から徴収する金額6, txt本年度最後の給与から徴収する金額7, txt本年度最後の給与から徴収する金額8, txt本年度最後の給与から徴収する金額9, txt本年度最後の給与から徴収する金額10}
+        Dim tb6() As TextBox = _
+             {txt翌年に繰り越して徴収する金額1, txt翌年に繰り越して徴収する金額2, txt翌年に繰り越して徴収する金額3, txt翌年に繰り越して徴収する金額4, txt翌年に繰り越して徴収する金額5,
+              txt翌年に繰り越して徴収する金額6, txt翌年に繰り越して徴収する金額7, txt翌年に繰り越して徴収する金額8, txt翌年に繰り越して徴収する金額9, txt翌年に繰り越して徴収する金額10}
+        Dim tb7() As TextBox = _
+             {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5,
+              txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
+
+        ' The group exists only when the table holds 81 to 90 rows. With 85 rows the loop below
+        ' runs I = 80 to 84.
+        If DataTable.Rows.Count > 80 And DataTable.Rows.Count <= 90 Then
+            For I = 80 To DataTable.Rows().Count - 1
+                tb1(I).Text = DataTable(I)("氏名").ToString
+
+                tb1_2(I).Text = tb1_3(I).Text
+
+                ' VB converts the text to Boolean here. "0" gives False and any other number gives
+                ' True, so a zero difference goes to the Else branch. Text that is not a number
+                ' throws InvalidCastException.
+                If tb1_2(I).Text Then
+                    ' The unary minus turns the text into a Double, so the additions that follow
+                    ' are numeric. For example, a difference of "500" with "0" in both other boxes
+                    ' gives -500.
+                    tb2(I).Text = -tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                    ' Both boxes copy tb2 after it has been rewritten, so these two lines must
+                    ' stay below the line that sets tb2.
+                    tb4(I).Text = tb2(I).Text
+                    tb7(I).Text = tb2(I).Text
+                Else
+                    tb5(I).Text = tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                End If
+            Next
+        Else
+            ' The message text names the 81–90 range that this handler covers.
+            MsgBox("81～90の範囲に該当する人はいません。", , "該当者")
+            ' Only the name boxes are cleared here. The amount boxes keep whatever values an
+            ' earlier click left in them.
+            For I = 0 To 9
+                tb1(I).Text = ""
+            Next
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Shows rows 91 and up of the employee list, with rows ordered by 整理番号 as in the 81–90
+    ''' handler.
+    ''' </summary>
+    Private Sub RadioButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.Click
+        Dim Connection As New _
+        OleDbConnection( _
+        "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim DataAdapter As New _
+        OleDbDataAdapter( _
+        "SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", Connection)
+        Dim DataTable As New DataTable
+        Dim DataAdapter2 As OleDbDataAdapter
+
+        DataAdapter.Fill(DataTable)
+        源泉徴収簿一覧.Show()
+        源泉徴収簿一覧.Hide()
+
+        DataAdapter2 = New OleDbDataAdapter( _
+                       "SELECT * FROM 給与", Connection)
+        Dim DataTable2 As New DataTable
+        DataAdapter2.Fill(DataTable2)
+
+        Dim I As Integer
+        Dim tb1() As TextBox = _
+            {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, _
+            txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
+        Dim tb1_2() As TextBox = _
+            {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, _
+             txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, _
+             txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
+        Dim tb1_3() As TextBox = _
+            {源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_2, 源泉徴収簿一覧.txt_20_3, 源泉徴収簿一覧.txt_20_4, _
+             源泉徴収簿一覧.txt_20_5, 源泉徴収簿一覧.txt_20_6, 源泉徴収簿一覧.txt_20_7, 源泉徴収簿一覧.txt_20_8, 源泉徴収簿一覧.txt_20_9, 源泉徴収簿一覧.txt_20_10}
+        Dim tb2() As TextBox = _
+            {txt本年度最後の給与から徴収する税額に充当する金額1, txt本年度最後の給与から徴収する税額に充当する金額2, txt本年度最後の給与から徴収する税額に充当する金額3, txt本年度最後の給与から徴収する税額に充当する金額4, txt本年度最後の給与から徴収する税額に充当する金額5,
+             txt本年度最後の給与から徴収する税額に充当する金額6, txt本年度最後の給与から徴収する税額に充当する金額7, txt本年度最後の給与から徴収する税額に充当する金額8, txt本年度最後の給与から徴収する税額に充当する金額9, txt本年度最後の給与から徴収する税額に充当する金額10}
+        Dim tb3() As TextBox = _
+            {txt未払い給与に関わる未徴収の税額に充当する金額1, txt未払い給与に関わる未徴収の税額に充当する金額2, txt未払い給与に関わる未徴収の税額に充当する金額3, txt未払い給与に関わる未徴収の税額に充当する金額4, txt未払い給与に関わる未徴収の税額に充当する金額5, _
+             txt未払い給与に関わる未徴収の税額に充当する金額6, txt未払い給与に関わる未徴収の税額に充当する金額7, txt未払い給与に関わる未徴収の税額に充当する金額8, txt未払い給与に関わる未徴収の税額に充当する金額9, txt未払い給与に関わる未徴収の税額に充当する金額10}
+        Dim tb4() As TextBox = _
+             {txt差引還付する金額1, txt差引還付する金額2, txt差引還付する金額3, txt差引還付する金額4, txt差引還付する金額5,
+              txt差引還付する金額6, txt差引還付する金額7, txt差引還付する金額8, txt差引還付する金額9, txt差引還付する金額10}
+        Dim tb5() As TextBox = _
+             {txt本年度最後の給与から徴収する金額1, txt本年度最後の給与から徴収する金額2, txt本年度最後の給与から徴収する金額3, txt本年度最後の給与から徴収する金額4, txt本年度最後の給与から徴収する金額5,
+              txt本年度最後の給与から徴収する金額6, txt本年度最後の給与から徴収する金額7, txt本年度最後の給与から徴収する金額8, txt本年度最後の給与から徴収する金額9, txt本年度最後の給与から徴収する金額10}
+        Dim tb6() As TextBox = _
+             {txt翌年に繰り越して徴収する金額1, txt翌年に繰り越して徴収する金額2, txt翌年に繰り越して徴収する金額3, txt翌年に繰り越して徴収する金額4, txt翌年に繰り越して徴収する金額5,
+              txt翌年に繰り越して徴収する金額6, txt翌年に繰り越して徴収する金額7, txt翌年に繰り越して徴収する金額8, txt翌年に繰り越して徴収する金額9, txt翌年に繰り越して徴収する金額10}
+        Dim tb7() As TextBox = _
+             {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5,
+              txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
+
+        ' There is no upper bound, so a table of more than 100 rows also takes this branch. With
+        ' 100 rows the loop runs I = 90 to 99.
+        If DataTable.Rows.Count > 90 Then
+            For I = 90 To DataTable.Rows().Count - 1
+                tb1(I).Text = DataTable(I)("氏名").ToString
+
+                tb1_2(I).Text = tb1_3(I).Text
+
+                If tb1_2(I).Text Then
+                    ' Int converts the text to a number and drops the fraction toward negative
+                    ' infinity. "1234.6" gives 1234 and "-10.5" gives -11. The difference keeps
+                    ' its sign here and is added to the other two amounts.
+                    tb2(I).Text = Int(tb1_2(I).Text) + IIf(IsDBNull(tb2(I).Text) = True, 0, Int(tb2(I).Text)) + IIf(IsDBNull(tb3(I).Text) = True, 0, Int(tb3(I).Text))
+                    ' Both boxes copy the tb2 value just computed, so these lines must follow that
+                    ' assignment.
+                    tb4(I).Text = tb2(I).Text
+                    tb7(I).Text = tb2(I).Text
+                Else
+                    tb5(I).Text = tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                End If
+            Next
+        Else
+            MsgBox("91～100の範囲に該当する人はいません。", , "該当者")
+            ' As in the 81–90 handler, only the ten name boxes are blanked and the amount boxes
+            ' are left unchanged.
+            For I = 0 To 9
+                tb1(I).Text = ""
+            Next
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class 基本データ一覧表
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtD9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtD5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtC9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtB2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA5 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ合計 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ7 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ4 As System.Windows.Forms.TextBox
+    Friend WithEvents txtリ6 As System.Windows.Forms.TextBox
+End Class

@@ -53,7 +53,7 @@ Public Class 報酬
         Dim ws As Microsoft.Office.Interop.Excel.Worksheet
 
         Myappliction = New System.Guid("00024500-0000-0000-C000-000000000046")
-        Myexcelapplication = CType(System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(Myappliction)), Microsoft.Office.Interop.Excel.Application)
+        Myexcelapplication = New Microsoft.Office.Interop.Excel.Application
         newMyexcelapplicationCollection = Myexcelapplication.Workbooks()
         sPath = "C:\給与計算\報酬.xltx"
         newMyexcelapplication = newMyexcelapplicationCollection.Open(sPath)

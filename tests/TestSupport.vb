@@ -20,6 +20,7 @@ Public MustInherit Class FormTest
         Dim folder = Path.Combine(Path.GetTempPath(), "payroll-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         PayrollAccountingTrial.My.MySettings.Default.DataFolder = folder
+        PayrollAccountingTrial.日本語Windowsの書式.設定()
         Messages.Clear() : Answers.Clear() : OnDialog = Nothing
         poll = New System.Windows.Forms.Timer With {.Interval = 30}
         poll.Start()

@@ -173,9 +173,8 @@ Partial Public Class 登録
         Dim s As Char() = " ".ToCharArray()
         Dim v1 As String()
         Dim hyouji As String
-        ' The file is written as Shift_JIS but read with the system default ANSI code page. Both
-        ' match only where that code page is Shift_JIS-compatible.
-        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.Default)
+        ' The file is read back in the Shift_JIS it was written in.
+        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.GetEncoding("Shift_JIS"))
         Do While sr.Peek >= 0
             hyouji = sr.ReadLine
             v1 = hyouji.Split(s)
@@ -305,7 +304,7 @@ Partial Public Class 登録
         Dim s As Char() = " ".ToCharArray()
         Dim v1 As String()
         Dim hyouji As String
-        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.Default)
+        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.GetEncoding("Shift_JIS"))
         Do While sr.Peek >= 0
             hyouji = sr.ReadLine
             v1 = hyouji.Split(s)
@@ -426,7 +425,7 @@ Partial Public Class 登録
         Dim s As Char() = " ".ToCharArray()
         Dim v1 As String()
         Dim hyouji As String
-        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.Default)
+        Dim sr As New IO.StreamReader("C:\Windows\temp\" & "Zip.txt", System.Text.Encoding.GetEncoding("Shift_JIS"))
         Do While sr.Peek >= 0
             hyouji = sr.ReadLine
             v1 = hyouji.Split(s)

@@ -5,6 +5,8 @@ Partial Public Class 登録
 
     Private Sub 登録_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' Mono のグリッドは新規行があると読み込んだ行を作らないので、読み込みの間だけ新規行を外す
+        介護支援事業者DataGridView.AllowUserToAddRows = False
         Me.介護支援事業者TableAdapter.Fill(Me.給与計算体験版DBDataSet.介護支援事業者)
 
         Me.介護支援事業者TableAdapter.Fill(Me.給与計算体験版DBDataSet.介護支援事業者)
@@ -14,6 +16,7 @@ Partial Public Class 登録
         Me.介護支援事業者TableAdapter.Fill(Me.給与計算体験版DBDataSet.介護支援事業者)
 
         Me.事業者登録TableAdapter.Fill(Me.給与計算体験版DBDataSet.事業者登録)
+        介護支援事業者DataGridView.AllowUserToAddRows = True
 
         SW = True
         Me.Refresh()

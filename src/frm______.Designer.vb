@@ -1428,7 +1428,7 @@ Partial Class 登録
         'chk出勤日日
         '
         Me.chk出勤日日.AutoSize = True
-        Me.chk出勤日日.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日日", True))
+        Me.chk出勤日日.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日日", True))
         Me.chk出勤日日.Location = New System.Drawing.Point(157, 30)
         Me.chk出勤日日.Name = "chk出勤日日"
         Me.chk出勤日日.Size = New System.Drawing.Size(15, 14)
@@ -1438,7 +1438,7 @@ Partial Class 登録
         'chk出勤日土
         '
         Me.chk出勤日土.AutoSize = True
-        Me.chk出勤日土.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日土", True))
+        Me.chk出勤日土.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日土", True))
         Me.chk出勤日土.Location = New System.Drawing.Point(135, 30)
         Me.chk出勤日土.Name = "chk出勤日土"
         Me.chk出勤日土.Size = New System.Drawing.Size(15, 14)
@@ -1448,7 +1448,7 @@ Partial Class 登録
         'chk出勤日月
         '
         Me.chk出勤日月.AutoSize = True
-        Me.chk出勤日月.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日月", True))
+        Me.chk出勤日月.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日月", True))
         Me.chk出勤日月.Location = New System.Drawing.Point(13, 30)
         Me.chk出勤日月.Name = "chk出勤日月"
         Me.chk出勤日月.Size = New System.Drawing.Size(15, 14)
@@ -1458,7 +1458,7 @@ Partial Class 登録
         'chk出勤日金
         '
         Me.chk出勤日金.AutoSize = True
-        Me.chk出勤日金.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日金", True))
+        Me.chk出勤日金.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日金", True))
         Me.chk出勤日金.Location = New System.Drawing.Point(112, 30)
         Me.chk出勤日金.Name = "chk出勤日金"
         Me.chk出勤日金.Size = New System.Drawing.Size(15, 14)
@@ -1468,7 +1468,7 @@ Partial Class 登録
         'chk出勤日木
         '
         Me.chk出勤日木.AutoSize = True
-        Me.chk出勤日木.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日木", True))
+        Me.chk出勤日木.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日木", True))
         Me.chk出勤日木.Location = New System.Drawing.Point(88, 30)
         Me.chk出勤日木.Name = "chk出勤日木"
         Me.chk出勤日木.Size = New System.Drawing.Size(15, 14)
@@ -1478,7 +1478,7 @@ Partial Class 登録
         'chk出勤日水
         '
         Me.chk出勤日水.AutoSize = True
-        Me.chk出勤日水.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日水", True))
+        Me.chk出勤日水.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日水", True))
         Me.chk出勤日水.Location = New System.Drawing.Point(63, 30)
         Me.chk出勤日水.Name = "chk出勤日水"
         Me.chk出勤日水.Size = New System.Drawing.Size(15, 14)
@@ -1488,7 +1488,7 @@ Partial Class 登録
         'chk出勤日火
         '
         Me.chk出勤日火.AutoSize = True
-        Me.chk出勤日火.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.サービス実施者BindingSource, "出勤日火", True))
+        Me.chk出勤日火.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.サービス実施者BindingSource, "出勤日火", True))
         Me.chk出勤日火.Location = New System.Drawing.Point(39, 30)
         Me.chk出勤日火.Name = "chk出勤日火"
         Me.chk出勤日火.Size = New System.Drawing.Size(15, 14)

@@ -1,0 +1,120 @@
+Imports System.IO
+Imports PayrollAccountingTrial
+
+''' <summary>
+''' 登録画面 (登録): 事業者とスタッフの登録、レコードの移動、郵便番号変換、入力の確認。
+''' </summary>
+<TestFixture>
+Public Class RegistrationTests
+    Inherits FormTest
+
+    ''' <summary>タイトルから登録画面を開く</summary>
+    Private Function 登録を開く() As 登録
+        Dim t = PayrollAccountingTrial.My.MyProject.Forms.タイトル
+        t.Show()
+        t.cmd登録.PerformClick()
+        Pump()
+        Return OpenForm(Of 登録)()
+    End Function
+
+    ''' <summary>スタッフのタブで一人分を入力して登録ボタンを押す</summary>
+    Private Sub スタッフを登録(ByVal f As 登録, ByVal 番号 As Integer, ByVal 氏名 As String, ByVal 月給 As String)
+        f.txt実施者整理番号.Text = 番号
+        f.txt実施者氏名.Text = 氏名
+        f.cbo資格.Text = "看護師"
+        f.cbo勤務形態.Text = "正社員"
+        f.txt生年月日スタッフ.Text = "S50/4/15"
+        f.txtスタッフ年齢.Text = "50"
+        f.txt実施者連絡先.Text = "045-000-0000"
+        f.chk出勤日月.Checked = True
+        f.rdo月給.Checked = True
+        f.txt月給.Text = 月給
+        f.cmd登録.PerformClick()
+        Pump()
+    End Sub
+
+    <Test>
+    Public Sub 事業者とスタッフを登録すると開き直しても表示される()
+        Dim f = 登録を開く()
+        f.txt事業所番号.Text = "1470000001"
+        f.txt事業所名.Text = "ケア横浜"
+        f.txt介護支援事業所番号.Text = "1470000002"
+        f.txt介護支援事業所名.Text = "支援センター高島"
+        f.cmd登録.PerformClick()
+        Pump()
+        CollectionAssert.Contains(Messages, "新規登録しました。")
+
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        f.cmd閉じる.PerformClick()
+        Pump()
+
+        f = 登録を開く()
+        Assert.AreEqual("ケア横浜", f.txt事業所名.Text)
+        Assert.AreEqual("支援センター高島", f.txt介護支援事業所名.Text)
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        Assert.AreEqual("山田花子", f.txt実施者氏名.Text)
+        Assert.AreEqual("看護師", f.cbo資格.Text)
+        Assert.IsTrue(f.rdo月給.Checked)
+        Assert.IsTrue(f.chk出勤日月.Checked)
+        Assert.IsFalse(f.chk出勤日火.Checked)
+    End Sub
+
+    <Test>
+    Public Sub 次へ前へ最初最後でスタッフを移動する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 2, "佐藤太郎", "230000")
+        スタッフを登録(f, 3, "鈴木一郎", "210000")
+
+        f.cmdFirst.PerformClick()
+        Assert.AreEqual("山田花子", f.txt実施者氏名.Text)
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("佐藤太郎", f.txt実施者氏名.Text)
+        f.cmdLast.PerformClick()
+        Assert.AreEqual("鈴木一郎", f.txt実施者氏名.Text)
+        f.cmdPrevious.PerformClick()
+        Assert.AreEqual("佐藤太郎", f.txt実施者氏名.Text)
+    End Sub
+
+    <Test>
+    Public Sub 郵便番号から所在地と級地区分になる()
+        ' 郵便番号変換は C:\Windows\temp\ の temp1.csv (郵便局の全国一括データの形) から Zip.txt を作って引く
+        Dim 元 = Environment.CurrentDirectory
+        Environment.CurrentDirectory = PayrollAccountingTrial.My.MySettings.Default.DataFolder
+        Try
+            Directory.CreateDirectory("C:\Windows\temp\")
+            File.Delete("C:\Windows\temp\Zip.txt")
+            File.WriteAllText("C:\Windows\temp\temp1.csv",
+                "14103,""220  "",""2200011"",""ｶﾅｶﾞﾜｹﾝ"",""ﾖｺﾊﾏｼﾆｼｸ"",""ﾀｶｼﾏ"",""神奈川県"",""横浜市西区"",""高島""" & vbCrLf,
+                System.Text.Encoding.GetEncoding("Shift_JIS"))
+
+            Dim f = 登録を開く()
+            f.txt郵便番号.Text = "2200011"
+            f.btn郵便番号変換.PerformClick()
+
+            Assert.AreEqual("横浜市西区高島", f.txt所在地.Text)
+            Assert.AreEqual("特甲地", f.txt級地区分.Text)
+        Finally
+            Environment.CurrentDirectory = 元
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub 資格が未選択なら確認のメッセージが出て登録されない()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        f.txt実施者整理番号.Text = 1
+        f.txt実施者氏名.Text = "山田花子"
+        f.cmd登録.PerformClick()
+        Pump()
+
+        CollectionAssert.Contains(Messages, "「資格」が選択されていません")
+        Assert.AreEqual(0, New 給与計算体験版DBDataSetTableAdapters.サービス実施者TableAdapter().GetData().Count)
+    End Sub
+End Class

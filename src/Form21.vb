@@ -58,25 +58,24 @@ Partial Public Class 基本データ一覧表
         ' The count comes from the staff table already loaded into 給与計算DBDataSet, not from the
         ' query result. More than ten rows means there is staff beyond the first range.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i As Integer = 10 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                ' An empty join result blanks the six fields instead of reading row 0 of an empty
-                ' table.
-                If ws2Table.Rows.Count > 0 Then
+            For i As Integer = 10 To Math.Min(19, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                ' A position past the end of the join result blanks the six fields.
+                If ws2Table.Rows.Count > i Then
                     ' This branch writes only the name and the five rate columns. The other
                     ' columns keep whatever text they showed before.
-                    shimei(i).Text = ws2Table(0)("氏名").ToString
-                    whouryou(i).Text = ws2Table(0)("基本給").ToString
-                    jikyuu(i).Text = ws2Table(0)("時給").ToString
-                    zangyou(i).Text = ws2Table(0)("残業単価").ToString
-                    houzangyou(i).Text = ws2Table(0)("深夜残業単価").ToString
-                    kyuujituzangyou(i).Text = ws2Table(0)("休日残業単価").ToString
+                    shimei(i - 10).Text = ws2Table(i)("氏名").ToString
+                    whouryou(i - 10).Text = ws2Table(i)("基本給").ToString
+                    jikyuu(i - 10).Text = ws2Table(i)("時給").ToString
+                    zangyou(i - 10).Text = ws2Table(i)("残業単価").ToString
+                    houzangyou(i - 10).Text = ws2Table(i)("深夜残業単価").ToString
+                    kyuujituzangyou(i - 10).Text = ws2Table(i)("休日残業単価").ToString
                 Else
-                    shimei(i).Text = ""
-                    whouryou(i).Text = ""
-                    jikyuu(i).Text = ""
-                    zangyou(i).Text = ""
-                    houzangyou(i).Text = ""
-                    kyuujituzangyou(i).Text = ""
+                    shimei(i - 10).Text = ""
+                    whouryou(i - 10).Text = ""
+                    jikyuu(i - 10).Text = ""
+                    zangyou(i - 10).Text = ""
+                    houzangyou(i - 10).Text = ""
+                    kyuujituzangyou(i - 10).Text = ""
                 End If
             Next
         Else
@@ -141,22 +140,22 @@ Partial Public Class 基本データ一覧表
         ws2Table = New DataTable
         ws2Adapter.Fill(ws2Table)
 
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i As Integer = 20 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If ws2Table.Rows.Count > 0 Then
-                    shimei(i).Text = ws2Table(0)("氏名").ToString
-                    whouryou(i).Text = ws2Table(0)("基本給").ToString
-                    jikyuu(i).Text = ws2Table(0)("時給").ToString
-                    zangyou(i).Text = ws2Table(0)("残業単価").ToString
-                    houzangyou(i).Text = ws2Table(0)("深夜残業単価").ToString
-                    kyuujituzangyou(i).Text = ws2Table(0)("休日残業単価").ToString
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 20 Then
+            For i As Integer = 20 To Math.Min(29, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If ws2Table.Rows.Count > i Then
+                    shimei(i - 20).Text = ws2Table(i)("氏名").ToString
+                    whouryou(i - 20).Text = ws2Table(i)("基本給").ToString
+                    jikyuu(i - 20).Text = ws2Table(i)("時給").ToString
+                    zangyou(i - 20).Text = ws2Table(i)("残業単価").ToString
+                    houzangyou(i - 20).Text = ws2Table(i)("深夜残業単価").ToString
+                    kyuujituzangyou(i - 20).Text = ws2Table(i)("休日残業単価").ToString
                 Else
-                    shimei(i).Text = ""
-                    whouryou(i).Text = ""
-                    jikyuu(i).Text = ""
-                    zangyou(i).Text = ""
-                    houzangyou(i).Text = ""
-                    kyuujituzangyou(i).Text = ""
+                    shimei(i - 20).Text = ""
+                    whouryou(i - 20).Text = ""
+                    jikyuu(i - 20).Text = ""
+                    zangyou(i - 20).Text = ""
+                    houzangyou(i - 20).Text = ""
+                    kyuujituzangyou(i - 20).Text = ""
                 End If
             Next
         Else
@@ -216,22 +215,22 @@ Partial Public Class 基本データ一覧表
         ws2Table = New DataTable
         ws2Adapter.Fill(ws2Table)
 
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i As Integer = 30 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If ws2Table.Rows.Count > 0 Then
-                    shimei(i).Text = ws2Table(0)("氏名").ToString
-                    whouryou(i).Text = ws2Table(0)("基本給").ToString
-                    jikyuu(i).Text = ws2Table(0)("時給").ToString
-                    zangyou(i).Text = ws2Table(0)("残業単価").ToString
-                    houzangyou(i).Text = ws2Table(0)("深夜残業単価").ToString
-                    kyuujituzangyou(i).Text = ws2Table(0)("休日残業単価").ToString
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 30 Then
+            For i As Integer = 30 To Math.Min(39, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If ws2Table.Rows.Count > i Then
+                    shimei(i - 30).Text = ws2Table(i)("氏名").ToString
+                    whouryou(i - 30).Text = ws2Table(i)("基本給").ToString
+                    jikyuu(i - 30).Text = ws2Table(i)("時給").ToString
+                    zangyou(i - 30).Text = ws2Table(i)("残業単価").ToString
+                    houzangyou(i - 30).Text = ws2Table(i)("深夜残業単価").ToString
+                    kyuujituzangyou(i - 30).Text = ws2Table(i)("休日残業単価").ToString
                 Else
-                    shimei(i).Text = ""
-                    whouryou(i).Text = ""
-                    jikyuu(i).Text = ""
-                    zangyou(i).Text = ""
-                    houzangyou(i).Text = ""
-                    kyuujituzangyou(i).Text = ""
+                    shimei(i - 30).Text = ""
+                    whouryou(i - 30).Text = ""
+                    jikyuu(i - 30).Text = ""
+                    zangyou(i - 30).Text = ""
+                    houzangyou(i - 30).Text = ""
+                    kyuujituzangyou(i - 30).Text = ""
                 End If
             Next
         Else

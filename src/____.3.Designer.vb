@@ -126,6 +126,7 @@ Partial Class 給与体系
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.年齢給DataGridViewTextBoxColumn, Me.年齢DataGridViewTextBoxColumn})
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.DataSource = Me.年齢給BindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(44, 202)
         Me.DataGridView1.Name = "DataGridView1"
@@ -152,6 +153,7 @@ Partial Class 給与体系
         Me.DataGridView2.AutoGenerateColumns = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.能力給DataGridViewTextBoxColumn, Me.等級DataGridViewTextBoxColumn, Me.号俸DataGridViewTextBoxColumn})
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.DataSource = Me.能力給BindingSource
         Me.DataGridView2.Location = New System.Drawing.Point(282, 202)
         Me.DataGridView2.Name = "DataGridView2"

@@ -52,28 +52,27 @@ Partial Public Class 基本データ一覧表
         ' The count comes from the サービス実施者 table held in 給与計算DBDataSet, not from dt. The branch
         ' therefore depends on how many staff that dataset holds, not on how many rows the join
         ' returned.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            ' The upper bound is recomputed from the dataset's row count, not from dt.
-            For idx = 40 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                ' When the join returns no rows, the fields are blanked instead of filled.
-                If dt.Rows.Count > 0 Then
-                    ' Every index in this loop reads dt(0), so all boxes filled here show the same
-                    ' record.
-                    flagArray(idx).Text = dt(0).Item("氏名").ToString()
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 40 Then
+            ' The upper bound is the end of this range or the dataset's row count, not from dt.
+            For idx = 40 To Math.Min(49, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                ' When the join has no row at this position, the fields are blanked instead of filled.
+                If dt.Rows.Count > idx Then
+                    ' Staff number idx + 1 is read from dt(idx) into box row idx - 40 + 1.
+                    flagArray(idx - 40).Text = dt(idx).Item("氏名").ToString()
                     ' ToString on a DBNull column gives an empty string, so a missing pay value
                     ' shows as a blank box instead of raising an error.
-                    array1(idx).Text = dt(0).Item("基本給").ToString()
-                    array2(idx).Text = dt(0).Item("時給").ToString()
-                    array3(idx).Text = dt(0).Item("残業単価").ToString()
-                    array4(idx).Text = dt(0).Item("深夜残業単価").ToString()
-                    array5(idx).Text = dt(0).Item("休日残業単価").ToString()
+                    array1(idx - 40).Text = dt(idx).Item("基本給").ToString()
+                    array2(idx - 40).Text = dt(idx).Item("時給").ToString()
+                    array3(idx - 40).Text = dt(idx).Item("残業単価").ToString()
+                    array4(idx - 40).Text = dt(idx).Item("深夜残業単価").ToString()
+                    array5(idx - 40).Text = dt(idx).Item("休日残業単価").ToString()
                 Else
-                    flagArray(idx).Text = ""
-                    array1(idx).Text = ""
-                    array2(idx).Text = ""
-                    array3(idx).Text = ""
-                    array4(idx).Text = ""
-                    array5(idx).Text = ""
+                    flagArray(idx - 40).Text = ""
+                    array1(idx - 40).Text = ""
+                    array2(idx - 40).Text = ""
+                    array3(idx - 40).Text = ""
+                    array4(idx - 40).Text = ""
+                    array5(idx - 40).Text = ""
                 End If
             Next
         Else
@@ -140,25 +139,24 @@ Partial Public Class 基本データ一覧表
         Dim array15 As TextBox() = New TextBox(9) {txtF1, txtF2, txtF3, txtF4, txtF5, txtF6, txtF7, txtF8, txtF9, txtF10}
         Dim array16 As TextBox() = New TextBox(9) {txtG1, txtG2, txtG3, txtG4, txtG5, txtG6, txtG7, txtG8, txtG9, txtG10}
 
-        ' This uses the same more-than-10 test as the 41 to 50 handler, not a threshold tied to
-        ' this range.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For idx = 50 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If dt.Rows.Count > 0 Then
-                    ' Here too every index reads dt(0).
-                    flagArray(idx).Text = dt(0).Item("氏名").ToString()
-                    array1(idx).Text = dt(0).Item("基本給").ToString()
-                    array2(idx).Text = dt(0).Item("時給").ToString()
-                    array3(idx).Text = dt(0).Item("残業単価").ToString()
-                    array4(idx).Text = dt(0).Item("深夜残業単価").ToString()
-                    array5(idx).Text = dt(0).Item("休日残業単価").ToString()
+        ' The same test as the 41 to 50 handler, tied to this range.
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 50 Then
+            For idx = 50 To Math.Min(59, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If dt.Rows.Count > idx Then
+                    ' Here too staff number idx + 1 is read from dt(idx).
+                    flagArray(idx - 50).Text = dt(idx).Item("氏名").ToString()
+                    array1(idx - 50).Text = dt(idx).Item("基本給").ToString()
+                    array2(idx - 50).Text = dt(idx).Item("時給").ToString()
+                    array3(idx - 50).Text = dt(idx).Item("残業単価").ToString()
+                    array4(idx - 50).Text = dt(idx).Item("深夜残業単価").ToString()
+                    array5(idx - 50).Text = dt(idx).Item("休日残業単価").ToString()
                 Else
-                    flagArray(idx).Text = ""
-                    array1(idx).Text = ""
-                    array2(idx).Text = ""
-                    array3(idx).Text = ""
-                    array4(idx).Text = ""
-                    array5(idx).Text = ""
+                    flagArray(idx - 50).Text = ""
+                    array1(idx - 50).Text = ""
+                    array2(idx - 50).Text = ""
+                    array3(idx - 50).Text = ""
+                    array4(idx - 50).Text = ""
+                    array5(idx - 50).Text = ""
                 End If
             Next
         Else
@@ -218,24 +216,24 @@ Partial Public Class 基本データ一覧表
         Dim array15 As TextBox() = New TextBox(9) {txtF1, txtF2, txtF3, txtF4, txtF5, txtF6, txtF7, txtF8, txtF9, txtF10}
         Dim array16 As TextBox() = New TextBox(9) {txtG1, txtG2, txtG3, txtG4, txtG5, txtG6, txtG7, txtG8, txtG9, txtG10}
 
-        ' This uses the same more-than-10 test as the other two handlers.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For idx = 60 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If dt.Rows.Count > 0 Then
-                    ' Here too every index reads dt(0).
-                    flagArray(idx).Text = dt(0).Item("氏名").ToString()
-                    array1(idx).Text = dt(0).Item("基本給").ToString()
-                    array2(idx).Text = dt(0).Item("時給").ToString()
-                    array3(idx).Text = dt(0).Item("残業単価").ToString()
-                    array4(idx).Text = dt(0).Item("深夜残業単価").ToString()
-                    array5(idx).Text = dt(0).Item("休日残業単価").ToString()
+        ' The same test as the other two handlers, tied to this range.
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 60 Then
+            For idx = 60 To Math.Min(69, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If dt.Rows.Count > idx Then
+                    ' Here too staff number idx + 1 is read from dt(idx).
+                    flagArray(idx - 60).Text = dt(idx).Item("氏名").ToString()
+                    array1(idx - 60).Text = dt(idx).Item("基本給").ToString()
+                    array2(idx - 60).Text = dt(idx).Item("時給").ToString()
+                    array3(idx - 60).Text = dt(idx).Item("残業単価").ToString()
+                    array4(idx - 60).Text = dt(idx).Item("深夜残業単価").ToString()
+                    array5(idx - 60).Text = dt(idx).Item("休日残業単価").ToString()
                 Else
-                    flagArray(idx).Text = ""
-                    array1(idx).Text = ""
-                    array2(idx).Text = ""
-                    array3(idx).Text = ""
-                    array4(idx).Text = ""
-                    array5(idx).Text = ""
+                    flagArray(idx - 60).Text = ""
+                    array1(idx - 60).Text = ""
+                    array2(idx - 60).Text = ""
+                    array3(idx - 60).Text = ""
+                    array4(idx - 60).Text = ""
+                    array5(idx - 60).Text = ""
                 End If
             Next
         Else

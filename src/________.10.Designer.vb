@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 基本データ一覧表
     Inherits System.Windows.Forms.Form
 

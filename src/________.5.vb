@@ -76,13 +76,14 @@ Partial Public Class 基本データ一覧表
     End Sub
 
     Private Sub 基本データ一覧表_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This fills only the サービス実施者 table of the bound data set; the list rows come from
+        ' This fills the サービス実施者 table of the bound data set; the list rows come from
         ' RefreshData.
         Me.サービス実施者TableAdapter.Fill(Me.給与計算DBDataSet.サービス実施者)
+        RefreshData()
     End Sub
     ''' <summary>
     ''' This loads every employee's basic data and fills the ten fixed rows, then the column totals.
-    ''' It requires at most ten matching rows and no NULL amounts except the two guarded ones.
+    ''' It shows the first ten matching rows and requires no NULL amounts except the two guarded ones.
     ''' </summary>
     Private Sub RefreshData()
         ' The connection is never opened here. Fill opens a closed connection and closes it again
@@ -97,8 +98,7 @@ Partial Public Class 基本データ一覧表
         '一覧表の表示
         Dim 合計1, 合計2, 合計3, 合計4, 合計5, 合計6, 合計7, 合計8, 合計9, 合計10, 合計11, 合計12, 合計13, 合計14, 合計15, 合計16 As Decimal
 
-        ' Each column has exactly ten boxes, indexes 0 to 9. An eleventh row from the query would
-        ' index past the end at the first assignment in the display loop.
+        ' Each column has exactly ten boxes, indexes 0 to 9, so the display loops stop at the tenth row.
         Dim txt氏名(9), txt基本給(9), txt時給(9),
             txt残業単価(9), txt深夜残業単価(9), txt休日残業単価(9), txt家族手当(9), txt業務手当(9), txt課税分交通費(9), txt非課税分交通費(9),
             txt標準報酬月額(9), txt該当(9), txt厚生年金保険標準報酬月額(9), txt雇用保険(9), txt扶養家族数(9), txt住民税(9), txt積立金(9) As TextBox
@@ -160,7 +160,7 @@ Partial Public Class 基本データ一覧表
         ' The first pass puts the raw values into the boxes. 合計 runs after it and before the
         ' second pass adds thousands separators, so the boxes still hold unformatted text at that
         ' point.
-        For Counter = 0 To myDataTable.Rows.Count - 1
+        For Counter = 0 To Math.Min(9, myDataTable.Rows.Count - 1)
             txt氏名(Counter).Text = myDataTable(Counter).Item("氏名").ToString
             txt基本給(Counter).Text = myDataTable(Counter).Item("基本給").ToString
             txt時給(Counter).Text = myDataTable(Counter).Item("時給").ToString
@@ -190,7 +190,7 @@ Partial Public Class 基本データ一覧表
         ' This pass reads the values back from the boxes, not from the DataTable. A NULL column
         ' becomes "" through ToString, and CDec of "" throws, so only the two standard monthly
         ' remuneration columns may be empty.
-        For flag1 = 0 To myDataTable.Rows.Count - 1
+        For flag1 = 0 To Math.Min(9, myDataTable.Rows.Count - 1)
             data1 = CDec(txt基本給(flag1).Text)
             data2 = CDec(txt時給(flag1).Text)
             data3 = CDec(txt残業単価(flag1).Text)

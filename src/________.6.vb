@@ -42,29 +42,29 @@ Partial Public Class 基本データ一覧表
         ' This branch looks at the rows already loaded into the form's dataset, not at dtb1. The
         ' dataset must be filled before this handler runs, or the warning is shown even when
         ' workers exist.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i = 70 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If dtb1.Rows.Count > 0 Then
-                    textboxes氏名(i).Text = dtb1(0)("氏名").ToString()
-                    textboxesイ(i).Text = dtb1(0)("基本給").ToString()
-                    textboxesロ(i).Text = dtb1(0)("時給").ToString()
-                    textboxesハ(i).Text = dtb1(0)("残業単価").ToString()
-                    textboxesニ(i).Text = dtb1(0)("深夜残業単価").ToString()
-                    textboxesホ(i).Text = dtb1(0)("休日残業単価").ToString()
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 70 Then
+            For i = 70 To Math.Min(79, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If dtb1.Rows.Count > i Then
+                    textboxes氏名(i - 70).Text = dtb1(i)("氏名").ToString()
+                    textboxesイ(i - 70).Text = dtb1(i)("基本給").ToString()
+                    textboxesロ(i - 70).Text = dtb1(i)("時給").ToString()
+                    textboxesハ(i - 70).Text = dtb1(i)("残業単価").ToString()
+                    textboxesニ(i - 70).Text = dtb1(i)("深夜残業単価").ToString()
+                    textboxesホ(i - 70).Text = dtb1(i)("休日残業単価").ToString()
                 Else
-                    ' When the join returns no rows, the six fields are blanked so values from an
+                    ' When the join has no row here, the six fields are blanked so values from an
                     ' earlier page are not left on screen.
-                    textboxes氏名(i).Text = ""
-                    textboxesイ(i).Text = ""
-                    textboxesロ(i).Text = ""
-                    textboxesハ(i).Text = ""
-                    textboxesニ(i).Text = ""
-                    textboxesホ(i).Text = ""
+                    textboxes氏名(i - 70).Text = ""
+                    textboxesイ(i - 70).Text = ""
+                    textboxesロ(i - 70).Text = ""
+                    textboxesハ(i - 70).Text = ""
+                    textboxesニ(i - 70).Text = ""
+                    textboxesホ(i - 70).Text = ""
                 End If
 
             Next
         Else
-            ' Reached when 10 or fewer workers are loaded. This branch clears all seventeen
+            ' Reached when 70 or fewer workers are loaded. This branch clears all seventeen
             ' columns, but the branch above only writes 氏名 and イ through ホ. Columns ヘ through G
             ' keep whatever they last held.
             MsgBox("71～80の範囲に該当する「サービス実施者」はいません。", , "該当者")
@@ -121,24 +121,23 @@ Partial Public Class 基本データ一覧表
         Dim textboxesF() As TextBox = {txtF1, txtF2, txtF3, txtF4, txtF5, txtF6, txtF7, txtF8, txtF9, txtF10}
         Dim textboxesG() As TextBox = {txtG1, txtG2, txtG3, txtG4, txtG5, txtG6, txtG7, txtG8, txtG9, txtG10}
 
-        ' This uses the same check as page 8. A count of 11 loaded workers passes it, even though
-        ' none of them fall in 81 to 90.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i = 80 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If dtb1.Rows.Count > 0 Then
-                    textboxes氏名(i).Text = dtb1(0)("氏名").ToString()
-                    textboxesイ(i).Text = dtb1(0)("基本給").ToString()
-                    textboxesロ(i).Text = dtb1(0)("時給").ToString()
-                    textboxesハ(i).Text = dtb1(0)("残業単価").ToString()
-                    textboxesニ(i).Text = dtb1(0)("深夜残業単価").ToString()
-                    textboxesホ(i).Text = dtb1(0)("休日残業単価").ToString()
+        ' The same check as page 8, tied to 81 to 90.
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 80 Then
+            For i = 80 To Math.Min(89, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If dtb1.Rows.Count > i Then
+                    textboxes氏名(i - 80).Text = dtb1(i)("氏名").ToString()
+                    textboxesイ(i - 80).Text = dtb1(i)("基本給").ToString()
+                    textboxesロ(i - 80).Text = dtb1(i)("時給").ToString()
+                    textboxesハ(i - 80).Text = dtb1(i)("残業単価").ToString()
+                    textboxesニ(i - 80).Text = dtb1(i)("深夜残業単価").ToString()
+                    textboxesホ(i - 80).Text = dtb1(i)("休日残業単価").ToString()
                 Else
-                    textboxes氏名(i).Text = ""
-                    textboxesイ(i).Text = ""
-                    textboxesロ(i).Text = ""
-                    textboxesハ(i).Text = ""
-                    textboxesニ(i).Text = ""
-                    textboxesホ(i).Text = ""
+                    textboxes氏名(i - 80).Text = ""
+                    textboxesイ(i - 80).Text = ""
+                    textboxesロ(i - 80).Text = ""
+                    textboxesハ(i - 80).Text = ""
+                    textboxesニ(i - 80).Text = ""
+                    textboxesホ(i - 80).Text = ""
                 End If
 
             Next
@@ -198,23 +197,23 @@ Partial Public Class 基本データ一覧表
         Dim textboxesF() As TextBox = {txtF1, txtF2, txtF3, txtF4, txtF5, txtF6, txtF7, txtF8, txtF9, txtF10}
         Dim textboxesG() As TextBox = {txtG1, txtG2, txtG3, txtG4, txtG5, txtG6, txtG7, txtG8, txtG9, txtG10}
 
-        ' This uses the same more-than-10 check as the other pages, not a check against 91 to 100.
-        If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i = 90 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
-                If dtb1.Rows.Count > 0 Then
-                    textboxes氏名(i).Text = dtb1(0)("氏名").ToString()
-                    textboxesイ(i).Text = dtb1(0)("基本給").ToString()
-                    textboxesロ(i).Text = dtb1(0)("時給").ToString()
-                    textboxesハ(i).Text = dtb1(0)("残業単価").ToString()
-                    textboxesニ(i).Text = dtb1(0)("深夜残業単価").ToString()
-                    textboxesホ(i).Text = dtb1(0)("休日残業単価").ToString()
+        ' The same check as the other pages, tied to 91 to 100.
+        If 給与計算DBDataSet.サービス実施者.Rows.Count > 90 Then
+            For i = 90 To Math.Min(99, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
+                If dtb1.Rows.Count > i Then
+                    textboxes氏名(i - 90).Text = dtb1(i)("氏名").ToString()
+                    textboxesイ(i - 90).Text = dtb1(i)("基本給").ToString()
+                    textboxesロ(i - 90).Text = dtb1(i)("時給").ToString()
+                    textboxesハ(i - 90).Text = dtb1(i)("残業単価").ToString()
+                    textboxesニ(i - 90).Text = dtb1(i)("深夜残業単価").ToString()
+                    textboxesホ(i - 90).Text = dtb1(i)("休日残業単価").ToString()
                 Else
-                    textboxes氏名(i).Text = ""
-                    textboxesイ(i).Text = ""
-                    textboxesロ(i).Text = ""
-                    textboxesハ(i).Text = ""
-                    textboxesニ(i).Text = ""
-                    textboxesホ(i).Text = ""
+                    textboxes氏名(i - 90).Text = ""
+                    textboxesイ(i - 90).Text = ""
+                    textboxesロ(i - 90).Text = ""
+                    textboxesハ(i - 90).Text = ""
+                    textboxesニ(i - 90).Text = ""
+                    textboxesホ(i - 90).Text = ""
                 End If
 
             Next

@@ -7,6 +7,7 @@ Partial Public Class 基本データ一覧表
     '■■■グローバル変数の宣言■■■
     'ヘルプファイル名の変数
     Dim helpFileName As String
+    Dim SW As Boolean
 
     ''' <summary>
     ''' Each column of boxes has a letter or kana prefix and rows run 1 to 10. 保存 pairs row n with
@@ -29,7 +30,22 @@ Partial Public Class 基本データ一覧表
     Friend WithEvents txtF10 As System.Windows.Forms.TextBox
     Friend WithEvents txtG10 As System.Windows.Forms.TextBox
 
-    Private Sub txtF10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtF10.KeyDown
+    Private Sub txtF10_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtF10.KeyDown,
+        txtA1.KeyDown, txtA2.KeyDown, txtA3.KeyDown, txtA4.KeyDown, txtA5.KeyDown, txtA6.KeyDown, txtA7.KeyDown, txtA8.KeyDown, txtA9.KeyDown,
+        txtB1.KeyDown, txtB2.KeyDown, txtB3.KeyDown, txtB4.KeyDown, txtB5.KeyDown, txtB6.KeyDown, txtB7.KeyDown, txtB8.KeyDown, txtB9.KeyDown,
+        txtC1.KeyDown, txtC2.KeyDown, txtC3.KeyDown, txtC4.KeyDown, txtC5.KeyDown, txtC6.KeyDown, txtC7.KeyDown, txtC8.KeyDown, txtC9.KeyDown,
+        txtD1.KeyDown, txtD2.KeyDown, txtD3.KeyDown, txtD4.KeyDown, txtD5.KeyDown, txtD6.KeyDown, txtD7.KeyDown, txtD8.KeyDown, txtD9.KeyDown,
+        txtE1.KeyDown, txtE2.KeyDown, txtE3.KeyDown, txtE4.KeyDown, txtE5.KeyDown, txtE6.KeyDown, txtE7.KeyDown, txtE8.KeyDown, txtE9.KeyDown,
+        txtF1.KeyDown, txtF2.KeyDown, txtF3.KeyDown, txtF4.KeyDown, txtF5.KeyDown, txtF6.KeyDown, txtF7.KeyDown, txtF8.KeyDown, txtF9.KeyDown,
+        txtイ3.KeyDown, txtイ4.KeyDown, txtイ5.KeyDown, txtイ6.KeyDown, txtイ7.KeyDown, txtイ8.KeyDown, txtイ9.KeyDown,
+        txtロ1.KeyDown, txtロ2.KeyDown, txtロ3.KeyDown, txtロ4.KeyDown, txtロ5.KeyDown, txtロ6.KeyDown, txtロ7.KeyDown, txtロ8.KeyDown, txtロ9.KeyDown,
+        txtハ1.KeyDown, txtハ2.KeyDown, txtハ3.KeyDown, txtハ4.KeyDown, txtハ5.KeyDown, txtハ6.KeyDown, txtハ7.KeyDown, txtハ8.KeyDown, txtハ9.KeyDown,
+        txtニ1.KeyDown, txtニ2.KeyDown, txtニ3.KeyDown, txtニ4.KeyDown, txtニ5.KeyDown, txtニ6.KeyDown, txtニ7.KeyDown, txtニ8.KeyDown, txtニ9.KeyDown,
+        txtホ1.KeyDown, txtホ2.KeyDown, txtホ3.KeyDown, txtホ4.KeyDown, txtホ5.KeyDown, txtホ6.KeyDown, txtホ7.KeyDown, txtホ8.KeyDown, txtホ9.KeyDown,
+        txtヘ1.KeyDown, txtヘ2.KeyDown, txtヘ3.KeyDown, txtヘ4.KeyDown, txtヘ5.KeyDown, txtヘ6.KeyDown, txtヘ7.KeyDown, txtヘ8.KeyDown, txtヘ9.KeyDown,
+        txtト1.KeyDown, txtト2.KeyDown, txtト3.KeyDown, txtト4.KeyDown, txtト5.KeyDown, txtト6.KeyDown, txtト7.KeyDown, txtト8.KeyDown, txtト9.KeyDown,
+        txtチ1.KeyDown, txtチ2.KeyDown, txtチ3.KeyDown, txtチ4.KeyDown, txtチ5.KeyDown, txtチ6.KeyDown, txtチ7.KeyDown, txtチ8.KeyDown, txtチ9.KeyDown,
+        txtリ1.KeyDown, txtリ2.KeyDown, txtリ3.KeyDown, txtリ4.KeyDown, txtリ5.KeyDown, txtリ6.KeyDown, txtリ7.KeyDown, txtリ8.KeyDown, txtリ9.KeyDown
         'Enterキーを押した場合、保存処理を実行
         If e.KeyCode = Keys.Enter Then
             ' Enter here saves all ten rows, not just this one. RefreshData runs only after every

@@ -69,15 +69,18 @@ Partial Public Class 基本給設定_見直し
             Me.Refresh()
             ' Cells 3 and 6 are read by position, so reordering the grid columns changes which
             ' values feed the base pay.
-            cbo年齢給.Text = DataGridView1.CurrentRow.Cells(3).Value
-            cbo職務給.Text = DataGridView1.CurrentRow.Cells(6).Value
+            ' Before any revision row is saved the grid has no current row.
+            If DataGridView1.CurrentRow IsNot Nothing Then
+                cbo年齢給.Text = DataGridView1.CurrentRow.Cells(3).Value
+                cbo職務給.Text = DataGridView1.CurrentRow.Cells(6).Value
+            End If
             ' Base pay is age-based pay plus ability-based pay, for example 180000 + 70000 =
             ' 250000. Val stops at the first character that is not part of a number, so "180,000"
             ' reads as 180.
             txt基本給.Text = Val(cbo年齢給.Text) + Val(cbo職務給.Text)
             ' Highlights the first row. The navigation buttons then move the highlight by row
             ' index.
-            DataGridView1.Rows(0).Selected = True
+            If DataGridView1.RowCount > 0 Then DataGridView1.Rows(0).Selected = True
         Else
             MsgBox(登録.txt実施者氏名.Text & "さんの給与の種類が「月給」でないため、開くことができません。" & vbCrLf &
                    "「登録]画面でサービス実施者の給与の種類が「月給」の人を選んで再度実施してください。", , "給与計算")

@@ -334,6 +334,8 @@ Partial Public Class 基本給設定_見直し
         dt3 = New DataTable
 
         da3.Fill(dt3)
+        ' Before the first revision row of the month is saved there are no totals to show.
+        If dt3.Rows.Count = 0 Then Exit Sub
 
         Me.txt年齢給合計.Text = dt3(0)("年齢給の合計").ToString
         Me.txt平均等級.Text = Val(dt3(0)("等級の合計").ToString) / Val(Me.txt対象者合計.Text)

@@ -1,7 +1,7 @@
 Partial Public Class 基本給設定_見直し
     Inherits System.Windows.Forms.Form
 
-    Private Sub cbo職務給_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbo職務給_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo職務給.SelectedIndexChanged
         ' Val reads only the leading number, so an empty combo adds 0.
         txt基本給.Text = Val(cbo年齢給.Text) + Val(cbo職務給.Text)
     End Sub

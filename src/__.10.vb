@@ -8,7 +8,7 @@ Partial Public Class 給与明細書
     ''' slot overwrites an existing row by WoID. Slot i always reads the boxes numbered i+1, so i =
     ''' 0 uses txt基本給1 and i = 9 uses txt基本給10.
     ''' </summary>
-    Private Sub 保存()
+    Private Sub 保存() Handles cmd保存.Click
 
 
         Dim cn5 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -516,7 +516,7 @@ Partial Public Class 給与明細書
                     ' Update sends every pending change in the dataset's 給与 table, not only 行. It
                     ' runs once per slot, so each employee is written before the next slot is
                     ' read.
-                    Me.給与TableAdapter.Update(Me.給与計算体験版DBDataSet.給与)
+                    Me.給与TableAdapter1.Update(Me.給与計算体験版DBDataSet.給与)
 
                 Catch ex As Exception
                     ' Exit Sub ends the whole save, not just this slot.
@@ -956,25 +956,25 @@ Partial Public Class 給与明細書
 
 
                     ' Every value passes through Val, which keeps only the leading number. Empty
-                    ' or non-numeric text becomes 0, and "12,000" becomes 12 because Val stops at
-                    ' the comma. The columns are spread over four UPDATEs on the same WoID.
+                    ' or non-numeric text becomes 0. The list shows "12,000", so the commas are
+                    ' removed first. The columns are spread over four UPDATEs on the same WoID.
                     ' Together they set exactly the columns the insert branch assigns, so a new
                     ' column has to be added in both branches. If DT5 has fewer than i+1 rows,
                     ' ElementAtOrDefault returns Nothing, indexing it throws, and the Catch below
                     ' reports it.
-                    com.CommandText = "UPDATE 給与 SET 基本給 ='" & Val(社員基本給(i).Text) & "', 時間外手当 ='" & Val(時間外手当(i).Text) & "', 賞与 ='" & Val(賞与(i).Text) & "', 家族手当 ='" & Val(家族手当(i).Text) & "', 業務手当 ='" & Val(業務手当(i).Text) & "', 課税分交通費 ='" & Val(課税分交通費(i).Text) & "', 非課税分交通費 ='" & Val(非課税分交通費(i).Text) & "', その他の非課税分 ='" & Val(その他の非課税分(i).Text) & "', 非課税分賃金額の合計 ='" & Val(非課税分賃金額の合計(i).Text) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
+                    com.CommandText = "UPDATE 給与 SET 基本給 ='" & Val(Replace(社員基本給(i).Text, ",", "")) & "', 時間外手当 ='" & Val(Replace(時間外手当(i).Text, ",", "")) & "', 賞与 ='" & Val(Replace(賞与(i).Text, ",", "")) & "', 家族手当 ='" & Val(Replace(家族手当(i).Text, ",", "")) & "', 業務手当 ='" & Val(Replace(業務手当(i).Text, ",", "")) & "', 課税分交通費 ='" & Val(Replace(課税分交通費(i).Text, ",", "")) & "', 非課税分交通費 ='" & Val(Replace(非課税分交通費(i).Text, ",", "")) & "', その他の非課税分 ='" & Val(Replace(その他の非課税分(i).Text, ",", "")) & "', 非課税分賃金額の合計 ='" & Val(Replace(非課税分賃金額の合計(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
                     com.ExecuteNonQuery()
 
                     ' IIf evaluates both arms before Val runs. The 住民税 column not used this month
                     ' is therefore written as 0, since Val("") is 0, while the insert branch
                     ' leaves that column unassigned.
-                    com.CommandText = "UPDATE 給与 SET 総支給額 ='" & Val(総支給額(i).Text) & "', 健康保険料 ='" & Val(健康保険料(i).Text) & "', 厚生年金保険料 ='" & Val(厚生年金保険料(i).Text) & "', 雇用保険料 ='" & Val(雇用保険料(i).Text) & "', 社会保険料控除額の合計 ='" & Val(社会保険料控除額の合計(i).Text) & "', 課税対象額 ='" & Val(課税対象額(i).Text) & "', 源泉所得税 ='" & Val(源泉所得税(i).Text) & "', 住民税第1回目 ='" & Val(IIf(月別給与一覧表.実施月.Text = "6月", 住民税(i).Text, "")) & "', 住民税第2回目以降 ='" & Val(IIf(月別給与一覧表.実施月.Text = "6月", "", 住民税(i).Text)) & "', 総控除額 ='" & Val(総控除額(i).Text) & "', 社会保険料調整額 ='" & Val(社会保険料調整額(i).Text) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
+                    com.CommandText = "UPDATE 給与 SET 総支給額 ='" & Val(Replace(総支給額(i).Text, ",", "")) & "', 健康保険料 ='" & Val(Replace(健康保険料(i).Text, ",", "")) & "', 厚生年金保険料 ='" & Val(Replace(厚生年金保険料(i).Text, ",", "")) & "', 雇用保険料 ='" & Val(Replace(雇用保険料(i).Text, ",", "")) & "', 社会保険料控除額の合計 ='" & Val(Replace(社会保険料控除額の合計(i).Text, ",", "")) & "', 課税対象額 ='" & Val(Replace(課税対象額(i).Text, ",", "")) & "', 源泉所得税 ='" & Val(Replace(源泉所得税(i).Text, ",", "")) & "', 住民税第1回目 ='" & Val(Replace(IIf(月別給与一覧表.実施月.Text = "6月", 住民税(i).Text, ""), ",", "")) & "', 住民税第2回目以降 ='" & Val(Replace(IIf(月別給与一覧表.実施月.Text = "6月", "", 住民税(i).Text), ",", "")) & "', 総控除額 ='" & Val(Replace(総控除額(i).Text, ",", "")) & "', 社会保険料調整額 ='" & Val(Replace(社会保険料調整額(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
                     com.ExecuteNonQuery()
 
-                    com.CommandText = "UPDATE 給与 SET 介護保険料 ='" & Val(介護保険料(i).Text) & "', 積立金 ='" & Val(積立金(i).Text) & "', 税還付 ='" & Val(税還付(i).Text) & "', 年末調整不足額 ='" & Val(年末調整不足額(i).Text) & "', 差引支給額 ='" & Val(差引支給額(i).Text) & "', 就業日数 ='" & Val(就業(i).Text) & "', 出勤日数 ='" & Val(出勤(i).Text) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
+                    com.CommandText = "UPDATE 給与 SET 介護保険料 ='" & Val(Replace(介護保険料(i).Text, ",", "")) & "', 積立金 ='" & Val(Replace(積立金(i).Text, ",", "")) & "', 税還付 ='" & Val(Replace(税還付(i).Text, ",", "")) & "', 年末調整不足額 ='" & Val(Replace(年末調整不足額(i).Text, ",", "")) & "', 差引支給額 ='" & Val(Replace(差引支給額(i).Text, ",", "")) & "', 就業日数 ='" & Val(Replace(就業(i).Text, ",", "")) & "', 出勤日数 ='" & Val(Replace(出勤(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
                     com.ExecuteNonQuery()
 
-                    com.CommandText = "UPDATE 給与 SET 有給休暇日数 ='" & Val(有給休暇(i).Text) & "', 特別日数 ='" & Val(特別(i).Text) & "', 欠勤日数 ='" & Val(欠勤(i).Text) & "', 遅刻日数 ='" & Val(遅刻(i).Text) & "', 出勤時間 ='" & Val(出勤時間(i).Text) & "', 残業時間 ='" & Val(残業時間(i).Text) & "', 深夜残業時間 ='" & Val(深夜残業時間(i).Text) & "', 休日出勤時間 ='" & Val(休日出勤時間(i).Text) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
+                    com.CommandText = "UPDATE 給与 SET 有給休暇日数 ='" & Val(Replace(有給休暇(i).Text, ",", "")) & "', 特別日数 ='" & Val(Replace(特別(i).Text, ",", "")) & "', 欠勤日数 ='" & Val(Replace(欠勤(i).Text, ",", "")) & "', 遅刻日数 ='" & Val(Replace(遅刻(i).Text, ",", "")) & "', 出勤時間 ='" & Val(Replace(出勤時間(i).Text, ",", "")) & "', 残業時間 ='" & Val(Replace(残業時間(i).Text, ",", "")) & "', 深夜残業時間 ='" & Val(Replace(深夜残業時間(i).Text, ",", "")) & "', 休日出勤時間 ='" & Val(Replace(休日出勤時間(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
                     com.ExecuteNonQuery()
 
 

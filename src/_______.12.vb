@@ -26,7 +26,7 @@ Partial Public Class 給与データ入力
         ' strTable is always assigned.
         If Month(Now) = 11 Or Month(Now) = 12 Then
             ' Left keeps the first three characters, so "H25.03" gives "H25.12".
-            strTable = Left(登録.cbo実施年月.Text, 3) & ".12"
+            strTable = Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) & ".12"
         End If
         If Month(Now) >= 1 And Month(Now) <= 6 Then
             ' Mid reads the two year digits, and the subtraction turns them into a number, so
@@ -733,7 +733,7 @@ Partial Public Class 給与データ入力
         ' to the last test. With "H25.03" selected it gives "H24" from January to May and "H25"
         ' from June to December.
         If Month(Now) = 11 Or Month(Now) = 12 Then
-            strTableh = Left(登録.cbo実施年月.Text, 3)
+            strTableh = Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3)
         End If
         If Month(Now) >= 1 And Month(Now) <= 6 Then
             strTableh = "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1
@@ -846,7 +846,7 @@ Partial Public Class 給与データ入力
         Dim x As Integer
 
         If RadioButton1.Checked = True Then
-            For x = 0 To DataTable10.Rows.Count - 2
+            For x = 0 To DataTable10.Rows.Count - 1
                 '    'メインフォームにデータをセットする処理
                 If Val(DataTable10.Rows(x)("整理番号").ToString) = x + 1 Then
                     ' Row x of each month table is paired with staff row x by position alone. Each

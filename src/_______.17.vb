@@ -5,7 +5,7 @@ Partial Public Class 給与データ入力
     ''' Fills the payroll template with up to ten employees' yearly figures, saves the result to the
     ''' documents folder and offers to print it.
     ''' </summary>
-    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs) Handles cmd帳票作成.Click
         If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\給与データ入力(H" & Year(Now) - 1988 & "FY).xlsx") = True Then
             ' Any earlier export for this year is deleted first. If that file is open elsewhere,
             ' Kill throws here, before any Excel instance has been started.

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 給与データ入力
     Inherits System.Windows.Forms.Form
 

@@ -64,7 +64,7 @@ Partial Class 給与データ入力
     ''' <summary>
     ''' cmd保護_Click メソッド
     ''' </summary>
-    Private Sub cmd保護_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd保護_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd保護.Click
 
         ' The caption must match exactly, including the full-width space.
         If cmd保護.Text = "保　護" Then                 ' 保護中?
@@ -88,6 +88,46 @@ Partial Class 給与データ入力
             ' Any exception from ShowHelp is reported as a missing file.
             MessageBox.Show("ヘルプファイルが見つかりません")
         End Try
+    End Sub
+
+    Private SW As Boolean
+
+    Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
+
+        Dim fnt1 As New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Regular)
+        Dim brs As New System.Drawing.SolidBrush(System.Drawing.Color.Purple)
+        Dim brs2 As New System.Drawing.SolidBrush(Color.Silver)
+        Dim 年号 As String
+
+        If Month(Now) = 11 Or Month(Now) = 12 Then
+            年号 = "平成" & Mid(登録.cbo実施年月.Text, 2, 2) & Label241.Text
+        End If
+        If Month(Now) >= 1 And Month(Now) <= 6 Then
+            年号 = "平成" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & Label241.Text
+        End If
+        If Month(Now) >= 6 And Month(Now) < 11 Then
+            年号 = "平成" & Mid(登録.cbo実施年月.Text, 2, 2) & Label241.Text
+        End If
+
+        e.Graphics.DrawString(年号, fnt1, brs2, 12, 25)
+        e.Graphics.DrawString(年号, fnt1, brs, 8, 21)
+
+    End Sub
+
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+
+        SW = True
+        If SW = True Then
+            作成(e)
+        Else
+            e.Graphics.Clear(Me.BackColor)
+        End If
+
+    End Sub
+
+    Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
+        年末調整の事務手順.Show()
     End Sub
 
 End Class

@@ -1,0 +1,151 @@
+Imports System.Data.Common
+Imports System.IO
+
+''' <summary>
+''' 給与の画面のテストの共通部分: 社員と月の勤怠をデータベースに入れ、登録の実施年月・整理番号を選ぶ。
+''' </summary>
+Public MustInherit Class 給与テスト
+    Inherits FormTest
+
+    Protected Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
+
+    Friend ReadOnly Property 画面 As PayrollAccountingTrial.My.MyProject.MyForms
+        Get
+            Return PayrollAccountingTrial.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>プログラムの OleDb の代わりの接続 (System.Data.OleDb の名前は System.Data.dll と重なるので型を名前で作る)</summary>
+    Private Function 接続() As DbConnection
+        Dim cn = CType(Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb.OleDbConnection", True), 接続文字列), DbConnection)
+        cn.Open()
+        Return cn
+    End Function
+
+    Protected Sub 実行(ByVal sql As String)
+        Using cn = 接続(), cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Protected Function 値(ByVal sql As String) As Object
+        Using cn = 接続(), cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' 社員 (標準報酬月額 300,000、扶養なし) を 1 人入れ、その月の勤怠 (基本給 300,000) を入れる。
+    ''' 基本データの画面は今年 (1 ～ 6 月は前の年) の 4 ～ 6 月の総支給額から標準報酬月額を決め直すので、その 3 か月も 300,000 にする。
+    ''' </summary>
+    Protected Sub 社員(ByVal 整理番号 As Integer, ByVal 氏名 As String, ByVal 実施年月 As String)
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 郵便番号, 住所) VALUES (" & 整理番号 & ", '" & 氏名 & "', '100-0001', '東京都千代田区')")
+        実行("INSERT INTO 基本データ (WoID, 基本給, 健康保険標準報酬月額, 厚生年金保険標準報酬月額, 扶養家族数, 配偶者有, 配偶者無, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 労働契約締結, 社会保険資格取得, 雇用保険資格取得, 給与所得者の源泉徴収票提出, 転勤等による特別徴収届出書提出, 社会保険資格喪失手続き, 雇用保険資格喪失手続き, 給与所得の源泉徴収表交付, 退職所得の源泉徴収票交付, [給与所得者の扶養控除等（異動）申告書提出], [健康保険・厚生年金の加入]) " &
+            "VALUES (" & 整理番号 & ", 300000, 300000, 300000, 0, 0, 1, 0, 1, 1, 1, 1, 0, 0, 0, 0, 0, 0, 1, 1)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 就業日数, 出勤日数, 出勤時間, 基本給, 時給, 日給, 源泉所得税) VALUES (" & 整理番号 & ", '" & 実施年月 & "', 20, 20, 160, 300000, 0, 0, 0)")
+        Dim 定時決定の年 = "H" & (Year(Now) - 1988 - If(Month(Now) <= 6, 1, 0))
+        For Each 月 In {".04", ".05", ".06"}
+            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 時給, 日給, 源泉所得税) VALUES (" & 整理番号 & ", '" & 定時決定の年 & 月 & "', 300000, 0, 0, 0)")
+        Next
+    End Sub
+
+    ''' <summary>登録で実施年月と社員を選んだ状態にする</summary>
+    Protected Sub 選ぶ(ByVal 実施年月 As String, ByVal 整理番号 As Integer)
+        画面.登録.cbo実施年月.Text = 実施年月
+        画面.登録.txt実施者整理番号.Text = CStr(整理番号)
+    End Sub
+End Class
+
+''' <summary>
+''' 給与データ入力と 月別給与一覧表表示: 月の給与の計算と保存、年の一覧、帳票、範囲の確認。
+''' </summary>
+<TestFixture>
+Public Class PayrollTests
+    Inherits 給与テスト
+
+    ''' <summary>給与データ入力が読む年 (今日の月で決まる: 1 ～ 5 月は前の年)</summary>
+    Private Function 一覧の年(ByVal 実施年月 As String) As String
+        If Month(Now) >= 6 Then Return Left(実施年月, 3)
+        Return "H" & (CInt(Mid(実施年月, 2, 2)) - 1)
+    End Function
+
+    <Test>
+    Public Sub 月の給与の保険料と税と差引支給額を計算して給与に保存する()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.04", 1)
+        画面.給与明細書.Show()
+        Pump()
+
+        画面.給与明細書.cmd保存.PerformClick()
+        Pump()
+
+        ' 健康保険料・厚生年金保険料は 基本データ の決めた標準報酬月額から、雇用保険料は 300,000 × 5/1000。
+        ' 一覧は "14,955" のように桁区切りで出るが、保存は数として入る。
+        Dim 行 = Function(列 As String) CDec(値("SELECT " & 列 & " FROM 給与 WHERE WoID=1 AND 実施年月='H24.04'"))
+        Dim 標準報酬月額 = CDec(値("SELECT 健康保険標準報酬月額 FROM 基本データ WHERE WoID=1"))
+        Assert.AreEqual(300000, 行("総支給額"))
+        Assert.AreEqual(Int(標準報酬月額 * 9.97D / 100 / 2), 行("健康保険料"))
+        Assert.AreEqual(1500, 行("雇用保険料"))
+        Assert.AreEqual(行("健康保険料") + 行("厚生年金保険料") + 行("雇用保険料"), 行("社会保険料控除額の合計"))
+        Assert.Greater(行("源泉所得税"), 0D)
+        Assert.AreEqual(0, 行("源泉所得税") Mod 10)
+        Assert.AreEqual(行("社会保険料控除額の合計") + 行("源泉所得税"), 行("総控除額"))
+        Assert.AreEqual(行("総支給額") - 行("総控除額"), 行("差引支給額"))
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
+    Public Sub 年の一覧に月の給与と社会保険と税が出る()
+        Dim 年 = 一覧の年("H24.08")
+        社員(1, "山田太郎", 年 & ".04")
+        実行("UPDATE 給与 SET 総支給額=300000, 社会保険料控除額の合計=41604, 源泉所得税=6850 WHERE WoID=1")
+        選ぶ("H24.08", 1)
+
+        画面.給与データ入力.Show()
+        Pump()
+
+        With 画面.給与データ入力
+            Assert.AreEqual("山田太郎", .txt氏名1.Text)
+            Assert.AreEqual(300000, Val(.txt給与4月1.Text.Replace(",", "")))
+            Assert.AreEqual(41604, Val(.txt給与社会保険4月1.Text.Replace(",", "")))
+            Assert.AreEqual(6850, Val(.txt給与所得税4月1.Text.Replace(",", "")))
+        End With
+    End Sub
+
+    <Test>
+    Public Sub 帳票作成で給与データ入力のファイルを書く()
+        Dim 年 = 一覧の年("H24.08")
+        社員(1, "山田太郎", 年 & ".04")
+        実行("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('山田商店', '東京都千代田区')")
+        選ぶ(年 & ".04", 1)
+        画面.給与データ入力.Show()
+        Pump()
+        Dim ファイル = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "給与データ入力(H" & Year(Now) - 1988 & "FY).xlsx")
+        If File.Exists(ファイル) Then File.Delete(ファイル)
+
+        Answers.Enqueue("No")
+        画面.給与データ入力.cmd帳票作成.PerformClick()
+        Pump()
+
+        Assert.IsTrue(File.Exists(ファイル))
+        StringAssert.Contains("山田太郎", File.ReadAllText(ファイル))
+        StringAssert.Contains("山田商店", File.ReadAllText(ファイル))
+        StringAssert.Contains("「給与データ入力」を作成しました。", Messages.Single())
+    End Sub
+
+    <Test>
+    Public Sub 次の十人がいないページを選ぶと該当者なしと言う()
+        Dim 年 = 一覧の年("H24.08")
+        社員(1, "山田太郎", 年 & ".04")
+        選ぶ("H24.08", 1)
+        画面.給与データ入力.Show()
+        Pump()
+
+        画面.給与データ入力.RadioButton2.PerformClick()
+        Pump()
+
+        Assert.AreEqual("11～20の範囲に該当する人はいません。", Messages.Single())
+    End Sub
+End Class

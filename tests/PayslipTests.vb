@@ -1,0 +1,96 @@
+Imports System.IO
+
+''' <summary>
+''' 給与明細書: 社員と月の明細の表示、社員の移動、帳票、保護。
+''' </summary>
+<TestFixture>
+Public Class PayslipTests
+    Inherits 給与テスト
+
+    ''' <summary>計算済みの月の給与 (保険料・税・差引支給額) を入れる</summary>
+    Private Sub 計算済み(ByVal 整理番号 As Integer)
+        実行("UPDATE 給与 SET 総支給額=300000, 健康保険料=14955, 厚生年金保険料=25149, 雇用保険料=1500, 社会保険料控除額の合計=41604, 課税対象額=134210, 源泉所得税=6850, 総控除額=48454, 差引支給額=251546 WHERE WoID=" & 整理番号)
+    End Sub
+
+    ''' <summary>給与計算関連から給与明細書を開く</summary>
+    Private Function 明細を開く() As PayrollAccountingTrial.給与明細書
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button5.PerformClick()
+        Pump()
+        Return 画面.給与明細書
+    End Function
+
+    <Test>
+    Public Sub 社員と月の支給と控除と差引支給額を表示する()
+        社員(1, "山田太郎", "H24.04")
+        計算済み(1)
+        選ぶ("H24.04", 1)
+
+        With 明細を開く()
+            Assert.AreEqual("山田太郎", .txt氏名.Text)
+            Assert.AreEqual("H24.04", .txt支給年月.Text)
+            Assert.AreEqual("\ 300,000", .txt基本給.Text)
+            Assert.AreEqual("\ 300,000", .txt総支給額.Text)
+            Assert.AreEqual("\ 41,604", .txt社会保険料合計.Text)
+            Assert.AreEqual("\ 6,850", .txt所得税.Text)
+            Assert.AreEqual("\ 251,546", .txt差引支給額.Text)
+        End With
+    End Sub
+
+    <Test>
+    Public Sub 次へで次の社員の明細に移る()
+        社員(1, "山田太郎", "H24.04")
+        社員(2, "鈴木花子", "H24.04")
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+        Assert.AreEqual("山田太郎", 明細.txt氏名.Text)
+
+        明細.cmdNext.PerformClick()
+        Pump()
+
+        Assert.AreEqual("鈴木花子", 明細.txt氏名.Text)
+    End Sub
+
+    <Test>
+    Public Sub 帳票作成で明細の金額をファイルに書く()
+        社員(1, "山田太郎", "H24.04")
+        計算済み(1)
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+        Dim ファイル = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "給与明細書(山田太郎_H" & Year(Now) - 1988 & "FY_).xlsx")
+        If File.Exists(ファイル) Then File.Delete(ファイル)
+
+        Answers.Enqueue("No")
+        明細.cmd帳票作成.PerformClick()
+        Pump()
+
+        Assert.IsTrue(File.Exists(ファイル))
+        Dim 内容 = File.ReadAllText(ファイル)
+        StringAssert.Contains("山田太郎", 内容)
+        StringAssert.Contains("251546", 内容)
+        StringAssert.Contains("「給与明細書」を作成しました。", Messages.Single())
+    End Sub
+
+    <Test>
+    Public Sub 保護はパスワードを入れるまで外れない()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+        Assert.IsTrue(明細.txt基本給.ReadOnly)
+
+        明細.Activate()
+        明細.cmd保護.PerformClick()
+        Pump()
+        Dim パスワード = OpenForm(Of PayrollAccountingTrial.管理者パスワード)()
+        パスワード.txtパスワード.Text = "違う"
+        パスワード.cmdOK.PerformClick()
+        Pump()
+        Assert.AreEqual("保　護", 明細.cmd保護.Text)
+        Assert.AreEqual("管理者パスワードが違います。", Messages.Single())
+
+        パスワード.txtパスワード.Text = "admin"
+        パスワード.cmdOK.PerformClick()
+        Pump()
+        Assert.AreEqual("非保護", 明細.cmd保護.Text)
+    End Sub
+End Class

@@ -19,7 +19,7 @@ Partial Public Class 賞与一覧表
         ' ending counts as month 0. Months 8 to 10 point at this calendar year's July, and all
         ' other months start from last year's July. The year comes from the system clock, not from
         ' the chosen text: in 2015 the first branch gives "H27.07" and the second gives "H26.07".
-        If Val(Right(登録.cbo実施年月.Text, 2)) > 7 And Val(Right(登録.cbo実施年月.Text, 2)) < 11 Then
+        If Val(Strings.Right(登録.cbo実施年月.Text, 2)) > 7 And Val(Strings.Right(登録.cbo実施年月.Text, 2)) < 11 Then
             対象支給年月 = "H" & (Year(Now) - 1988) & ".07"
         Else
             対象支給年月 = "H" & (Year(Now) - 1989) & ".07"
@@ -28,7 +28,7 @@ Partial Public Class 賞与一覧表
         ' This runs after the block above and overrides it. Months 1 to 5, and a non-numeric month
         ' read as 0, end up on December of the previous calendar year instead of last July. The
         ' resulting text depends on the "ge.mm" date format.
-        If Val(Right(登録.cbo実施年月.Text, 2)) < 6 Then
+        If Val(Strings.Right(登録.cbo実施年月.Text, 2)) < 6 Then
             対象支給年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
         End If
 
@@ -36,7 +36,7 @@ Partial Public Class 賞与一覧表
         ' Mid(...,2,2) plus 1988 turns the two year digits of the chosen text into a calendar
         ' year, so "H27" gives 2015. When that is the current year, the period uses today's month.
         ' For any other year, the chosen text is used as it stands.
-        If Val(Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Right(登録.cbo実施年月.Text, 2)) = 12 Then
+        If Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             If CDbl(Mid(登録.cbo実施年月.Text, 2, 2)) + 1988 = Year(Now) Then
                 対象支給年月 = "H" & (Year(Now) - 1988) & "." & Month(Now)
             Else

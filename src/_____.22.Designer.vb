@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 賞与明細書
     Inherits System.Windows.Forms.Form
 

@@ -27,7 +27,7 @@ Partial Public Class 賞与一覧表
             ' of 12,387.5 becomes 1,238.8, then 12,388.
             txt健康保険料9.Text = Int(Math.Round(Int(txt総支給額9.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
             ' Not rounded, so fractions can show: 250,001 at 18.3 gives about 22,875.09.
-            txt厚生年金保険料9.Text = Val(txt総支給額9.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt厚生年金保険料9.Text = Int(txt総支給額9.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
 
         Else
             txt健康保険料9.Text = ""
@@ -52,10 +52,190 @@ Partial Public Class 賞与一覧表
 
         If Val(txt総支給額10.Text) > 0 Then
             txt健康保険料10.Text = Int(Math.Round(Int(txt総支給額10.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料10.Text = Val(txt総支給額10.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt厚生年金保険料10.Text = Int(txt総支給額10.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料10.Text = ""
             txt厚生年金保険料10.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額1_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額1.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額1.Text) > 0 Then
+            txt健康保険料1.Text = Int(Math.Round(Int(txt総支給額1.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料1.Text = Int(txt総支給額1.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料1.Text = ""
+            txt厚生年金保険料1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額2_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額2.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額2.Text) > 0 Then
+            txt健康保険料2.Text = Int(Math.Round(Int(txt総支給額2.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料2.Text = Int(txt総支給額2.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料2.Text = ""
+            txt厚生年金保険料2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額3_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額3.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額3.Text) > 0 Then
+            txt健康保険料3.Text = Int(Math.Round(Int(txt総支給額3.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料3.Text = Int(txt総支給額3.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料3.Text = ""
+            txt厚生年金保険料3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額6_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額6.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額6.Text) > 0 Then
+            txt健康保険料6.Text = Int(Math.Round(Int(txt総支給額6.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料6.Text = Int(txt総支給額6.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料6.Text = ""
+            txt厚生年金保険料6.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額7_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額7.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額7.Text) > 0 Then
+            txt健康保険料7.Text = Int(Math.Round(Int(txt総支給額7.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料7.Text = Int(txt総支給額7.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料7.Text = ""
+            txt厚生年金保険料7.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額8_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額8.TextChanged
+        'データベースの設定
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        'データベース「サービス実施者」を設定
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        If Val(txt総支給額8.Text) > 0 Then
+            txt健康保険料8.Text = Int(Math.Round(Int(txt総支給額8.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料8.Text = Int(txt総支給額8.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料8.Text = ""
+            txt厚生年金保険料8.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt賞与額1_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額1.KeyDown
+        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+
+        Dim RecipientAdapter As OleDbDataAdapter
+        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
+        Dim RecipientTable As New DataTable
+        RecipientAdapter.Fill(RecipientTable)
+
+        Dim 賞与月 As String
+        賞与月 = "H" & Year(Now) - 1988 & ".07"
+
+        Dim KyuyoAdapter1 As OleDbDataAdapter
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        Dim KyuyoTable1 As New DataTable
+        KyuyoAdapter1.Fill(KyuyoTable1)
+
+        Dim KihonAdapter As OleDbDataAdapter
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        Dim KihonTable As New DataTable
+        KihonAdapter.Fill(KihonTable)
+
+        Dim BonusAdapter As OleDbDataAdapter
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        Dim BonusTable As New DataTable
+        BonusAdapter.Fill(BonusTable)
+
+        If e.KeyCode = Keys.Enter Then
+            txt賞与及び諸手当の合計1.Text = txt賞与額1.Text
+            txtその他の非課税分1.Text = BonusTable(0).Item("その他の非課税分").ToString
+            txt健康保険料1.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
+            txt介護保険料1.Text = BonusTable(0).Item("介護保険料").ToString
+            txt賞与及び諸手当の合計1.Text = Val(txt賞与額1.Text)
+            txt総支給額1.Text = Val(txt賞与及び諸手当の合計1.Text) + Val(txtその他の非課税分1.Text)
+            If chk雇用保険に加入1.Checked = True Then
+                txt雇用保険料1.Text = Int(Val(txt総支給額1.Text) * 6 / 1000)
+            Else
+                txt雇用保険料1.Text = 0
+            End If
+            txt社会保険料調整額1.Text = 0
+            txt社会保険料控除額の合計1.Text = Val(txt健康保険料1.Text) + Val(txt介護保険料1.Text) + Val(txt厚生年金保険料1.Text) + Val(txt雇用保険料1.Text)
+            txt課税対象額1.Text = Val(txt賞与及び諸手当の合計1.Text) - Val(txt社会保険料控除額の合計1.Text)
+            If IsDBNull(txt課税対象額に対する所得税率1.Text) = False Then
+                If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率1.Text, 1) = "%" Then
+                    txt源泉所得税1.Text = Val(txt課税対象額1.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率1.Text, Len(txt課税対象額に対する所得税率1.Text) - 1)) / 100
+                Else
+                    txt源泉所得税1.Text = Val(txt課税対象額1.Text) * Val(txt課税対象額に対する所得税率1.Text) / 100
+                End If
+            End If
+            txt住民税1.Text = 0
+            txt税金等控除額の合計1.Text = Val(txt源泉所得税1.Text) + Val(txt住民税1.Text)
+            txt総控除額1.Text = Val(txt社会保険料控除額の合計1.Text) + Val(txt税金等控除額の合計1.Text)
+            txt税還付1.Text = 0
+            txt年末調整不足額1.Text = 0
+            txt差引支給額1.Text = Val(txt総支給額1.Text) - Val(txt総控除額1.Text)
+
+            表示()
+
         End If
     End Sub
 
@@ -124,13 +304,12 @@ Partial Public Class 賞与一覧表
             ' Example: a bonus of 300,000 less 45,000 insurance gives 255,000 taxable.
             txt課税対象額2.Text = Val(txt賞与及び諸手当の合計2.Text) - Val(txt社会保険料控除額の合計2.Text)
             If IsDBNull(txt課税対象額に対する所得税率2.Text) = False Then
-                ' A rate ending in "%" is a percentage, so "10.21%" on 255,000 gives 26,035.5. Any
-                ' other text is a fraction such as 0.1021. A blank rate takes the other branch and
-                ' gives 0. The result is not rounded.
+                ' The rate is a percentage, with or without a trailing "%", as the page fills it, so
+                ' "10.21" on 255,000 gives 26,035.5. A blank rate gives 0. The result is not rounded.
                 If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率2.Text, 1) = "%" Then
                     txt源泉所得税2.Text = Val(txt課税対象額2.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率2.Text, Len(txt課税対象額に対する所得税率2.Text) - 1)) / 100
                 Else
-                    txt源泉所得税2.Text = Val(txt課税対象額2.Text) * Val(txt課税対象額に対する所得税率2.Text)
+                    txt源泉所得税2.Text = Val(txt課税対象額2.Text) * Val(txt課税対象額に対する所得税率2.Text) / 100
                 End If
             End If
             ' Resident tax, refund and year-end shortfall are always 0 for bonus rows, so total
@@ -201,7 +380,7 @@ Partial Public Class 賞与一覧表
                 If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率3.Text, 1) = "%" Then
                     txt源泉所得税3.Text = Val(txt課税対象額3.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率3.Text, Len(txt課税対象額に対する所得税率3.Text) - 1)) / 100
                 Else
-                    txt源泉所得税3.Text = Val(txt課税対象額3.Text) * Val(txt課税対象額に対する所得税率3.Text)
+                    txt源泉所得税3.Text = Val(txt課税対象額3.Text) * Val(txt課税対象額に対する所得税率3.Text) / 100
                 End If
             End If
             txt住民税3.Text = 0
@@ -268,7 +447,7 @@ Partial Public Class 賞与一覧表
                 If Microsoft.VisualBasic.Right(txt課税対象額に対する所得税率4.Text, 1) = "%" Then
                     txt源泉所得税4.Text = Val(txt課税対象額4.Text) * Val(Microsoft.VisualBasic.Left(txt課税対象額に対する所得税率4.Text, Len(txt課税対象額に対する所得税率4.Text) - 1)) / 100
                 Else
-                    txt源泉所得税4.Text = Val(txt課税対象額4.Text) * Val(txt課税対象額に対する所得税率4.Text)
+                    txt源泉所得税4.Text = Val(txt課税対象額4.Text) * Val(txt課税対象額に対する所得税率4.Text) / 100
                 End If
             End If
             txt住民税4.Text = 0

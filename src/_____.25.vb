@@ -62,16 +62,16 @@ Partial Public Class 賞与一覧表
             ' in the gross but out of the taxable amount.
             txt課税対象額5.Text = Val(txt賞与及び諸手当の合計5.Text) - Val(txt社会保険料控除額の合計5.Text)
             If Not IsDBNull(txt課税対象額に対する所得税率5.Text) Then
-                If Right(txt課税対象額に対する所得税率5.Text, 1) = "%" Then
+                If Strings.Right(txt課税対象額に対する所得税率5.Text, 1) = "%" Then
                     ' A rate ending in "%" is read as a percentage. With a taxable amount of
                     ' 200,000 and a rate of "10%", the tax is 200,000 * 10 / 100 = 20,000. The
                     ' result is not rounded.
-                    txt源泉所得税5.Text = Val(txt課税対象額5.Text) * Val(Left(txt課税対象額に対する所得税率5.Text, Len(txt課税対象額に対する所得税率5.Text) - 1)) / 100
+                    txt源泉所得税5.Text = Val(txt課税対象額5.Text) * Val(Strings.Left(txt課税対象額に対する所得税率5.Text, Len(txt課税対象額に対する所得税率5.Text) - 1)) / 100
                 Else
 
                     ' Without "%", the rate text is used as a plain multiplier, so "0.1" gives the
                     ' same tax as "10%".
-                    txt源泉所得税5.Text = Val(txt課税対象額5.Text) * Val(txt課税対象額に対する所得税率5.Text)
+                    txt源泉所得税5.Text = Val(txt課税対象額5.Text) * Val(txt課税対象額に対する所得税率5.Text) / 100
 
                 End If
             End If
@@ -133,11 +133,11 @@ Partial Public Class 賞与一覧表
             txt社会保険料控除額の合計6.Text = Val(txt健康保険料6.Text) + Val(txt介護保険料6.Text) + Val(txt厚生年金保険料6.Text) + Val(txt雇用保険料6.Text)
             txt課税対象額6.Text = Val(txt賞与及び諸手当の合計6.Text) - Val(txt社会保険料控除額の合計6.Text)
             If Not IsDBNull(txt課税対象額に対する所得税率6.Text) Then
-                If Right(txt課税対象額に対する所得税率6.Text, 1) = "%" Then
-                    txt源泉所得税6.Text = Val(txt課税対象額6.Text) * Val(Left(txt課税対象額に対する所得税率6.Text, Len(txt課税対象額に対する所得税率6.Text) - 1)) / 100
+                If Strings.Right(txt課税対象額に対する所得税率6.Text, 1) = "%" Then
+                    txt源泉所得税6.Text = Val(txt課税対象額6.Text) * Val(Strings.Left(txt課税対象額に対する所得税率6.Text, Len(txt課税対象額に対する所得税率6.Text) - 1)) / 100
                 Else
 
-                    txt源泉所得税6.Text = Val(txt課税対象額6.Text) * Val(txt課税対象額に対する所得税率6.Text)
+                    txt源泉所得税6.Text = Val(txt課税対象額6.Text) * Val(txt課税対象額に対する所得税率6.Text) / 100
 
                 End If
             End If
@@ -196,11 +196,11 @@ Partial Public Class 賞与一覧表
             txt社会保険料控除額の合計7.Text = Val(txt健康保険料7.Text) + Val(txt介護保険料7.Text) + Val(txt厚生年金保険料7.Text) + Val(txt雇用保険料7.Text)
             txt課税対象額7.Text = Val(txt賞与及び諸手当の合計7.Text) - Val(txt社会保険料控除額の合計7.Text)
             If Not IsDBNull(txt課税対象額に対する所得税率7.Text) Then
-                If Right(txt課税対象額に対する所得税率7.Text, 1) = "%" Then
-                    txt源泉所得税7.Text = Val(txt課税対象額7.Text) * Val(Left(txt課税対象額に対する所得税率7.Text, Len(txt課税対象額に対する所得税率7.Text) - 1)) / 100
+                If Strings.Right(txt課税対象額に対する所得税率7.Text, 1) = "%" Then
+                    txt源泉所得税7.Text = Val(txt課税対象額7.Text) * Val(Strings.Left(txt課税対象額に対する所得税率7.Text, Len(txt課税対象額に対する所得税率7.Text) - 1)) / 100
                 Else
 
-                    txt源泉所得税7.Text = Val(txt課税対象額7.Text) * Val(txt課税対象額に対する所得税率7.Text)
+                    txt源泉所得税7.Text = Val(txt課税対象額7.Text) * Val(txt課税対象額に対する所得税率7.Text) / 100
 
                 End If
             End If
@@ -259,11 +259,11 @@ Partial Public Class 賞与一覧表
             txt社会保険料控除額の合計8.Text = Val(txt健康保険料8.Text) + Val(txt介護保険料8.Text) + Val(txt厚生年金保険料8.Text) + Val(txt雇用保険料8.Text)
             txt課税対象額8.Text = Val(txt賞与及び諸手当の合計8.Text) - Val(txt社会保険料控除額の合計8.Text)
             If Not IsDBNull(txt課税対象額に対する所得税率8.Text) Then
-                If Right(txt課税対象額に対する所得税率8.Text, 1) = "%" Then
-                    txt源泉所得税8.Text = Val(txt課税対象額8.Text) * Val(Left(txt課税対象額に対する所得税率8.Text, Len(txt課税対象額に対する所得税率8.Text) - 1)) / 100
+                If Strings.Right(txt課税対象額に対する所得税率8.Text, 1) = "%" Then
+                    txt源泉所得税8.Text = Val(txt課税対象額8.Text) * Val(Strings.Left(txt課税対象額に対する所得税率8.Text, Len(txt課税対象額に対する所得税率8.Text) - 1)) / 100
                 Else
 
-                    txt源泉所得税8.Text = Val(txt課税対象額8.Text) * Val(txt課税対象額に対する所得税率8.Text)
+                    txt源泉所得税8.Text = Val(txt課税対象額8.Text) * Val(txt課税対象額に対する所得税率8.Text) / 100
 
                 End If
             End If

@@ -53,13 +53,12 @@ Partial Public Class 賞与一覧表
             ' Taxable amount leaves out the non-taxable part, which only enters gross pay.
             txt課税対象額9.Text = CStr(Val(txt賞与及び諸手当の合計9.Text) - Val(txt社会保険料控除額の合計9.Text))
             If IsDBNull(txt課税対象額に対する所得税率9.Text) = False Then
-                ' A trailing "%" means a percent, so "4.084%" on 100,000 gives 4,084. Without it
-                ' the value is used as a fraction, so "0.04084" gives the same result. An empty
-                ' box or a lone "%" gives 0. The tax is not rounded.
+                ' The rate is a percentage, with or without a trailing "%", so "4.084" on 100,000
+                ' gives 4,084. An empty box or a lone "%" gives 0. The tax is not rounded.
                 If Strings.Right(txt課税対象額に対する所得税率9.Text, 1) = "%" Then
                     txt源泉所得税9.Text = CStr(Val(txt課税対象額9.Text) * Val(Strings.Left(txt課税対象額に対する所得税率9.Text, Len(txt課税対象額に対する所得税率9.Text) - 1)) / 100)
                 Else
-                    txt源泉所得税9.Text = CStr(Val(txt課税対象額9.Text) * Val(txt課税対象額に対する所得税率9.Text))
+                    txt源泉所得税9.Text = CStr(Val(txt課税対象額9.Text) * Val(txt課税対象額に対する所得税率9.Text) / 100)
                 End If
             End If
             txt住民税9.Text = 0
@@ -115,7 +114,7 @@ Partial Public Class 賞与一覧表
                 If Strings.Right(txt課税対象額に対する所得税率10.Text, 1) = "%" Then
                     txt源泉所得税10.Text = CStr(Val(txt課税対象額10.Text) * Val(Strings.Left(txt課税対象額に対する所得税率10.Text, Len(txt課税対象額に対する所得税率10.Text) - 1)) / 100)
                 Else
-                    txt源泉所得税10.Text = CStr(Val(txt課税対象額10.Text) * Val(txt課税対象額に対する所得税率10.Text))
+                    txt源泉所得税10.Text = CStr(Val(txt課税対象額10.Text) * Val(txt課税対象額に対する所得税率10.Text) / 100)
                 End If
             End If
             txt住民税10.Text = 0

@@ -4,7 +4,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 Partial Public Class 賞与一覧表
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmd帳票作成_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd帳票作成_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd帳票作成.Click
 
 
         Dim i As Integer, Msg As String, 内容 As String, PATH As Object
@@ -19,7 +19,7 @@ Partial Public Class 賞与一覧表
         Dim オブジェクト As Guid = New Guid("00024500-0000-0000-C000-000000000046")
         ' The created object is cast to Excel.Application, so the class behind this GUID must
         ' expose that interface or the cast throws.
-        Dim Xlb As Excel.Application = CType(Activator.CreateInstance(Type.GetTypeFromCLSID(オブジェクト)), Excel.Application)
+        Dim Xlb As Excel.Application = New Excel.Application
 
         Dim XlBooks As Excel.Workbooks = Xlb.Workbooks
         ' The template is only read here. Results go to a new .xlsx through SaveAs, so the
@@ -231,7 +231,7 @@ Partial Public Class 賞与一覧表
 
     End Sub
 
-    Private Sub cmd保護_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd保護_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd保護.Click
         If cmd保護.Text = "保　護" Then
             管理者パスワード.Show()
         Else

@@ -9,7 +9,7 @@ Partial Public Class 賞与明細書
     ''' from the current month. Amounts are copied from the matching row of 賞与一覧表, and attendance
     ''' figures are read from the 賞与 table.
     ''' </summary>
-    Private Sub 賞与明細書_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 賞与明細書_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Q_賞与TableAdapter.Fill(Me.給与計算体験版DBDataSet.Q_賞与)
 
         賞与一覧表.Show()
@@ -62,7 +62,7 @@ Partial Public Class 賞与明細書
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
                 Dim myDataAdapter As New OleDbDataAdapter _
                 ("SELECT 賞与.*, サービス実施者.氏名, 賞与.支給年月 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 賞与.支給年月=?", myConnection)
-                myDataAdapter.SelectCommand.Parameters.AddWithValue("@支給年月", Left(登録.cbo実施年月.Text, 3) & ".12")
+                myDataAdapter.SelectCommand.Parameters.AddWithValue("@支給年月", Strings.Left(登録.cbo実施年月.Text, 3) & ".12")
                 Dim myDataTable As New DataTable
                 myDataAdapter.Fill(myDataTable)
 
@@ -78,14 +78,14 @@ Partial Public Class 賞与明細書
                     Me.Close()
                     登録.Show()
                 Else
-                    支給年月.Text = Left(登録.cbo実施年月.Text, 3) & ".12"
+                    支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".12"
                     MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
                 End If
             Else
 
                 Dim myDataAdapter As New OleDbDataAdapter _
                 ("SELECT 賞与.*, サービス実施者.氏名, 賞与.支給年月 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 賞与.支給年月=?", myConnection)
-                myDataAdapter.SelectCommand.Parameters.AddWithValue("@支給年月", Left(登録.cbo実施年月.Text, 3) & ".12")
+                myDataAdapter.SelectCommand.Parameters.AddWithValue("@支給年月", Strings.Left(登録.cbo実施年月.Text, 3) & ".12")
                 Dim myDataTable As New DataTable
                 myDataAdapter.Fill(myDataTable)
 
@@ -99,7 +99,7 @@ Partial Public Class 賞与明細書
                     Me.Close()
                     登録.Show()
                 Else
-                    支給年月.Text = Left(登録.cbo実施年月.Text, 3) & ".12"
+                    支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".12"
                     MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
                 End If
             End If

@@ -6,7 +6,7 @@ Partial Public Class 賞与明細書
     ''' Steps back one WoID within the pay month in 支給年月 and reloads that bonus record. Each Fill
     ''' opens and closes the connection itself, so nothing here leaves it open.
     ''' </summary>
-    Private Sub cmdPrevious_Click(sender As Object, e As EventArgs)
+    Private Sub cmdPrevious_Click(sender As Object, e As EventArgs) Handles cmdPrevious.Click
 
         '接続
         Dim cn As OleDbConnection
@@ -229,7 +229,7 @@ Partial Public Class 賞与明細書
     ''' Jumps to the record with WoID 1 for the pay month in 支給年月. It does not look for the lowest
     ''' WoID that actually exists.
     ''' </summary>
-    Private Sub cmdFirst_Click(sender As Object, e As EventArgs)
+    Private Sub cmdFirst_Click(sender As Object, e As EventArgs) Handles cmdFirst.Click
         '接続
         Dim cn As OleDbConnection
 

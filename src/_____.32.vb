@@ -7,7 +7,7 @@ Partial Public Class 賞与明細書
     Dim helpFileName As String
 
     '帳票作成ボタン
-    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs) Handles cmd帳票作成.Click
 
         'Excel起動処理
         If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\賞与明細書(" & 氏名.Text & "_H" & Year(Now) - 1988 & "FY_).xlsx") Then
@@ -185,6 +185,10 @@ Partial Public Class 賞与明細書
         Catch ex As Exception
             MessageBox.Show("ヘルプファイルが見つかりません")
         End Try
+    End Sub
+
+    Private Sub cmd閉じる_Click(sender As System.Object, e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
     End Sub
 
 End Class

@@ -86,7 +86,7 @@ Partial Public Class 賞与の設定A
     ''' The cell indexes follow the query's column order: 氏名 and よみ first, then the table's columns.
     ''' Changing the SELECT list or the table layout shifts every field.
     ''' </summary>
-    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
         社員氏名.Text = DataGridView1.CurrentRow.Cells(0).Value
         年齢.Text = DataGridView1.CurrentRow.Cells(3).Value
         年齢給.Text = DataGridView1.CurrentRow.Cells(4).Value

@@ -20,8 +20,7 @@ Partial Public Class 賞与の設定A
 
         '新しいエクセルブックを作成
         Dim t As Type = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
-        Dim oXlApp As Microsoft.Office.Interop.Excel.Application = DirectCast(System.Activator.CreateInstance(t), _
-            Microsoft.Office.Interop.Excel.Application)
+        Dim oXlApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application
         Dim oBooks As Microsoft.Office.Interop.Excel.Workbooks = oXlApp.Workbooks
         Dim oBook As Microsoft.Office.Interop.Excel.Workbook = oBooks.Open("C:\給与計算\給与賞与シミュレーションA.xltx")
 

@@ -7,7 +7,7 @@ Partial Public Class 賞与の設定A
     ''' data updates 給与賞与シミュレーションA; otherwise a new row is inserted. The 賞与 row for this WoID and
     ''' month is then inserted or updated.
     ''' </summary>
-    Private Sub 賞与の基本給比例率_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub 賞与の基本給比例率_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles 賞与の基本給比例率.KeyDown
         Dim cnAc As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         ' Sums the five assessment scores per WoID for the current year's July record. The year is
         ' "H" plus the first four characters of the short date minus 1988, so it assumes a

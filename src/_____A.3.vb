@@ -12,7 +12,7 @@ Partial Public Class 賞与の設定A
     ''' Recomputes 顧客対応 from 顧客対応査定 plus the stored sum of 顧客対応査定 for one 支給年月. The 支給年月 is picked
     ''' from the current month, and the stored value is 0 when no row is found.
     ''' </summary>
-    Private Sub 顧客対応査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub 顧客対応査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 顧客対応査定.KeyDown
 
         ' Fill opens and closes this connection itself when it is closed, so no explicit Open or
         ' Close is needed.
@@ -77,7 +77,7 @@ Partial Public Class 賞与の設定A
     ''' Same lookup as the KeyDown handler but with no key check, so leaving the field always
     ''' rewrites 顧客対応.
     ''' </summary>
-    Private Sub 顧客対応査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 顧客対応査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 顧客対応査定.Leave
 
         Dim myConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         '上期期中採用社員を含めた合計の計算        
@@ -119,7 +119,7 @@ Partial Public Class 賞与の設定A
     ''' Runs for every change to 顧客対応査定.Text, including each typed character, and queries the
     ''' database each time.
     ''' </summary>
-    Private Sub 顧客対応査定_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 顧客対応査定_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 顧客対応査定.TextChanged
 
         Dim myConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         '上期期中採用社員を含めた合計の計算        
@@ -160,7 +160,7 @@ Partial Public Class 賞与の設定A
     ''' <summary>
     ''' Same as 顧客対応査定_KeyDown, but it reads 報連相査定の合計 and writes the result to 報連相.
     ''' </summary>
-    Private Sub 報連相査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub 報連相査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 報連相査定.KeyDown
 
         Dim myConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         '上期期中採用社員を含めた合計の計算        

@@ -7,7 +7,7 @@ Partial Public Class 賞与の設定A
     ''' Runs when the clerical-work rating field is left. Val turns empty or non-numeric text into
     ''' 0, so blank fields count as zero points.
     ''' </summary>
-    Private Sub 事務処理査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 事務処理査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 事務処理査定.Leave
         ' Fill opens and closes this connection itself, so it is never opened here.
         Dim bonusCon As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 

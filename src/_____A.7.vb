@@ -8,7 +8,7 @@ Partial Public Class 賞与の設定A
     ''' When the attendance entry loses focus, this rebuilds the 勤務態度 period total for the bonus
     ''' period chosen by the current month.
     ''' </summary>
-    Private Sub 勤務態度査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub 勤務態度査定_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles 勤務態度査定.Leave
         'データベースへの接続文
         Dim 接続文 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
@@ -93,7 +93,7 @@ Partial Public Class 賞与の設定A
 
 
     '事務処理査定が入力された場合の処理　ここから
-    Private Sub 事務処理査定_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 事務処理査定_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 事務処理査定.TextChanged
 
         'データベースへの接続文
         Dim 接続文 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -224,7 +224,7 @@ Partial Public Class 賞与の設定A
     End Sub
     '事務処理査定が入力された場合の処理　ここまで
 
-    Private Sub 勤務態度査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub 勤務態度査定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles 勤務態度査定.KeyDown
         'データベースへの接続文
         Dim 接続文 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 

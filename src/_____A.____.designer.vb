@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 賞与の設定A
     Inherits System.Windows.Forms.Form
 

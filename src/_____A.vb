@@ -8,7 +8,7 @@ Partial Public Class 賞与の設定A
     ''' 登録.cbo実施年月. It then shows either the saved simulation rows for that month or base-pay
     ''' summaries for the employee chosen in 登録.
     ''' </summary>
-    Private Sub 賞与の設定A_Load(sender As Object, e As System.EventArgs)
+    Private Sub 賞与の設定A_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         実施年月TableAdapter.Fill(Me.給与計算体験版DBDataSet.実施年月)
         給与賞与シミュレーションATableAdapter.Fill(Me.給与計算体験版DBDataSet.給与賞与シミュレーションA)
 
@@ -384,5 +384,20 @@ Partial Public Class 賞与の設定A
 
     End Sub
 
+
+    Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
+        賞与計算.Show()
+    End Sub
+
+    'フォームを現在の状態にします（txtWoIDの社員の氏名を表示する）
+    Private Sub Form_Current()
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As New OleDbDataAdapter("SELECT 氏名 FROM サービス実施者 WHERE 整理番号=?", cn)
+        da.SelectCommand.Parameters.AddWithValue("整理番号", Val(txtWoID.Text))
+        Dim dt As New DataTable
+        da.Fill(dt)
+        If dt.Rows.Count > 0 Then 社員氏名.Text = dt(0)("氏名").ToString
+    End Sub
 
 End Class

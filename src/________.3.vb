@@ -56,6 +56,7 @@ Partial Public Class 個人別賞与一覧表
         da1.Fill(dt1)
 
         氏名.Text = dt1(0).Item("氏名").ToString
+        txt整理番号.Text = dt1(0).Item("整理番号").ToString
 
         RefreshData()
 
@@ -268,7 +269,7 @@ Partial Public Class 個人別賞与一覧表
         End Try
     End Sub
 
-    Private Sub cmd保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmd保存_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd保存.Click
         保存()
     End Sub
 
@@ -283,6 +284,32 @@ Partial Public Class 個人別賞与一覧表
 
     Private Sub cmd賞与明細書_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd賞与明細書.Click
         賞与明細書.Show()
+    End Sub
+
+    Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
+        賞与計算.Show()
+    End Sub
+
+    Dim SW As Boolean
+
+    'フォーム上の文字を印刷する設定
+    Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
+        Dim HFont As New Font("MS UI Gothic", 18, FontStyle.Regular)
+        Dim SB1 As New System.Drawing.SolidBrush(Color.Silver) '「影」の色を指定
+        Dim SB2 As New System.Drawing.SolidBrush(Color.Purple) '「本体」の色を指定
+        Dim Text As String = Label64.Text & "H" & Year(Now) - 1988 & "年度）"
+        e.Graphics.DrawString(Text, HFont, SB1, 8, 12)
+        e.Graphics.DrawString(Text, HFont, SB2, 4, 8)
+    End Sub
+
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+        SW = True
+        If SW = True Then
+            作成(e)
+        Else
+            e.Graphics.Clear(Me.BackColor)
+        End If
     End Sub
 
 End Class

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 個人別賞与一覧表
     Inherits System.Windows.Forms.Form
 

@@ -1,0 +1,126 @@
+Imports System.Data.Common
+Imports System.IO
+
+''' <summary>
+''' 賞与の設定A: 賞与計算の画面から開き、査定を入れて賞与の基本給比例率で Enter を押すと、社員ごとに
+''' 合計して 給与賞与シミュレーションA と 賞与 に保存する。比例率の範囲の誤りを知らせ、帳票を書く。
+''' </summary>
+<TestFixture>
+Public Class BonusSettingTests
+    Inherits FormTest
+
+    Private Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
+    Private ReadOnly 年 As String = "H" & (Year(Now) - 1988)
+    Private ReadOnly 今月 As String = 年 & "." & Format(Month(Now), "00")
+
+    ''' <summary>プログラムの OleDb の代わりの型 (System.Data.OleDb の名前は System.Data.dll と重なるので名前で作る)</summary>
+    Private Shared Function 新規(ByVal 型名 As String, ByVal ParamArray 引数() As Object) As Object
+        Return Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb." & 型名, True), 引数)
+    End Function
+
+    Private Sub 実行(ByVal sql As String, ByVal ParamArray 値() As Object)
+        Using cn = CType(新規("OleDbConnection", 接続文字列), DbConnection)
+            cn.Open()
+            Dim cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            For Each v In 値
+                Dim p = cmd.CreateParameter()
+                p.Value = v
+                cmd.Parameters.Add(p)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Function 読む(ByVal sql As String, ByVal ParamArray 値() As Object) As DataTable
+        Dim da = CType(新規("OleDbDataAdapter", sql, 新規("OleDbConnection", 接続文字列)), DbDataAdapter)
+        For Each v In 値
+            Dim p = da.SelectCommand.CreateParameter()
+            p.Value = v
+            da.SelectCommand.Parameters.Add(p)
+        Next
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Return dt
+    End Function
+
+    Private Sub Enterキー(ByVal box As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        Pump()
+    End Sub
+
+    ''' <summary>月給 300,000 円の社員 1 人を登録で選び、賞与計算から賞与の設定A を開く</summary>
+    Private Function 賞与の設定を開く() As PayrollAccountingTrial.賞与の設定A
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ, 年齢, 月給) VALUES (1, '山田太郎', 'やまだたろう', 40, 300000)")
+        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 能力給, 基本給) VALUES (1, ?, 40, 150000, 3, 150000, 300000)", 今月)
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .登録.cbo実施年月.Text = 今月
+            .登録.txt実施者整理番号.Text = "1"
+            .賞与計算.Show()
+            .賞与計算.cmd賞与の設定.PerformClick()
+        End With
+        Pump()
+        Return OpenForm(Of PayrollAccountingTrial.賞与の設定A)()
+    End Function
+
+    <Test>
+    Public Sub 査定を入れて比例率でEnterを押すと社員ごとに合計して保存する()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        Dim f = 賞与の設定を開く()
+        Assert.AreEqual("山田太郎", f.社員氏名.Text)
+
+        f.勤務態度査定.Text = "5"
+        f.自己啓発査定.Text = "4"
+        f.顧客対応査定.Text = "3"
+        f.報連相査定.Text = "2"
+        f.事務処理査定.Text = "1"
+        f.賞与予算額.Text = "600000"
+        f.賞与の基本給比例率.Text = "0.5"
+        Enterキー(f.賞与の基本給比例率)
+
+        ' 基本給比例分 300,000 × 0.5 = 150,000、実績給比例分 600,000 − 150,000 = 450,000
+        Assert.AreEqual("600000", f.賞与総額.Text)
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Assert.AreEqual(1, dt.Rows.Count)
+        Assert.AreEqual(15, CInt(dt(0)("査定ポイント計")))
+        Assert.AreEqual(15, CInt(dt(0)("実績ポイント計")))
+        Assert.AreEqual(150000, CInt(dt(0)("基本給比例賞与額")))
+        Assert.AreEqual(600000, CInt(dt(0)("賞与総額")))
+        Dim 賞与 = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Assert.AreEqual(600000D, CDec(賞与(0)("賞与額")))
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
+    Public Sub 比例率が1以上なら知らせて保存しない()
+        Dim f = 賞与の設定を開く()
+        f.賞与の基本給比例率.Text = "1.2"
+        Enterキー(f.賞与の基本給比例率)
+
+        Assert.AreEqual("１より小さい値を記入してください。", Messages.Last())
+        Assert.AreEqual(0, 読む("SELECT * FROM 給与賞与シミュレーションA").Rows.Count)
+    End Sub
+
+    <Test>
+    Public Sub 帳票作成はファイルを書く()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        Dim f = 賞与の設定を開く()
+        f.勤務態度査定.Text = "5"
+        f.賞与予算額.Text = "600000"
+        f.賞与の基本給比例率.Text = "0.5"
+        Enterキー(f.賞与の基本給比例率)
+        Dim path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "給与賞与シミュレーションA(_" & 年 & "FY_).xlsx")
+        If File.Exists(path) Then File.Delete(path)
+        Answers.Enqueue("No")
+
+        f.cmd帳票作成.PerformClick()
+        Pump()
+
+        Assert.IsTrue(File.Exists(path))
+        ' 4 行目が 1 人目: I 列が勤務態度査定、P 列が賞与総額
+        StringAssert.Contains("I4" & vbTab & "5" & vbLf, File.ReadAllText(path))
+        StringAssert.Contains("P4" & vbTab & "600000" & vbLf, File.ReadAllText(path))
+        StringAssert.Contains("引き続き印刷しますか？", Messages.Last())
+        File.Delete(path)
+    End Sub
+End Class

@@ -1,0 +1,193 @@
+Imports System.Data.Common
+Imports System.IO
+
+''' <summary>
+''' 賞与一覧表・賞与明細書・個人別賞与一覧表: 賞与計算の画面から開き、賞与額の入力で保険料・税・差引支給額を
+''' 計算して賞与に保存し、明細書と個人別の一覧に出し、帳票を書く。
+''' 支給年月はプログラムと同じく今日の日付から決まる (11・12 月は今年の 12 月分)。
+''' </summary>
+<TestFixture>
+Public Class BonusTests
+    Inherits FormTest
+
+    Private Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
+    Private ReadOnly 年 As String = "H" & (Year(Now) - 1988)
+    Private ReadOnly 今月 As String = 年 & "." & Format(Month(Now), "00")
+
+    ''' <summary>プログラムの OleDb の代わりの型 (System.Data.OleDb の名前は System.Data.dll と重なるので名前で作る)</summary>
+    Private Shared Function 新規(ByVal 型名 As String, ByVal ParamArray 引数() As Object) As Object
+        Return Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb." & 型名, True), 引数)
+    End Function
+
+    Private Sub 実行(ByVal sql As String, ByVal ParamArray 値() As Object)
+        Using cn = CType(新規("OleDbConnection", 接続文字列), DbConnection)
+            cn.Open()
+            Dim cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            For Each v In 値
+                Dim p = cmd.CreateParameter()
+                p.Value = v
+                cmd.Parameters.Add(p)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Function 読む(ByVal sql As String, ByVal ParamArray 値() As Object) As DataTable
+        Dim da = CType(新規("OleDbDataAdapter", sql, 新規("OleDbConnection", 接続文字列)), DbDataAdapter)
+        For Each v In 値
+            Dim p = da.SelectCommand.CreateParameter()
+            p.Value = v
+            da.SelectCommand.Parameters.Add(p)
+        Next
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Return dt
+    End Function
+
+    ''' <summary>社員 1 人 (扶養 0 人)、今年 12 月の給与 (課税対象 255,000 円)、7 月と 12 月の賞与の行</summary>
+    Private Sub 社員と賞与の行を入れる()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (1, ?, 300000, 45000)", 年 & ".12")
+        For Each 月 In {".07", ".12"}
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, 1, 0, 0, 0, 0)", 年 & 月)
+        Next
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
+        PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
+    End Sub
+
+    ''' <summary>テキストボックスで Enter キーを押す</summary>
+    Private Sub Enterキー(ByVal box As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        Pump()
+    End Sub
+
+    ''' <summary>賞与計算から賞与一覧表を開き、1～10 人目を出して 1 人目に賞与額を入れる</summary>
+    Private Function 賞与額を入れる(ByVal 賞与額 As String) As PayrollAccountingTrial.賞与一覧表
+        With PayrollAccountingTrial.My.MyProject.Forms
+            ' 給与関連の料率 (健康保険料・厚生年金保険料の計算に使う) を、給与の一覧表と同じく読み込んでおく
+            .給与関連.Show() : .給与関連.Hide()
+            .賞与計算.Show()
+            .賞与計算.cmd賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Dim f = OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
+        f.実施月.Text = "12月度"
+        f.RadioButton1.PerformClick()
+        Pump()
+        f.txt賞与額1.Text = 賞与額
+        Enterキー(f.txt賞与額1)
+        Return f
+    End Function
+
+    <Test>
+    Public Sub 賞与額を入れると保険料と税と差引支給額を計算し保存で賞与に書く()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        社員と賞与の行を入れる()
+
+        Dim f = 賞与額を入れる("510000")
+
+        Assert.AreEqual("山田太郎", f.txt氏名1.Text)
+        Assert.AreEqual("255,000", f.txt前月の課税対象額1.Text)
+        Assert.AreEqual("6.126", f.txt課税対象額に対する所得税率1.Text)
+        ' 健康保険料 510,000 × 9.97% ÷ 2 = 25,423.5 (円未満は切り上げ)、厚生年金保険料 510,000 × 16.766% ÷ 2 = 42,753.3、
+        ' 雇用保険料 510,000 × 6/1000 = 3,060
+        Assert.AreEqual(25424D, CDec(f.txt健康保険料1.Text))
+        Assert.AreEqual(42753D, CDec(f.txt厚生年金保険料1.Text))
+        Assert.AreEqual(3060D, CDec(f.txt雇用保険料1.Text))
+        ' 課税対象額 510,000 − 71,237.3 = 438,762.7、源泉所得税 × 6.126% = 26,878.6、差引支給額 411,884.1 (円未満は四捨五入で表示)
+        Assert.AreEqual("438,763", f.txt課税対象額1.Text)
+        Assert.AreEqual("26,879", f.txt源泉所得税1.Text)
+        Assert.AreEqual("411,884", f.txt差引支給額1.Text)
+
+        f.cmd保存ボ.PerformClick()
+        Pump()
+
+        Dim dt = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Assert.AreEqual(510000D, CDec(dt(0)("賞与額")))
+        Assert.AreEqual(71237D, CDec(dt(0)("社会保険料控除額の合計")))
+        Assert.AreEqual(6.126, CDbl(dt(0)("所得税率")))
+        Assert.AreEqual(411884D, CDec(dt(0)("差引支給額")))
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表から開いた賞与明細書に入れた賞与が出る()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        社員と賞与の行を入れる()
+        賞与額を入れる("510000")
+
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .賞与計算.cmd個人別賞与一覧表.PerformClick()
+            Pump()
+            OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)().cmd賞与明細書.PerformClick()
+        End With
+        Pump()
+
+        Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
+        Assert.AreEqual(年 & ".12の「賞与明細書」を表示します", Messages.Last())
+        Assert.AreEqual("山田太郎", slip.氏名.Text)
+        Assert.AreEqual("\ 510,000", slip.総支給額.Text)
+        Assert.AreEqual("\ 71,237", slip.社会保険料合計.Text)
+        Assert.AreEqual("\ 26,879", slip.所得税.Text)
+        Assert.AreEqual("\ 411,884", slip.差引支給額.Text)
+    End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表は保存した賞与を年の合計に出す()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        社員と賞与の行を入れる()
+        実行("UPDATE 賞与 SET 前月の課税対象額=255000, 所得税率=6.126, 賞与額=500000, 賞与及び諸手当の合計=500000, 総支給額=500000, 健康保険料=24925, 厚生年金保険料=41915, 雇用保険料=3000, 社会保険料控除額の合計=69840, 課税対象額=430160, 源泉所得税=26352, 住民税=0, 税金等控除額の合計=26352, 総控除額=96192, 税還付=0, 年末調整不足額=0, 差引支給額=403808 WHERE 支給年月=?", 年 & ".12")
+
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .賞与計算.Show()
+            .賞与計算.cmd個人別賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+        f.cmdFirst.PerformClick()
+        Pump()
+
+        Assert.AreEqual("今年度の「個人別賞与一覧表」を表示します。", Messages.Single())
+        Assert.AreEqual("山田太郎", f.氏名.Text)
+        Assert.AreEqual("500,000", f.txt賞与額合計.Text)
+        Assert.AreEqual("96,192", f.txt総控除額合計.Text)
+        Assert.AreEqual("403,808", f.txt差引支給額合計.Text)
+    End Sub
+
+    <Test>
+    Public Sub 賞与一覧表の帳票作成はファイルを書く()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        社員と賞与の行を入れる()
+        Dim f = 賞与額を入れる("510000")
+        Dim path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "賞与一覧表(12月度).xlsx")
+        If File.Exists(path) Then File.Delete(path)
+        Answers.Enqueue("No")
+
+        f.cmd帳票作成.PerformClick()
+        Pump()
+
+        Assert.IsTrue(File.Exists(path))
+        ' E 列が 1 人目: E5 氏名、E12 賞与額
+        StringAssert.Contains("E5" & vbTab & "山田太郎" & vbLf, File.ReadAllText(path))
+        StringAssert.Contains("E12" & vbTab & "510,000" & vbLf, File.ReadAllText(path))
+        StringAssert.Contains("引き続き印刷しますか？", Messages.Last())
+        File.Delete(path)
+    End Sub
+
+    <Test>
+    Public Sub 該当者のいないページを選ぶと知らせる()
+        社員と賞与の行を入れる()
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .賞与計算.Show()
+            .賞与計算.cmd賞与一覧表.PerformClick()
+        End With
+        Pump()
+
+        OpenForm(Of PayrollAccountingTrial.賞与一覧表)().RadioButton2.PerformClick()
+        Pump()
+
+        Assert.AreEqual("11～20の範囲に該当する人はいません。", Messages.Last())
+    End Sub
+End Class

@@ -15,10 +15,7 @@ Partial Public Class 賞与一覧表
             Kill(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\賞与一覧表(" & Me.実施月.Text & ")" & ".xlsx")
         End If
 
-        'CreateObject メソッドの代わりに GetTypeFromProgID メソッドと Activator.CreateInstance メソッドを使用//
         Dim オブジェクト As Guid = New Guid("00024500-0000-0000-C000-000000000046")
-        ' The created object is cast to Excel.Application, so the class behind this GUID must
-        ' expose that interface or the cast throws.
         Dim Xlb As Excel.Application = New Excel.Application
 
         Dim XlBooks As Excel.Workbooks = Xlb.Workbooks

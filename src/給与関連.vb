@@ -4,8 +4,10 @@ Partial Public Class 給与関連
 
     ''' <summary>
     ''' 給与計算に使う保険料率 (%) を 給与賞与年調関連 から読んで表示する。
+    ''' 賞与一覧表はこの画面を開かずに率を読むので、作るときに読む。
     ''' </summary>
-    Private Sub 給与関連_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         Dim da As New OleDbDataAdapter("SELECT 介護保険第2号被保険者非該当健康保険料率, 介護保険第2号被保険者該当健康保険料率, 介護保険料率, 厚生年金保険料率 FROM 給与賞与年調関連", cn)
         Dim dt As New DataTable
@@ -17,5 +19,4 @@ Partial Public Class 給与関連
             txt厚生年金保険料率.Text = dt(0)("厚生年金保険料率").ToString
         End If
     End Sub
-
 End Class

@@ -174,6 +174,7 @@ Partial Class 基本給設定_見直し
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.WoIDDataGridViewTextBoxColumn, Me.氏名DataGridViewTextBoxColumn, Me.年齢DataGridViewTextBoxColumn, Me.年齢給DataGridViewTextBoxColumn, Me.等級DataGridViewTextBoxColumn, Me.号俸DataGridViewTextBoxColumn, Me.能力給DataGridViewTextBoxColumn, Me.基本給DataGridViewTextBoxColumn, Me.修正基本給DataGridViewTextBoxColumn, Me.基本給予算額DataGridViewTextBoxColumn, Me.実施年月DataGridViewTextBoxColumn})

@@ -4,8 +4,11 @@
 ' フォルダー (空ならユーザーのアプリケーション データの 給与計算体験版) にある同名の .sqlite ファイルになる。
 ' ファイルが無ければ、埋め込みリソース db.schema.sql、続いてほかの db.*.sql を名前順に実行して作る。
 ' SQL の ? は OleDb と同じく位置で結び付く。
+' Jet と同じく、数値の列に書いた日本語の書式の数の文字 ('510,000'、'\ 300,000') は数になり (作るときに数値の列ごとに
+' 関数 JETNUM を呼ぶトリガーを置く)、SQL の名前は文字の幅を区別せずにデータベースの表・列の名前に合う。
 Imports System.Data.Common
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -58,6 +61,13 @@ Namespace Global.System.Data.OleDb
         Private _connectionString As String = ""
         Friend Inner As SqliteConnection
         Friend CurrentTransaction As OleDbTransaction
+        ''' <summary>ファイルごとの、表・列の名前とその NFKC 形 -> 名前</summary>
+        Private Shared ReadOnly 名前表 As New Dictionary(Of String, Dictionary(Of String, String))
+        Private 名前 As Dictionary(Of String, String)
+
+        Shared Sub New()
+            SqliteFunction.RegisterFunction(GetType(JetNumber))
+        End Sub
 
         Public Sub New()
         End Sub
@@ -129,7 +139,54 @@ Namespace Global.System.Data.OleDb
             If Not IO.File.Exists(file) Then CreateDatabase(file)
             Inner = New SqliteConnection("Data Source=" & file & ";Version=3;Default Timeout=30")
             Inner.Open()
+            If Not 名前表.TryGetValue(file, 名前) Then
+                名前 = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                For Each c In 列の一覧(Inner)
+                    名前(c(0)) = c(0) : 名前(c(1)) = c(1)
+                Next
+                For Each n In 名前.Values.ToList()
+                    If Not 名前.ContainsKey(n.Normalize(Text.NormalizationForm.FormKC)) Then 名前.Add(n.Normalize(Text.NormalizationForm.FormKC), n)
+                Next
+                名前表(file) = 名前
+            End If
         End Sub
+
+        ''' <summary>
+        ''' Jet と同じく文字の幅を区別しない: SQL の名前 (引用符の文字の外) のうち、表・列の名前になく、NFKC 形が表・列の名前の
+        ''' NFKC 形と同じもの (住民税第１回目、健康保険･厚生年金の加入) を、その名前 (住民税第1回目、健康保険・厚生年金の加入) にする。
+        ''' </summary>
+        Friend Function 名前を合わせる(ByVal sql As String) As String
+            Return Regex.Replace(sql, "'[^']*'|""[^""]*""|[^\s,()=<>+\-*/;'""`\[\].!&|%^~?@:]+",
+                Function(m)
+                    Dim n As String = Nothing
+                    If "'""".Contains(m.Value(0)) OrElse 名前.ContainsKey(m.Value) Then Return m.Value
+                    If 名前.TryGetValue(m.Value.Normalize(Text.NormalizationForm.FormKC), n) Then Return n
+                    Return m.Value
+                End Function)
+        End Function
+
+        ''' <summary>表とビューの列: {表, 列, 型, "table" か "view"}</summary>
+        Private Shared Function 列の一覧(ByVal cn As SqliteConnection) As List(Of String())
+            Dim tables As New List(Of String())
+            Using cmd As New SqliteCommand("SELECT name, type FROM sqlite_master WHERE type IN ('table', 'view') AND name NOT LIKE 'sqlite_%'", cn), r = cmd.ExecuteReader()
+                While r.Read()
+                    tables.Add({r.GetString(0), r.GetString(1)})
+                End While
+            End Using
+            Dim list As New List(Of String())
+            For Each t In tables
+                Using cmd As New SqliteCommand("PRAGMA table_info(" & 引用(t(0)) & ")", cn), r = cmd.ExecuteReader()
+                    While r.Read()
+                        list.Add({t(0), r.GetString(1), r.GetString(2).ToUpperInvariant(), t(1)})
+                    End While
+                End Using
+            Next
+            Return list
+        End Function
+
+        Private Shared Function 引用(ByVal name As String) As String
+            Return """" & name.Replace("""", """""") & """"
+        End Function
 
         ''' <summary>埋め込みの db.schema.sql、続いてほかの db.*.sql を名前順に実行してデータベースを作る</summary>
         Private Shared Sub CreateDatabase(ByVal file As String)
@@ -151,6 +208,17 @@ Namespace Global.System.Data.OleDb
                                 If cmd.CommandText.Trim() <> "" Then cmd.ExecuteNonQuery()
                             End Using
                         End Using
+                    Next
+                    ' 数値の列のある表ごとに、挿入・更新した行の数値の列を JETNUM で数にするトリガー
+                    For Each t In 列の一覧(cn).Where(Function(c) c(3) = "table" AndAlso {"INT", "INTEGER", "SMALLINT", "CURRENCY", "DOUBLE"}.Contains(c(2))).GroupBy(Function(c) c(0))
+                        Dim sets = String.Join(", ", t.Select(Function(c) 引用(c(1)) & "=JETNUM(" & 引用(c(1)) & ")"))
+                        For Each ev In {"INSERT", "UPDATE"}
+                            Using cmd = cn.CreateCommand()
+                                cmd.Transaction = tr
+                                cmd.CommandText = "CREATE TRIGGER " & 引用(t.Key & "_数値_" & ev) & " AFTER " & ev & " ON " & 引用(t.Key) & " BEGIN UPDATE " & 引用(t.Key) & " SET " & sets & " WHERE rowid=NEW.rowid; END"
+                                cmd.ExecuteNonQuery()
+                            End Using
+                        Next
                     Next
                     tr.Commit()
                 End Using
@@ -195,6 +263,22 @@ Namespace Global.System.Data.OleDb
             If disposing Then Close()
             MyBase.Dispose(disposing)
         End Sub
+    End Class
+
+    ''' <summary>SQLite の関数 JETNUM: 日本語の書式の数 (\ や ¥ の通貨記号、桁区切り、符号、小数) だけの文字を数にし、ほかはそのまま返す</summary>
+    <SqliteFunction(Name:="JETNUM", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend NotInheritable Class JetNumber
+        Inherits SqliteFunction
+
+        Private Shared ReadOnly 書式 As New Globalization.NumberFormatInfo With {.CurrencySymbol = "\"}
+
+        Public Overrides Function Invoke(ByVal args As Object()) As Object
+            Dim s = TryCast(args(0), String)
+            Dim d As Decimal
+            If s Is Nothing OrElse Not Decimal.TryParse(s.Replace("¥"c, "\"c).Replace("￥"c, "\"c), Globalization.NumberStyles.Currency, 書式, d) Then Return args(0)
+            If d = Decimal.Truncate(d) Then Return CLng(d)
+            Return CDbl(d)
+        End Function
     End Class
 
     Public NotInheritable Class OleDbTransaction
@@ -374,7 +458,7 @@ Namespace Global.System.Data.OleDb
             Dim sql As New Text.StringBuilder()
             Dim n = 0
             Dim quote As Char = Nothing
-            For Each c In _commandText
+            For Each c In _connection.名前を合わせる(_commandText)
                 If quote <> Nothing Then
                     If c = quote Then quote = Nothing
                 ElseIf c = "'"c OrElse c = """"c OrElse c = "`"c Then

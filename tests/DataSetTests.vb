@@ -50,6 +50,7 @@ Public Class DataSetTests
         detail.WoRow = 1
         detail.作業日付 = "2024/04/01"
         detail.勤怠状況 = "出勤"
+        detail.休祭日 = False
         ds.tblWorkOrderDetails.AddtblWorkOrderDetailsRow(detail)
         Assert.AreEqual(2, manager.UpdateAll(ds))
 

@@ -61,4 +61,30 @@ Public Class DatabaseTests
         ' Jet と同じく、二度出る列は 表名.列名
         Assert.AreEqual("H24.04", dt.Rows(0)("給与.実施年月"))
     End Sub
+
+    <Test>
+    Public Sub 書式付きの金額は数になり幅の違う名前も読め_YesNoはNullにならない()
+        Dim cn = 新規("OleDbConnection", 接続文字列)
+        cn.Open()
+        Dim cmd = 新規("OleDbCommand", "INSERT INTO 給与 (WoID, 実施年月, 基本給, 住民税第１回目) VALUES (1, 'H24.06', ?, '2,891')", cn)
+        cmd.Parameters.AddWithValue("?", "510,000")
+        cmd.ExecuteNonQuery()
+        cmd = 新規("OleDbCommand", "INSERT INTO 給与 (WoID, 実施年月, 基本給) VALUES (2, 'H24.06', '\ 300,000')", cn)
+        cmd.ExecuteNonQuery()
+        cmd = 新規("OleDbCommand", "INSERT INTO 基本データ (WoID, 健康保険･厚生年金の加入) VALUES (1, ?)", cn)
+        cmd.Parameters.AddWithValue("?", DBNull.Value)
+        cmd.ExecuteNonQuery()
+        cn.Close()
+
+        Dim da = 新規("OleDbDataAdapter", "SELECT SUM(基本給) AS 合計, SUM(住民税第１回目) AS 住民税第１回目の合計, MAX(実施年月) AS 月 FROM 給与", cn)
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Assert.AreEqual(810000, CInt(dt.Rows(0)("合計")))
+        Assert.AreEqual(2891, CInt(dt.Rows(0)("住民税第１回目の合計")))
+        Assert.AreEqual("H24.06", dt.Rows(0)("月"))
+        da = 新規("OleDbDataAdapter", "SELECT 健康保険･厚生年金の加入 FROM 基本データ", cn)
+        dt = New DataTable
+        da.Fill(dt)
+        Assert.AreEqual(False, dt.Rows(0)(0))
+    End Sub
 End Class

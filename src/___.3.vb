@@ -171,11 +171,11 @@ Partial Public Class 集計表
             ' added across all six months.
             txt上期給料等税額.Text = Val(dt4(0).Item("源泉所得税の合計").ToString) + Val(dt7(0).Item("源泉所得税の合計").ToString) + Val(dt8(0).Item("源泉所得税の合計").ToString) + Val(dt9(0).Item("源泉所得税の合計").ToString) + Val(dt10(0).Item("源泉所得税の合計").ToString) + Val(dt11(0).Item("源泉所得税の合計").ToString) + Val(dt4(0).Item("住民税第1回目の合計").ToString) + Val(dt7(0).Item("住民税第1回目の合計").ToString) + Val(dt8(0).Item("住民税第1回目の合計").ToString) + Val(dt9(0).Item("住民税第1回目の合計").ToString) + Val(dt10(0).Item("住民税第1回目の合計").ToString) + Val(dt11(0).Item("住民税第1回目の合計").ToString) + Val(dt4(0).Item("住民税第2回目以降の合計").ToString) + Val(dt7(0).Item("住民税第2回目以降の合計").ToString) + Val(dt8(0).Item("住民税第2回目以降の合計").ToString) + Val(dt9(0).Item("住民税第2回目以降の合計").ToString) + Val(dt10(0).Item("住民税第2回目以降の合計").ToString) + Val(dt11(0).Item("住民税第2回目以降の合計").ToString)
 
-            txt上期支給額合計.Text = IIf(txt上期給料等支給額.Text = "", 0, Int(txt上期給料等支給額.Text)) + IIf(txt上期賞与支給額.Text = "", 0, Int(txt上期賞与支給額.Text)) + IIf(txt上期報酬支給額.Text = "", 0, Val(txt上期報酬支給額.Text))
+            txt上期支給額合計.Text = IIf(txt上期給料等支給額.Text = "", 0, Int(txt上期給料等支給額.Text)) + IIf(txt上期賞与支給額.Text = "", 0, Val(txt上期賞与支給額.Text)) + IIf(txt上期報酬支給額.Text = "", 0, Val(txt上期報酬支給額.Text))
             If txt上期報酬税額.Text = "" Then
-                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Int(txt上期賞与税額.Text)
+                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Val(txt上期賞与税額.Text)
             Else
-                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Int(txt上期賞与税額.Text) + Int(txt上期報酬税額.Text)
+                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Val(txt上期賞与税額.Text) + Int(txt上期報酬税額.Text)
             End If
 
             txt下期給料等人数.Text = dt2p.Rows.Count
@@ -190,12 +190,12 @@ Partial Public Class 集計表
             txt下期賞与支給額.Text = dt5.Rows(0).Item("賞与額の合計").ToString
             txt下期賞与税額.Text = dt5(0).Item("所得税").ToString
 
-            txt下期支給額合計.Text = Int(txt下期給料等支給額.Text) + Int(txt下期賞与支給額.Text)
+            txt下期支給額合計.Text = Int(txt下期給料等支給額.Text) + Val(txt下期賞与支給額.Text)
 
             If txt下期報酬税額.Text = "" Then
-                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Int(txt下期賞与税額.Text)
+                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text)
             Else
-                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Int(txt下期賞与税額.Text) + Int(txt下期報酬税額.Text)
+                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text) + Int(txt下期報酬税額.Text)
             End If
 
             txt人数合計.Text = (Val(txt上期給料等人数.Text) + Val(dt(0).Item("上期賞与人数").ToString) + Val(dt(0).Item("上期報酬人数").ToString) + Val(txt下期給料等人数.Text) + Val(dt(0).Item("下期賞与人数").ToString) + Val(dt(0).Item("下期報酬人数").ToString)) & "人"
@@ -209,12 +209,12 @@ Partial Public Class 集計表
             ' them.
             Dim t1 As Decimal = Val(txt上期支給額合計.Text)
             Dim t7 As Decimal = Val(txt上期税額合計.Text)
-            Dim t1a As Decimal = txt上期賞与支給額.Text
-            Dim t7a As Decimal = txt上期賞与税額.Text
+            Dim t1a As Decimal = Val(txt上期賞与支給額.Text)
+            Dim t7a As Decimal = Val(txt上期賞与税額.Text)
             Dim t2 As Decimal = txt下期支給額合計.Text
             Dim t8 As Decimal = txt下期税額合計.Text
-            Dim t2a As Decimal = txt下期賞与支給額.Text
-            Dim t8a As Decimal = txt下期賞与税額.Text
+            Dim t2a As Decimal = Val(txt下期賞与支給額.Text)
+            Dim t8a As Decimal = Val(txt下期賞与税額.Text)
             Dim t3 As Decimal = txt支給額合計.Text
             Dim t9 As Decimal = txt税額合計.Text
             Dim t3a As Decimal = txt上期給料等支給額.Text
@@ -253,9 +253,9 @@ Partial Public Class 集計表
             txt上期賞与支給額.Text = dt5.Rows(0).Item("賞与額の合計").ToString
 
             If txt上期報酬税額.Text = "" Then
-                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Int(txt上期賞与税額.Text)
+                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Val(txt上期賞与税額.Text)
             Else
-                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Int(txt上期賞与税額.Text) + Int(txt上期報酬税額.Text)
+                txt上期税額合計.Text = Int(txt上期給料等税額.Text) + Val(txt上期賞与税額.Text) + Int(txt上期報酬税額.Text)
             End If
 
             txt下期人数合計.Text = (Val(dt6(0).Item("給与人数").ToString) + Val(dt5(0).Item("賞与人数").ToString)) & "人"
@@ -265,19 +265,19 @@ Partial Public Class 集計表
 
             ' In this branch the second-half pay total comes from dt6 and dt5, not from the six
             ' monthly sums shown above it.
-            txt下期支給額合計.Text = Int(dt6(0).Item("給与の合計").ToString) + Int(dt5.Rows(0).Item("賞与額の合計").ToString)
+            txt下期支給額合計.Text = Val(dt6(0).Item("給与の合計").ToString) + Val(dt5.Rows(0).Item("賞与額の合計").ToString)
             txt下期賞与支給額.Text = dt5.Rows(0).Item("賞与額の合計").ToString
             txt下期賞与税額.Text = dt5(0).Item("所得税").ToString
 
             If txt下期税額合計.Text = "" Or txt下期給料等税額.Text = "" Or txt下期賞与税額.Text = "" Or txt下期報酬税額.Text = "" Then
                 txt下期税額合計.Text = Val(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text) + Val(txt下期報酬税額.Text)
             Else
-                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Int(txt下期賞与税額.Text) + Int(txt下期報酬税額.Text)
+                txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text) + Int(txt下期報酬税額.Text)
             End If
 
             ' This replaces whatever the If block above produced. As a result, in this branch the
             ' second-half tax total is only pay tax plus bonus tax.
-            txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Int(txt下期賞与税額.Text)
+            txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text)
 
             txt人数合計.Text = (Val(dt(0).Item("上期給料等人数").ToString) + Val(dt(0).Item("上期賞与人数").ToString) + Val(dt(0).Item("上期報酬人数").ToString) + Val(dt(0).Item("下期給料等人数").ToString) + Val(dt(0).Item("下期賞与人数").ToString) + Val(dt(0).Item("下期報酬人数").ToString)) & "人"
 
@@ -286,12 +286,12 @@ Partial Public Class 集計表
 
             Dim t1 As Decimal = Val(txt上期支給額合計.Text)
             Dim t7 As Decimal = Val(txt上期税額合計.Text)
-            Dim t1a As Decimal = txt上期賞与支給額.Text
-            Dim t7a As Decimal = txt上期賞与税額.Text
+            Dim t1a As Decimal = Val(txt上期賞与支給額.Text)
+            Dim t7a As Decimal = Val(txt上期賞与税額.Text)
             Dim t2 As Decimal = txt下期支給額合計.Text
             Dim t8 As Decimal = txt下期税額合計.Text
-            Dim t2a As Decimal = txt下期賞与支給額.Text
-            Dim t8a As Decimal = txt下期賞与税額.Text
+            Dim t2a As Decimal = Val(txt下期賞与支給額.Text)
+            Dim t8a As Decimal = Val(txt下期賞与税額.Text)
             Dim t3 As Decimal = txt支給額合計.Text
             Dim t9 As Decimal = txt税額合計.Text
             Dim t3a As Decimal = txt上期給料等支給額.Text

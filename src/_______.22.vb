@@ -1,7 +1,7 @@
 Partial Public Class 過不足金額一覧
     Inherits System.Windows.Forms.Form
 
-    Private Sub 過不足金額一覧_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub 過不足金額一覧_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.過不足金額TableAdapter.Fill(Me.給与計算体験版DBDataSet.過不足金額)
         ' The Jet 4.0 provider loads only in a 32-bit process, so the program must run as x86. The
         ' database path is fixed here and is repeated in 保存.
@@ -63,8 +63,8 @@ Partial Public Class 過不足金額一覧
                 差引超過不足額(7) = txt差引超過不足額8
                 差引超過不足額(8) = txt差引超過不足額9
                 差引超過不足額(9) = txt差引超過不足額10
-                ' This array has 11 slots and slots 0 and 1 both point to txt_20_1. So row p reads
-                ' txt_20_p for p of 1 or more, and txt_20_1 for p = 0.
+                ' This array has 11 slots and slots 0 and 1 both point to txt_20_1. Row p reads
+                ' slot p + 1, that is txt_20_(p + 1).
                 Dim txt20(10) As TextBox
                 txt20(0) = 源泉徴収簿一覧.txt_20_1
                 txt20(1) = 源泉徴収簿一覧.txt_20_1
@@ -175,7 +175,7 @@ Partial Public Class 過不足金額一覧
 
                     End If
                 Else
-                    差引超過不足額(p).Text = Int(txt20(p).Text)
+                    差引超過不足額(p).Text = Int(txt20(p + 1).Text)
                     ' Int floors toward negative infinity, for example Int(-2.5) = -3. Int("")
                     ' throws, so the txt_20 box for this row must not be empty.
                     If Val(差引超過不足額(p).Text) < 0 Then
@@ -188,7 +188,6 @@ Partial Public Class 過不足金額一覧
                         If 本年度最後の給与から徴収する税額に充当する金額(p).Text <> "" Then
                             差引還付する金額(p).Text = Int(本年度最後の給与から徴収する税額に充当する金額(p).Text)
                             本年中に還付する金額(p).Text = Int(本年度最後の給与から徴収する税額に充当する金額(p).Text)
-                            翌年に繰り越して徴収する金額(p).Text = DT2(p).Item("翌年に繰越して徴収する金額").ToString
 
 
                         End If
@@ -204,9 +203,10 @@ Partial Public Class 過不足金額一覧
 
                 ' Val stops reading at the first character it cannot parse and gives 0 for empty
                 ' text. A box already shown as "12,345" reads back as 12. This matters when the
-                ' handler runs again on text this method formatted.
+                ' handler runs again on text this method formatted. The ledger's box is always
+                ' shown with separators, so its commas are dropped before Val.
                 Dim 差引_本年度決定額 As Decimal = Val(差引超過不足額(p).Text)
-                Dim 本年度決定額 As Decimal = Val(txt20(p).Text)
+                Dim 本年度決定額 As Decimal = Val(Replace(txt20(p + 1).Text, ",", ""))
 
                 Dim 差引還付額_最後の給与から徴収する税額に充当する金額 As Decimal = Val(本年度最後の給与から徴収する税額に充当する金額(p).Text)
                 Dim 差引還付額_未払い給与から徴収する金額 As Decimal = Val(未払い給与に関わる未徴収の税額に充当する金額(p).Text)
@@ -220,7 +220,7 @@ Partial Public Class 過不足金額一覧
                 差引超過不足額(p).Text = 差引_本年度決定額.ToString("#,##0")
                 ' This writes back into the other form's box, so that form then shows the
                 ' formatted value too.
-                txt20(p).Text = 本年度決定額.ToString("#,##0")
+                txt20(p + 1).Text = 本年度決定額.ToString("#,##0")
 
                 本年度最後の給与から徴収する税額に充当する金額(p).Text = 差引還付額_最後の給与から徴収する税額に充当する金額.ToString("#,##0")
                 未払い給与に関わる未徴収の税額に充当する金額(p).Text = 差引還付額_未払い給与から徴収する金額.ToString("#,##0")
@@ -238,7 +238,7 @@ Partial Public Class 過不足金額一覧
     ''' Clicking this reruns the whole load: it re-queries both tables and recomputes every row from
     ''' the text now in the boxes.
     ''' </summary>
-    Private Sub RadioButton1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub RadioButton1_Click(sender As System.Object, e As System.EventArgs) Handles RadioButton1.Click
         過不足金額一覧_Load(sender, e)
     End Sub
 
@@ -453,7 +453,7 @@ Partial Public Class 過不足金額一覧
     ''' taken from the last salary. Example: 12,000 - 5,000 = 7,000. Int throws if either box is
     ''' empty.
     ''' </summary>
-    Private Sub txt本年度最後の給与から徴収する金額1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額1.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額1.Text = Int(txt差引超過不足額1.Text) - Int(txt本年度最後の給与から徴収する金額1.Text)
         End If
@@ -461,40 +461,91 @@ Partial Public Class 過不足金額一覧
 
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額2.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額2.Text = Int(txt差引超過不足額2.Text) - Int(txt本年度最後の給与から徴収する金額2.Text)
         End If
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額3_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額3_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額3.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額3.Text = Int(txt差引超過不足額3.Text) - Int(txt本年度最後の給与から徴収する金額3.Text)
         End If
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額4.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額4.Text = Int(txt差引超過不足額4.Text) - Int(txt本年度最後の給与から徴収する金額4.Text)
         End If
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額5_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額5_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額5.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額5.Text = Int(txt差引超過不足額5.Text) - Int(txt本年度最後の給与から徴収する金額5.Text)
         End If
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額6_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額6_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額6.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額6.Text = Int(txt差引超過不足額6.Text) - Int(txt本年度最後の給与から徴収する金額6.Text)
         End If
     End Sub
 
-    Private Sub txt本年度最後の給与から徴収する金額7_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt本年度最後の給与から徴収する金額7_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt本年度最後の給与から徴収する金額7.KeyDown
         If e.KeyCode = Keys.Return Then
             txt翌年に繰り越して徴収する金額7.Text = Int(txt差引超過不足額7.Text) - Int(txt本年度最後の給与から徴収する金額7.Text)
         End If
+    End Sub
+
+    Private SW As Boolean
+    Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
+        Dim fnt1 As New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Regular)
+        Dim 年号 As String = "平成" & Year(Now) - 1988 & Label241.Text
+
+        e.Graphics.DrawString(年号, fnt1, New SolidBrush(Color.Silver), 12, 25)
+        e.Graphics.DrawString(年号, fnt1, New SolidBrush(Color.Purple), 8, 21)
+    End Sub
+
+    Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+        SW = True
+        If SW = True Then
+            作成(e)
+        Else
+            e.Graphics.Clear(Me.BackColor)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 11～20人目は、源泉徴収簿一覧の同じページから差引超過額又は不足額を写す。
+    ''' </summary>
+    Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
+        Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As New System.Data.OleDb.OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
+        Dim dt_サービス実施者 As New DataTable()
+        da.Fill(dt_サービス実施者)
+        源泉徴収簿一覧.Show()
+        源泉徴収簿一覧.Hide()
+
+        Dim txt_ As TextBox() = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
+        Dim txt_差引超過不足額 As TextBox() = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
+        Dim txt_20 As TextBox() = {源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_2, 源泉徴収簿一覧.txt_20_3, 源泉徴収簿一覧.txt_20_4, 源泉徴収簿一覧.txt_20_5, 源泉徴収簿一覧.txt_20_6, 源泉徴収簿一覧.txt_20_7, 源泉徴収簿一覧.txt_20_8, 源泉徴収簿一覧.txt_20_9, 源泉徴収簿一覧.txt_20_10}
+        If dt_サービス実施者.Rows.Count > 10 And dt_サービス実施者.Rows.Count <= 20 Then
+            For i As Integer = 10 To dt_サービス実施者.Rows.Count - 1
+                txt_(i - 10).Text = dt_サービス実施者(i)("氏名").ToString
+                txt_差引超過不足額(i - 10).Text = txt_20(i - 10).Text
+            Next i
+        Else
+            MsgBox("11～20の範囲に該当する人はいません。", MsgBoxStyle.OkOnly, "該当者")
+            For i As Integer = 0 To 9
+                txt_(i).Text = ""
+            Next i
+        End If
+    End Sub
+
+    Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
+        Call 保存()
+        Me.Close()
+        年末調整の事務手順.Show()
     End Sub
 
 End Class

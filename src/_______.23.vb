@@ -45,7 +45,7 @@ Partial Public Class 過不足金額一覧
     ''' from the form, saves it to the documents folder and offers printing. Needs a month picked in
     ''' 登録.cbo実施年月.
     ''' </summary>
-    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub cmd帳票作成_Click(sender As System.Object, e As System.EventArgs) Handles cmd帳票作成.Click
 
         Dim strMessage As String
 
@@ -61,7 +61,7 @@ Partial Public Class 過不足金額一覧
         Dim ExlObj As Type = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
         ' This starts a separate, hidden Excel process. It only ends after Quit and the releases
         ' at the end of this method.
-        Dim exl As Excel.Application = Activator.CreateInstance(ExlObj)
+        Dim exl As Excel.Application = New Excel.Application
         Dim wbks As Excel.Workbooks = exl.Workbooks
         Dim strFileName As String = "C:\給与計算\過不足金額一覧.xltx"
         Dim wb As Excel.Workbook = wbks.Open(strFileName)

@@ -159,7 +159,7 @@ Partial Public Class 源泉徴収簿一覧
                     一覧給与総額(rec1).Text = 一覧給与小計(rec1).Text
                     一覧賞与総額(rec1).Text = 一覧賞与小計(rec1).Text
                     一覧給与総額トータル(rec1).Text = Int(一覧給与総額(rec1).Text) + Int(一覧賞与総額(rec1).Text)
-                    一覧給与源泉税額(rec1).Text = dta2(0)("源泉所得税の合計").ToString
+                    一覧給与源泉税額(rec1).Text = 一覧給与所得税小計(rec1).Text
                     一覧賞与源泉税額(rec1).Text = 一覧賞与所得税小計(rec1).Text
                     ' Int on empty text throws, while Val reads it as 0. Val is therefore used
                     ' whenever either part is empty.
@@ -210,7 +210,7 @@ Partial Public Class 源泉徴収簿一覧
                         ElseIf Val(一覧給与総額トータル(rec1).Text) >= Val(dta14.Rows(0)("給与総額2").ToString) And Val(一覧給与総額トータル(rec1).Text) <= Val(dta14.Rows(0)("給与総額3").ToString) Then
                             一覧年調給与額(rec1).Text = Val(一覧給与総額トータル(rec1).Text) - 給与総額階差1 Mod Val(dta14.Rows(0)("階差1").ToString)
 
-                        ElseIf Val(一覧給与総額トータル(rec1).Text) >= Val(dta14.Rows(0)("給与総額4").ToString) And Val(一覧給与源泉税額(rec1).Text) <= Val(dta14(0)("給与総額4").ToString) Then
+                        ElseIf Val(一覧給与総額トータル(rec1).Text) >= Val(dta14.Rows(0)("給与総額4").ToString) And Val(一覧給与総額トータル(rec1).Text) <= Val(dta14(0)("給与総額5").ToString) Then
                             一覧年調給与額(rec1).Text = Val(一覧給与総額トータル(rec1).Text) - 給与総額階差2 Mod Val(dta14(0)("階差2").ToString)
 
                         ElseIf Val(一覧給与総額トータル(rec1).Text) >= Val(dta14(0)("給与総額6").ToString) And Val(一覧給与総額トータル(rec1).Text) <= Val(dta14(0)("給与総額7").ToString) Then
@@ -424,7 +424,7 @@ Partial Public Class 源泉徴収簿一覧
                     Dim J給与総額トータル As Decimal = Int(一覧給与総額トータル(rec1).Text)
                     ' The summed withheld tax can be empty text when 給与 has no records for the
                     ' period.
-                    Dim J給与源泉税額 As Decimal = Val(一覧給与源泉税額(rec1).Text)
+                    Dim J給与源泉税額 As Decimal = Int(一覧給与源泉税額(rec1).Text)
                     Dim J賞与源泉税額 As Decimal = Int(一覧賞与源泉税額(rec1).Text)
                     Dim J源泉税額合計 As Decimal = Val(一覧源泉税額合計(rec1).Text)
                     Dim J控除後の給与所得金額 As Decimal = Int(一覧控除後の給与所得金額(rec1).Text)

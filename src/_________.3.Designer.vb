@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 過不足金額一覧
     Inherits System.Windows.Forms.Form
 

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 配偶者特別控除の申告書
     Inherits System.Windows.Forms.Form
 

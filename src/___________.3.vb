@@ -62,7 +62,7 @@ Partial Public Class 保険料控除申告書データ
         daHalfExemption.SelectCommand.Parameters.AddWithValue("実施年月", 登録.cbo実施年月.Text)
         daPayrollHalfExemptionTable = New DataTable
         daHalfExemption.Fill(daPayrollHalfExemptionTable)
-        daShaho = New OleDbDataAdapter("SELECT * FROM 事業h差登録", cnPayroll)
+        daShaho = New OleDbDataAdapter("SELECT * FROM 事業者登録", cnPayroll)
         daShahoTable = New DataTable
         daShaho.Fill(daShahoTable)
 
@@ -71,7 +71,7 @@ Partial Public Class 保険料控除申告書データ
             ' 実施年月 value are used as the era year.
             .Cells(2, 1) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
             .Cells(7, 2) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
-            ' Needs at least one row in 事業h差登録, or indexing row 0 throws.
+            ' Needs at least one row in 事業者登録, or indexing row 0 throws.
             .Cells(2, 8) = daShahoTable(0).Item("居宅サービス事業者").ToString
             .Cells(3, 8) = daShahoTable(0).Item("所在地").ToString
             ' There is one sheet column per サービス実施者 row, but each box array holds only ten
@@ -202,4 +202,37 @@ Partial Public Class 保険料控除申告書データ
         End Try
 
     End Sub
+
+    Private SW As Boolean
+    Private helpFileName As String = "C:\給与計算\給与計算ヘルプ.chm"
+    Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
+        Dim fnt As New Font("MS UI Gothic", 18, FontStyle.Regular)
+        Dim str1 As String = "平成" & Year(Now) - 1988 & "年分　" & Label241.Text
+
+        e.Graphics.DrawString(str1, fnt, New SolidBrush(Color.Silver), 22, 25)
+        e.Graphics.DrawString(str1, fnt, New SolidBrush(Color.Purple), 18, 21)
+    End Sub
+
+    Private Sub Panel1_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
+        SW = True
+        If SW Then
+            作成(e)
+        Else
+            e.Graphics.Clear(Me.BackColor)
+        End If
+    End Sub
+
+    Private Sub cmd閉じる_Click(sender As System.Object, e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
+        年末調整の事務手順.Show()
+    End Sub
+
+    Private Sub 保険料控除申告書データ_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.保険料控除申告書TableAdapter.Fill(Me.給与計算体験版DBDataSet.保険料控除申告書)
+
+        If RadioButton1.Checked Then
+            Call RefreshData()
+        End If
+    End Sub
+
 End Class

@@ -49,6 +49,7 @@ Partial Public Class 配偶者特別控除の申告書
     Friend WithEvents TableAdapterManager As PayrollAccountingTrial.給与計算体験版DBDataSetTableAdapters.TableAdapterManager
 
     Private SW As Boolean
+    Private helpFileName As String = "C:\給与計算\給与計算ヘルプ.chm"
     ''' <summary>
     ''' Draws the three-line title (era year, then Label36 and Label37 text) with a silver shadow
     ''' under purple text.

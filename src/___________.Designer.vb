@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 保険料控除申告書データ
     Inherits System.Windows.Forms.Form
 

@@ -338,7 +338,7 @@ Partial Public Class 保険料控除申告書データ
                                                                         "A = ?, B = ?, C = ?, D = ?, E = ?, 損保控除額 = ?, " & _
                                                                         "社会保険料控除 = ?, 中小企業事業団の共済契約 = ?, 個人年金加入者掛金 = ?, " & _
                                                                         "心身障害者扶養共済制度に基づく契約 = ?" & _
-                                                                        " WHERE WoID =" & Val(登録.txt介護支援事業者整理番号.Text)
+                                                                        " WHERE WoID =" & (a + 1)
                                 ' The same command object is reused on every pass, so the previous
                                 ' pass's nineteen parameters have to be removed before adding new
                                 ' ones.

@@ -1,0 +1,7 @@
+Public Class 所得税源泉徴収簿兼賃金台帳
+
+    Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
+        Me.Close()
+        年末調整の事務手順.Show()
+    End Sub
+End Class

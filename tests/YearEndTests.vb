@@ -1,0 +1,127 @@
+Imports System.IO
+Imports PayrollAccountingTrial
+
+''' <summary>
+''' 年末調整 I: 年末調整の事務手順から開く 源泉徴収簿一覧・過不足金額一覧・集計表・報酬。
+''' </summary>
+<TestFixture>
+Public Class YearEndTests
+    Inherits FormTest
+
+    ''' <summary>テスト用の 1 人: 1 月と 12 月の給与 200,000 円と 300,000 円 (源泉所得税 4,000 円と 6,000 円)、7 月の賞与 100,000 円 (3,000 円)。</summary>
+    Private Sub 一人分の給与()
+        Nencho.Exec("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
+        Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".01', 200000, 200000, 4000)")
+        Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 300000, 6000)")
+        Nencho.Exec("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 賞与及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".07', 100000, 100000, 100000, 3000)")
+        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
+    End Sub
+
+    ''' <summary>年末調整の事務手順を開き、その手順のパネルをクリックする</summary>
+    Private Sub 手順(panel As Func(Of 年末調整の事務手順, Panel))
+        Dim f = Global.PayrollAccountingTrial.My.MyProject.Forms.年末調整の事務手順
+        f.Show()
+        Pump()
+        Nencho.Click(panel(f))
+        Pump(300)
+    End Sub
+
+    <Test>
+    Public Sub 源泉徴収簿一覧は一年の給与と賞与と源泉税を合計する()
+        一人分の給与()
+        手順(Function(m) m.pnl源泉徴収簿一覧)
+        Dim f = OpenForm(Of 源泉徴収簿一覧)()
+        Assert.That(f.txt氏名1.Text, [Is].EqualTo("山田太郎"))
+        Assert.That({f.txt_1_1.Text, f.txt_2_1.Text, f.txt_3_1.Text}, [Is].EqualTo({"500,000", "100,000", "600,000"}))
+        Assert.That({f.txt_4_1.Text, f.txt_5_1.Text, f.txt_6_1.Text}, [Is].EqualTo({"10,000", "3,000", "13,000"}))
+        ' 給与所得控除後の金額が 0 なので、源泉徴収した全額が超過額になる
+        Assert.That(f.txt_20_1.Text, [Is].EqualTo("-13,000"))
+    End Sub
+
+    <Test>
+    Public Sub 過不足額は一覧に写り閉じると保存される()
+        一人分の給与()
+        手順(Function(m) m.pnl過不足一覧)
+        Dim f = OpenForm(Of 過不足金額一覧)()
+        Assert.That(f, [Is].Not.Null)
+        Dim 過不足額 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧.txt_20_1.Text
+        Assert.That(f.txt差引超過不足額1.Text, [Is].EqualTo(過不足額))
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Dim dt = Nencho.Query("SELECT * FROM 過不足金額 WHERE WoID = 1")
+        Assert.That(dt.Rows.Count, [Is].EqualTo(1))
+        Assert.That(CInt(dt(0)("差引超過額または不足額")), [Is].EqualTo(CInt(Val(過不足額.Replace(",", "")))))
+    End Sub
+
+    <Test>
+    Public Sub 集計表と報酬は帳票のファイルを書く()
+        一人分の給与()
+        Nencho.Exec("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('テスト事業所', '東京都')")
+        手順(Function(m) m.pnl集計表)
+        Dim 集計 = OpenForm(Of 集計表)()
+        Answers.Enqueue("No")
+        集計.cmd帳票作成.PerformClick()
+        Assert.That(File.Exists(Nencho.帳票("集計表")), [Is].True)
+
+        集計.cmd閉じる.PerformClick()
+        Pump()
+        手順(Function(m) m.pnl報酬)
+        Dim 報酬 = OpenForm(Of 報酬)()
+        報酬.txt支払金額1.Text = "120000"
+        Answers.Enqueue("No")
+        報酬.cmd帳票作成.PerformClick()
+        Assert.That(File.ReadAllText(Nencho.帳票("報酬")), Does.Contain("120000"))
+    End Sub
+
+    <Test>
+    Public Sub 該当者のいないページを選ぶとメッセージが出る()
+        一人分の給与()
+        手順(Function(m) m.pnl源泉徴収簿一覧)
+        OpenForm(Of 源泉徴収簿一覧)().RadioButton2.PerformClick()
+        Pump()
+        Assert.That(Messages, Has.Some.EqualTo("11～20の範囲に該当する人はいません。"))
+    End Sub
+End Class
+
+''' <summary>年末調整のテストに共通の小道具</summary>
+Friend Module Nencho
+    Private Const 接続 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
+
+    ''' <summary>登録.cbo実施年月 の年 (平成表記)</summary>
+    Public ReadOnly Property 年 As String
+        Get
+            Return "H" & (Year(Now) - 1988)
+        End Get
+    End Property
+
+    ''' <summary>プログラムの OleDb (SQLite に渡す代わり) で SQL を実行する</summary>
+    Public Sub Exec(sql As String)
+        Dim cn As Object = Activator.CreateInstance(OleDb("OleDbConnection"), 接続)
+        cn.Open()
+        Dim cmd As Object = cn.CreateCommand()
+        cmd.CommandText = sql
+        cmd.ExecuteNonQuery()
+        cn.Close()
+    End Sub
+
+    Public Function Query(sql As String) As DataTable
+        Dim dt As New DataTable
+        Dim da As Object = Activator.CreateInstance(OleDb("OleDbDataAdapter"), sql, Activator.CreateInstance(OleDb("OleDbConnection"), 接続))
+        da.Fill(dt)
+        Return dt
+    End Function
+
+    Private Function OleDb(name As String) As Type
+        Return GetType(LoginForm1).Assembly.GetType("System.Data.OleDb." & name)
+    End Function
+
+    ''' <summary>帳票が保存されるファイル (マイドキュメントの 名前(H..FY).xlsx)</summary>
+    Public Function 帳票(name As String) As String
+        Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), name & "(H" & (Year(Now) - 1988) & "FY).xlsx")
+    End Function
+
+    ''' <summary>パネルやラベルのクリック</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+End Module

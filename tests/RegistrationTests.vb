@@ -87,7 +87,8 @@ Public Class RegistrationTests
         Dim 元 = Environment.CurrentDirectory
         Environment.CurrentDirectory = PayrollAccountingTrial.My.MySettings.Default.DataFolder
         Try
-            Directory.CreateDirectory("C:\Windows\temp\")
+            ' MONO_IOMAP はファイルのパスの \ を / と読むので、そのフォルダーを作っておく
+            Directory.CreateDirectory("C:/Windows/temp")
             File.Delete("C:\Windows\temp\Zip.txt")
             File.WriteAllText("C:\Windows\temp\temp1.csv",
                 "14103,""220  "",""2200011"",""ｶﾅｶﾞﾜｹﾝ"",""ﾖｺﾊﾏｼﾆｼｸ"",""ﾀｶｼﾏ"",""神奈川県"",""横浜市西区"",""高島""" & vbCrLf,

@@ -29,10 +29,10 @@ Partial Public Class 賞与一覧表
             Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             ' Characters 2 and 3 of the combo are its Heisei year; with late binding the string is
             ' added as a number, so "27" + 1988 = 2015. Month(Now()) is appended with no zero
-            ' padding, so June in 2015 gives "H26.6". When the years differ, the combo text is
+            ' padding, so June in 2015 gives "H27.6". When the years differ, the combo text is
             ' used unchanged.
             If Microsoft.VisualBasic.Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now()) Then
-                実施年月 = "H" & Year(Now()) - 1989 & "." & Month(Now())
+                実施年月 = "H" & Year(Now()) - 1988 & "." & Month(Now())
             Else
                 実施年月 = 登録.cbo実施年月.Text
             End If
@@ -161,32 +161,32 @@ Partial Public Class 賞与一覧表
         Dim 差引支給額() = TextBoxes18_
 
 
-        ' Runs only when the staff table holds 81 to 90 rows. With 85 rows, positions 80 to 84 are
-        ' processed; with 80 or fewer, or more than 90, the message below is shown instead.
-        If wo1.Rows.Count > 80 And wo1.Rows.Count <= 90 Then
+        ' Runs only when the staff table holds more than 80 rows. With 85 rows, positions 80 to 84
+        ' go to screen rows 1 to 5; with 80 or fewer, the message below is shown instead.
+        If wo1.Rows.Count > 80 Then
 
             Dim i As Integer
             Dim j As Integer
 
             ' The rest runs only while RadioButton9 is checked after the click.
             If RadioButton9.Checked = True Then
-                For i = 80 To wo1.Rows.Count - 1
+                For i = 0 To Math.Min(wo1.Rows.Count, 90) - 81
 
-                    氏名(i).Text = wo1(i)("氏名").ToString
+                    氏名(i).Text = wo1(i + 80)("氏名").ToString
 
                 Next
                 ' Bound by the row count of 基本データ, not of the staff table, so the two counts may
                 ' cover different positions.
-                For i = 80 To kihon.Rows.Count - 1
+                For i = 0 To Math.Min(kihon.Rows.Count, 90) - 81
 
-                    扶養家族数(i).Text = kihon(i)("扶養家族数").ToString
+                    扶養家族数(i).Text = kihon(i + 80)("扶養家族数").ToString
 
                 Next
                 ' Driven by the rows of w3, which holds only people with a bonus row for 実施年月.
                 ' People without one leave their check boxes as they were.
-                For j = 80 To w3.Rows.Count - 1
+                For j = 0 To Math.Min(w3.Rows.Count, 90) - 81
 
-                    If w3(j)("健康保険厚生年金の加入") = True Then
+                    If w3(j + 80)("健康保険厚生年金の加入") = True Then
 
                         厚生年金保険に加入(j).Checked = True
 
@@ -196,7 +196,7 @@ Partial Public Class 賞与一覧表
 
                     End If
 
-                    If w3(j)("介護保険40歳以上65歳未満に該当") = True Then
+                    If w3(j + 80)("介護保険40歳以上65歳未満に該当") = True Then
 
                         介護保険該当(j).Checked = True
 
@@ -206,7 +206,7 @@ Partial Public Class 賞与一覧表
 
                     End If
 
-                    If w3(j)("雇用保険の加入") = True Then
+                    If w3(j + 80)("雇用保険の加入") = True Then
 
                         雇用保険に(j).Checked = True
 
@@ -221,7 +221,7 @@ Partial Public Class 賞与一覧表
                 ' Per person: work out the previous taxable amount, pick the rate band, then build
                 ' the deductions. Steps later in the loop read the text boxes that earlier steps
                 ' wrote, so the order must stay as it is.
-                For j = 80 To w3.Rows.Count - 1
+                For j = 0 To Math.Min(w3.Rows.Count, 90) - 81
                     ' Only "7月度" and "12月度" load a value. For any other text the box keeps its
                     ' current content, and that content is then used for the band lookup.
                     If 実施月.Text = "7月度" Then
@@ -232,7 +232,7 @@ Partial Public Class 賞与一覧表
                         d10.SelectCommand.Parameters.AddWithValue("@実施年月", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".07")
                         Dim w10 As New DataTable
                         d10.Fill(w10)
-                        前月の課税対象額(j).Text = Val(w10(j)("総支給額").ToString) - Val(w10(j)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額(j).Text = Val(w10(j + 80)("総支給額").ToString) - Val(w10(j + 80)("社会保険料控除額の合計").ToString)
                     End If
                     ' Same as the 7月度 case but for the ".12" pay month. The amount is 総支給額 minus
                     ' 社会保険料控除額の合計, e.g. 300000 - 45000 = 255000.
@@ -241,7 +241,7 @@ Partial Public Class 賞与一覧表
                         d10.SelectCommand.Parameters.AddWithValue("@実施年月", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".12")
                         Dim w10 As New DataTable
                         d10.Fill(w10)
-                        前月の課税対象額(j).Text = Val(w10(j)("総支給額").ToString) - Val(w10(j)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額(j).Text = Val(w10(j + 80)("総支給額").ToString) - Val(w10(j + 80)("社会保険料控除額の合計").ToString)
                     End If
                     ' Looks up the rate in the grid on 賞与計算関連. For dependants n, column 2n+1 holds
                     ' a band's lower bound and column 2n+2 its upper bound, both in thousands,

@@ -39,6 +39,10 @@ Partial Public Class 賞与一覧表
         Me.Close()
     End Sub
 
+    Private Sub cmd個人別帳票一覧表_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd個人別帳票一覧表.Click
+        個人別賞与一覧表.Show()
+    End Sub
+
     Private Sub cmd保存ボ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd保存ボ.Click
         保存()
     End Sub
@@ -125,9 +129,9 @@ Partial Public Class 賞与一覧表
         Dim 税率() As Double = {0, 2.042, 4.084, 6.126, 8.168, 10.21, 12.252, 14.294, 16.336, 18.378, 20.42, 22.462, 24.504, 26.546, 28.588, 30.63, 32.672, 35.735, 38.798, 40.84}
         Dim i, j1, j2, n, r As Integer
 
-        If dt1.Rows.Count > 0 And dt1.Rows.Count <= 10 Then
+        If dt1.Rows.Count > 0 Then
             If RadioButton1.Checked = True Then
-                For i = 0 To dt1.Rows.Count - 1
+                For i = 0 To Math.Min(dt1.Rows.Count, 10) - 1
                     t氏名(i).Text = dt1(i)("氏名").ToString
                 Next i
                 For i = 0 To Math.Min(dt2.Rows.Count, 10) - 1

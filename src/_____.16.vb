@@ -132,10 +132,10 @@ Partial Public Class 賞与一覧表
             End If
         Else
 
-            ' Each record is written from the form row at the same index. The arrays hold ten
-            ' entries, so an eleventh record raises an index error. That error is caught below and
-            ' reported like any other failed update.
-            For IndexOK1 As Integer = 0 To dt1.Rows.Count - 1
+            ' Each record of the page chosen with RadioButton1 to 10 (records 11 to 20 for
+            ' RadioButton2, and so on) is written from the form row at the same place on the page.
+            Dim ページ As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+            For IndexOK1 As Integer = 0 To Math.Min(dt1.Rows.Count - ページ, 10) - 1
                 ' A new connection is opened for each record and disposed in Finally. A failed
                 ' record shows a message, and the loop still goes on to the next one.
                 Dim cn1 As New OleDb.OleDbConnection _
@@ -173,7 +173,7 @@ Partial Public Class 賞与一覧表
                                       "税還付 =?, " & _
                                       "年末調整不足額 =?, " & _
                                       "差引支給額 =? " & _
-                                      "WHERE 支給年月=? AND WoID=" & dt1(IndexOK1)("WoID").ToString
+                                      "WHERE 支給年月=? AND WoID=" & dt1(IndexOK1 + ページ)("WoID").ToString
                     ' The yes/no columns are given 1 or 0 from the check boxes.
                     cmd.Parameters.AddWithValue("?", IIf(chk健康保険厚生年金加入(IndexOK1).Checked = True, 1, 0))
                     cmd.Parameters.AddWithValue("?", IIf(chk介護保険該当(IndexOK1).Checked = True, 1, 0))

@@ -64,7 +64,7 @@ Partial Public Class 賞与一覧表
         ' and each array lists ten boxes.
         Dim arrtxt氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
         Dim arrchk介護保険該当() As CheckBox = {chk健康保険厚生年金加入1, chk健康保険厚生年金加入2, chk健康保険厚生年金加入3, chk健康保険厚生年金加入4, chk健康保険厚生年金加入5, chk健康保険厚生年金加入6, chk健康保険厚生年金加入7, chk健康保険厚生年金加入8, chk健康保険厚生年金加入9, chk健康保険厚生年金加入10}
-        Dim arrchk介護保険該当2() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
+        Dim arrchk介護保険該当2() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
 
         Dim arrchk雇用保険に加入() As CheckBox = {chk雇用保険に加入1, chk雇用保険に加入2, chk雇用保険に加入3, chk雇用保険に加入4, chk雇用保険に加入5, chk雇用保険に加入6, chk雇用保険に加入7, chk雇用保険に加入8, chk雇用保険に加入9, chk雇用保険に加入10}
         Dim arrtxt扶養家族数() As TextBox = {txt扶養家族数1, txt扶養家族数2, txt扶養家族数3, txt扶養家族数4, txt扶養家族数5, txt扶養家族数6, txt扶養家族数7, txt扶養家族数8, txt扶養家族数9, txt扶養家族数10}
@@ -91,49 +91,49 @@ Partial Public Class 賞与一覧表
         Dim arrtxt税還付() As TextBox = {txt税還付1, txt税還付2, txt税還付3, txt税還付4, txt税還付5, txt税還付6, txt税還付7, txt税還付8, txt税還付9, txt税還付10}
         Dim arrtxt年末調整不足額() As TextBox = {txt年末調整不足額1, txt年末調整不足額2, txt年末調整不足額3, txt年末調整不足額4, txt年末調整不足額5, txt年末調整不足額6, txt年末調整不足額7, txt年末調整不足額8, txt年末調整不足額9, txt年末調整不足額10}
         Dim arrtxt差引支給額() As TextBox = {txt差引支給額1, txt差引支給額2, txt差引支給額3, txt差引支給額4, txt差引支給額5, txt差引支給額6, txt差引支給額7, txt差引支給額8, txt差引支給額9, txt差引支給額10}
-        ' This branch runs only when the staff table has between 91 and 100 rows inclusive. Any
-        ' other count, including more than 100, falls through to the message at the end.
-        If 表1.Rows.Count > 90 And 表1.Rows.Count <= 100 Then
+        ' This branch runs only when the staff table has more than 90 rows. Any other count falls
+        ' through to the message at the end.
+        If 表1.Rows.Count > 90 Then
             If RadioButton10.Checked Then
-                Dim m今回該当範囲 As Integer = 90
-                Dim lastrow3 As Integer = 表1.Rows.Count - 1
-                ' Row 90 is the 91st staff record in 整理番号 order. The loop ends at the last row,
-                ' which the check above limits to index 99.
+                Dim m今回該当範囲 As Integer = 0
+                Dim lastrow3 As Integer = Math.Min(表1.Rows.Count, 100) - 91
+                ' Row 90 is the 91st staff record in 整理番号 order and goes to screen row 1. The loop
+                ' ends at the last row, at most index 99.
                 For i As Integer = m今回該当範囲 To lastrow3
-                    arrtxt氏名(i).Text = 表1(i)("氏名").ToString
+                    arrtxt氏名(i).Text = 表1(i + 90)("氏名").ToString
                 Next
                 Dim m扶養家族該当範囲 As Integer = 0
-                Dim lastrow4 As Integer = 表3.Rows.Count - 1
-                ' Dependant counts are read from 基本データ starting at its first row, not at row 90.
+                Dim lastrow4 As Integer = Math.Min(表3.Rows.Count, 100) - 91
+                ' Dependant counts are read from 基本データ starting at row 90, as the names are.
                 For I As Integer = m扶養家族該当範囲 To lastrow4
-                    arrtxt扶養家族数(I).Text = 表3(I)("扶養家族数").ToString
+                    arrtxt扶養家族数(I).Text = 表3(I + 90)("扶養家族数").ToString
                 Next
 
                 ' Both the flag loop and the calculation loop start at the same index as the name
                 ' loop. All three loops must stay aligned with it.
-                m今回該当範囲2 = 90
-                Dim lastrow2 As Integer = 表2.Rows.Count - 1
+                m今回該当範囲2 = 0
+                Dim lastrow2 As Integer = Math.Min(表2.Rows.Count, 100) - 91
                 For j As Integer = m今回該当範囲2 To lastrow2
                     ' The flag columns are compared to True through late binding. A flag that is
                     ' False unchecks the box, so the box never keeps an earlier state.
-                    If 表2(j)("健康保険厚生年金の加入") = True Then
+                    If 表2(j + 90)("健康保険厚生年金の加入") = True Then
                         arrchk介護保険該当(j).Checked = True
                     Else
                         arrchk介護保険該当(j).Checked = False
                     End If
-                    If 表2(j)("介護保険40歳以上65歳未満に該当") = True Then
+                    If 表2(j + 90)("介護保険40歳以上65歳未満に該当") = True Then
                         arrchk介護保険該当2(j).Checked = True
                     Else
                         arrchk介護保険該当2(j).Checked = False
                     End If
-                    If 表2(j)("雇用保険の加入") = True Then
+                    If 表2(j + 90)("雇用保険の加入") = True Then
                         arrchk雇用保険に加入(j).Checked = True
                     Else
                         arrchk雇用保険に加入(j).Checked = False
                     End If
                 Next
-                Dim m今回該当範囲3 As Integer = 90
-                Dim lastrow6 As Integer = 表2.Rows.Count - 1
+                Dim m今回該当範囲3 As Integer = 0
+                Dim lastrow6 As Integer = Math.Min(表2.Rows.Count, 100) - 91
                 ' This loop runs over the bonus rows in 表2, not the staff rows in 表1. The two
                 ' counts can differ because of the join.
                 For i As Integer = m今回該当範囲3 To lastrow6
@@ -153,9 +153,9 @@ Partial Public Class 賞与一覧表
                         アダプタ11.Fill(表11)
                         ' Previous month's taxable amount = 総支給額 − 社会保険料控除額の合計. For example,
                         ' 300000 − 45000 = 255000. Val turns an empty or non-numeric field into 0.
-                        ' Row i of 表11 is paired with row i of the bonus rows purely by position,
+                        ' Row i + 90 of 表11 is paired with that bonus row purely by position,
                         ' so both sets must list the same staff in the same order.
-                        arrtxt前月の課税対象額(i).Text = Val(表11(i)("総支給額").ToString) - Val(表11(i)("社会保険料控除額の合計").ToString)
+                        arrtxt前月の課税対象額(i).Text = Val(表11(i + 90)("総支給額").ToString) - Val(表11(i + 90)("社会保険料控除額の合計").ToString)
                     End If
                     If 実施月.Text = "12月度" Then
                         Dim 実行コマンド12 As String
@@ -164,7 +164,7 @@ Partial Public Class 賞与一覧表
                         アダプタ12.SelectCommand.Parameters.AddWithValue("?", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".12")
                         Dim 表12 As New DataTable
                         アダプタ12.Fill(表12)
-                        arrtxt前月の課税対象額(i).Text = Val(表12(i)("総支給額").ToString) - Val(表12(i)("社会保険料控除額の合計").ToString)
+                        arrtxt前月の課税対象額(i).Text = Val(表12(i + 90)("総支給額").ToString) - Val(表12(i + 90)("社会保険料控除額の合計").ToString)
                     End If
                     ' Each dependant count from 0 to 7 reads its own pair of grid columns: for n
                     ' dependants, the lower bound is in cell 2n+1 and the upper bound in cell

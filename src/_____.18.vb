@@ -112,9 +112,8 @@ Partial Public Class 賞与一覧表
         chk介護保険該当(5) = chk介護保険該当6
         chk介護保険該当(6) = chk介護保険該当7
         chk介護保険該当(7) = chk介護保険該当8
-        chk介護保険該当(8) = chk介護保険該当8
-        chk介護保険該当(9) = chk介護保険該当9
-        chk介護保険該当(10) = chk介護保険該当10
+        chk介護保険該当(8) = chk介護保険該当9
+        chk介護保険該当(9) = chk介護保険該当10
 
         Dim chk雇用保険に加入(9) As CheckBox
         chk雇用保険に加入(0) = chk雇用保険に加入1
@@ -380,43 +379,43 @@ Partial Public Class 賞与一覧表
         txt差引支給額(8) = txt差引支給額9
         txt差引支給額(9) = txt差引支給額10
 
-        ' The block runs only when the staff table holds 71 to 80 rows. Any other count, including
-        ' zero, shows the message below and leaves the form unchanged.
-        If ds1.Rows.Count > 70 And ds1.Rows.Count <= 80 Then
+        ' The block runs only when the staff table holds more than 70 rows. Any other count,
+        ' including zero, shows the message below and leaves the form unchanged.
+        If ds1.Rows.Count > 70 Then
 
             ' The handler runs on Click, so this check only passes while RadioButton8 ends up
             ' selected.
             If RadioButton8.Checked = True Then
 
                 Dim n氏名 As Integer
-                ' Row indexes start at 70, the 71st staff row in 整理番号 order.
-                For n氏名 = 70 To ds1.Rows.Count - 1
-                    txt氏名(n氏名).Text = ds1(n氏名)!氏名.ToString
+                ' Row index 70, the 71st staff row in 整理番号 order, goes to screen row 1.
+                For n氏名 = 0 To Math.Min(ds1.Rows.Count, 80) - 71
+                    txt氏名(n氏名).Text = ds1(n氏名 + 70)!氏名.ToString
                 Next
 
                 Dim n扶養家族数 As Integer
                 ' Reads dependants from 基本データ by the same row index used for the staff rows.
-                For n扶養家族数 = 70 To ds2.Rows.Count - 1
-                    txt扶養家族数(n扶養家族数).Text = ds2(n扶養家族数)!扶養家族数.ToString
+                For n扶養家族数 = 0 To Math.Min(ds2.Rows.Count, 80) - 71
+                    txt扶養家族数(n扶養家族数).Text = ds2(n扶養家族数 + 70)!扶養家族数.ToString
                 Next
 
                 Dim 健康保険厚生年金の加入 As Integer
                 ' The three flags come from the bonus row at the same index. A flag that is not
                 ' True leaves its box unchecked.
-                For 健康保険厚生年金の加入 = 70 To ds7.Rows.Count - 1
-                    If ds7(健康保険厚生年金の加入)!健康保険厚生年金の加入 = True Then
+                For 健康保険厚生年金の加入 = 0 To Math.Min(ds7.Rows.Count, 80) - 71
+                    If ds7(健康保険厚生年金の加入 + 70)!健康保険厚生年金の加入 = True Then
                         chk健康保険厚生年金加入(健康保険厚生年金の加入).Checked = True
                     Else
                         chk健康保険厚生年金加入(健康保険厚生年金の加入).Checked = False
                     End If
 
-                    If ds7(健康保険厚生年金の加入)!介護保険40歳以上65歳未満に該当 = True Then
+                    If ds7(健康保険厚生年金の加入 + 70)!介護保険40歳以上65歳未満に該当 = True Then
                         chk介護保険該当(健康保険厚生年金の加入).Checked = True
                     Else
                         chk介護保険該当(健康保険厚生年金の加入).Checked = False
                     End If
 
-                    If ds7(健康保険厚生年金の加入)!雇用保険の加入 = True Then
+                    If ds7(健康保険厚生年金の加入 + 70)!雇用保険の加入 = True Then
                         chk雇用保険に加入(健康保険厚生年金の加入).Checked = True
                     Else
                         chk雇用保険に加入(健康保険厚生年金の加入).Checked = False
@@ -426,7 +425,7 @@ Partial Public Class 賞与一覧表
                 Dim 項目 As Integer
                 ' One pass per bonus row. The person's rate, pension, employment insurance, tax
                 ' and net pay are all computed in this pass.
-                For 項目 = 70 To ds7.Rows.Count - 1
+                For 項目 = 0 To Math.Min(ds7.Rows.Count, 80) - 71
                     ' Only 実施月 values "7月度" and "12月度" load a previous taxable amount. Any other
                     ' text leaves txt前月の課税対象額 as it was, and the rate lookup below reads that old
                     ' value.
@@ -442,7 +441,7 @@ Partial Public Class 賞与一覧表
                         cmd8.Fill(ds8)
                         ' Previous taxable amount = gross pay − total social insurance from that
                         ' salary row. For example, 300,000 − 42,000 = 258,000.
-                        txt前月の課税対象額(項目).Text = Val(ds8(項目)!総支給額.ToString) - Val(ds8(項目)!社会保険料控除額の合計.ToString)
+                        txt前月の課税対象額(項目).Text = Val(ds8(項目 + 70)!総支給額.ToString) - Val(ds8(項目 + 70)!社会保険料控除額の合計.ToString)
                     End If
 
                     If 実施月.Text = "12月度" Then
@@ -451,7 +450,7 @@ Partial Public Class 賞与一覧表
                         cmd9.SelectCommand.Parameters.AddWithValue("@実施年月", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".12")
                         Dim ds9 As New DataTable
                         cmd9.Fill(ds9)
-                        txt前月の課税対象額(項目).Text = Val(ds9(項目)!総支給額.ToString) - Val(ds9(項目)!社会保険料控除額の合計.ToString)
+                        txt前月の課税対象額(項目).Text = Val(ds9(項目 + 70)!総支給額.ToString) - Val(ds9(項目 + 70)!社会保険料控除額の合計.ToString)
                     End If
 
                     '扶養家族数０人

@@ -107,9 +107,8 @@ Partial Public Class 賞与一覧表
         chk介護保険該当(5) = chk介護保険該当6
         chk介護保険該当(6) = chk介護保険該当7
         chk介護保険該当(7) = chk介護保険該当8
-        chk介護保険該当(8) = chk介護保険該当8
-        chk介護保険該当(9) = chk介護保険該当9
-        chk介護保険該当(10) = chk介護保険該当10
+        chk介護保険該当(8) = chk介護保険該当9
+        chk介護保険該当(9) = chk介護保険該当10
 
         Dim chk雇用保険加入(9) As CheckBox
         chk雇用保険加入(0) = chk雇用保険に加入1
@@ -375,48 +374,48 @@ Partial Public Class 賞与一覧表
         txt差引支給額(8) = txt差引支給額9
         txt差引支給額(9) = txt差引支給額10
 
-        ' The range is inclusive: 61 to 70 staff rows pass. Any other count shows the message at
-        ' the end, and nothing is filled.
-        Dim 行範囲 As Boolean = (データセット1.Rows.Count > 60 And データセット1.Rows.Count <= 70)
+        ' More than 60 staff rows pass. Any other count shows the message at the end, and nothing
+        ' is filled.
+        Dim 行範囲 As Boolean = (データセット1.Rows.Count > 60)
         If 行範囲 Then
             Dim 選択 As Boolean = RadioButton7.Checked
             If 選択 Then
-                ' Starting at 60 skips the first 60 staff in 整理番号 order, so the first row handled
-                ' is the 61st.
-                For i As Integer = 60 To データセット1.Rows.Count - 1
+                ' Position i + 60 skips the first 60 staff in 整理番号 order, so the first row handled
+                ' is the 61st, shown on screen row 1.
+                For i As Integer = 0 To Math.Min(データセット1.Rows.Count, 70) - 61
                     ' ElementAtOrDefault walks the row sequence by position. The loop bound keeps
                     ' i inside the row count, so a row is always returned.
-                    txt氏名(i).Text = System.Linq.Enumerable.ElementAtOrDefault(データセット1.AsEnumerable, i).Item("氏名").ToString
+                    txt氏名(i).Text = System.Linq.Enumerable.ElementAtOrDefault(データセット1.AsEnumerable, i + 60).Item("氏名").ToString
                 Next
 
                 ' This loop's bound comes from the 基本データ row count, which does not depend on the
                 ' staff count.
-                For i As Integer = 60 To データセット2.Rows.Count - 1
-                    txt扶養家族数(i).Text = System.Linq.Enumerable.ElementAtOrDefault(データセット2.AsEnumerable, i).Item("扶養家族数").ToString
+                For i As Integer = 0 To Math.Min(データセット2.Rows.Count, 70) - 61
+                    txt扶養家族数(i).Text = System.Linq.Enumerable.ElementAtOrDefault(データセット2.AsEnumerable, i + 60).Item("扶養家族数").ToString
                 Next
 
                 ' This loop and the one below are bounded by the number of bonus rows for 年月, not
                 ' by the staff count. With 60 or fewer bonus rows, neither loop runs.
-                For i As Integer = 60 To データセット3.Rows.Count - 1
+                For i As Integer = 0 To Math.Min(データセット3.Rows.Count, 70) - 61
 
                     ' The three flags are copied from the bonus row for the same position. Each
                     ' check box is set both ways, so an old tick from an earlier click is always
                     ' cleared.
-                    Dim 健康保険条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i).Item("健康保険厚生年金の加入") = True)
+                    Dim 健康保険条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i + 60).Item("健康保険厚生年金の加入") = True)
                     If 健康保険条件 Then
                         chk健康保険(i).Checked = True
                     Else
                         chk健康保険(i).Checked = False
                     End If
 
-                    Dim 介護保険該当条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i).Item("介護保険40歳以上65歳未満に該当") = True)
+                    Dim 介護保険該当条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i + 60).Item("介護保険40歳以上65歳未満に該当") = True)
                     If 介護保険該当条件 Then
                         chk介護保険該当(i).Checked = True
                     Else
                         chk介護保険該当(i).Checked = False
                     End If
 
-                    Dim 雇用保険条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i).Item("雇用保険の加入") = True)
+                    Dim 雇用保険条件 As Boolean = (System.Linq.Enumerable.ElementAtOrDefault(データセット3.AsEnumerable, i + 60).Item("雇用保険の加入") = True)
                     If 雇用保険条件 Then
                         chk雇用保険加入(i).Checked = True
                     Else
@@ -427,7 +426,7 @@ Partial Public Class 賞与一覧表
                 ' Each pass computes one person's bonus in a fixed order. The rate lookup needs
                 ' the previous month's taxable pay, and the tax needs the deductions. Each total
                 ' reads boxes filled earlier in the same pass.
-                For i As Integer = 60 To データセット3.Rows.Count - 1
+                For i As Integer = 0 To Math.Min(データセット3.Rows.Count, 70) - 61
 
                     ' When 実施月 reads "7月度", last month's taxable pay comes from the July salary
                     ' run of the chosen year. For any other text except "12月度", the box keeps
@@ -443,8 +442,8 @@ Partial Public Class 賞与一覧表
                         アダプタ6.Fill(データセット6)
                         ' Taxable pay equals gross pay minus total social insurance from that
                         ' salary row. For example, 300000 - 45000 = 255000. The July run must have
-                        ' at least i + 1 rows.
-                        txt前月の課税対象額(i).Text = Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i).Item("総支給額").ToString) - Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i).Item("社会保険料控除額の合計").ToString)
+                        ' at least i + 61 rows.
+                        txt前月の課税対象額(i).Text = Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i + 60).Item("総支給額").ToString) - Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i + 60).Item("社会保険料控除額の合計").ToString)
                     End If
 
                     ' "12月度" does the same lookup against the December salary run of the chosen
@@ -455,7 +454,7 @@ Partial Public Class 賞与一覧表
                         アダプタ6.SelectCommand.Parameters.AddWithValue("?", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".12")
                         Dim データセット6 As New System.Data.DataTable
                         アダプタ6.Fill(データセット6)
-                        txt前月の課税対象額(i).Text = Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i).Item("総支給額").ToString) - Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i).Item("社会保険料控除額の合計").ToString)
+                        txt前月の課税対象額(i).Text = Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i + 60).Item("総支給額").ToString) - Val(System.Linq.Enumerable.ElementAtOrDefault(データセット6.AsEnumerable, i + 60).Item("社会保険料控除額の合計").ToString)
                     End If
 
 

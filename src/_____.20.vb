@@ -105,7 +105,7 @@ Partial Public Class 賞与一覧表
         arr健康保険厚生年金 = New CheckBox() {chk健康保険厚生年金加入1, chk健康保険厚生年金加入2, chk健康保険厚生年金加入3, chk健康保険厚生年金加入4, chk健康保険厚生年金加入5 _
                                     , chk健康保険厚生年金加入6, chk健康保険厚生年金加入7, chk健康保険厚生年金加入8, chk健康保険厚生年金加入9, chk健康保険厚生年金加入10}
         arr介護保険該当 = New CheckBox() {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5 _
-                                    , chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
+                                    , chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
         arr雇用保険に加入 = New CheckBox() {chk雇用保険に加入1, chk雇用保険に加入2, chk雇用保険に加入3, chk雇用保険に加入4, chk雇用保険に加入5 _
                                     , chk雇用保険に加入6, chk雇用保険に加入7, chk雇用保険に加入8, chk雇用保険に加入9, chk雇用保険に加入10}
         arr扶養家族数 = New TextBox() {txt扶養家族数1, txt扶養家族数2, txt扶養家族数3, txt扶養家族数4, txt扶養家族数5 _
@@ -151,39 +151,39 @@ Partial Public Class 賞与一覧表
         arr差引支給額 = New TextBox() {txt差引支給額1, txt差引支給額2, txt差引支給額3, txt差引支給額4, txt差引支給額5 _
                                     , txt差引支給額6, txt差引支給額7, txt差引支給額8, txt差引支給額9, txt差引支給額10}
 
-        ' Index 40 is the 41st row, so this page runs only when there are 41 to 50 staff. Any
-        ' other count, including more than 50, goes to the message at the end.
-        If ds実施者賞与一覧.Rows.Count > 40 And ds実施者賞与一覧.Rows.Count <= 50 Then
+        ' Index 40 is the 41st row, shown on screen row 1, so this page runs only when there are
+        ' more than 40 staff. Any other count goes to the message at the end.
+        If ds実施者賞与一覧.Rows.Count > 40 Then
             If RadioButton5.Checked = True Then
                 ' Each of the three fill loops runs to its own table's row count. Tables of
                 ' different lengths therefore fill different numbers of rows.
-                For i = 40 To ds実施者賞与一覧.Rows.Count - 1
-                    arr氏名(i).Text = ds実施者賞与一覧(i).Item("氏名").ToString
+                For i = 0 To Math.Min(ds実施者賞与一覧.Rows.Count, 50) - 41
+                    arr氏名(i).Text = ds実施者賞与一覧(i + 40).Item("氏名").ToString
                 Next
 
-                For j = 40 To ds基本賞与一覧.Rows.Count - 1
+                For j = 0 To Math.Min(ds基本賞与一覧.Rows.Count, 50) - 41
 
                     ' The dependents count is copied as text and later compared with numbers in
                     ' the rate steps.
-                    arr扶養家族数(j).Text = ds基本賞与一覧(j).Item("扶養家族数").ToString
+                    arr扶養家族数(j).Text = ds基本賞与一覧(j + 40).Item("扶養家族数").ToString
 
                 Next
 
                 ' The calculation loops walk the bonus rows for the month, not the staff list.
-                For k = 40 To ds賞与賞与一覧.Rows.Count - 1
+                For k = 0 To Math.Min(ds賞与賞与一覧.Rows.Count, 50) - 41
                     ' Each flag is written both ways, so a box left checked by earlier data is
                     ' cleared when the flag is False.
-                    If ds賞与賞与一覧(k).Item("健康保険厚生年金の加入") = True Then
+                    If ds賞与賞与一覧(k + 40).Item("健康保険厚生年金の加入") = True Then
                         arr健康保険厚生年金(k).Checked = True
                     Else
                         arr健康保険厚生年金(k).Checked = False
                     End If
-                    If ds賞与賞与一覧(k).Item("介護保険40歳以上65歳未満に該当") = True Then
+                    If ds賞与賞与一覧(k + 40).Item("介護保険40歳以上65歳未満に該当") = True Then
                         arr介護保険該当(k).Checked = True
                     Else
                         arr介護保険該当(k).Checked = False
                     End If
-                    If ds賞与賞与一覧(k).Item("雇用保険の加入") = True Then
+                    If ds賞与賞与一覧(k + 40).Item("雇用保険の加入") = True Then
                         arr雇用保険に加入(k).Checked = True
                     Else
                         arr雇用保険に加入(k).Checked = False
@@ -192,7 +192,7 @@ Partial Public Class 賞与一覧表
                 Next
 
                 ' For文により該当職員の数を取得する
-                For k = 40 To ds賞与賞与一覧.Rows.Count - 1
+                For k = 0 To Math.Min(ds賞与賞与一覧.Rows.Count, 50) - 41
 
                     '「賞与」
                     If 実施月.Text = "7月度" Then
@@ -215,7 +215,7 @@ Partial Public Class 賞与一覧表
                         ' as the k-th bonus row. The figure is that month's 総支給額 minus its
                         ' 社会保険料控除額の合計. For example, 300000 - 45000 gives 255000, and that amount
                         ' picks the rate below.
-                        arr前月の課税対象額(k).Text = Val(ds給与賞与2(k).Item("総支給額").ToString) - Val(ds給与賞与2(k).Item("社会保険料控除額の合計").ToString)
+                        arr前月の課税対象額(k).Text = Val(ds給与賞与2(k + 40).Item("総支給額").ToString) - Val(ds給与賞与2(k + 40).Item("社会保険料控除額の合計").ToString)
                     End If
 
                     If 実施月.Text = "12月度" Then
@@ -228,7 +228,7 @@ Partial Public Class 賞与一覧表
 
                         adp給与賞与3.Fill(ds給与賞与3)
 
-                        arr前月の課税対象額(k).Text = Val(ds給与賞与3(k).Item("総支給額").ToString) - Val(ds給与賞与3(k).Item("社会保険料控除額の合計").ToString)
+                        arr前月の課税対象額(k).Text = Val(ds給与賞与3(k + 40).Item("総支給額").ToString) - Val(ds給与賞与3(k + 40).Item("社会保険料控除額の合計").ToString)
                     End If
 
 

@@ -116,7 +116,7 @@ Partial Public Class 賞与一覧表
         chk健康保険厚生年金加入10 _
         }
 
-        Dim 介護保険該当() As CheckBox = New CheckBox(10) { _
+        Dim 介護保険該当() As CheckBox = New CheckBox(9) { _
         chk介護保険該当1, _
         chk介護保険該当2, _
         chk介護保険該当3, _
@@ -124,7 +124,6 @@ Partial Public Class 賞与一覧表
         chk介護保険該当5, _
         chk介護保険該当6, _
         chk介護保険該当7, _
-        chk介護保険該当8, _
         chk介護保険該当8, _
         chk介護保険該当9, _
         chk介護保険該当10 _
@@ -404,23 +403,23 @@ txt差引支給額10 _
 }
 
 
-        ' This screen handles only the 31st to 40th person, so it runs only when 31 to 40 people
-        ' are registered. With 30 or fewer, or more than 40, the message below is shown instead.
-        If DbSet_1.Rows.Count > 30 And DbSet_1.Rows.Count <= 40 Then
+        ' This screen handles only the 31st to 40th person, on screen rows 1 to 10, so it runs
+        ' only when more than 30 people are registered. With 30 or fewer, the message below is shown.
+        If DbSet_1.Rows.Count > 30 Then
             ' The handler runs on Click, so this test keeps it from filling the list unless the
             ' button is actually selected.
             If RadioButton4.Checked = True Then
                 Dim i As Integer
-                ' Row index 30 is the 31st person in 整理番号 order.
-                For i = 30 To DbSet_1.Rows.Count - 1
-                    txt氏名(i).Text = DbSet_1(i)("氏名").ToString
+                ' Row index 30 is the 31st person in 整理番号 order, shown on screen row 1.
+                For i = 0 To Math.Min(DbSet_1.Rows.Count, 40) - 31
+                    txt氏名(i).Text = DbSet_1(i + 30)("氏名").ToString
                 Next i
 
                 Dim ii As Integer
                 ' This loop is bounded by the 基本データ row count, not by the number of people. That
                 ' query has no ORDER BY, so its rows are matched to people by position only.
-                For ii = 30 To DbSet_2.Rows.Count - 1
-                    扶養家族数(ii).Text = DbSet_2(ii)("扶養家族数").ToString
+                For ii = 0 To Math.Min(DbSet_2.Rows.Count, 40) - 31
+                    扶養家族数(ii).Text = DbSet_2(ii + 30)("扶養家族数").ToString
                 Next ii
 
 
@@ -430,22 +429,22 @@ txt差引支給額10 _
                 ' Row positions in DbSet_3 serve as the person index for all remaining columns.
                 ' The bonus rows must come back in the same order as the people list, or flags,
                 ' rates and amounts land on the wrong person.
-                For iv = 30 To DbSet_3.Rows.Count - 1
+                For iv = 0 To Math.Min(DbSet_3.Rows.Count, 40) - 31
                     ' The three flags are copied from the bonus record into the row's checkboxes.
                     ' Only 雇用保険加入 is read back further down, to decide employment insurance.
-                    If DbSet_3(iv)("健康保険厚生年金の加入") = True Then
+                    If DbSet_3(iv + 30)("健康保険厚生年金の加入") = True Then
                         健康保険厚生年金加入(iv).Checked = True
                     Else
                         健康保険厚生年金加入(iv).Checked = False
                     End If
 
-                    If DbSet_3(iv)("介護保険40歳以上65歳未満に該当") = True Then
+                    If DbSet_3(iv + 30)("介護保険40歳以上65歳未満に該当") = True Then
                         介護保険該当(iv).Checked = True
                     Else
                         介護保険該当(iv).Checked = False
                     End If
 
-                    If DbSet_3(iv)("雇用保険の加入") = True Then
+                    If DbSet_3(iv + 30)("雇用保険の加入") = True Then
                         雇用保険加入(iv).Checked = True
                     Else
                         雇用保険加入(iv).Checked = False
@@ -457,7 +456,7 @@ txt差引支給額10 _
                 ' There is one pass per bonus row from position 30 on. Each pass fills that row's
                 ' tax rate, pay totals, deductions and net pay, in that order, because each step
                 ' reads the boxes written by the step before.
-                For iii = 30 To DbSet_3.Rows.Count - 1
+                For iii = 0 To Math.Min(DbSet_3.Rows.Count, 40) - 31
 
 
                     ' For the "7月度" period, the previous pay comes from the 給与 record for July of
@@ -482,7 +481,7 @@ txt差引支給額10 _
                         ' turns blank or non-numeric fields into 0. For example, 320,000 minus
                         ' 46,000 gives 274,000.
                         objAdapter_K7.Fill(DbSet_K7)
-                        前月の課税対象額(iii).Text = Val(DbSet_K7(iii)("総支給額").ToString) - Val(DbSet_K7(iii)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額(iii).Text = Val(DbSet_K7(iii + 30)("総支給額").ToString) - Val(DbSet_K7(iii + 30)("社会保険料控除額の合計").ToString)
                     End If
 
                     ' This is the same lookup for "12月度", reading the chosen year's December pay
@@ -499,7 +498,7 @@ txt差引支給額10 _
                         DbSet_K12 = New System.Data.DataTable
                         objAdapter_K12.Fill(DbSet_K12)
 
-                        前月の課税対象額(iii).Text = Val(DbSet_K12(iii)("総支給額").ToString) - Val(DbSet_K12(iii)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額(iii).Text = Val(DbSet_K12(iii + 30)("総支給額").ToString) - Val(DbSet_K12(iii + 30)("社会保険料控除額の合計").ToString)
                     End If
 
                     '給与賞与に対する源泉徴収税額の算出率の表

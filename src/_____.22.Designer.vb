@@ -885,7 +885,7 @@ Partial Class 賞与明細書
         Me.cmd保護.Name = "cmd保護"
         Me.cmd保護.Size = New System.Drawing.Size(70, 34)
         Me.cmd保護.TabIndex = 3
-        Me.cmd保護.Text = "保　　護"
+        Me.cmd保護.Text = "保　護"
         Me.cmd保護.UseVisualStyleBackColor = True
         '
         'cmd帳票作成

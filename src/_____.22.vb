@@ -67,7 +67,7 @@ Partial Public Class 賞与一覧表
         ' across all columns to address one person's row.
         Dim 氏名Array() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
         Dim 厚生年金加入Array() As CheckBox = {chk健康保険厚生年金加入1, chk健康保険厚生年金加入2, chk健康保険厚生年金加入3, chk健康保険厚生年金加入4, chk健康保険厚生年金加入5, chk健康保険厚生年金加入6, chk健康保険厚生年金加入7, chk健康保険厚生年金加入8, chk健康保険厚生年金加入9, chk健康保険厚生年金加入10}
-        Dim 介護保険Array() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
+        Dim 介護保険Array() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
         Dim 雇用保険Array() As CheckBox = {chk雇用保険に加入1, chk雇用保険に加入2, chk雇用保険に加入3, chk雇用保険に加入4, chk雇用保険に加入5, chk雇用保険に加入6, chk雇用保険に加入7, chk雇用保険に加入8, chk雇用保険に加入9, chk雇用保険に加入10}
         Dim 扶養家族数Array() As TextBox = {txt扶養家族数1, txt扶養家族数2, txt扶養家族数3, txt扶養家族数4, txt扶養家族数5, txt扶養家族数6, txt扶養家族数7, txt扶養家族数8, txt扶養家族数9, txt扶養家族数10}
         Dim 前月の課税対象額Array() As TextBox = {txt前月の課税対象額1, txt前月の課税対象額2, txt前月の課税対象額3, txt前月の課税対象額4, txt前月の課税対象額5, txt前月の課税対象額6, txt前月の課税対象額7, txt前月の課税対象額8, txt前月の課税対象額9, txt前月の課税対象額10}
@@ -92,38 +92,37 @@ Partial Public Class 賞与一覧表
         Dim 差引支給額Array() As TextBox = {txt差引支給額1, txt差引支給額2, txt差引支給額3, txt差引支給額4, txt差引支給額5, txt差引支給額6, txt差引支給額7, txt差引支給額8, txt差引支給額9, txt差引支給額10}
         Dim i, j As Integer
 
-        ' Runs only when more than 20 and at most 30 people are registered; zero-based row 20 is
-        ' the 21st person. Twenty people or fewer, and also more than thirty, fall through to the
-        ' message at the end.
-        If dt1.Rows.Count > 20 And dt1.Rows.Count <= 30 Then
+        ' Runs only when more than 20 people are registered; zero-based row 20 is the 21st person
+        ' and goes to screen row 1. Twenty people or fewer fall through to the message at the end.
+        If dt1.Rows.Count > 20 Then
 
             If Me.RadioButton3.Checked Then
                 ' Each loop below stops at its own table's row count, so the three tables can fill
                 ' a different number of rows.
-                For i = 20 To dt1.Rows.Count - 1
-                    氏名Array(i).Text = dt1(i)("氏名").ToString
+                For i = 0 To Math.Min(dt1.Rows.Count, 30) - 21
+                    氏名Array(i).Text = dt1(i + 20)("氏名").ToString
                 Next
 
-                For i = 20 To dt2.Rows.Count - 1
-                    扶養家族数Array(i).Text = dt2(i)("扶養家族数").ToString
+                For i = 0 To Math.Min(dt2.Rows.Count, 30) - 21
+                    扶養家族数Array(i).Text = dt2(i + 20)("扶養家族数").ToString
                 Next
 
                 ' Each flag from the bonus row is copied to its check box. Both branches set the
                 ' box, so a tick left from an earlier click is cleared when the flag is off.
-                For i = 20 To dt3.Rows.Count - 1
-                    If dt3(i)("健康保険厚生年金の加入") = True Then
+                For i = 0 To Math.Min(dt3.Rows.Count, 30) - 21
+                    If dt3(i + 20)("健康保険厚生年金の加入") = True Then
                         厚生年金加入Array(i).Checked = True
                     Else
                         厚生年金加入Array(i).Checked = False
                     End If
 
-                    If dt3(i)("介護保険40歳以上65歳未満に該当") = True Then
+                    If dt3(i + 20)("介護保険40歳以上65歳未満に該当") = True Then
                         介護保険Array(i).Checked = True
                     Else
                         介護保険Array(i).Checked = False
                     End If
 
-                    If dt3(i)("雇用保険の加入") = True Then
+                    If dt3(i + 20)("雇用保険の加入") = True Then
                         雇用保険Array(i).Checked = True
                     Else
                         雇用保険Array(i).Checked = False
@@ -132,7 +131,7 @@ Partial Public Class 賞与一覧表
 
                 ' A second pass over the same bonus rows. The employment insurance box set in the
                 ' loop above is read further down, so that loop has to finish first.
-                For i = 20 To dt3.Rows.Count - 1
+                For i = 0 To Math.Min(dt3.Rows.Count, 30) - 21
                     ' Only July and December fill the previous-month taxable amount from the
                     ' salary table. In any other month the box keeps whatever it already holds,
                     ' and that text drives the rate lookup below.
@@ -148,7 +147,7 @@ Partial Public Class 賞与一覧表
                         ' row. For example, 300,000 − 45,000 gives 255,000. Val reads a blank
                         ' field as 0.
                         da50.Fill(dt50)
-                        前月の課税対象額Array(i).Text = Val(dt50(i)("総支給額").ToString) - Val(dt50(i)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額Array(i).Text = Val(dt50(i + 20)("総支給額").ToString) - Val(dt50(i + 20)("社会保険料控除額の合計").ToString)
                     End If
 
                     ' Same as the July case, with ".12" as the month part of the key.
@@ -157,7 +156,7 @@ Partial Public Class 賞与一覧表
                         da50.SelectCommand.Parameters.AddWithValue("@実施年月", "H" & Mid(登録.cbo実施年月.Text, 2, 2) & ".12")
                         Dim dt50 As System.Data.DataTable = New System.Data.DataTable()
                         da50.Fill(dt50)
-                        前月の課税対象額Array(i).Text = Val(dt50(i)("総支給額").ToString) - Val(dt50(i)("社会保険料控除額の合計").ToString)
+                        前月の課税対象額Array(i).Text = Val(dt50(i + 20)("総支給額").ToString) - Val(dt50(i + 20)("社会保険料控除額の合計").ToString)
                     End If
 
 

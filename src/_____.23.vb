@@ -32,9 +32,9 @@ Partial Public Class 賞与一覧表
             ' giving 2017. The branch is taken only when the selected Heisei year matches the
             ' current calendar year.
             If Microsoft.VisualBasic.Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) Then
-                ' The key is the current year minus 1989, plus Month(Now) with no leading zero. In
-                ' June 2017 this is "H28.6", so it only matches rows stored in exactly that form.
-                strJDate = "H" & CStr(Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) - 1989) & "." & Microsoft.VisualBasic.DateAndTime.Month(Microsoft.VisualBasic.Now())
+                ' The key is the current Heisei year plus Month(Now) with no leading zero. In
+                ' June 2017 this is "H29.6", so it only matches rows stored in exactly that form.
+                strJDate = "H" & CStr(Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) - 1988) & "." & Microsoft.VisualBasic.DateAndTime.Month(Microsoft.VisualBasic.Now())
             Else
                 ' For any other year, the selected text is used as the 支給年月 key as it stands.
                 strJDate = 登録.cbo実施年月.Text
@@ -122,9 +122,8 @@ Partial Public Class 賞与一覧表
         chk介護保険該当(5) = chk介護保険該当6
         chk介護保険該当(6) = chk介護保険該当7
         chk介護保険該当(7) = chk介護保険該当8
-        chk介護保険該当(8) = chk介護保険該当8
-        chk介護保険該当(9) = chk介護保険該当9
-        chk介護保険該当(10) = chk介護保険該当10
+        chk介護保険該当(8) = chk介護保険該当9
+        chk介護保険該当(9) = chk介護保険該当10
 
         Dim chk雇用保険に加入(9) As CheckBox
         chk雇用保険に加入(0) = chk雇用保険に加入1
@@ -391,49 +390,48 @@ Partial Public Class 賞与一覧表
         txt差引支給額(8) = txt差引支給額9
         txt差引支給額(9) = txt差引支給額10
 
-        ' The detail only runs when there are 11 to 20 staff rows. With 10 or fewer, or more than
-        ' 20, only the message box is shown.
-        If Dt1.Rows.Count > 10 And Dt1.Rows.Count <= 20 Then
+        ' The detail only runs when there are more than 10 staff rows. With 10 or fewer, only the
+        ' message box is shown.
+        If Dt1.Rows.Count > 10 Then
             If RadioButton2.Checked = True Then
 
                 Dim k11 As Integer
                 With Dt1
-                    ' The loops start at row index 10, the 11th row, because rows 1 to 10 belong
-                    ' to the other option. The count check above keeps the last index at or below
-                    ' 19.
-                    Dim k5 As Integer = 10
-                    Dim intMax1 As Integer = .Rows.Count - 1
+                    ' Rows 11 to 20 go to screen rows 1 to 10, so the loops count the screen rows
+                    ' from 0 and read the tables at k11 + 10, the 11th row, up to the 20th row.
+                    Dim k5 As Integer = 0
+                    Dim intMax1 As Integer = Math.Min(.Rows.Count, 20) - 11
                     For k11 = k5 To intMax1
-                        txt氏名(k11).Text = Dt1(k11).Item("氏名").ToString
+                        txt氏名(k11).Text = Dt1(k11 + 10).Item("氏名").ToString
                     Next k11
 
-                    Dim k4 As Integer = 10
+                    Dim k4 As Integer = 0
                     ' The end of this loop comes from 基本データ's own row count. If that table has 10
                     ' rows or fewer, the loop body runs zero times and dependants are left as they
                     ' were.
-                    Dim intMax As Integer = Dt2.Rows.Count - 1
+                    Dim intMax As Integer = Math.Min(Dt2.Rows.Count, 20) - 11
                     For k11 = k4 To intMax
-                        txt扶養家族数(k11).Text = Dt2(k11).Item("扶養家族数").ToString
+                        txt扶養家族数(k11).Text = Dt2(k11 + 10).Item("扶養家族数").ToString
                     Next k11
 
-                    Dim k3 As Integer = 10
+                    Dim k3 As Integer = 0
                     ' This loop is bounded by the bonus rows for the chosen 支給年月. If there are 10
                     ' or fewer, no flags are set here.
-                    Dim intMax2 As Integer = Dt3.Rows.Count - 1
+                    Dim intMax2 As Integer = Math.Min(Dt3.Rows.Count, 20) - 11
                     For k11 = k3 To intMax2
                         ' Only a stored True ticks the box; any other value clears it, so a stale
                         ' tick from an earlier run is reset.
-                        If Dt3(k11).Item("健康保険厚生年金の加入") = True Then
+                        If Dt3(k11 + 10).Item("健康保険厚生年金の加入") = True Then
                             chk健康保険厚生年金加入(k11).Checked = True
                         Else : chk健康保険厚生年金加入(k11).Checked = False
                         End If
 
-                        If Dt3(k11).Item("介護保険40歳以上65歳未満に該当") = True Then
+                        If Dt3(k11 + 10).Item("介護保険40歳以上65歳未満に該当") = True Then
                             chk介護保険該当(k11).Checked = True
                         Else : chk介護保険該当(k11).Checked = False
                         End If
 
-                        If Dt3(k11).Item("雇用保険の加入") = True Then
+                        If Dt3(k11 + 10).Item("雇用保険の加入") = True Then
                             chk雇用保険に加入(k11).Checked = True
                         Else : chk雇用保険に加入(k11).Checked = False
                         End If
@@ -442,10 +440,10 @@ Partial Public Class 賞与一覧表
                     Next k11
 
 
-                    Dim k2 As Integer = 10
+                    Dim k2 As Integer = 0
                     ' The calculation also runs once per bonus row from index 10. Staff beyond the
                     ' last bonus row get no rate, insurance or net pay.
-                    Dim intMax3 As Integer = Dt3.Rows.Count - 1
+                    Dim intMax3 As Integer = Math.Min(Dt3.Rows.Count, 20) - 11
                     For k11 = k2 To intMax3
                         ' Last month's taxable pay comes from the July payroll of the selected
                         ' year. If 実施月 is neither "7月度" nor "12月度", the previous value in that box
@@ -462,10 +460,10 @@ Partial Public Class 賞与一覧表
                             Dim Dt5 As New DataTable
                             Adp5.Fill(Dt5)
 
-                            ' Payroll rows are ordered by WoID and taken by position k11, so the
-                            ' month needs at least k11 + 1 rows. For example, 300000 - 45000 gives
+                            ' Payroll rows are ordered by WoID and taken by position k11 + 10, so the
+                            ' month needs at least k11 + 11 rows. For example, 300000 - 45000 gives
                             ' 255000. Val turns empty cells into 0.
-                            txt前月の課税対象額(k11).Text = Val(Dt5(k11).Item("総支給額").ToString) - Val(Dt5(k11).Item("社会保険料控除額の合計").ToString) ' 総支給額ー社会保険料の合計
+                            txt前月の課税対象額(k11).Text = Val(Dt5(k11 + 10).Item("総支給額").ToString) - Val(Dt5(k11 + 10).Item("社会保険料控除額の合計").ToString) ' 総支給額ー社会保険料の合計
 
                         End If
 
@@ -482,7 +480,7 @@ Partial Public Class 賞与一覧表
                             Adp6.Fill(Dt6)
 
                             ' Same formula as for July. For example, 350000 - 52000 gives 298000.
-                            txt前月の課税対象額(k11).Text = Val(Dt6(k11).Item("総支給額").ToString) - Val(Dt6(k11).Item("社会保険料控除額の合計").ToString) ' ここが「ー社会保険料の合計」
+                            txt前月の課税対象額(k11).Text = Val(Dt6(k11 + 10).Item("総支給額").ToString) - Val(Dt6(k11 + 10).Item("社会保険料控除額の合計").ToString) ' ここが「ー社会保険料の合計」
 
                         End If
 

@@ -408,6 +408,12 @@ Partial Public Class 賞与一覧表
         '------------------------------------------------------------------------------------------
         'テキストボックスに取得したデータを反映する処理
 
+        '前回の表示で入れたカンマを取り除く（Val はカンマの前までしか読まないため）
+        For Each 列 As TextBox() In {Txt_前月の課税対象額, Txt_賞与額, Txt_賞与及び諸手当の合計, Txt_その他の非課税分, Txt_総支給額, Txt_健康保険料, Txt_介護保険料, Txt_厚生年金保険料, Txt_雇用保険料, Txt_社会保険料調整額, Txt_社会保険料控除額の合計, Txt_課税対象額, Txt_源泉所得税, Txt_住民税, Txt_税金等控除額の合計, Txt_総控除額, Txt_税還付, Txt_年末調整不足額, Txt_差引支給額}
+            For Each 欄 As TextBox In 列
+                欄.Text = Replace(欄.Text, ",", "")
+            Next
+        Next
 
         For i = 0 To dtSh.Rows.Count - 1
 #Region "各統計値を表示する処理"
@@ -759,14 +765,13 @@ Partial Public Class 賞与一覧表
 
         '賞与一覧表へ各データを表示する処理
 
-        For i = 0 To dtSh.Rows.Count - 1
+        For i = 0 To Math.Min(dtSh.Rows.Count, 10) - 1
 
             'テキストを変数に代入する処理
             Dim 前月の課税対象額 As Decimal = Val(Txt_前月の課税対象額(i).Text)
             ' i selects the same position in every box array, and each array has ten entries, so
-            ' the row count must not exceed ten, because index 10 would fall outside the arrays.
-            ' Boxes at positions from the row count up to 9 keep their text as it was, without
-            ' separators.
+            ' at most ten rows are formatted. Boxes at positions from the row count up to 9 keep
+            ' their text as it was, without separators.
             Dim 賞与 As Decimal = Val(Txt_賞与額(i).Text)
             Dim 賞与及び諸手当の合計 As Decimal = Val(Txt_賞与及び諸手当の合計(i).Text)
             Dim その他に非課税 As Decimal = Val(Txt_その他の非課税分(i).Text)

@@ -46,9 +46,8 @@ Partial Public Class 賞与一覧表
         xlSheet.Cells(5, 2) = Val(実施月.Text) & "月度"
 
         ' Each database row maps to one employee column, from column 5 (E) for i = 0 to column 14
-        ' (N) for i = 9. There are only ten controls per field, so more than ten rows would run
-        ' past the arrays.
-        For i = 0 To dt.Rows.Count - 1
+        ' (N) for i = 9. There are only ten controls per field, so at most ten rows are written.
+        For i = 0 To Math.Min(dt.Rows.Count, 10) - 1
 
             ' The arrays pair index i with the controls ending in i + 1, so their order must match
             ' the screen layout.

@@ -200,9 +200,9 @@ Partial Public Class 個人別賞与一覧表
 
         Dim i4 As Integer
 
-        ' The text is converted implicitly to Integer. Empty or non-numeric text raises an
-        ' exception, and this handler does not catch it.
-        i4 = txt整理番号.Text
+        ' Val reads the box as 0 while it is still empty, before First has shown a record, so Next
+        ' then shows record 1.
+        i4 = Val(txt整理番号.Text)
 
         i4 = i4 + 1
 

@@ -21,10 +21,10 @@ Partial Public Class 個人別賞与一覧表
         da1.Fill(dt1)
 
         Dim intNumber As Integer
-        intNumber = CInt(txt整理番号.Text)
+        intNumber = Val(txt整理番号.Text)
         intNumber = intNumber - 1
-        ' Stepping back from 1 stays on record 1, so the lower bound is clamped. CInt throws if
-        ' the box holds text that is not a number.
+        ' Stepping back from 1 stays on record 1, so the lower bound is clamped. Val reads the
+        ' box as 0 while it is still empty, before First has shown a record.
         If intNumber < 1 Then
             intNumber = 1
         End If
@@ -69,7 +69,7 @@ Partial Public Class 個人別賞与一覧表
         da1.Fill(dt1)
 
         Dim intNumber As Integer
-        intNumber = CInt(txt整理番号.Text)
+        intNumber = Val(txt整理番号.Text)
         ' The last number is taken as the row count, so this lands on the last record only while
         ' 整理番号 runs 1..N with no gaps.
         intNumber = dt1.Rows.Count

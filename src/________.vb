@@ -48,7 +48,7 @@ Partial Public Class 個人別賞与一覧表
         Dim txt差引支給額() As TextBox = {txt差引支給額1, txt差引支給額2, txt差引支給額3, txt差引支給額4}
 
         If cmd保護.Text = "保　護" Then
-            For i = 0 To dt_宛名.Rows.Count - 1
+            For i = 0 To 3
                 txt前月の課税対象額(i).ReadOnly = True
                 txt課税対象額に対する所得税率(i).ReadOnly = True
                 txt賞与額(i).ReadOnly = True

@@ -64,7 +64,7 @@ Partial Public Class 賞与一覧表
 
         Dim t氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
         Dim chk健康保険厚生年金加入() As CheckBox = {chk健康保険厚生年金加入1, chk健康保険厚生年金加入2, chk健康保険厚生年金加入3, chk健康保険厚生年金加入4, chk健康保険厚生年金加入5, chk健康保険厚生年金加入6, chk健康保険厚生年金加入7, chk健康保険厚生年金加入8, chk健康保険厚生年金加入9, chk健康保険厚生年金加入10}
-        Dim chk介護保険該当() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
+        Dim chk介護保険該当() As CheckBox = {chk介護保険該当1, chk介護保険該当2, chk介護保険該当3, chk介護保険該当4, chk介護保険該当5, chk介護保険該当6, chk介護保険該当7, chk介護保険該当8, chk介護保険該当9, chk介護保険該当10}
         Dim chk雇用保険加入() As CheckBox = {chk雇用保険に加入1, chk雇用保険に加入2, chk雇用保険に加入3, chk雇用保険に加入4, chk雇用保険に加入5, chk雇用保険に加入6, chk雇用保険に加入7, chk雇用保険に加入8, chk雇用保険に加入9, chk雇用保険に加入10}
         Dim t扶養家族数() As TextBox = {txt扶養家族数1, txt扶養家族数2, txt扶養家族数3, txt扶養家族数4, txt扶養家族数5, txt扶養家族数6, txt扶養家族数7, txt扶養家族数8, txt扶養家族数9, txt扶養家族数10}
         Dim t前月の課税対象額() As TextBox = {txt前月の課税対象額1, txt前月の課税対象額2, txt前月の課税対象額3, txt前月の課税対象額4, txt前月の課税対象額5, txt前月の課税対象額6, txt前月の課税対象額7, txt前月の課税対象額8, txt前月の課税対象額9, txt前月の課税対象額10}
@@ -91,30 +91,30 @@ Partial Public Class 賞与一覧表
         Dim j1 As Integer
         Dim j2 As Integer
 
-        ' The sheet is filled only when the staff count is from 51 to 60. Any other count,
-        ' including more than 60, shows the message at the end instead.
-        If dt1.Rows.Count > 50 And dt1.Rows.Count <= 60 Then
+        ' The sheet is filled only when there are more than 50 staff; the 51st to 60th go to screen
+        ' rows 1 to 10. Any other count shows the message at the end instead.
+        If dt1.Rows.Count > 50 Then
             ' Nothing is loaded or computed unless the button is checked when the click arrives.
             If RadioButton6.Checked = True Then
-                For i = 50 To dt1.Rows.Count - 1
-                    t氏名(i).Text = dt1(i)("氏名").ToString
+                For i = 0 To Math.Min(dt1.Rows.Count, 60) - 51
+                    t氏名(i).Text = dt1(i + 50)("氏名").ToString
                 Next i
-                For i = 50 To dt2.Rows.Count - 1
-                    t扶養家族数(i).Text = dt2(i)("扶養家族数").ToString
+                For i = 0 To Math.Min(dt2.Rows.Count, 60) - 51
+                    t扶養家族数(i).Text = dt2(i + 50)("扶養家族数").ToString
                 Next i
-                For j1 = 50 To dt3.Rows.Count - 1
-                    If dt3(j1)("健康保険厚生年金の加入") = True Then
+                For j1 = 0 To Math.Min(dt3.Rows.Count, 60) - 51
+                    If dt3(j1 + 50)("健康保険厚生年金の加入") = True Then
                         chk健康保険厚生年金加入(j1).Checked = True
                     Else
                         chk健康保険厚生年金加入(j1).Checked = False
                     End If
                     ' This flag is only shown. No care insurance premium is derived from it here.
-                    If dt3(j1)("介護保険40歳以上65歳未満に該当") = True Then
+                    If dt3(j1 + 50)("介護保険40歳以上65歳未満に該当") = True Then
                         chk介護保険該当(j1).Checked = True
                     Else
                         chk介護保険該当(j1).Checked = False
                     End If
-                    If dt3(j1)("雇用保険の加入") = True Then
+                    If dt3(j1 + 50)("雇用保険の加入") = True Then
                         chk雇用保険加入(j1).Checked = True
                     Else
                         chk雇用保険加入(j1).Checked = False
@@ -123,7 +123,7 @@ Partial Public Class 賞与一覧表
                 ' Per-row order: previous taxable amount, then rate lookup, then totals,
                 ' insurance, taxable pay, tax and net pay. Each step reads the boxes written
                 ' before it.
-                For j2 = 50 To dt3.Rows.Count - 1
+                For j2 = 0 To Math.Min(dt3.Rows.Count, 60) - 51
                     If 実施月.Text = "7月度" Then
                         Dim da4 As New OleDbDataAdapter("SELECT 給与.* FROM 給与 WHERE 給与.実施年月 =? ORDER BY 給与.WoID;", cn)
                         ' Builds the July salary month from the selected era year, e.g. "H29.07".
@@ -137,7 +137,7 @@ Partial Public Class 賞与一覧表
                         ' insurance. For example, 300000 - 45000 = 255000. This amount drives the
                         ' rate lookup below. If 実施月 is neither "7月度" nor "12月度", the box keeps
                         ' whatever it held before.
-                        t前月の課税対象額(j2).Text = Val(dt4(j2)("総支給額").ToString) - Val(dt4(j2)("社会保険料控除額の合計").ToString)
+                        t前月の課税対象額(j2).Text = Val(dt4(j2 + 50)("総支給額").ToString) - Val(dt4(j2 + 50)("社会保険料控除額の合計").ToString)
                     End If
                     If 実施月.Text = "12月度" Then
                         Dim da4 As New OleDbDataAdapter("SELECT 給与.* FROM 給与 WHERE 給与.実施年月 =? ORDER BY 給与.WoID;", cn)
@@ -146,7 +146,7 @@ Partial Public Class 賞与一覧表
 
                         Dim dt4 As New DataTable
                         da4.Fill(dt4)
-                        t前月の課税対象額(j2).Text = Val(dt4(j2)("総支給額").ToString) - Val(dt4(j2)("社会保険料控除額の合計").ToString)
+                        t前月の課税対象額(j2).Text = Val(dt4(j2 + 50)("総支給額").ToString) - Val(dt4(j2 + 50)("社会保険料控除額の合計").ToString)
                         '十二月度の賞与の支給の場合12月の給与合計額から社会保険料を差し引いた額を前月の課税対象額とする。
                     End If
 

@@ -57,6 +57,20 @@ Public Class BonusTests
         PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
     End Sub
 
+    ''' <summary>社員 12 人 (扶養 0 人)、今年 12 月の給与、7 月と 12 月の賞与の行</summary>
+    Private Sub 社員12人と賞与の行を入れる()
+        For i = 1 To 12
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
+            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
+            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & ".12")
+            For Each 月 In {".07", ".12"}
+                実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, 年 & 月)
+            Next
+        Next
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
+        PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
+    End Sub
+
     ''' <summary>テキストボックスで Enter キーを押す</summary>
     Private Sub Enterキー(ByVal box As Control)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
@@ -132,6 +146,47 @@ Public Class BonusTests
         Assert.AreEqual("\ 71,237", slip.社会保険料合計.Text)
         Assert.AreEqual("\ 26,879", slip.所得税.Text)
         Assert.AreEqual("\ 411,884", slip.差引支給額.Text)
+        Assert.IsTrue(slip.総支給額.ReadOnly)
+    End Sub
+
+    <Test>
+    Public Sub 十一人目からは2ページ目に出て保存はそのページの人に書く()
+        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
+        社員12人と賞与の行を入れる()
+        Dim f = 賞与額を入れる("500000")
+        f.txt賞与額2.Text = "510000"
+        Enterキー(f.txt賞与額2)
+        Assert.AreEqual("500,000", f.txt賞与額1.Text)
+        f.cmd保存ボ.PerformClick()
+
+        f.RadioButton2.PerformClick()
+        Pump()
+        Assert.AreEqual("社員11", f.txt氏名1.Text)
+        Assert.AreEqual("社員12", f.txt氏名2.Text)
+        f.txt賞与額1.Text = "610000"
+        Enterキー(f.txt賞与額1)
+        f.cmd保存ボ.PerformClick()
+        Pump()
+
+        Dim dt = 読む("SELECT 賞与額 FROM 賞与 WHERE 支給年月=? ORDER BY WoID", 年 & ".12")
+        CollectionAssert.AreEqual({500000D, 510000D, 610000D}, {CDec(dt(0)(0)), CDec(dt(1)(0)), CDec(dt(10)(0))})
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表は最初へを押す前の次へで1人目を出し5人目以降へも進む()
+        社員12人と賞与の行を入れる()
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .賞与計算.Show()
+            .賞与計算.cmd個人別賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("社員1", f.氏名.Text)
+        f.cmdLast.PerformClick()
+        Assert.AreEqual("社員12", f.氏名.Text)
     End Sub
 
     <Test>

@@ -315,5 +315,8 @@ Partial Public Class 集計表
 
 
         End If
+
+        ' 箱は「\」付きの金額や「人」付きの人数の表示になったので、閉じるときの検証でデータに戻さないよう連結を止める
+        Me.集計表BindingSource.SuspendBinding()
     End Sub
 End Class

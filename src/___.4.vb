@@ -9,6 +9,18 @@ Partial Public Class 集計表
         年末調整の事務手順.Show()
     End Sub
 
+    Private Sub cmdチェックリスト_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdチェックリスト.Click
+        扶養控除等関係チェックリスト.Show()
+    End Sub
+
+    Private Sub cmdヘルプ_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdヘルプ.Click
+        Try
+            Help.ShowHelp(Me, helpFileName)
+        Catch ex As Exception
+            MessageBox.Show("ヘルプファイルが見つかりません")
+        End Try
+    End Sub
+
     Private Sub cmd帳票作成_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd帳票作成.Click
 
 #Region "Excelの集計表を作成"

@@ -86,9 +86,9 @@ Partial Public Class 源泉徴収簿一覧
             .Cells(5, 4) = "平成" & Mid(dt(0).Item("実施年月").ToString, 2, 2) & "年度分"
 
             ' Employee NN goes to column 7 + NN, so the first is column G (7) and the tenth is
-            ' column P (16). Each array holds exactly 10 boxes, so サービス実施者 must have at most 10
-            ' rows.
-            For NN As Integer = 0 To dt1.Rows.Count - 1
+            ' column P (16). Each array holds exactly 10 boxes, so only the first ten rows of
+            ' サービス実施者 are written.
+            For NN As Integer = 0 To Math.Min(9, dt1.Rows.Count - 1)
 
                 'テキストの配列化
                 Dim txt氏名() As TextBox = New TextBox() {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}

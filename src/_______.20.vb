@@ -51,7 +51,7 @@ Partial Public Class 過不足金額一覧
 
                 ' Copies the difference shown on the withholding ledger form, so that form's boxes
                 ' must already hold a number for this row.
-                txtc取得税額(i - 50).Text = txtc前年の取得税額(i - 50).Text
+                txtc取得税額(i - 50).Text = txtc前年の取得税額(i - 49).Text
 
                 ' The text converts to Boolean: any nonzero number takes the first branch and "0"
                 ' the second; an empty box or other non-numeric text throws InvalidCastException.
@@ -117,7 +117,7 @@ Partial Public Class 過不足金額一覧
                 Dim txt翌年に繰り越して徴収する税額() As TextBox = {txt翌年に繰り越して徴収する金額1, txt翌年に繰り越して徴収する金額2, txt翌年に繰り越して徴収する金額3, txt翌年に繰り越して徴収する金額4, txt翌年に繰り越して徴収する金額5, txt翌年に繰り越して徴収する金額6, txt翌年に繰り越して徴収する金額7, txt翌年に繰り越して徴収する金額8, txt翌年に繰り越して徴収する金額9, txt翌年に繰り越して徴収する金額10}
                 Dim txt本年中に還付する税額() As TextBox = {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5, txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
 
-                txtc取得税額(i - 60).Text = txtc前年の取得税額(i - 60).Text
+                txtc取得税額(i - 60).Text = txtc前年の取得税額(i - 59).Text
 
                 ' "0" takes the Else branch; an empty or non-numeric box throws
                 ' InvalidCastException.
@@ -179,7 +179,7 @@ Partial Public Class 過不足金額一覧
                 Dim txt翌年に繰り越して徴収する税額() As TextBox = {txt翌年に繰り越して徴収する金額1, txt翌年に繰り越して徴収する金額2, txt翌年に繰り越して徴収する金額3, txt翌年に繰り越して徴収する金額4, txt翌年に繰り越して徴収する金額5, txt翌年に繰り越して徴収する金額6, txt翌年に繰り越して徴収する金額7, txt翌年に繰り越して徴収する金額8, txt翌年に繰り越して徴収する金額9, txt翌年に繰り越して徴収する金額10}
                 Dim txt本年中に還付する税額() As TextBox = {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5, txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
 
-                txtc取得税額(i - 70).Text = txtc前年の取得税額(i - 70).Text
+                txtc取得税額(i - 70).Text = txtc前年の取得税額(i - 69).Text
 
                 ' "0" takes the Else branch; an empty or non-numeric box throws
                 ' InvalidCastException.

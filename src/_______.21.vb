@@ -64,24 +64,24 @@ Partial Public Class 過不足金額一覧
         ' runs I = 80 to 84.
         If DataTable.Rows.Count > 80 And DataTable.Rows.Count <= 90 Then
             For I = 80 To DataTable.Rows().Count - 1
-                tb1(I).Text = DataTable(I)("氏名").ToString
+                tb1(I - 80).Text = DataTable(I)("氏名").ToString
 
-                tb1_2(I).Text = tb1_3(I).Text
+                tb1_2(I - 80).Text = tb1_3(I - 79).Text
 
                 ' VB converts the text to Boolean here. "0" gives False and any other number gives
                 ' True, so a zero difference goes to the Else branch. Text that is not a number
                 ' throws InvalidCastException.
-                If tb1_2(I).Text Then
+                If tb1_2(I - 80).Text Then
                     ' The unary minus turns the text into a Double, so the additions that follow
                     ' are numeric. For example, a difference of "500" with "0" in both other boxes
                     ' gives -500.
-                    tb2(I).Text = -tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                    tb2(I - 80).Text = -tb1_2(I - 80).Text + IIf(IsDBNull(tb2(I - 80).Text) = True, 0, tb2(I - 80).Text) + IIf(IsDBNull(tb3(I - 80).Text) = True, 0, tb3(I - 80).Text)
                     ' Both boxes copy tb2 after it has been rewritten, so these two lines must
                     ' stay below the line that sets tb2.
-                    tb4(I).Text = tb2(I).Text
-                    tb7(I).Text = tb2(I).Text
+                    tb4(I - 80).Text = tb2(I - 80).Text
+                    tb7(I - 80).Text = tb2(I - 80).Text
                 Else
-                    tb5(I).Text = tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                    tb5(I - 80).Text = tb1_2(I - 80).Text + IIf(IsDBNull(tb2(I - 80).Text) = True, 0, tb2(I - 80).Text) + IIf(IsDBNull(tb3(I - 80).Text) = True, 0, tb3(I - 80).Text)
                 End If
             Next
         Else
@@ -150,25 +150,25 @@ Partial Public Class 過不足金額一覧
              {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5,
               txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
 
-        ' There is no upper bound, so a table of more than 100 rows also takes this branch. With
-        ' 100 rows the loop runs I = 90 to 99.
+        ' There is no upper bound, so a table of more than 100 rows also takes this branch. The
+        ' loop stops at I = 99, the tenth box.
         If DataTable.Rows.Count > 90 Then
-            For I = 90 To DataTable.Rows().Count - 1
-                tb1(I).Text = DataTable(I)("氏名").ToString
+            For I = 90 To Math.Min(99, DataTable.Rows().Count - 1)
+                tb1(I - 90).Text = DataTable(I)("氏名").ToString
 
-                tb1_2(I).Text = tb1_3(I).Text
+                tb1_2(I - 90).Text = tb1_3(I - 89).Text
 
-                If tb1_2(I).Text Then
+                If tb1_2(I - 90).Text Then
                     ' Int converts the text to a number and drops the fraction toward negative
                     ' infinity. "1234.6" gives 1234 and "-10.5" gives -11. The difference keeps
                     ' its sign here and is added to the other two amounts.
-                    tb2(I).Text = Int(tb1_2(I).Text) + IIf(IsDBNull(tb2(I).Text) = True, 0, Int(tb2(I).Text)) + IIf(IsDBNull(tb3(I).Text) = True, 0, Int(tb3(I).Text))
+                    tb2(I - 90).Text = Int(tb1_2(I - 90).Text) + IIf(IsDBNull(tb2(I - 90).Text) = True, 0, Int(tb2(I - 90).Text)) + IIf(IsDBNull(tb3(I - 90).Text) = True, 0, Int(tb3(I - 90).Text))
                     ' Both boxes copy the tb2 value just computed, so these lines must follow that
                     ' assignment.
-                    tb4(I).Text = tb2(I).Text
-                    tb7(I).Text = tb2(I).Text
+                    tb4(I - 90).Text = tb2(I - 90).Text
+                    tb7(I - 90).Text = tb2(I - 90).Text
                 Else
-                    tb5(I).Text = tb1_2(I).Text + IIf(IsDBNull(tb2(I).Text) = True, 0, tb2(I).Text) + IIf(IsDBNull(tb3(I).Text) = True, 0, tb3(I).Text)
+                    tb5(I - 90).Text = tb1_2(I - 90).Text + IIf(IsDBNull(tb2(I - 90).Text) = True, 0, tb2(I - 90).Text) + IIf(IsDBNull(tb3(I - 90).Text) = True, 0, tb3(I - 90).Text)
                 End If
             Next
         Else

@@ -19,10 +19,9 @@ Partial Public Class 過不足金額一覧
         源泉徴収簿一覧.Hide()
 
         ' The preceding Show/Hide creates the default instance of 源泉徴収簿一覧 and runs its Load once
-        ' before its txt_20 boxes are read below. With more than ten employees the whole block is
-        ' skipped and every box keeps its current text.
-        If DT1.Rows.Count <= 10 Then
-            For q As Integer = 0 To DT1.Rows.Count - 1
+        ' before its txt_20 boxes are read below. This page shows the first ten employees.
+        If DT1.Rows.Count > 0 Then
+            For q As Integer = 0 To Math.Min(9, DT1.Rows.Count - 1)
                 Dim txt氏名(9) As TextBox
                 txt氏名(0) = txt氏名1
                 txt氏名(1) = txt氏名2
@@ -40,7 +39,7 @@ Partial Public Class 過不足金額一覧
 
             Next
 
-            For p As Integer = 0 To DT1.Rows.Count - 1
+            For p As Integer = 0 To Math.Min(9, DT1.Rows.Count - 1)
                 Dim txt氏名(9) As TextBox
                 txt氏名(0) = txt氏名1
                 txt氏名(1) = txt氏名2
@@ -161,19 +160,14 @@ Partial Public Class 過不足金額一覧
 
                 OleSql2.Fill(DT2)
                 If DT2.Rows.Count > 0 Then
-                    ' Saved values are copied into the boxes only for p = 0. For other rows that
-                    ' have a saved record, the boxes keep their current text and are only
-                    ' reformatted below.
-                    If p < 1 Then
-                        差引超過不足額(p).Text = DT2(p).Item("差引超過額または不足額").ToString
-                        本年度最後の給与から徴収する税額に充当する金額(p).Text = DT2(p).Item("最後の給与から税額に充当する金額").ToString
-                        未払い給与に関わる未徴収の税額に充当する金額(p).Text = DT2(p).Item("未払い給与から税額に充当する金額").ToString
-                        差引還付する金額(p).Text = DT2(p).Item("差引還付する金額").ToString
-                        本年度最後の給与から徴収する金額(p).Text = DT2(p).Item("最後の給与から徴収する金額").ToString
-                        翌年に繰り越して徴収する金額(p).Text = DT2(p).Item("翌年に繰越して徴収する金額").ToString
-                        本年中に還付する金額(p).Text = DT2(p).Item("本年中に還付する金額").ToString
-
-                    End If
+                    ' DT2 holds only this employee's saved row, so its row 0 is copied into box p.
+                    差引超過不足額(p).Text = DT2(0).Item("差引超過額または不足額").ToString
+                    本年度最後の給与から徴収する税額に充当する金額(p).Text = DT2(0).Item("最後の給与から税額に充当する金額").ToString
+                    未払い給与に関わる未徴収の税額に充当する金額(p).Text = DT2(0).Item("未払い給与から税額に充当する金額").ToString
+                    差引還付する金額(p).Text = DT2(0).Item("差引還付する金額").ToString
+                    本年度最後の給与から徴収する金額(p).Text = DT2(0).Item("最後の給与から徴収する金額").ToString
+                    翌年に繰り越して徴収する金額(p).Text = DT2(0).Item("翌年に繰越して徴収する金額").ToString
+                    本年中に還付する金額(p).Text = DT2(0).Item("本年中に還付する金額").ToString
                 Else
                     差引超過不足額(p).Text = Int(txt20(p + 1).Text)
                     ' Int floors toward negative infinity, for example Int(-2.5) = -3. Int("")
@@ -370,8 +364,8 @@ Partial Public Class 過不足金額一覧
         ' have a row, the update path is taken, and employees without a row are left unchanged by
         ' their UPDATE.
         If DT1.Rows.Count = 0 Then
-            ' The box arrays have indices 0 to 9, so the loop assumes at most ten employees.
-            For p As Integer = 0 To DT20.Rows.Count - 1
+            ' The box arrays have indices 0 to 9, so only the first ten employees are saved.
+            For p As Integer = 0 To Math.Min(9, DT20.Rows.Count - 1)
 
                 ' The new row belongs to the dataset table filled in the load handler, and the
                 ' adapter pushes it from there.
@@ -401,7 +395,7 @@ Partial Public Class 過不足金額一覧
                 End Try
             Next
         Else
-            For p As Integer = 0 To DT20.Rows.Count - 1
+            For p As Integer = 0 To Math.Min(9, DT20.Rows.Count - 1)
 
                 ' Each employee gets its own connection, and Using closes it even when the UPDATE
                 ' throws.
@@ -543,7 +537,8 @@ Partial Public Class 過不足金額一覧
     End Sub
 
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
-        Call 保存()
+        ' 保存は1～10人目の箱を扱うので、そのページを表示しているときだけ保存する
+        If RadioButton1.Checked Then Call 保存()
         Me.Close()
         年末調整の事務手順.Show()
     End Sub

@@ -104,9 +104,9 @@ Partial Public Class 過不足金額一覧
         sht.Cells(4, 2) = "平成" & Mid(Ds給与(0).Item("実施年月").ToString, 2, 2) & "年度分　過不足金額一覧"
         sht.Cells(6, 2) = "平成" & Mid(Ds給与(0).Item("実施年月").ToString, 2, 2) & "年度分"
 
-        ' One pass per row of サービス実施者. The form only holds ten rows of boxes, so more than ten
-        ' staff rows makes the array index run past the end and throws.
-        For RecNum = 0 To Dsサービス実施者.Rows.Count - 1
+        ' One pass per row of サービス実施者. The form only holds ten rows of boxes, so only the
+        ' first ten staff rows are written.
+        For RecNum = 0 To Math.Min(9, Dsサービス実施者.Rows.Count - 1)
             Dim txt氏名 As TextBox() = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
             Dim txt差引超過不足額 As TextBox() = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
             Dim txtIT過不足額 As TextBox() = {源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_2, 源泉徴収簿一覧.txt_20_3, 源泉徴収簿一覧.txt_20_4, 源泉徴収簿一覧.txt_20_5, 源泉徴収簿一覧.txt_20_6, 源泉徴収簿一覧.txt_20_7, 源泉徴収簿一覧.txt_20_8, 源泉徴収簿一覧.txt_20_9, 源泉徴収簿一覧.txt_20_10}

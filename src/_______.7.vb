@@ -37,6 +37,9 @@ Partial Public Class 源泉徴収簿一覧
         扶養控除等異動申告書.Show()
         扶養控除等異動申告書.Hide()
 
+        配偶者特別控除の申告書.Show()
+        配偶者特別控除の申告書.Hide()
+
         Dim rec1 As Integer
 
         ' The Show/Hide pairs above run each form's Load once, so any values it sets are in place
@@ -82,7 +85,7 @@ Partial Public Class 源泉徴収簿一覧
         Dim 一覧給与所得税小計() As TextBox = {給与データ入力.txt給与所得税小計1, 給与データ入力.txt給与所得税小計2, 給与データ入力.txt給与所得税小計3, 給与データ入力.txt給与所得税小計4, 給与データ入力.txt給与所得税小計5, 給与データ入力.txt給与所得税小計6, 給与データ入力.txt給与所得税小計7, 給与データ入力.txt給与所得税小計8, 給与データ入力.txt給与所得税小計9, 給与データ入力.txt給与所得税小計10}
         Dim 一覧賞与所得税小計() As TextBox = {給与データ入力.txt賞与所得税小計1, 給与データ入力.txt賞与所得税小計2, 給与データ入力.txt賞与所得税小計3, 給与データ入力.txt賞与所得税小計4, 給与データ入力.txt賞与所得税小計5, 給与データ入力.txt賞与所得税小計6, 給与データ入力.txt賞与所得税小計7, 給与データ入力.txt賞与所得税小計8, 給与データ入力.txt賞与所得税小計9, 給与データ入力.txt賞与所得税小計10}
         Dim 一覧所得社会保険合計() As TextBox = {給与データ入力.txt所得社会保険合計1, 給与データ入力.txt所得社会保険合計2, 給与データ入力.txt所得社会保険合計3, 給与データ入力.txt所得社会保険合計4, 給与データ入力.txt所得社会保険合計5, 給与データ入力.txt所得社会保険合計6, 給与データ入力.txt所得社会保険合計7, 給与データ入力.txt所得社会保険合計8, 給与データ入力.txt所得社会保険合計9, 給与データ入力.txt所得社会保険合計10}
-        ' Holds five boxes, so only rec1 values 0 to 4 index it.
+        ' Holds five boxes, so only rec1 values 0 to 4 index it; rows 5 to 9 take 0.
         Dim 一覧配偶者の特別控除額() As TextBox = {配偶者特別控除の申告書.txt配偶者の特別控除額1, 配偶者特別控除の申告書.txt配偶者の特別控除額2, 配偶者特別控除の申告書.txt配偶者の特別控除額3, 配偶者特別控除の申告書.txt配偶者の特別控除額4, 配偶者特別控除の申告書.txt配偶者の特別控除額5}
 
         Dim 一覧ハ() As TextBox = {保険料控除申告書データ.txtハ1, 保険料控除申告書データ.txtハ2, 保険料控除申告書データ.txtハ3, 保険料控除申告書データ.txtハ4, 保険料控除申告書データ.txtハ5, 保険料控除申告書データ.txtハ6, 保険料控除申告書データ.txtハ7, 保険料控除申告書データ.txtハ8, 保険料控除申告書データ.txtハ9, 保険料控除申告書データ.txtハ10}
@@ -141,7 +144,7 @@ Partial Public Class 源泉徴収簿一覧
 
             ' With no rows nothing is written, and every box keeps its previous contents.
             If dta6.Rows.Count > 0 Then
-                For rec1 = 0 To dta6.Rows.Count - 1
+                For rec1 = 0 To Math.Min(9, dta6.Rows.Count - 1)
 
                     '***************給与データ入力*********************
 
@@ -333,9 +336,10 @@ Partial Public Class 源泉徴収簿一覧
                     Dim dta15 As New DataTable
                     ' In the statements after the dependant total, IsDBNull is applied to
                     ' TextBox.Text, a String, so it is always False and each IIf reduces to Val,
-                    ' which reads empty text as 0. The income-deduction total is cut down to whole
-                    ' thousands, so 1,234,567 becomes 1,234,000. The taxable amount is floored at
-                    ' 0.
+                    ' which reads empty text as 0. The other forms show their amounts with
+                    ' separators, so the commas are dropped before Val. The income-deduction total
+                    ' is cut down to whole thousands, so 1,234,567 becomes 1,234,000. The taxable
+                    ' amount is floored at 0.
                     ada15.Fill(dta15)
 
                     一覧扶養控除等の合計額(rec1).Text = Val(一覧基礎控除(rec1).Text) * 380000 + _
@@ -355,16 +359,17 @@ Partial Public Class 源泉徴収簿一覧
 
                     '**************保険料控除申告書*************
 
-                    一覧申告社会保険料控除(rec1).Text = 一覧社会保険料控除額(rec1).Text
+                    一覧申告社会保険料控除(rec1).Text = Replace(一覧社会保険料控除額(rec1).Text, ",", "")
 
-                    一覧小規模企業共済(rec1).Text = IIf(IsDBNull(一覧共済協約(rec1).Text), 0, Val(一覧共済協約(rec1).Text)) _
-                                           + IIf(IsDBNull(一覧掛金(rec1).Text), 0, Val(一覧掛金(rec1).Text)) _
-                                           + IIf(IsDBNull(一覧共済制度(rec1).Text), 0, Val(一覧共済制度(rec1).Text))
+                    一覧小規模企業共済(rec1).Text = IIf(IsDBNull(一覧共済協約(rec1).Text), 0, Val(Replace(一覧共済協約(rec1).Text, ",", ""))) _
+                                           + IIf(IsDBNull(一覧掛金(rec1).Text), 0, Val(Replace(一覧掛金(rec1).Text, ",", ""))) _
+                                           + IIf(IsDBNull(一覧共済制度(rec1).Text), 0, Val(Replace(一覧共済制度(rec1).Text, ",", "")))
 
-                    一覧生命保険料控除(rec1).Text = IIf(IsDBNull(一覧生命保険料控除額(rec1).Text), 0, Val(一覧生命保険料控除額(rec1).Text))
-                    一覧地震保険料控除(rec1).Text = IIf(IsDBNull(一覧損害保険料控除額(rec1).Text), 0, Val(一覧損害保険料控除額(rec1).Text))
+                    一覧生命保険料控除(rec1).Text = IIf(IsDBNull(一覧生命保険料控除額(rec1).Text), 0, Val(Replace(一覧生命保険料控除額(rec1).Text, ",", "")))
+                    一覧地震保険料控除(rec1).Text = IIf(IsDBNull(一覧損害保険料控除額(rec1).Text), 0, Val(Replace(一覧損害保険料控除額(rec1).Text, ",", "")))
+                    一覧配偶者特別控除(rec1).Text = If(rec1 < 5, Val(Replace(一覧配偶者の特別控除額(rec1).Text, ",", "")), 0)
 
-                    一覧所得控除合計(rec1).Text = Int((IIf(一覧社会保険料控除(rec1).Text = "", 0, Val(一覧社会保険料控除(rec1).Text)) _
+                    一覧所得控除合計(rec1).Text = Int((IIf(一覧社会保険料控除(rec1).Text = "", 0, Val(Replace(一覧社会保険料控除(rec1).Text, ",", ""))) _
                                                    + IIf(IsDBNull(一覧申告社会保険料控除(rec1).Text), 0, Val(一覧申告社会保険料控除(rec1).Text)) _
                                                    + IIf(IsDBNull(一覧小規模企業共済(rec1).Text), 0, Val(一覧小規模企業共済(rec1).Text)) _
                                                    + IIf(IsDBNull(一覧生命保険料控除(rec1).Text), 0, Val(一覧生命保険料控除(rec1).Text)) _
@@ -398,14 +403,14 @@ Partial Public Class 源泉徴収簿一覧
 
                     '***********全体****************
 
-                    一覧一般生命保険21(rec1).Text = IIf(IsDBNull(一覧ハ(rec1).Text), 0, Val(一覧ハ(rec1).Text))
-                    一覧個人年金11(rec1).Text = IIf(IsDBNull(一覧ヘ(rec1).Text), 0, Val(一覧ヘ(rec1).Text))
-                    一覧長期損害保険22(rec1).Text = IIf(IsDBNull(一覧A(rec1).Text), 0, Val(一覧A(rec1).Text))
-                    一覧短期損害保険22(rec1).Text = IIf(IsDBNull(一覧B(rec1).Text), 0, Val(一覧B(rec1).Text))
-                    一覧一般生命保険11(rec1).Text = IIf(IsDBNull(一覧ト(rec1).Text), 0, Val(一覧ト(rec1).Text))
-                    一覧個人年金21(rec1).Text = IIf(IsDBNull(一覧チ(rec1).Text), 0, Val(一覧チ(rec1).Text))
-                    一覧長期損害保険12(rec1).Text = IIf(IsDBNull(一覧C(rec1).Text), 0, Val(一覧C(rec1).Text))
-                    一覧短期損害保険12(rec1).Text = IIf(IsDBNull(一覧D(rec1).Text), 0, Val(一覧D(rec1).Text))
+                    一覧一般生命保険21(rec1).Text = IIf(IsDBNull(一覧ハ(rec1).Text), 0, Val(Replace(一覧ハ(rec1).Text, ",", "")))
+                    一覧個人年金11(rec1).Text = IIf(IsDBNull(一覧ヘ(rec1).Text), 0, Val(Replace(一覧ヘ(rec1).Text, ",", "")))
+                    一覧長期損害保険22(rec1).Text = IIf(IsDBNull(一覧A(rec1).Text), 0, Val(Replace(一覧A(rec1).Text, ",", "")))
+                    一覧短期損害保険22(rec1).Text = IIf(IsDBNull(一覧B(rec1).Text), 0, Val(Replace(一覧B(rec1).Text, ",", "")))
+                    一覧一般生命保険11(rec1).Text = IIf(IsDBNull(一覧ト(rec1).Text), 0, Val(Replace(一覧ト(rec1).Text, ",", "")))
+                    一覧個人年金21(rec1).Text = IIf(IsDBNull(一覧チ(rec1).Text), 0, Val(Replace(一覧チ(rec1).Text, ",", "")))
+                    一覧長期損害保険12(rec1).Text = IIf(IsDBNull(一覧C(rec1).Text), 0, Val(Replace(一覧C(rec1).Text, ",", "")))
+                    一覧短期損害保険12(rec1).Text = IIf(IsDBNull(一覧D(rec1).Text), 0, Val(Replace(一覧D(rec1).Text, ",", "")))
 
 
 
@@ -413,7 +418,6 @@ Partial Public Class 源泉徴収簿一覧
                     一覧老年者控除(rec1).Text = IIf(Val(一覧控除後の給与所得金額(rec1).Text) > 10000000, "  適 用 除 外", "  ")
                     一覧寡婦控除(rec1).Text = IIf(Val(一覧控除後の給与所得金額(rec1).Text) > 5000000, "  適 用 注 意", "")
 
-                    一覧配偶者特別控除(rec1).Text = IIf(IsDBNull(一覧配偶者の特別控除額(rec1).Text), 0, Val(一覧配偶者の特別控除額(rec1).Text))
 
                     ' This pass has to run after every calculation. Once a box is rewritten as
                     ' "#,##0", Val would read "1,234" as 1. Int throws on empty or non-numeric

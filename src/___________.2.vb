@@ -264,7 +264,7 @@ Partial Public Class 保険料控除申告書データ
             If dt.Rows.Count > 0 Then
                 ' 生命保険料控除額 is ト plus チ, computed with Val from the raw field text. Val returns 0
                 ' for an empty or null field, so a missing チ leaves the total equal to ト.
-                For i As Integer = 0 To dt.Rows.Count - 1
+                For i As Integer = 0 To Math.Min(9, dt.Rows.Count - 1)
 
                     氏名(i).Text = dt(i)("氏名").ToString
                     イ(i).Text = dt(i)("イ").ToString
@@ -294,7 +294,7 @@ Partial Public Class 保険料控除申告書データ
             Else
                 ' Only the name boxes are written here. The amount boxes keep whatever text they
                 ' already held.
-                For i As Integer = 0 To dt2.Rows.Count - 1
+                For i As Integer = 0 To Math.Min(9, dt2.Rows.Count - 1)
 
                     氏名(i).Text = dt2(i)("氏名").ToString
 
@@ -307,244 +307,244 @@ Partial Public Class 保険料控除申告書データ
         If RadioButton2.Checked Then
             ' This option starts at row 10, and each later option starts ten rows further on, up
             ' to 90 for RadioButton10. The loop bodies are the same for every page.
-            For i As Integer = 10 To dt.Rows.Count - 1
+            For i As Integer = 10 To Math.Min(19, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 10).Text = dt(i)("氏名").ToString
+                イ(i - 10).Text = dt(i)("イ").ToString
+                ロ(i - 10).Text = dt(i)("ロ").ToString
+                ハ(i - 10).Text = dt(i)("ハ").ToString
+                ニ(i - 10).Text = dt(i)("ニ").ToString
+                ホ(i - 10).Text = dt(i)("ホ").ToString
+                へ(i - 10).Text = dt(i)("へ").ToString
+                ト(i - 10).Text = dt(i)("ト").ToString
+                チ(i - 10).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 10).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 10).Text = dt(i)("A").ToString
+                B(i - 10).Text = dt(i)("B").ToString
+                C(i - 10).Text = dt(i)("C").ToString
+                D(i - 10).Text = dt(i)("D").ToString
+                E(i - 10).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 10).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 10).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 10).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 10).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 10).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton3.Checked Then
-            For i As Integer = 20 To dt.Rows.Count - 1
+            For i As Integer = 20 To Math.Min(29, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 20).Text = dt(i)("氏名").ToString
+                イ(i - 20).Text = dt(i)("イ").ToString
+                ロ(i - 20).Text = dt(i)("ロ").ToString
+                ハ(i - 20).Text = dt(i)("ハ").ToString
+                ニ(i - 20).Text = dt(i)("ニ").ToString
+                ホ(i - 20).Text = dt(i)("ホ").ToString
+                へ(i - 20).Text = dt(i)("へ").ToString
+                ト(i - 20).Text = dt(i)("ト").ToString
+                チ(i - 20).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 20).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 20).Text = dt(i)("A").ToString
+                B(i - 20).Text = dt(i)("B").ToString
+                C(i - 20).Text = dt(i)("C").ToString
+                D(i - 20).Text = dt(i)("D").ToString
+                E(i - 20).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 20).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 20).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 20).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 20).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 20).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton4.Checked Then
-            For i As Integer = 30 To dt.Rows.Count - 1
+            For i As Integer = 30 To Math.Min(39, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 30).Text = dt(i)("氏名").ToString
+                イ(i - 30).Text = dt(i)("イ").ToString
+                ロ(i - 30).Text = dt(i)("ロ").ToString
+                ハ(i - 30).Text = dt(i)("ハ").ToString
+                ニ(i - 30).Text = dt(i)("ニ").ToString
+                ホ(i - 30).Text = dt(i)("ホ").ToString
+                へ(i - 30).Text = dt(i)("へ").ToString
+                ト(i - 30).Text = dt(i)("ト").ToString
+                チ(i - 30).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 30).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 30).Text = dt(i)("A").ToString
+                B(i - 30).Text = dt(i)("B").ToString
+                C(i - 30).Text = dt(i)("C").ToString
+                D(i - 30).Text = dt(i)("D").ToString
+                E(i - 30).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 30).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 30).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 30).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 30).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 30).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton5.Checked Then
-            For i As Integer = 40 To dt.Rows.Count - 1
+            For i As Integer = 40 To Math.Min(49, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 40).Text = dt(i)("氏名").ToString
+                イ(i - 40).Text = dt(i)("イ").ToString
+                ロ(i - 40).Text = dt(i)("ロ").ToString
+                ハ(i - 40).Text = dt(i)("ハ").ToString
+                ニ(i - 40).Text = dt(i)("ニ").ToString
+                ホ(i - 40).Text = dt(i)("ホ").ToString
+                へ(i - 40).Text = dt(i)("へ").ToString
+                ト(i - 40).Text = dt(i)("ト").ToString
+                チ(i - 40).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 40).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 40).Text = dt(i)("A").ToString
+                B(i - 40).Text = dt(i)("B").ToString
+                C(i - 40).Text = dt(i)("C").ToString
+                D(i - 40).Text = dt(i)("D").ToString
+                E(i - 40).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 40).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 40).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 40).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 40).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 40).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton6.Checked Then
-            For i As Integer = 50 To dt.Rows.Count - 1
+            For i As Integer = 50 To Math.Min(59, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 50).Text = dt(i)("氏名").ToString
+                イ(i - 50).Text = dt(i)("イ").ToString
+                ロ(i - 50).Text = dt(i)("ロ").ToString
+                ハ(i - 50).Text = dt(i)("ハ").ToString
+                ニ(i - 50).Text = dt(i)("ニ").ToString
+                ホ(i - 50).Text = dt(i)("ホ").ToString
+                へ(i - 50).Text = dt(i)("へ").ToString
+                ト(i - 50).Text = dt(i)("ト").ToString
+                チ(i - 50).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 50).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 50).Text = dt(i)("A").ToString
+                B(i - 50).Text = dt(i)("B").ToString
+                C(i - 50).Text = dt(i)("C").ToString
+                D(i - 50).Text = dt(i)("D").ToString
+                E(i - 50).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 50).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 50).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 50).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 50).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 50).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton7.Checked Then
-            For i As Integer = 60 To dt.Rows.Count - 1
+            For i As Integer = 60 To Math.Min(69, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 60).Text = dt(i)("氏名").ToString
+                イ(i - 60).Text = dt(i)("イ").ToString
+                ロ(i - 60).Text = dt(i)("ロ").ToString
+                ハ(i - 60).Text = dt(i)("ハ").ToString
+                ニ(i - 60).Text = dt(i)("ニ").ToString
+                ホ(i - 60).Text = dt(i)("ホ").ToString
+                へ(i - 60).Text = dt(i)("へ").ToString
+                ト(i - 60).Text = dt(i)("ト").ToString
+                チ(i - 60).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 60).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 60).Text = dt(i)("A").ToString
+                B(i - 60).Text = dt(i)("B").ToString
+                C(i - 60).Text = dt(i)("C").ToString
+                D(i - 60).Text = dt(i)("D").ToString
+                E(i - 60).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 60).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 60).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 60).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 60).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 60).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton8.Checked Then
-            For i As Integer = 70 To dt.Rows.Count - 1
+            For i As Integer = 70 To Math.Min(79, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 70).Text = dt(i)("氏名").ToString
+                イ(i - 70).Text = dt(i)("イ").ToString
+                ロ(i - 70).Text = dt(i)("ロ").ToString
+                ハ(i - 70).Text = dt(i)("ハ").ToString
+                ニ(i - 70).Text = dt(i)("ニ").ToString
+                ホ(i - 70).Text = dt(i)("ホ").ToString
+                へ(i - 70).Text = dt(i)("へ").ToString
+                ト(i - 70).Text = dt(i)("ト").ToString
+                チ(i - 70).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 70).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 70).Text = dt(i)("A").ToString
+                B(i - 70).Text = dt(i)("B").ToString
+                C(i - 70).Text = dt(i)("C").ToString
+                D(i - 70).Text = dt(i)("D").ToString
+                E(i - 70).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 70).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 70).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 70).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 70).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 70).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton9.Checked Then
-            For i As Integer = 80 To dt.Rows.Count - 1
+            For i As Integer = 80 To Math.Min(89, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 80).Text = dt(i)("氏名").ToString
+                イ(i - 80).Text = dt(i)("イ").ToString
+                ロ(i - 80).Text = dt(i)("ロ").ToString
+                ハ(i - 80).Text = dt(i)("ハ").ToString
+                ニ(i - 80).Text = dt(i)("ニ").ToString
+                ホ(i - 80).Text = dt(i)("ホ").ToString
+                へ(i - 80).Text = dt(i)("へ").ToString
+                ト(i - 80).Text = dt(i)("ト").ToString
+                チ(i - 80).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 80).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 80).Text = dt(i)("A").ToString
+                B(i - 80).Text = dt(i)("B").ToString
+                C(i - 80).Text = dt(i)("C").ToString
+                D(i - 80).Text = dt(i)("D").ToString
+                E(i - 80).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 80).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 80).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 80).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 80).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 80).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
 
         If RadioButton10.Checked Then
-            For i As Integer = 90 To dt.Rows.Count - 1
+            For i As Integer = 90 To Math.Min(99, dt.Rows.Count - 1)
 
-                氏名(i).Text = dt(i)("氏名").ToString
-                イ(i).Text = dt(i)("イ").ToString
-                ロ(i).Text = dt(i)("ロ").ToString
-                ハ(i).Text = dt(i)("ハ").ToString
-                ニ(i).Text = dt(i)("ニ").ToString
-                ホ(i).Text = dt(i)("ホ").ToString
-                へ(i).Text = dt(i)("へ").ToString
-                ト(i).Text = dt(i)("ト").ToString
-                チ(i).Text = dt(i)("チ").ToString
-                生命保険料控除額(i).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
-                A(i).Text = dt(i)("A").ToString
-                B(i).Text = dt(i)("B").ToString
-                C(i).Text = dt(i)("C").ToString
-                D(i).Text = dt(i)("D").ToString
-                E(i).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
-                損害保険料控除額(i).Text = dt(i)("損保控除額").ToString
-                社会保険料控除額(i).Text = dt(i)("社会保険料控除").ToString
-                共済協約(i).Text = dt(i)("中小企業事業団の共済契約").ToString
-                掛金(i).Text = dt(i)("個人年金加入者掛金").ToString
-                共済制度(i).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
+                氏名(i - 90).Text = dt(i)("氏名").ToString
+                イ(i - 90).Text = dt(i)("イ").ToString
+                ロ(i - 90).Text = dt(i)("ロ").ToString
+                ハ(i - 90).Text = dt(i)("ハ").ToString
+                ニ(i - 90).Text = dt(i)("ニ").ToString
+                ホ(i - 90).Text = dt(i)("ホ").ToString
+                へ(i - 90).Text = dt(i)("へ").ToString
+                ト(i - 90).Text = dt(i)("ト").ToString
+                チ(i - 90).Text = dt(i)("チ").ToString
+                生命保険料控除額(i - 90).Text = Val(dt(i)("ト").ToString) + Val(dt(i)("チ").ToString)
+                A(i - 90).Text = dt(i)("A").ToString
+                B(i - 90).Text = dt(i)("B").ToString
+                C(i - 90).Text = dt(i)("C").ToString
+                D(i - 90).Text = dt(i)("D").ToString
+                E(i - 90).Text = Val(dt(i)("C").ToString) + Val(dt(i)("D").ToString)
+                損害保険料控除額(i - 90).Text = dt(i)("損保控除額").ToString
+                社会保険料控除額(i - 90).Text = dt(i)("社会保険料控除").ToString
+                共済協約(i - 90).Text = dt(i)("中小企業事業団の共済契約").ToString
+                掛金(i - 90).Text = dt(i)("個人年金加入者掛金").ToString
+                共済制度(i - 90).Text = dt(i)("心身障害者扶養共済制度に基づく契約").ToString
 
             Next i
         End If
@@ -579,7 +579,7 @@ Partial Public Class 保険料控除申告書データ
         ' This pass reads back the text the fill just wrote rather than dt, so it must run after
         ' the fill loops. "#,##0" adds group separators and drops decimals by rounding, so 1234567
         ' shows as "1,234,567" and 1500.6 as "1,501". Empty boxes show "0".
-        For i As Integer = 0 To dt.Rows.Count - 1
+        For i As Integer = 0 To Math.Min(9, dt.Rows.Count - 1)
 
             ' Every box is read before any is rewritten. Val stops at the first comma, so reading
             ' an already formatted "1,234" would yield 1. The derived totals above are summed from

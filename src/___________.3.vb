@@ -75,8 +75,8 @@ Partial Public Class 保険料控除申告書データ
             .Cells(2, 8) = daShahoTable(0).Item("居宅サービス事業者").ToString
             .Cells(3, 8) = daShahoTable(0).Item("所在地").ToString
             ' There is one sheet column per サービス実施者 row, but each box array holds only ten
-            ' entries. An eleventh row would index past the end.
-            For i As Integer = 0 To daUserAccountsTable.Rows.Count - 1 Step 1
+            ' entries, so only the first ten rows are written.
+            For i As Integer = 0 To Math.Min(9, daUserAccountsTable.Rows.Count - 1) Step 1
                 Dim 名前 As TextBox() = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
                 Dim イ As TextBox() = {txtイ1, txtイ2, txtイ3, txtイ4, txtイ5, txtイ6, txtイ7, txtイ8, txtイ9, txtイ10}
                 Dim ロ As TextBox() = {txtロ1, txtロ2, txtロ3, txtロ4, txtロ5, txtロ6, txtロ7, txtロ8, txtロ9, txtロ10}

@@ -19,7 +19,7 @@ Partial Public Class 配偶者特別控除の申告書
         ' The branch depends only on the row count: the message is shown when there are ten or
         ' fewer rows.
         If d_pop.Rows.Count > 10 Then
-            For conter = 20 To d_pop.Rows.Count - 1
+            For conter = 10 To d_pop.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -245,7 +245,7 @@ Partial Public Class 配偶者特別控除の申告書
             .Cells(7, 7) = 事業者登録(0)("居宅サービス事業者").ToString
             .Cells(8, 7) = 事業者登録(0)("所在地").ToString
 
-            For I As Integer = 0 To サービス実施者.Rows.Count - 1
+            For I As Integer = 0 To Math.Min(4, サービス実施者.Rows.Count - 1)
 
                 Dim 氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5}
                 Dim 配偶者氏名() As TextBox = {txt配偶者氏名1, txt配偶者氏名2, txt配偶者氏名3, txt配偶者氏名4, txt配偶者氏名5}

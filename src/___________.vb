@@ -395,7 +395,7 @@ Partial Public Class 保険料控除申告書データ
         ' More than 10 rows means at least an 11th person exists, which is the range named in the
         ' message below.
         If tableName.Rows.Count > 10 Then
-            For i = 20 To tableName.Rows.Count - 1
+            For i = 10 To tableName.Rows.Count - 1
 
 
                 RefreshData()

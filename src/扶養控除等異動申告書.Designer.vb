@@ -23,7 +23,6 @@ Partial Class 扶養控除等異動申告書
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.cmdチェックリスト = New System.Windows.Forms.Button()
         Me.cmd閉じる = New System.Windows.Forms.Button()
         Me.lbl氏名 = New System.Windows.Forms.Label()
         Me.lbl基礎控除 = New System.Windows.Forms.Label()
@@ -199,15 +198,6 @@ Partial Class 扶養控除等異動申告書
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(600, 24)
         Me.Label1.Text = "扶養控除等（異動）申告書を基に、該当する人数を入力する。"
-        '
-        'cmdチェックリスト
-        '
-        Me.cmdチェックリスト.Location = New System.Drawing.Point(820, 12)
-        Me.cmdチェックリスト.Name = "cmdチェックリスト"
-        Me.cmdチェックリスト.Size = New System.Drawing.Size(95, 28)
-        Me.cmdチェックリスト.TabIndex = 0
-        Me.cmdチェックリスト.Text = "チェックリスト"
-        Me.cmdチェックリスト.UseVisualStyleBackColor = True
         '
         'cmd閉じる
         '
@@ -1710,7 +1700,6 @@ Partial Class 扶養控除等異動申告書
         Me.Controls.Add(Me.lbl基礎控除)
         Me.Controls.Add(Me.lbl氏名)
         Me.Controls.Add(Me.cmd閉じる)
-        Me.Controls.Add(Me.cmdチェックリスト)
         Me.Controls.Add(Me.Label1)
         Me.Name = "扶養控除等異動申告書"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -1720,7 +1709,6 @@ Partial Class 扶養控除等異動申告書
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents cmdチェックリスト As System.Windows.Forms.Button
     Friend WithEvents cmd閉じる As System.Windows.Forms.Button
     Friend WithEvents lbl氏名 As System.Windows.Forms.Label
     Friend WithEvents lbl基礎控除 As System.Windows.Forms.Label

@@ -16,10 +16,6 @@ Public Class 扶養控除等異動申告書
         Next
     End Sub
 
-    Private Sub cmdチェックリスト_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdチェックリスト.Click
-        扶養控除等関係チェックリスト.Show()
-    End Sub
-
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
         Me.Hide()
         年末調整の事務手順.Show()

@@ -83,6 +83,17 @@ Public Class DeductionTests
         Assert.That(OpenForm(Of 配偶者特別控除の申告書)().txt合計所得金額1.Text, [Is].EqualTo("380,000"))
     End Sub
 
+    <Test>
+    Public Sub 源泉徴収簿一覧は申告書の控除を所得控除合計に入れる()
+        Nencho.Exec("INSERT INTO 保険料控除申告書 (WoID, ト, チ, 社会保険料控除) VALUES (1, 40000, 20000, 5000)")
+        Nencho.Exec("INSERT INTO 配偶者特別控除申告書 (WoID, 配偶者氏名, 配偶者特別控除額) VALUES (1, '山田花子', 260000)")
+        Nencho.Click(Forms.年末調整の事務手順.pnl源泉徴収簿一覧)
+        Pump()
+        Dim f = OpenForm(Of 源泉徴収簿一覧)()
+        Assert.That({f.txt_11_1.Text, f.txt_13_1.Text}, [Is].EqualTo({"60,000", "260,000"}))
+        Assert.That(f.txt_15_1.Text, [Is].EqualTo("325,000"))
+    End Sub
+
     ''' <summary>住宅借入金の手順からチェックリスト、年末調整関連へ進み、控除率と限度額を登録する</summary>
     Private Function 年末調整関連を開く() As 年末調整関連
         Nencho.Click(Forms.年末調整の事務手順.pnl住宅借入金)

@@ -65,12 +65,34 @@ Public Class YearEndTests
 
         集計.cmd閉じる.PerformClick()
         Pump()
+        Assert.That(集計.IsDisposed, [Is].True)
         手順(Function(m) m.pnl報酬)
         Dim 報酬 = OpenForm(Of 報酬)()
         報酬.txt支払金額1.Text = "120000"
         Answers.Enqueue("No")
         報酬.cmd帳票作成.PerformClick()
         Assert.That(File.ReadAllText(Nencho.帳票("報酬")), Does.Contain("120000"))
+    End Sub
+
+    <Test>
+    Public Sub 十一人目からは二ページ目に出て保存した値は開き直すと出る()
+        For n = 1 To 12
+            Nencho.Exec("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
+            Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.年 & ".12', 300000, 300000, 6000)")
+        Next
+        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
+        手順(Function(m) m.pnl過不足一覧)
+        Dim f = OpenForm(Of 過不足金額一覧)()
+        Assert.That(f.txt氏名10.Text, [Is].EqualTo("社員10"))
+        f.RadioButton2.PerformClick()
+        Assert.That({f.txt氏名1.Text, f.txt氏名2.Text}, [Is].EqualTo({"社員11", "社員12"}))
+        f.RadioButton1.PerformClick()
+        f.txt本年中に還付する金額2.Text = "777"
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.That(Nencho.Query("SELECT * FROM 過不足金額").Rows.Count, [Is].EqualTo(10))
+        手順(Function(m) m.pnl過不足一覧)
+        Assert.That(OpenForm(Of 過不足金額一覧)().txt本年中に還付する金額2.Text, [Is].EqualTo("777"))
     End Sub
 
     <Test>

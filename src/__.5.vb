@@ -15,7 +15,7 @@ Partial Public Class 登録
         ' read as the last two characters, so it must be typed as two digits, for example "05".
         If Strings.Left(txt生年月日スタッフ.Text, 1) = "M" Then
             If Strings.Mid(txt生年月日スタッフ.Text, 3, 1) = "/" Then
-                If Strings.Mid(txt生年月日スタッフ.Text, 5, 1) = "." Then
+                If Strings.Mid(txt生年月日スタッフ.Text, 5, 1) = "/" Then
                     ' Meiji year 1 is 1868, so the offset is 1867; for example, year 5 gives 1872.
                     ' The addition runs before the string joins because "+" binds tighter than
                     ' "&". The "/0" pads a one-digit month so the text reads like "1872/03/15"
@@ -53,7 +53,7 @@ Partial Public Class 登録
                     End If
                 End If
             Else
-                If Mid(Me.txt生年月日スタッフ.Text, 6, 1) = "." Then
+                If Mid(Me.txt生年月日スタッフ.Text, 6, 1) = "/" Then
                     ' A two-digit era year is read from positions 2 and 3, so the month starts at
                     ' position 5.
                     Dim 誕生日 As Date = CDbl(Mid(Me.txt生年月日スタッフ.Text, 2, 2)) + 1867 & "/0" & Mid(Me.txt生年月日スタッフ.Text, 5, 1) & "/" & Strings.Right(Me.txt生年月日スタッフ.Text, 2)

@@ -148,7 +148,7 @@ Partial Class 基本データ
         'chk退職所得の源泉徴収票交付済み
         '
         Me.chk退職所得の源泉徴収票交付済み.AutoSize = True
-        Me.chk退職所得の源泉徴収票交付済み.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "退職所得の源泉徴収票交付", True))
+        Me.chk退職所得の源泉徴収票交付済み.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "退職所得の源泉徴収票交付", True))
         Me.chk退職所得の源泉徴収票交付済み.Location = New System.Drawing.Point(394, 107)
         Me.chk退職所得の源泉徴収票交付済み.Name = "chk退職所得の源泉徴収票交付済み"
         Me.chk退職所得の源泉徴収票交付済み.Size = New System.Drawing.Size(246, 16)
@@ -169,7 +169,7 @@ Partial Class 基本データ
         'chk源泉徴収票交付済み
         '
         Me.chk源泉徴収票交付済み.AutoSize = True
-        Me.chk源泉徴収票交付済み.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "給与所得の源泉徴収表交付", True))
+        Me.chk源泉徴収票交付済み.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "給与所得の源泉徴収表交付", True))
         Me.chk源泉徴収票交付済み.Location = New System.Drawing.Point(394, 85)
         Me.chk源泉徴収票交付済み.Name = "chk源泉徴収票交付済み"
         Me.chk源泉徴収票交付済み.Size = New System.Drawing.Size(270, 16)
@@ -180,7 +180,7 @@ Partial Class 基本データ
         'chk源泉徴収票取得済
         '
         Me.chk源泉徴収票取得済.AutoSize = True
-        Me.chk源泉徴収票取得済.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "給与所得者の源泉徴収票提出", True))
+        Me.chk源泉徴収票取得済.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "給与所得者の源泉徴収票提出", True))
         Me.chk源泉徴収票取得済.Location = New System.Drawing.Point(28, 107)
         Me.chk源泉徴収票取得済.Name = "chk源泉徴収票取得済"
         Me.chk源泉徴収票取得済.Size = New System.Drawing.Size(294, 16)
@@ -191,7 +191,7 @@ Partial Class 基本データ
         'chk雇用保険喪失手続き
         '
         Me.chk雇用保険喪失手続き.AutoSize = True
-        Me.chk雇用保険喪失手続き.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "雇用保険資格喪失手続き", True))
+        Me.chk雇用保険喪失手続き.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "雇用保険資格喪失手続き", True))
         Me.chk雇用保険喪失手続き.Location = New System.Drawing.Point(394, 63)
         Me.chk雇用保険喪失手続き.Name = "chk雇用保険喪失手続き"
         Me.chk雇用保険喪失手続き.Size = New System.Drawing.Size(209, 16)
@@ -202,7 +202,7 @@ Partial Class 基本データ
         'chk給与所得者の扶養控除申告書
         '
         Me.chk給与所得者の扶養控除申告書.AutoSize = True
-        Me.chk給与所得者の扶養控除申告書.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "給与所得者の扶養控除等（異動）申告書提出", True))
+        Me.chk給与所得者の扶養控除申告書.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "給与所得者の扶養控除等（異動）申告書提出", True))
         Me.chk給与所得者の扶養控除申告書.Location = New System.Drawing.Point(28, 85)
         Me.chk給与所得者の扶養控除申告書.Name = "chk給与所得者の扶養控除申告書"
         Me.chk給与所得者の扶養控除申告書.Size = New System.Drawing.Size(352, 16)
@@ -213,7 +213,7 @@ Partial Class 基本データ
         'chk社会保険資格喪失手続き
         '
         Me.chk社会保険資格喪失手続き.AutoSize = True
-        Me.chk社会保険資格喪失手続き.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "社会保険資格喪失手続き", True))
+        Me.chk社会保険資格喪失手続き.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "社会保険資格喪失手続き", True))
         Me.chk社会保険資格喪失手続き.Location = New System.Drawing.Point(394, 41)
         Me.chk社会保険資格喪失手続き.Name = "chk社会保険資格喪失手続き"
         Me.chk社会保険資格喪失手続き.Size = New System.Drawing.Size(233, 16)
@@ -224,7 +224,7 @@ Partial Class 基本データ
         'chk雇用保険資格取得済
         '
         Me.chk雇用保険資格取得済.AutoSize = True
-        Me.chk雇用保険資格取得済.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "雇用保険資格取得", True))
+        Me.chk雇用保険資格取得済.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "雇用保険資格取得", True))
         Me.chk雇用保険資格取得済.Location = New System.Drawing.Point(28, 63)
         Me.chk雇用保険資格取得済.Name = "chk雇用保険資格取得済"
         Me.chk雇用保険資格取得済.Size = New System.Drawing.Size(144, 16)
@@ -235,7 +235,7 @@ Partial Class 基本データ
         'chk特別徴収届出書
         '
         Me.chk特別徴収届出書.AutoSize = True
-        Me.chk特別徴収届出書.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "転勤等による特別徴収届出書提出", True))
+        Me.chk特別徴収届出書.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "転勤等による特別徴収届出書提出", True))
         Me.chk特別徴収届出書.Location = New System.Drawing.Point(394, 19)
         Me.chk特別徴収届出書.Name = "chk特別徴収届出書"
         Me.chk特別徴収届出書.Size = New System.Drawing.Size(311, 16)
@@ -246,7 +246,7 @@ Partial Class 基本データ
         'chk社会保険資格取得済
         '
         Me.chk社会保険資格取得済.AutoSize = True
-        Me.chk社会保険資格取得済.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "社会保険資格取得", True))
+        Me.chk社会保険資格取得済.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "社会保険資格取得", True))
         Me.chk社会保険資格取得済.Location = New System.Drawing.Point(28, 41)
         Me.chk社会保険資格取得済.Name = "chk社会保険資格取得済"
         Me.chk社会保険資格取得済.Size = New System.Drawing.Size(144, 16)
@@ -257,7 +257,7 @@ Partial Class 基本データ
         'chk労働契約提携済
         '
         Me.chk労働契約提携済.AutoSize = True
-        Me.chk労働契約提携済.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "労働契約締結", True))
+        Me.chk労働契約提携済.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "労働契約締結", True))
         Me.chk労働契約提携済.Location = New System.Drawing.Point(28, 19)
         Me.chk労働契約提携済.Name = "chk労働契約提携済"
         Me.chk労働契約提携済.Size = New System.Drawing.Size(120, 16)
@@ -620,7 +620,7 @@ Partial Class 基本データ
         'chk健康保険厚生年金保険の加入
         '
         Me.chk健康保険厚生年金保険の加入.AutoSize = True
-        Me.chk健康保険厚生年金保険の加入.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "健康保険・厚生年金の加入", True))
+        Me.chk健康保険厚生年金保険の加入.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "健康保険・厚生年金の加入", True))
         Me.chk健康保険厚生年金保険の加入.ForeColor = System.Drawing.Color.Blue
         Me.chk健康保険厚生年金保険の加入.Location = New System.Drawing.Point(19, 34)
         Me.chk健康保険厚生年金保険の加入.Name = "chk健康保険厚生年金保険の加入"
@@ -632,7 +632,7 @@ Partial Class 基本データ
         'chk雇用保険の加入
         '
         Me.chk雇用保険の加入.AutoSize = True
-        Me.chk雇用保険の加入.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "雇用保険の加入", True))
+        Me.chk雇用保険の加入.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "雇用保険の加入", True))
         Me.chk雇用保険の加入.ForeColor = System.Drawing.Color.Blue
         Me.chk雇用保険の加入.Location = New System.Drawing.Point(210, 34)
         Me.chk雇用保険の加入.Name = "chk雇用保険の加入"
@@ -644,7 +644,7 @@ Partial Class 基本データ
         'chk介護保険該当
         '
         Me.chk介護保険該当.AutoSize = True
-        Me.chk介護保険該当.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.基本データBindingSource, "介護保険40歳以上65歳未満に該当", True))
+        Me.chk介護保険該当.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.基本データBindingSource, "介護保険40歳以上65歳未満に該当", True))
         Me.chk介護保険該当.ForeColor = System.Drawing.Color.Blue
         Me.chk介護保険該当.Location = New System.Drawing.Point(19, 14)
         Me.chk介護保険該当.Name = "chk介護保険該当"

@@ -1170,7 +1170,7 @@ Partial Class 登録
         '
         'txt日給
         '
-        Me.txt日給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "日給", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "C0"))
+        Me.txt日給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "日給", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C0"))
         Me.txt日給.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt日給.Location = New System.Drawing.Point(390, 63)
         Me.txt日給.Name = "txt日給"
@@ -1180,7 +1180,7 @@ Partial Class 登録
         '
         'txt時給
         '
-        Me.txt時給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "時給", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "C0"))
+        Me.txt時給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "時給", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C0"))
         Me.txt時給.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt時給.Location = New System.Drawing.Point(274, 63)
         Me.txt時給.Name = "txt時給"
@@ -1190,7 +1190,7 @@ Partial Class 登録
         '
         'txt月給
         '
-        Me.txt月給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "月給", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "C0"))
+        Me.txt月給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource, "月給", True, System.Windows.Forms.DataSourceUpdateMode.Never, Nothing, "C0"))
         Me.txt月給.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt月給.Location = New System.Drawing.Point(541, 65)
         Me.txt月給.Name = "txt月給"

@@ -60,6 +60,10 @@ Public Class RegistrationTests
         Assert.IsTrue(f.rdo月給.Checked)
         Assert.IsTrue(f.chk出勤日月.Checked)
         Assert.IsFalse(f.chk出勤日火.Checked)
+        ' 月給が "\250,000" と表示されていても閉じられる
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.IsNull(OpenForm(Of 登録)())
     End Sub
 
     <Test>
@@ -79,6 +83,20 @@ Public Class RegistrationTests
         Assert.AreEqual("鈴木一郎", f.txt実施者氏名.Text)
         f.cmdPrevious.PerformClick()
         Assert.AreEqual("佐藤太郎", f.txt実施者氏名.Text)
+    End Sub
+
+    <Test>
+    Public Sub 明治の生年月日から年齢になる()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        ' 明治元年は 1868 年: 明治44年は 1911 年、明治5年は 1872 年
+        For Each 生年月日 In {"M44/3/15", "M5/3/15"}
+            Dim 年 = 1867 + Val(Mid(生年月日, 2))
+            f.txt生年月日スタッフ.Text = 生年月日
+            f.btnサービス実施者年齢変換.PerformClick()
+            Assert.AreEqual(CStr(Year(Today) - 年 - If(Today < DateSerial(Year(Today), 3, 15), 1, 0)), f.txtスタッフ年齢.Text, 生年月日)
+        Next
     End Sub
 
     <Test>

@@ -484,10 +484,10 @@ Partial Public Class 給与明細書
                     行.社会保険料控除額の合計 = 社会保険料控除額の合計(i).Text
                     行.課税対象額 = 課税対象額(i).Text
                     行.源泉所得税 = 源泉所得税(i).Text
-                    ' The comparison is on exact text: only "6月" sends 住民税 to 住民税第1回目. Any other
-                    ' value in 実施月, including "06月" or "６月", goes to 住民税第2回目以降. The column not
-                    ' chosen is left unassigned on the new row.
-                    If 月別給与一覧表.実施月.Text = "6月" Then
+                    ' 実施月 holds the month as "H24.06", so only June sends 住民税 to 住民税第1回目. Any
+                    ' other month goes to 住民税第2回目以降. The column not chosen is left unassigned on
+                    ' the new row.
+                    If Microsoft.VisualBasic.Right(月別給与一覧表.実施月.Text, 2) = "06" Then
                         行.住民税第1回目 = 住民税(i).Text
                     Else : 行.住民税第2回目以降 = 住民税(i).Text
                     End If
@@ -968,7 +968,7 @@ Partial Public Class 給与明細書
                     ' IIf evaluates both arms before Val runs. The 住民税 column not used this month
                     ' is therefore written as 0, since Val("") is 0, while the insert branch
                     ' leaves that column unassigned.
-                    com.CommandText = "UPDATE 給与 SET 総支給額 ='" & Val(Replace(総支給額(i).Text, ",", "")) & "', 健康保険料 ='" & Val(Replace(健康保険料(i).Text, ",", "")) & "', 厚生年金保険料 ='" & Val(Replace(厚生年金保険料(i).Text, ",", "")) & "', 雇用保険料 ='" & Val(Replace(雇用保険料(i).Text, ",", "")) & "', 社会保険料控除額の合計 ='" & Val(Replace(社会保険料控除額の合計(i).Text, ",", "")) & "', 課税対象額 ='" & Val(Replace(課税対象額(i).Text, ",", "")) & "', 源泉所得税 ='" & Val(Replace(源泉所得税(i).Text, ",", "")) & "', 住民税第1回目 ='" & Val(Replace(IIf(月別給与一覧表.実施月.Text = "6月", 住民税(i).Text, ""), ",", "")) & "', 住民税第2回目以降 ='" & Val(Replace(IIf(月別給与一覧表.実施月.Text = "6月", "", 住民税(i).Text), ",", "")) & "', 総控除額 ='" & Val(Replace(総控除額(i).Text, ",", "")) & "', 社会保険料調整額 ='" & Val(Replace(社会保険料調整額(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
+                    com.CommandText = "UPDATE 給与 SET 総支給額 ='" & Val(Replace(総支給額(i).Text, ",", "")) & "', 健康保険料 ='" & Val(Replace(健康保険料(i).Text, ",", "")) & "', 厚生年金保険料 ='" & Val(Replace(厚生年金保険料(i).Text, ",", "")) & "', 雇用保険料 ='" & Val(Replace(雇用保険料(i).Text, ",", "")) & "', 社会保険料控除額の合計 ='" & Val(Replace(社会保険料控除額の合計(i).Text, ",", "")) & "', 課税対象額 ='" & Val(Replace(課税対象額(i).Text, ",", "")) & "', 源泉所得税 ='" & Val(Replace(源泉所得税(i).Text, ",", "")) & "', 住民税第1回目 ='" & Val(Replace(IIf(Microsoft.VisualBasic.Right(月別給与一覧表.実施月.Text, 2) = "06", 住民税(i).Text, ""), ",", "")) & "', 住民税第2回目以降 ='" & Val(Replace(IIf(Microsoft.VisualBasic.Right(月別給与一覧表.実施月.Text, 2) = "06", "", 住民税(i).Text), ",", "")) & "', 総控除額 ='" & Val(Replace(総控除額(i).Text, ",", "")) & "', 社会保険料調整額 ='" & Val(Replace(社会保険料調整額(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)
                     com.ExecuteNonQuery()
 
                     com.CommandText = "UPDATE 給与 SET 介護保険料 ='" & Val(Replace(介護保険料(i).Text, ",", "")) & "', 積立金 ='" & Val(Replace(積立金(i).Text, ",", "")) & "', 税還付 ='" & Val(Replace(税還付(i).Text, ",", "")) & "', 年末調整不足額 ='" & Val(Replace(年末調整不足額(i).Text, ",", "")) & "', 差引支給額 ='" & Val(Replace(差引支給額(i).Text, ",", "")) & "', 就業日数 ='" & Val(Replace(就業(i).Text, ",", "")) & "', 出勤日数 ='" & Val(Replace(出勤(i).Text, ",", "")) & "' WHERE WoID=" & Val(DT5.AsEnumerable.ElementAtOrDefault(i)("WoID").ToString)

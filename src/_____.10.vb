@@ -552,8 +552,8 @@ Partial Public Class 給与明細書
 
         Dim bangou As Integer
         ' Only the pass where bangou + 1 equals the clamped code does any work. This is the same
-        ' as reading index code - 1 directly.
-        For bangou = 0 To 社員コードテーブル.Rows.Count - 1
+        ' as reading index code - 1 directly. A code above 10 has no list row and matches no pass.
+        For bangou = 0 To Math.Min(9, 社員コードテーブル.Rows.Count - 1)
 
             '次ボタンを押されたときの製作書の数だけループを回す
             If CDbl(txt社員コード.Text) = bangou + 1 Then

@@ -561,11 +561,11 @@ Partial Public Class 給与明細書
         Dim W_Kikan26 As Decimal
         Dim W_Kikan27 As Decimal
 
-        For i = 0 To dt1.Rows.Count - 1
+        For i = 0 To Math.Min(9, dt1.Rows.Count - 1)
             ' Option Strict is off, so the text is converted to a number before this comparison,
             ' and "7" matches i = 6. The code was just set to the row count, so only the final
-            ' pass matches. That i also indexes the ten-slot arrays, so with more than ten
-            ' employees the next line raises IndexOutOfRangeException.
+            ' pass matches. That i also indexes the ten-slot arrays, so the loop stops at the tenth;
+            ' with more than ten employees no pass matches and the slip keeps what it showed.
             If txt社員コード.Text = i + 1 Then
                 ' Int converts the text to Double and rounds down, so blank text raises
                 ' InvalidCastException, "1234.6" becomes 1234, and "-0.5" becomes -1. Any one

@@ -621,8 +621,8 @@ Partial Public Class 給与データ入力
         sv給与所得税小計1(9) = txt給与所得税小計10
 
 
-        ' The staff list is sorted by 整理番号 so that row i lines up with grid slot i and with row i
-        ' of each month's salary table.
+        ' The staff list is sorted by 整理番号 so that row i lines up with grid slot i (less the page
+        ' start) and with row i of each month's salary table.
         Dim DB1 As New System.Data.OleDb.OleDbDataAdapter("SELECT * " & _
         "FROM サービス実施者 " & _
         "ORDER BY 整理番号;", DB)
@@ -633,7 +633,7 @@ Partial Public Class 給与データ入力
         ' On page one, staff row i goes into name and address slot i.
         If RadioButton1.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 0 To DataTable10.Rows.Count - 1
+                For i = 0 To Math.Min(9, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
                     sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
                     sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
@@ -643,89 +643,89 @@ Partial Public Class 給与データ入力
 
         If RadioButton2.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 10 To DataTable10.Rows.Count - 1
+                For i = 10 To Math.Min(19, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 10).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 10).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton3.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 0 To DataTable10.Rows.Count - 1
+                For i = 20 To Math.Min(29, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 20).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 20).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton4.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 30 To DataTable10.Rows.Count - 1
+                For i = 30 To Math.Min(39, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 30).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 30).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton5.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 40 To DataTable10.Rows.Count - 1
+                For i = 40 To Math.Min(49, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 40).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 40).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
         If RadioButton6.Checked = True Then
             If DataTable1.Rows.Count > 0 Then
-                For i = 0 To DataTable10.Rows.Count - 1
+                For i = 50 To Math.Min(59, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 50).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 50).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton7.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 0 To DataTable10.Rows.Count - 1
+                For i = 60 To Math.Min(69, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 60).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 60).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton8.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 70 To DataTable10.Rows.Count - 1
+                For i = 70 To Math.Min(79, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 70).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 70).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton9.Checked = True Then
             If DataTable1.Rows.Count > 0 Then
-                For i = 0 To DataTable10.Rows.Count - 1
+                For i = 80 To Math.Min(89, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 80).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 80).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
 
         If RadioButton10.Checked = True Then
             If DataTable10.Rows.Count > 0 Then
-                For i = 90 To DataTable10.Rows.Count - 1
+                For i = 90 To Math.Min(99, DataTable10.Rows.Count - 1)
                     '    'メインフォームにデータをセットする処理
-                    sv氏名(i).Text = DataTable10.Rows(i)("氏名").ToString
-                    sv住所(i).Text = DataTable10.Rows(i)("住所").ToString
+                    sv氏名(i - 90).Text = DataTable10.Rows(i)("氏名").ToString
+                    sv住所(i - 90).Text = DataTable10.Rows(i)("住所").ToString
                 Next i
             End If
         End If
@@ -846,7 +846,7 @@ Partial Public Class 給与データ入力
         Dim x As Integer
 
         If RadioButton1.Checked = True Then
-            For x = 0 To DataTable10.Rows.Count - 1
+            For x = 0 To Math.Min(9, DataTable10.Rows.Count - 1)
                 '    'メインフォームにデータをセットする処理
                 If Val(DataTable10.Rows(x)("整理番号").ToString) = x + 1 Then
                     ' Row x of each month table is paired with staff row x by position alone. Each
@@ -959,67 +959,67 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(y)("整理番号").ToString) = y + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(y).Text = Val(DataTable2.Rows(y)("総支給額").ToString)
-                            sv給与社会保険1月1(y).Text = DataTable2.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(y).Text = CInt(DataTable2.Rows(y)("源泉所得税").ToString)
+                            sv給与1月1(y - 10).Text = Val(DataTable2.Rows(y)("総支給額").ToString)
+                            sv給与社会保険1月1(y - 10).Text = DataTable2.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(y - 10).Text = CInt(DataTable2.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(y).Text = DataTable9.Rows(y)("総支給額").ToString
-                            sv給与社会保険2月1(y).Text = DataTable9.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(y).Text = CInt(DataTable9.Rows(y)("源泉所得税").ToString)
+                            sv給与2月1(y - 10).Text = DataTable9.Rows(y)("総支給額").ToString
+                            sv給与社会保険2月1(y - 10).Text = DataTable9.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(y - 10).Text = CInt(DataTable9.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(y).Text = DataTable99.Rows(y)("総支給額").ToString
-                            sv給与社会保険3月1(y).Text = DataTable99.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(y).Text = CInt(DataTable99.Rows(y)("源泉所得税").ToString)
+                            sv給与3月1(y - 10).Text = DataTable99.Rows(y)("総支給額").ToString
+                            sv給与社会保険3月1(y - 10).Text = DataTable99.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(y - 10).Text = CInt(DataTable99.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(y).Text = DataTable999.Rows(y)("総支給額").ToString
-                            sv給与社会保険4月1(y).Text = DataTable999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(y).Text = CInt(DataTable999.Rows(y)("源泉所得税").ToString)
+                            sv給与4月1(y - 10).Text = DataTable999.Rows(y)("総支給額").ToString
+                            sv給与社会保険4月1(y - 10).Text = DataTable999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(y - 10).Text = CInt(DataTable999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(y).Text = DataTable9999.Rows(y)("総支給額").ToString
-                            sv給与社会保険5月1(y).Text = DataTable9999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(y).Text = CInt(DataTable9999.Rows(y)("源泉所得税").ToString)
+                            sv給与5月1(y - 10).Text = DataTable9999.Rows(y)("総支給額").ToString
+                            sv給与社会保険5月1(y - 10).Text = DataTable9999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(y - 10).Text = CInt(DataTable9999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(y).Text = DataTable99999.Rows(y)("総支給額").ToString
-                            sv給与社会保険6月1(y).Text = DataTable99999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(y).Text = CInt(DataTable99999.Rows(y)("源泉所得税").ToString)
+                            sv給与6月1(y - 10).Text = DataTable99999.Rows(y)("総支給額").ToString
+                            sv給与社会保険6月1(y - 10).Text = DataTable99999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(y - 10).Text = CInt(DataTable99999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(y).Text = DataTable999999.Rows(y)("総支給額").ToString
-                            sv給与社会保険7月1(y).Text = DataTable999999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(y).Text = CInt(DataTable999999.Rows(y)("源泉所得税").ToString)
+                            sv給与7月1(y - 10).Text = DataTable999999.Rows(y)("総支給額").ToString
+                            sv給与社会保険7月1(y - 10).Text = DataTable999999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(y - 10).Text = CInt(DataTable999999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(y).Text = DataTable9999999.Rows(y)("総支給額").ToString
-                            sv給与社会保険8月1(y).Text = DataTable9999999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(y).Text = CInt(DataTable9999999.Rows(y)("源泉所得税").ToString)
+                            sv給与8月1(y - 10).Text = DataTable9999999.Rows(y)("総支給額").ToString
+                            sv給与社会保険8月1(y - 10).Text = DataTable9999999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(y - 10).Text = CInt(DataTable9999999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(y).Text = DataTable99999999.Rows(y)("総支給額").ToString
-                            sv給与社会保険9月1(y).Text = DataTable99999999.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(y).Text = CInt(DataTable99999999.Rows(y)("源泉所得税").ToString)
+                            sv給与9月1(y - 10).Text = DataTable99999999.Rows(y)("総支給額").ToString
+                            sv給与社会保険9月1(y - 10).Text = DataTable99999999.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(y - 10).Text = CInt(DataTable99999999.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(y).Text = DataTable3.Rows(y)("総支給額").ToString
-                            sv給与社会保険10月1(y).Text = DataTable3.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(y).Text = CInt(DataTable3.Rows(y)("源泉所得税").ToString)
+                            sv給与10月1(y - 10).Text = DataTable3.Rows(y)("総支給額").ToString
+                            sv給与社会保険10月1(y - 10).Text = DataTable3.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(y - 10).Text = CInt(DataTable3.Rows(y)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(y).Text = DataTable4.Rows(y)("総支給額").ToString
-                            sv給与社会保険11月1(y).Text = DataTable4.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与11月1(y - 10).Text = DataTable4.Rows(y)("総支給額").ToString
+                            sv給与社会保険11月1(y - 10).Text = DataTable4.Rows(y)("社会保険料控除額の合計").ToString
                             ' Here November's tax is copied as text without CInt, so decimals are
                             ' kept and a null shows blank. January to October and December still
                             ' go through CInt.
-                            sv給与所得税11月1(y).Text = DataTable4.Rows(y)("源泉所得税").ToString
+                            sv給与所得税11月1(y - 10).Text = DataTable4.Rows(y)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(y).Text = DataTable5.Rows(y)("総支給額").ToString
-                            sv給与社会保険12月1(y).Text = DataTable5.Rows(y)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(y).Text = CInt(DataTable5.Rows(y)("源泉所得税").ToString)
+                            sv給与12月1(y - 10).Text = DataTable5.Rows(y)("総支給額").ToString
+                            sv給与社会保険12月1(y - 10).Text = DataTable5.Rows(y)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(y - 10).Text = CInt(DataTable5.Rows(y)("源泉所得税").ToString)
                         End If
                     End If
                 Next
@@ -1047,64 +1047,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(z)("整理番号").ToString) = z + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(z).Text = Val(DataTable2.Rows(z)("総支給額").ToString)
-                            sv給与社会保険1月1(z).Text = DataTable2.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(z).Text = CInt(DataTable2.Rows(z)("源泉所得税").ToString)
+                            sv給与1月1(z - 20).Text = Val(DataTable2.Rows(z)("総支給額").ToString)
+                            sv給与社会保険1月1(z - 20).Text = DataTable2.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(z - 20).Text = CInt(DataTable2.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(z).Text = DataTable9.Rows(z)("総支給額").ToString
-                            sv給与社会保険2月1(z).Text = DataTable9.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(z).Text = CInt(DataTable9.Rows(z)("源泉所得税").ToString)
+                            sv給与2月1(z - 20).Text = DataTable9.Rows(z)("総支給額").ToString
+                            sv給与社会保険2月1(z - 20).Text = DataTable9.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(z - 20).Text = CInt(DataTable9.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(z).Text = DataTable99.Rows(z)("総支給額").ToString
-                            sv給与社会保険3月1(z).Text = DataTable99.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(z).Text = CInt(DataTable99.Rows(z)("源泉所得税").ToString)
+                            sv給与3月1(z - 20).Text = DataTable99.Rows(z)("総支給額").ToString
+                            sv給与社会保険3月1(z - 20).Text = DataTable99.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(z - 20).Text = CInt(DataTable99.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(z).Text = DataTable999.Rows(z)("総支給額").ToString
-                            sv給与社会保険4月1(z).Text = DataTable999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(z).Text = CInt(DataTable999.Rows(z)("源泉所得税").ToString)
+                            sv給与4月1(z - 20).Text = DataTable999.Rows(z)("総支給額").ToString
+                            sv給与社会保険4月1(z - 20).Text = DataTable999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(z - 20).Text = CInt(DataTable999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(z).Text = DataTable9999.Rows(z)("総支給額").ToString
-                            sv給与社会保険5月1(z).Text = DataTable9999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(z).Text = CInt(DataTable9999.Rows(z)("源泉所得税").ToString)
+                            sv給与5月1(z - 20).Text = DataTable9999.Rows(z)("総支給額").ToString
+                            sv給与社会保険5月1(z - 20).Text = DataTable9999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(z - 20).Text = CInt(DataTable9999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(z).Text = DataTable99999.Rows(z)("総支給額").ToString
-                            sv給与社会保険6月1(z).Text = DataTable99999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(z).Text = CInt(DataTable99999.Rows(z)("源泉所得税").ToString)
+                            sv給与6月1(z - 20).Text = DataTable99999.Rows(z)("総支給額").ToString
+                            sv給与社会保険6月1(z - 20).Text = DataTable99999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(z - 20).Text = CInt(DataTable99999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(z).Text = DataTable999999.Rows(z)("総支給額").ToString
-                            sv給与社会保険7月1(z).Text = DataTable999999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(z).Text = CInt(DataTable999999.Rows(z)("源泉所得税").ToString)
+                            sv給与7月1(z - 20).Text = DataTable999999.Rows(z)("総支給額").ToString
+                            sv給与社会保険7月1(z - 20).Text = DataTable999999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(z - 20).Text = CInt(DataTable999999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(z).Text = DataTable9999999.Rows(z)("総支給額").ToString
-                            sv給与社会保険8月1(z).Text = DataTable9999999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(z).Text = CInt(DataTable9999999.Rows(z)("源泉所得税").ToString)
+                            sv給与8月1(z - 20).Text = DataTable9999999.Rows(z)("総支給額").ToString
+                            sv給与社会保険8月1(z - 20).Text = DataTable9999999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(z - 20).Text = CInt(DataTable9999999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(z).Text = DataTable99999999.Rows(z)("総支給額").ToString
-                            sv給与社会保険9月1(z).Text = DataTable99999999.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(z).Text = CInt(DataTable99999999.Rows(z)("源泉所得税").ToString)
+                            sv給与9月1(z - 20).Text = DataTable99999999.Rows(z)("総支給額").ToString
+                            sv給与社会保険9月1(z - 20).Text = DataTable99999999.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(z - 20).Text = CInt(DataTable99999999.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(z).Text = DataTable3.Rows(z)("総支給額").ToString
-                            sv給与社会保険10月1(z).Text = DataTable3.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(z).Text = CInt(DataTable3.Rows(z)("源泉所得税").ToString)
+                            sv給与10月1(z - 20).Text = DataTable3.Rows(z)("総支給額").ToString
+                            sv給与社会保険10月1(z - 20).Text = DataTable3.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(z - 20).Text = CInt(DataTable3.Rows(z)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(z).Text = DataTable4.Rows(z)("総支給額").ToString
-                            sv給与社会保険11月1(z).Text = DataTable4.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(z).Text = DataTable4.Rows(z)("源泉所得税").ToString
+                            sv給与11月1(z - 20).Text = DataTable4.Rows(z)("総支給額").ToString
+                            sv給与社会保険11月1(z - 20).Text = DataTable4.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(z - 20).Text = DataTable4.Rows(z)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(z).Text = DataTable5.Rows(z)("総支給額").ToString
-                            sv給与社会保険12月1(z).Text = DataTable5.Rows(z)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(z).Text = CInt(DataTable5.Rows(z)("源泉所得税").ToString)
+                            sv給与12月1(z - 20).Text = DataTable5.Rows(z)("総支給額").ToString
+                            sv給与社会保険12月1(z - 20).Text = DataTable5.Rows(z)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(z - 20).Text = CInt(DataTable5.Rows(z)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1129,64 +1129,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(a)("整理番号").ToString) = a + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(a).Text = Val(DataTable2.Rows(a)("総支給額").ToString)
-                            sv給与社会保険1月1(a).Text = DataTable2.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(a).Text = CInt(DataTable2.Rows(a)("源泉所得税").ToString)
+                            sv給与1月1(a - 30).Text = Val(DataTable2.Rows(a)("総支給額").ToString)
+                            sv給与社会保険1月1(a - 30).Text = DataTable2.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(a - 30).Text = CInt(DataTable2.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(a).Text = DataTable9.Rows(a)("総支給額").ToString
-                            sv給与社会保険2月1(a).Text = DataTable9.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(a).Text = CInt(DataTable9.Rows(a)("源泉所得税").ToString)
+                            sv給与2月1(a - 30).Text = DataTable9.Rows(a)("総支給額").ToString
+                            sv給与社会保険2月1(a - 30).Text = DataTable9.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(a - 30).Text = CInt(DataTable9.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(a).Text = DataTable99.Rows(a)("総支給額").ToString
-                            sv給与社会保険3月1(a).Text = DataTable99.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(a).Text = CInt(DataTable99.Rows(a)("源泉所得税").ToString)
+                            sv給与3月1(a - 30).Text = DataTable99.Rows(a)("総支給額").ToString
+                            sv給与社会保険3月1(a - 30).Text = DataTable99.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(a - 30).Text = CInt(DataTable99.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(a).Text = DataTable999.Rows(a)("総支給額").ToString
-                            sv給与社会保険4月1(a).Text = DataTable999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(a).Text = CInt(DataTable999.Rows(a)("源泉所得税").ToString)
+                            sv給与4月1(a - 30).Text = DataTable999.Rows(a)("総支給額").ToString
+                            sv給与社会保険4月1(a - 30).Text = DataTable999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(a - 30).Text = CInt(DataTable999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(a).Text = DataTable9999.Rows(a)("総支給額").ToString
-                            sv給与社会保険5月1(a).Text = DataTable9999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(a).Text = CInt(DataTable9999.Rows(a)("源泉所得税").ToString)
+                            sv給与5月1(a - 30).Text = DataTable9999.Rows(a)("総支給額").ToString
+                            sv給与社会保険5月1(a - 30).Text = DataTable9999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(a - 30).Text = CInt(DataTable9999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(a).Text = DataTable99999.Rows(a)("総支給額").ToString
-                            sv給与社会保険6月1(a).Text = DataTable99999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(a).Text = CInt(DataTable99999.Rows(a)("源泉所得税").ToString)
+                            sv給与6月1(a - 30).Text = DataTable99999.Rows(a)("総支給額").ToString
+                            sv給与社会保険6月1(a - 30).Text = DataTable99999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(a - 30).Text = CInt(DataTable99999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(a).Text = DataTable999999.Rows(a)("総支給額").ToString
-                            sv給与社会保険7月1(a).Text = DataTable999999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(a).Text = CInt(DataTable999999.Rows(a)("源泉所得税").ToString)
+                            sv給与7月1(a - 30).Text = DataTable999999.Rows(a)("総支給額").ToString
+                            sv給与社会保険7月1(a - 30).Text = DataTable999999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(a - 30).Text = CInt(DataTable999999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(a).Text = DataTable9999999.Rows(a)("総支給額").ToString
-                            sv給与社会保険8月1(a).Text = DataTable9999999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(a).Text = CInt(DataTable9999999.Rows(a)("源泉所得税").ToString)
+                            sv給与8月1(a - 30).Text = DataTable9999999.Rows(a)("総支給額").ToString
+                            sv給与社会保険8月1(a - 30).Text = DataTable9999999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(a - 30).Text = CInt(DataTable9999999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(a).Text = DataTable99999999.Rows(a)("総支給額").ToString
-                            sv給与社会保険9月1(a).Text = DataTable99999999.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(a).Text = CInt(DataTable99999999.Rows(a)("源泉所得税").ToString)
+                            sv給与9月1(a - 30).Text = DataTable99999999.Rows(a)("総支給額").ToString
+                            sv給与社会保険9月1(a - 30).Text = DataTable99999999.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(a - 30).Text = CInt(DataTable99999999.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(a).Text = DataTable3.Rows(a)("総支給額").ToString
-                            sv給与社会保険10月1(a).Text = DataTable3.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(a).Text = CInt(DataTable3.Rows(a)("源泉所得税").ToString)
+                            sv給与10月1(a - 30).Text = DataTable3.Rows(a)("総支給額").ToString
+                            sv給与社会保険10月1(a - 30).Text = DataTable3.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(a - 30).Text = CInt(DataTable3.Rows(a)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(a).Text = DataTable4.Rows(a)("総支給額").ToString
-                            sv給与社会保険11月1(a).Text = DataTable4.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(a).Text = DataTable4.Rows(a)("源泉所得税").ToString
+                            sv給与11月1(a - 30).Text = DataTable4.Rows(a)("総支給額").ToString
+                            sv給与社会保険11月1(a - 30).Text = DataTable4.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(a - 30).Text = DataTable4.Rows(a)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(a).Text = DataTable5.Rows(a)("総支給額").ToString
-                            sv給与社会保険12月1(a).Text = DataTable5.Rows(a)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(a).Text = CInt(DataTable5.Rows(a)("源泉所得税").ToString)
+                            sv給与12月1(a - 30).Text = DataTable5.Rows(a)("総支給額").ToString
+                            sv給与社会保険12月1(a - 30).Text = DataTable5.Rows(a)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(a - 30).Text = CInt(DataTable5.Rows(a)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1209,64 +1209,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(b)("整理番号").ToString) = b + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(b).Text = Val(DataTable2.Rows(b)("総支給額").ToString)
-                            sv給与社会保険1月1(b).Text = DataTable2.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(b).Text = CInt(DataTable2.Rows(b)("源泉所得税").ToString)
+                            sv給与1月1(b - 40).Text = Val(DataTable2.Rows(b)("総支給額").ToString)
+                            sv給与社会保険1月1(b - 40).Text = DataTable2.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(b - 40).Text = CInt(DataTable2.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(b).Text = DataTable9.Rows(b)("総支給額").ToString
-                            sv給与社会保険2月1(b).Text = DataTable9.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(b).Text = CInt(DataTable9.Rows(b)("源泉所得税").ToString)
+                            sv給与2月1(b - 40).Text = DataTable9.Rows(b)("総支給額").ToString
+                            sv給与社会保険2月1(b - 40).Text = DataTable9.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(b - 40).Text = CInt(DataTable9.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(b).Text = DataTable99.Rows(b)("総支給額").ToString
-                            sv給与社会保険3月1(b).Text = DataTable99.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(b).Text = CInt(DataTable99.Rows(b)("源泉所得税").ToString)
+                            sv給与3月1(b - 40).Text = DataTable99.Rows(b)("総支給額").ToString
+                            sv給与社会保険3月1(b - 40).Text = DataTable99.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(b - 40).Text = CInt(DataTable99.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(b).Text = DataTable999.Rows(b)("総支給額").ToString
-                            sv給与社会保険4月1(b).Text = DataTable999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(b).Text = CInt(DataTable999.Rows(b)("源泉所得税").ToString)
+                            sv給与4月1(b - 40).Text = DataTable999.Rows(b)("総支給額").ToString
+                            sv給与社会保険4月1(b - 40).Text = DataTable999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(b - 40).Text = CInt(DataTable999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(b).Text = DataTable9999.Rows(b)("総支給額").ToString
-                            sv給与社会保険5月1(b).Text = DataTable9999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(b).Text = CInt(DataTable9999.Rows(b)("源泉所得税").ToString)
+                            sv給与5月1(b - 40).Text = DataTable9999.Rows(b)("総支給額").ToString
+                            sv給与社会保険5月1(b - 40).Text = DataTable9999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(b - 40).Text = CInt(DataTable9999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(b).Text = DataTable99999.Rows(b)("総支給額").ToString
-                            sv給与社会保険6月1(b).Text = DataTable99999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(b).Text = CInt(DataTable99999.Rows(b)("源泉所得税").ToString)
+                            sv給与6月1(b - 40).Text = DataTable99999.Rows(b)("総支給額").ToString
+                            sv給与社会保険6月1(b - 40).Text = DataTable99999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(b - 40).Text = CInt(DataTable99999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(b).Text = DataTable999999.Rows(b)("総支給額").ToString
-                            sv給与社会保険7月1(b).Text = DataTable999999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(b).Text = CInt(DataTable999999.Rows(b)("源泉所得税").ToString)
+                            sv給与7月1(b - 40).Text = DataTable999999.Rows(b)("総支給額").ToString
+                            sv給与社会保険7月1(b - 40).Text = DataTable999999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(b - 40).Text = CInt(DataTable999999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(b).Text = DataTable9999999.Rows(b)("総支給額").ToString
-                            sv給与社会保険8月1(b).Text = DataTable9999999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(b).Text = CInt(DataTable9999999.Rows(b)("源泉所得税").ToString)
+                            sv給与8月1(b - 40).Text = DataTable9999999.Rows(b)("総支給額").ToString
+                            sv給与社会保険8月1(b - 40).Text = DataTable9999999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(b - 40).Text = CInt(DataTable9999999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(b).Text = DataTable99999999.Rows(b)("総支給額").ToString
-                            sv給与社会保険9月1(b).Text = DataTable99999999.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(b).Text = CInt(DataTable99999999.Rows(b)("源泉所得税").ToString)
+                            sv給与9月1(b - 40).Text = DataTable99999999.Rows(b)("総支給額").ToString
+                            sv給与社会保険9月1(b - 40).Text = DataTable99999999.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(b - 40).Text = CInt(DataTable99999999.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(b).Text = DataTable3.Rows(b)("総支給額").ToString
-                            sv給与社会保険10月1(b).Text = DataTable3.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(b).Text = CInt(DataTable3.Rows(b)("源泉所得税").ToString)
+                            sv給与10月1(b - 40).Text = DataTable3.Rows(b)("総支給額").ToString
+                            sv給与社会保険10月1(b - 40).Text = DataTable3.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(b - 40).Text = CInt(DataTable3.Rows(b)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(b).Text = DataTable4.Rows(b)("総支給額").ToString
-                            sv給与社会保険11月1(b).Text = DataTable4.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(b).Text = DataTable4.Rows(b)("源泉所得税").ToString
+                            sv給与11月1(b - 40).Text = DataTable4.Rows(b)("総支給額").ToString
+                            sv給与社会保険11月1(b - 40).Text = DataTable4.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(b - 40).Text = DataTable4.Rows(b)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(b).Text = DataTable5.Rows(b)("総支給額").ToString
-                            sv給与社会保険12月1(b).Text = DataTable5.Rows(b)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(b).Text = CInt(DataTable5.Rows(b)("源泉所得税").ToString)
+                            sv給与12月1(b - 40).Text = DataTable5.Rows(b)("総支給額").ToString
+                            sv給与社会保険12月1(b - 40).Text = DataTable5.Rows(b)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(b - 40).Text = CInt(DataTable5.Rows(b)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1290,64 +1290,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(c)("整理番号").ToString) = c + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(c).Text = Val(DataTable2.Rows(c)("総支給額").ToString)
-                            sv給与社会保険1月1(c).Text = DataTable2.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(c).Text = CInt(DataTable2.Rows(c)("源泉所得税").ToString)
+                            sv給与1月1(c - 50).Text = Val(DataTable2.Rows(c)("総支給額").ToString)
+                            sv給与社会保険1月1(c - 50).Text = DataTable2.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(c - 50).Text = CInt(DataTable2.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(c).Text = DataTable9.Rows(c)("総支給額").ToString
-                            sv給与社会保険2月1(c).Text = DataTable9.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(c).Text = CInt(DataTable9.Rows(c)("源泉所得税").ToString)
+                            sv給与2月1(c - 50).Text = DataTable9.Rows(c)("総支給額").ToString
+                            sv給与社会保険2月1(c - 50).Text = DataTable9.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(c - 50).Text = CInt(DataTable9.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(c).Text = DataTable99.Rows(c)("総支給額").ToString
-                            sv給与社会保険3月1(c).Text = DataTable99.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(c).Text = CInt(DataTable99.Rows(c)("源泉所得税").ToString)
+                            sv給与3月1(c - 50).Text = DataTable99.Rows(c)("総支給額").ToString
+                            sv給与社会保険3月1(c - 50).Text = DataTable99.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(c - 50).Text = CInt(DataTable99.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(c).Text = DataTable999.Rows(c)("総支給額").ToString
-                            sv給与社会保険4月1(c).Text = DataTable999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(c).Text = CInt(DataTable999.Rows(c)("源泉所得税").ToString)
+                            sv給与4月1(c - 50).Text = DataTable999.Rows(c)("総支給額").ToString
+                            sv給与社会保険4月1(c - 50).Text = DataTable999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(c - 50).Text = CInt(DataTable999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(c).Text = DataTable9999.Rows(c)("総支給額").ToString
-                            sv給与社会保険5月1(c).Text = DataTable9999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(c).Text = CInt(DataTable9999.Rows(c)("源泉所得税").ToString)
+                            sv給与5月1(c - 50).Text = DataTable9999.Rows(c)("総支給額").ToString
+                            sv給与社会保険5月1(c - 50).Text = DataTable9999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(c - 50).Text = CInt(DataTable9999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(c).Text = DataTable99999.Rows(c)("総支給額").ToString
-                            sv給与社会保険6月1(c).Text = DataTable99999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(c).Text = CInt(DataTable99999.Rows(c)("源泉所得税").ToString)
+                            sv給与6月1(c - 50).Text = DataTable99999.Rows(c)("総支給額").ToString
+                            sv給与社会保険6月1(c - 50).Text = DataTable99999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(c - 50).Text = CInt(DataTable99999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(c).Text = DataTable999999.Rows(c)("総支給額").ToString
-                            sv給与社会保険7月1(c).Text = DataTable999999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(c).Text = CInt(DataTable999999.Rows(c)("源泉所得税").ToString)
+                            sv給与7月1(c - 50).Text = DataTable999999.Rows(c)("総支給額").ToString
+                            sv給与社会保険7月1(c - 50).Text = DataTable999999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(c - 50).Text = CInt(DataTable999999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(c).Text = DataTable9999999.Rows(c)("総支給額").ToString
-                            sv給与社会保険8月1(c).Text = DataTable9999999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(c).Text = CInt(DataTable9999999.Rows(c)("源泉所得税").ToString)
+                            sv給与8月1(c - 50).Text = DataTable9999999.Rows(c)("総支給額").ToString
+                            sv給与社会保険8月1(c - 50).Text = DataTable9999999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(c - 50).Text = CInt(DataTable9999999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(c).Text = DataTable99999999.Rows(c)("総支給額").ToString
-                            sv給与社会保険9月1(c).Text = DataTable99999999.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(c).Text = CInt(DataTable99999999.Rows(c)("源泉所得税").ToString)
+                            sv給与9月1(c - 50).Text = DataTable99999999.Rows(c)("総支給額").ToString
+                            sv給与社会保険9月1(c - 50).Text = DataTable99999999.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(c - 50).Text = CInt(DataTable99999999.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(c).Text = DataTable3.Rows(c)("総支給額").ToString
-                            sv給与社会保険10月1(c).Text = DataTable3.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(c).Text = CInt(DataTable3.Rows(c)("源泉所得税").ToString)
+                            sv給与10月1(c - 50).Text = DataTable3.Rows(c)("総支給額").ToString
+                            sv給与社会保険10月1(c - 50).Text = DataTable3.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(c - 50).Text = CInt(DataTable3.Rows(c)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(c).Text = DataTable4.Rows(c)("総支給額").ToString
-                            sv給与社会保険11月1(c).Text = DataTable4.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(c).Text = DataTable4.Rows(c)("源泉所得税").ToString
+                            sv給与11月1(c - 50).Text = DataTable4.Rows(c)("総支給額").ToString
+                            sv給与社会保険11月1(c - 50).Text = DataTable4.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(c - 50).Text = DataTable4.Rows(c)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(c).Text = DataTable5.Rows(c)("総支給額").ToString
-                            sv給与社会保険12月1(c).Text = DataTable5.Rows(c)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(c).Text = CInt(DataTable5.Rows(c)("源泉所得税").ToString)
+                            sv給与12月1(c - 50).Text = DataTable5.Rows(c)("総支給額").ToString
+                            sv給与社会保険12月1(c - 50).Text = DataTable5.Rows(c)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(c - 50).Text = CInt(DataTable5.Rows(c)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1371,64 +1371,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(d)("整理番号").ToString) = d + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(d).Text = Val(DataTable2.Rows(d)("総支給額").ToString)
-                            sv給与社会保険1月1(d).Text = DataTable2.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(d).Text = CInt(DataTable2.Rows(d)("源泉所得税").ToString)
+                            sv給与1月1(d - 60).Text = Val(DataTable2.Rows(d)("総支給額").ToString)
+                            sv給与社会保険1月1(d - 60).Text = DataTable2.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(d - 60).Text = CInt(DataTable2.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(d).Text = DataTable9.Rows(d)("総支給額").ToString
-                            sv給与社会保険2月1(d).Text = DataTable9.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(d).Text = CInt(DataTable9.Rows(d)("源泉所得税").ToString)
+                            sv給与2月1(d - 60).Text = DataTable9.Rows(d)("総支給額").ToString
+                            sv給与社会保険2月1(d - 60).Text = DataTable9.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(d - 60).Text = CInt(DataTable9.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(d).Text = DataTable99.Rows(d)("総支給額").ToString
-                            sv給与社会保険3月1(d).Text = DataTable99.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(d).Text = CInt(DataTable99.Rows(d)("源泉所得税").ToString)
+                            sv給与3月1(d - 60).Text = DataTable99.Rows(d)("総支給額").ToString
+                            sv給与社会保険3月1(d - 60).Text = DataTable99.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(d - 60).Text = CInt(DataTable99.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(d).Text = DataTable999.Rows(d)("総支給額").ToString
-                            sv給与社会保険4月1(d).Text = DataTable999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(d).Text = CInt(DataTable999.Rows(d)("源泉所得税").ToString)
+                            sv給与4月1(d - 60).Text = DataTable999.Rows(d)("総支給額").ToString
+                            sv給与社会保険4月1(d - 60).Text = DataTable999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(d - 60).Text = CInt(DataTable999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(d).Text = DataTable9999.Rows(d)("総支給額").ToString
-                            sv給与社会保険5月1(d).Text = DataTable9999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(d).Text = CInt(DataTable9999.Rows(d)("源泉所得税").ToString)
+                            sv給与5月1(d - 60).Text = DataTable9999.Rows(d)("総支給額").ToString
+                            sv給与社会保険5月1(d - 60).Text = DataTable9999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(d - 60).Text = CInt(DataTable9999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(d).Text = DataTable99999.Rows(d)("総支給額").ToString
-                            sv給与社会保険6月1(d).Text = DataTable99999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(d).Text = CInt(DataTable99999.Rows(d)("源泉所得税").ToString)
+                            sv給与6月1(d - 60).Text = DataTable99999.Rows(d)("総支給額").ToString
+                            sv給与社会保険6月1(d - 60).Text = DataTable99999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(d - 60).Text = CInt(DataTable99999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(d).Text = DataTable999999.Rows(d)("総支給額").ToString
-                            sv給与社会保険7月1(d).Text = DataTable999999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(d).Text = CInt(DataTable999999.Rows(d)("源泉所得税").ToString)
+                            sv給与7月1(d - 60).Text = DataTable999999.Rows(d)("総支給額").ToString
+                            sv給与社会保険7月1(d - 60).Text = DataTable999999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(d - 60).Text = CInt(DataTable999999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(d).Text = DataTable9999999.Rows(d)("総支給額").ToString
-                            sv給与社会保険8月1(d).Text = DataTable9999999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(d).Text = CInt(DataTable9999999.Rows(d)("源泉所得税").ToString)
+                            sv給与8月1(d - 60).Text = DataTable9999999.Rows(d)("総支給額").ToString
+                            sv給与社会保険8月1(d - 60).Text = DataTable9999999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(d - 60).Text = CInt(DataTable9999999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(d).Text = DataTable99999999.Rows(d)("総支給額").ToString
-                            sv給与社会保険9月1(d).Text = DataTable99999999.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(d).Text = CInt(DataTable99999999.Rows(d)("源泉所得税").ToString)
+                            sv給与9月1(d - 60).Text = DataTable99999999.Rows(d)("総支給額").ToString
+                            sv給与社会保険9月1(d - 60).Text = DataTable99999999.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(d - 60).Text = CInt(DataTable99999999.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(d).Text = DataTable3.Rows(d)("総支給額").ToString
-                            sv給与社会保険10月1(d).Text = DataTable3.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(d).Text = CInt(DataTable3.Rows(d)("源泉所得税").ToString)
+                            sv給与10月1(d - 60).Text = DataTable3.Rows(d)("総支給額").ToString
+                            sv給与社会保険10月1(d - 60).Text = DataTable3.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(d - 60).Text = CInt(DataTable3.Rows(d)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(d).Text = DataTable4.Rows(d)("総支給額").ToString
-                            sv給与社会保険11月1(d).Text = DataTable4.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(d).Text = DataTable4.Rows(d)("源泉所得税").ToString
+                            sv給与11月1(d - 60).Text = DataTable4.Rows(d)("総支給額").ToString
+                            sv給与社会保険11月1(d - 60).Text = DataTable4.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(d - 60).Text = DataTable4.Rows(d)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(d).Text = DataTable5.Rows(d)("総支給額").ToString
-                            sv給与社会保険12月1(d).Text = DataTable5.Rows(d)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(d).Text = CInt(DataTable5.Rows(d)("源泉所得税").ToString)
+                            sv給与12月1(d - 60).Text = DataTable5.Rows(d)("総支給額").ToString
+                            sv給与社会保険12月1(d - 60).Text = DataTable5.Rows(d)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(d - 60).Text = CInt(DataTable5.Rows(d)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1452,64 +1452,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(e)("整理番号").ToString) = e + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(e).Text = Val(DataTable2.Rows(e)("総支給額").ToString)
-                            sv給与社会保険1月1(e).Text = DataTable2.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(e).Text = CInt(DataTable2.Rows(e)("源泉所得税").ToString)
+                            sv給与1月1(e - 70).Text = Val(DataTable2.Rows(e)("総支給額").ToString)
+                            sv給与社会保険1月1(e - 70).Text = DataTable2.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(e - 70).Text = CInt(DataTable2.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(e).Text = DataTable9.Rows(e)("総支給額").ToString
-                            sv給与社会保険2月1(e).Text = DataTable9.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(e).Text = CInt(DataTable9.Rows(e)("源泉所得税").ToString)
+                            sv給与2月1(e - 70).Text = DataTable9.Rows(e)("総支給額").ToString
+                            sv給与社会保険2月1(e - 70).Text = DataTable9.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(e - 70).Text = CInt(DataTable9.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(e).Text = DataTable99.Rows(e)("総支給額").ToString
-                            sv給与社会保険3月1(e).Text = DataTable99.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(e).Text = CInt(DataTable99.Rows(e)("源泉所得税").ToString)
+                            sv給与3月1(e - 70).Text = DataTable99.Rows(e)("総支給額").ToString
+                            sv給与社会保険3月1(e - 70).Text = DataTable99.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(e - 70).Text = CInt(DataTable99.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(e).Text = DataTable999.Rows(e)("総支給額").ToString
-                            sv給与社会保険4月1(e).Text = DataTable999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(e).Text = CInt(DataTable999.Rows(e)("源泉所得税").ToString)
+                            sv給与4月1(e - 70).Text = DataTable999.Rows(e)("総支給額").ToString
+                            sv給与社会保険4月1(e - 70).Text = DataTable999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(e - 70).Text = CInt(DataTable999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(e).Text = DataTable9999.Rows(e)("総支給額").ToString
-                            sv給与社会保険5月1(e).Text = DataTable9999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(e).Text = CInt(DataTable9999.Rows(e)("源泉所得税").ToString)
+                            sv給与5月1(e - 70).Text = DataTable9999.Rows(e)("総支給額").ToString
+                            sv給与社会保険5月1(e - 70).Text = DataTable9999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(e - 70).Text = CInt(DataTable9999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(e).Text = DataTable99999.Rows(e)("総支給額").ToString
-                            sv給与社会保険6月1(e).Text = DataTable99999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(e).Text = CInt(DataTable99999.Rows(e)("源泉所得税").ToString)
+                            sv給与6月1(e - 70).Text = DataTable99999.Rows(e)("総支給額").ToString
+                            sv給与社会保険6月1(e - 70).Text = DataTable99999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(e - 70).Text = CInt(DataTable99999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(e).Text = DataTable999999.Rows(e)("総支給額").ToString
-                            sv給与社会保険7月1(e).Text = DataTable999999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(e).Text = CInt(DataTable999999.Rows(e)("源泉所得税").ToString)
+                            sv給与7月1(e - 70).Text = DataTable999999.Rows(e)("総支給額").ToString
+                            sv給与社会保険7月1(e - 70).Text = DataTable999999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(e - 70).Text = CInt(DataTable999999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(e).Text = DataTable9999999.Rows(e)("総支給額").ToString
-                            sv給与社会保険8月1(e).Text = DataTable9999999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(e).Text = CInt(DataTable9999999.Rows(e)("源泉所得税").ToString)
+                            sv給与8月1(e - 70).Text = DataTable9999999.Rows(e)("総支給額").ToString
+                            sv給与社会保険8月1(e - 70).Text = DataTable9999999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(e - 70).Text = CInt(DataTable9999999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(e).Text = DataTable99999999.Rows(e)("総支給額").ToString
-                            sv給与社会保険9月1(e).Text = DataTable99999999.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(e).Text = CInt(DataTable99999999.Rows(e)("源泉所得税").ToString)
+                            sv給与9月1(e - 70).Text = DataTable99999999.Rows(e)("総支給額").ToString
+                            sv給与社会保険9月1(e - 70).Text = DataTable99999999.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(e - 70).Text = CInt(DataTable99999999.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(e).Text = DataTable3.Rows(e)("総支給額").ToString
-                            sv給与社会保険10月1(e).Text = DataTable3.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(e).Text = CInt(DataTable3.Rows(e)("源泉所得税").ToString)
+                            sv給与10月1(e - 70).Text = DataTable3.Rows(e)("総支給額").ToString
+                            sv給与社会保険10月1(e - 70).Text = DataTable3.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(e - 70).Text = CInt(DataTable3.Rows(e)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(e).Text = DataTable4.Rows(e)("総支給額").ToString
-                            sv給与社会保険11月1(e).Text = DataTable4.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(e).Text = DataTable4.Rows(e)("源泉所得税").ToString
+                            sv給与11月1(e - 70).Text = DataTable4.Rows(e)("総支給額").ToString
+                            sv給与社会保険11月1(e - 70).Text = DataTable4.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(e - 70).Text = DataTable4.Rows(e)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(e).Text = DataTable5.Rows(e)("総支給額").ToString
-                            sv給与社会保険12月1(e).Text = DataTable5.Rows(e)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(e).Text = CInt(DataTable5.Rows(e)("源泉所得税").ToString)
+                            sv給与12月1(e - 70).Text = DataTable5.Rows(e)("総支給額").ToString
+                            sv給与社会保険12月1(e - 70).Text = DataTable5.Rows(e)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(e - 70).Text = CInt(DataTable5.Rows(e)("源泉所得税").ToString)
                         End If
                     End If
                 Next
@@ -1533,64 +1533,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(f)("整理番号").ToString) = f + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(f).Text = Val(DataTable2.Rows(f)("総支給額").ToString)
-                            sv給与社会保険1月1(f).Text = DataTable2.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(f).Text = CInt(DataTable2.Rows(f)("源泉所得税").ToString)
+                            sv給与1月1(f - 80).Text = Val(DataTable2.Rows(f)("総支給額").ToString)
+                            sv給与社会保険1月1(f - 80).Text = DataTable2.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(f - 80).Text = CInt(DataTable2.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(f).Text = DataTable9.Rows(f)("総支給額").ToString
-                            sv給与社会保険2月1(f).Text = DataTable9.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(f).Text = CInt(DataTable9.Rows(f)("源泉所得税").ToString)
+                            sv給与2月1(f - 80).Text = DataTable9.Rows(f)("総支給額").ToString
+                            sv給与社会保険2月1(f - 80).Text = DataTable9.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(f - 80).Text = CInt(DataTable9.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(f).Text = DataTable99.Rows(f)("総支給額").ToString
-                            sv給与社会保険3月1(f).Text = DataTable99.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(f).Text = CInt(DataTable99.Rows(f)("源泉所得税").ToString)
+                            sv給与3月1(f - 80).Text = DataTable99.Rows(f)("総支給額").ToString
+                            sv給与社会保険3月1(f - 80).Text = DataTable99.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(f - 80).Text = CInt(DataTable99.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(f).Text = DataTable999.Rows(f)("総支給額").ToString
-                            sv給与社会保険4月1(f).Text = DataTable999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(f).Text = CInt(DataTable999.Rows(f)("源泉所得税").ToString)
+                            sv給与4月1(f - 80).Text = DataTable999.Rows(f)("総支給額").ToString
+                            sv給与社会保険4月1(f - 80).Text = DataTable999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(f - 80).Text = CInt(DataTable999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(f).Text = DataTable9999.Rows(f)("総支給額").ToString
-                            sv給与社会保険5月1(f).Text = DataTable9999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(f).Text = CInt(DataTable9999.Rows(f)("源泉所得税").ToString)
+                            sv給与5月1(f - 80).Text = DataTable9999.Rows(f)("総支給額").ToString
+                            sv給与社会保険5月1(f - 80).Text = DataTable9999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(f - 80).Text = CInt(DataTable9999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(f).Text = DataTable99999.Rows(f)("総支給額").ToString
-                            sv給与社会保険6月1(f).Text = DataTable99999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(f).Text = CInt(DataTable99999.Rows(f)("源泉所得税").ToString)
+                            sv給与6月1(f - 80).Text = DataTable99999.Rows(f)("総支給額").ToString
+                            sv給与社会保険6月1(f - 80).Text = DataTable99999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(f - 80).Text = CInt(DataTable99999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(f).Text = DataTable999999.Rows(f)("総支給額").ToString
-                            sv給与社会保険7月1(f).Text = DataTable999999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(f).Text = CInt(DataTable999999.Rows(f)("源泉所得税").ToString)
+                            sv給与7月1(f - 80).Text = DataTable999999.Rows(f)("総支給額").ToString
+                            sv給与社会保険7月1(f - 80).Text = DataTable999999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(f - 80).Text = CInt(DataTable999999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(f).Text = DataTable9999999.Rows(f)("総支給額").ToString
-                            sv給与社会保険8月1(f).Text = DataTable9999999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(f).Text = CInt(DataTable9999999.Rows(f)("源泉所得税").ToString)
+                            sv給与8月1(f - 80).Text = DataTable9999999.Rows(f)("総支給額").ToString
+                            sv給与社会保険8月1(f - 80).Text = DataTable9999999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(f - 80).Text = CInt(DataTable9999999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(f).Text = DataTable99999999.Rows(f)("総支給額").ToString
-                            sv給与社会保険9月1(f).Text = DataTable99999999.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(f).Text = CInt(DataTable99999999.Rows(f)("源泉所得税").ToString)
+                            sv給与9月1(f - 80).Text = DataTable99999999.Rows(f)("総支給額").ToString
+                            sv給与社会保険9月1(f - 80).Text = DataTable99999999.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(f - 80).Text = CInt(DataTable99999999.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(f).Text = DataTable3.Rows(f)("総支給額").ToString
-                            sv給与社会保険10月1(f).Text = DataTable3.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(f).Text = CInt(DataTable3.Rows(f)("源泉所得税").ToString)
+                            sv給与10月1(f - 80).Text = DataTable3.Rows(f)("総支給額").ToString
+                            sv給与社会保険10月1(f - 80).Text = DataTable3.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(f - 80).Text = CInt(DataTable3.Rows(f)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(f).Text = DataTable4.Rows(f)("総支給額").ToString
-                            sv給与社会保険11月1(f).Text = DataTable4.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(f).Text = DataTable4.Rows(f)("源泉所得税").ToString
+                            sv給与11月1(f - 80).Text = DataTable4.Rows(f)("総支給額").ToString
+                            sv給与社会保険11月1(f - 80).Text = DataTable4.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(f - 80).Text = DataTable4.Rows(f)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(f).Text = DataTable5.Rows(f)("総支給額").ToString
-                            sv給与社会保険12月1(f).Text = DataTable5.Rows(f)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(f).Text = CInt(DataTable5.Rows(f)("源泉所得税").ToString)
+                            sv給与12月1(f - 80).Text = DataTable5.Rows(f)("総支給額").ToString
+                            sv給与社会保険12月1(f - 80).Text = DataTable5.Rows(f)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(f - 80).Text = CInt(DataTable5.Rows(f)("源泉所得税").ToString)
                         End If
 
                     End If
@@ -1617,64 +1617,64 @@ Partial Public Class 給与データ入力
                     If Val(DataTable10.Rows(g)("整理番号").ToString) = g + 1 Then
 
                         If DataTable2.Rows.Count > 0 Then
-                            sv給与1月1(g).Text = Val(DataTable2.Rows(g)("総支給額").ToString)
-                            sv給与社会保険1月1(g).Text = DataTable2.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税1月1(g).Text = CInt(DataTable2.Rows(g)("源泉所得税").ToString)
+                            sv給与1月1(g - 90).Text = Val(DataTable2.Rows(g)("総支給額").ToString)
+                            sv給与社会保険1月1(g - 90).Text = DataTable2.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税1月1(g - 90).Text = CInt(DataTable2.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable9.Rows.Count > 0 Then
-                            sv給与2月1(g).Text = DataTable9.Rows(g)("総支給額").ToString
-                            sv給与社会保険2月1(g).Text = DataTable9.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税2月1(g).Text = CInt(DataTable9.Rows(g)("源泉所得税").ToString)
+                            sv給与2月1(g - 90).Text = DataTable9.Rows(g)("総支給額").ToString
+                            sv給与社会保険2月1(g - 90).Text = DataTable9.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税2月1(g - 90).Text = CInt(DataTable9.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable99.Rows.Count > 0 Then
-                            sv給与3月1(g).Text = DataTable99.Rows(g)("総支給額").ToString
-                            sv給与社会保険3月1(g).Text = DataTable99.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税3月1(g).Text = CInt(DataTable99.Rows(g)("源泉所得税").ToString)
+                            sv給与3月1(g - 90).Text = DataTable99.Rows(g)("総支給額").ToString
+                            sv給与社会保険3月1(g - 90).Text = DataTable99.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税3月1(g - 90).Text = CInt(DataTable99.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable999.Rows.Count > 0 Then
-                            sv給与4月1(g).Text = DataTable999.Rows(g)("総支給額").ToString
-                            sv給与社会保険4月1(g).Text = DataTable999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税4月1(g).Text = CInt(DataTable999.Rows(g)("源泉所得税").ToString)
+                            sv給与4月1(g - 90).Text = DataTable999.Rows(g)("総支給額").ToString
+                            sv給与社会保険4月1(g - 90).Text = DataTable999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税4月1(g - 90).Text = CInt(DataTable999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable9999.Rows.Count > 0 Then
-                            sv給与5月1(g).Text = DataTable9999.Rows(g)("総支給額").ToString
-                            sv給与社会保険5月1(g).Text = DataTable9999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税5月1(g).Text = CInt(DataTable9999.Rows(g)("源泉所得税").ToString)
+                            sv給与5月1(g - 90).Text = DataTable9999.Rows(g)("総支給額").ToString
+                            sv給与社会保険5月1(g - 90).Text = DataTable9999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税5月1(g - 90).Text = CInt(DataTable9999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable99999.Rows.Count > 0 Then
-                            sv給与6月1(g).Text = DataTable99999.Rows(g)("総支給額").ToString
-                            sv給与社会保険6月1(g).Text = DataTable99999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税6月1(g).Text = CInt(DataTable99999.Rows(g)("源泉所得税").ToString)
+                            sv給与6月1(g - 90).Text = DataTable99999.Rows(g)("総支給額").ToString
+                            sv給与社会保険6月1(g - 90).Text = DataTable99999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税6月1(g - 90).Text = CInt(DataTable99999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable999999.Rows.Count > 0 Then
-                            sv給与7月1(g).Text = DataTable999999.Rows(g)("総支給額").ToString
-                            sv給与社会保険7月1(g).Text = DataTable999999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税7月1(g).Text = CInt(DataTable999999.Rows(g)("源泉所得税").ToString)
+                            sv給与7月1(g - 90).Text = DataTable999999.Rows(g)("総支給額").ToString
+                            sv給与社会保険7月1(g - 90).Text = DataTable999999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税7月1(g - 90).Text = CInt(DataTable999999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable9999999.Rows.Count > 0 Then
-                            sv給与8月1(g).Text = DataTable9999999.Rows(g)("総支給額").ToString
-                            sv給与社会保険8月1(g).Text = DataTable9999999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税8月1(g).Text = CInt(DataTable9999999.Rows(g)("源泉所得税").ToString)
+                            sv給与8月1(g - 90).Text = DataTable9999999.Rows(g)("総支給額").ToString
+                            sv給与社会保険8月1(g - 90).Text = DataTable9999999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税8月1(g - 90).Text = CInt(DataTable9999999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable99999999.Rows.Count > 0 Then
-                            sv給与9月1(g).Text = DataTable99999999.Rows(g)("総支給額").ToString
-                            sv給与社会保険9月1(g).Text = DataTable99999999.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税9月1(g).Text = CInt(DataTable99999999.Rows(g)("源泉所得税").ToString)
+                            sv給与9月1(g - 90).Text = DataTable99999999.Rows(g)("総支給額").ToString
+                            sv給与社会保険9月1(g - 90).Text = DataTable99999999.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税9月1(g - 90).Text = CInt(DataTable99999999.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable3.Rows.Count > 0 Then
-                            sv給与10月1(g).Text = DataTable3.Rows(g)("総支給額").ToString
-                            sv給与社会保険10月1(g).Text = DataTable3.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税10月1(g).Text = CInt(DataTable3.Rows(g)("源泉所得税").ToString)
+                            sv給与10月1(g - 90).Text = DataTable3.Rows(g)("総支給額").ToString
+                            sv給与社会保険10月1(g - 90).Text = DataTable3.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税10月1(g - 90).Text = CInt(DataTable3.Rows(g)("源泉所得税").ToString)
                         End If
                         If DataTable4.Rows.Count > 0 Then
-                            sv給与11月1(g).Text = DataTable4.Rows(g)("総支給額").ToString
-                            sv給与社会保険11月1(g).Text = DataTable4.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税11月1(g).Text = DataTable4.Rows(g)("源泉所得税").ToString
+                            sv給与11月1(g - 90).Text = DataTable4.Rows(g)("総支給額").ToString
+                            sv給与社会保険11月1(g - 90).Text = DataTable4.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税11月1(g - 90).Text = DataTable4.Rows(g)("源泉所得税").ToString
                         End If
                         If DataTable5.Rows.Count > 0 Then
-                            sv給与12月1(g).Text = DataTable5.Rows(g)("総支給額").ToString
-                            sv給与社会保険12月1(g).Text = DataTable5.Rows(g)("社会保険料控除額の合計").ToString
-                            sv給与所得税12月1(g).Text = CInt(DataTable5.Rows(g)("源泉所得税").ToString)
+                            sv給与12月1(g - 90).Text = DataTable5.Rows(g)("総支給額").ToString
+                            sv給与社会保険12月1(g - 90).Text = DataTable5.Rows(g)("社会保険料控除額の合計").ToString
+                            sv給与所得税12月1(g - 90).Text = CInt(DataTable5.Rows(g)("源泉所得税").ToString)
                         End If
 
                     End If

@@ -167,7 +167,7 @@ Partial Public Class 給与データ入力
             ' Index a walks Pay7. A row is shown only when its WoID equals a+1, so WoID 3 must sit
             ' at index 2 to appear in the third screen row. WoIDs need to start at 1 with no gaps
             ' for rows to reach their own slots.
-            For a As Integer = 0 To Pay7.Rows.Count - 1
+            For a As Integer = 0 To Math.Min(9, Pay7.Rows.Count - 1)
                 ' Right(…, 2) on "202407" gives "07", and Val turns that into 7. VB's And does not
                 ' short-circuit, so both the month test and the WoID test are always evaluated.
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
@@ -184,7 +184,7 @@ Partial Public Class 給与データ入力
             Next
             ' B and D are filled inside this loop, so they are refreshed only for indexes below
             ' the number of month-12 rows.
-            For a As Integer = 0 To Pay12.Rows.Count - 1
+            For a As Integer = 0 To Math.Min(9, Pay12.Rows.Count - 1)
                 ' Right(…, 2) on "202412" gives "12", and Val turns that into 12.
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
                      Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
@@ -213,30 +213,30 @@ Partial Public Class 給与データ入力
 
         If RadioButton2.Checked = True Then
 
-            ' The same index a addresses PayData, Pay7 and the ten-entry box arrays.
-            For a As Integer = 10 To PayData.Rows.Count - 1
+            ' Index a addresses PayData and Pay7; a less the page start addresses the box arrays.
+            For a As Integer = 10 To Math.Min(19, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
                     ' Column A takes 総支給額 from Pay7 at the same position a.
-                    txt賞与金額A月(a).Text = Pay7(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = Pay7(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 10).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 10).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 10).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 10 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay12(a)("総支給額").ToString()
-                    txt賞与社保C月(a).Text = Pay12(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得C月(a).Text = Pay12(a)("源泉所得税").ToString()
+            For a As Integer = 10 To Math.Min(19, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 10).Text = Pay12(a)("総支給額").ToString()
+                    txt賞与社保C月(a - 10).Text = Pay12(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得C月(a - 10).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 10).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 10).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 10).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 10).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 10).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 10).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
@@ -245,246 +245,246 @@ Partial Public Class 給与データ入力
         ' insurance is computed from the configured rates instead of being read from the table.
         If RadioButton3.Checked = True Then
 
-            For a As Integer = 20 To PayData.Rows.Count - 1
+            For a As Integer = 20 To Math.Min(29, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
                     ' Here the month-7 test and the copied values both come from PayData(a).
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 20).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 20).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 20).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 20 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 20 To Math.Min(29, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 20).Text = Pay12(a)("総支給額").ToString()
                     ' C's insurance is based on the column A amount as it stands on screen at this
                     ' point. The three rates are percentages read from the rate boxes on the
                     ' 賞与計算関連 form, and a fixed 0.005 share is added on top. With A = 500000 and
                     ' rates 10, 1.8 and 18.3: 50000 + 9000 + 91500 + 2500 = 153000. An empty rate
                     ' box reads as 0 and adds nothing. The result is not rounded here. It becomes
                     ' a whole number only when the cell is redisplayed below.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 20).Text = Val(txt賞与金額A月(a - 20).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 20).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 20).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 20).Text) * 0.005
+                    txt賞与所得C月(a - 20).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 20).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 20).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 20).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 20).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 20).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 20).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton4.Checked = True Then
 
-            For a As Integer = 30 To PayData.Rows.Count - 1
+            For a As Integer = 30 To Math.Min(39, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 30).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 30).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 30).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 30 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 30 To Math.Min(39, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 30).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 30).Text = Val(txt賞与金額A月(a - 30).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 30).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 30).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 30).Text) * 0.005
+                    txt賞与所得C月(a - 30).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 30).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 30).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 30).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 30).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 30).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 30).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton5.Checked = True Then
 
-            For a As Integer = 40 To PayData.Rows.Count - 1
+            For a As Integer = 40 To Math.Min(49, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 40).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 40).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 40).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 40 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 40 To Math.Min(49, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 40).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 40).Text = Val(txt賞与金額A月(a - 40).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 40).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 40).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 40).Text) * 0.005
+                    txt賞与所得C月(a - 40).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 40).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 40).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 40).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 40).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 40).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 40).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton6.Checked = True Then
 
-            For a As Integer = 50 To PayData.Rows.Count - 1
+            For a As Integer = 50 To Math.Min(59, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 50).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 50).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 50).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 50 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 50 To Math.Min(59, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 50).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 50).Text = Val(txt賞与金額A月(a - 50).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 50).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 50).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 50).Text) * 0.005
+                    txt賞与所得C月(a - 50).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 50).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 50).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 50).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 50).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 50).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 50).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton7.Checked = True Then
 
-            For a As Integer = 60 To PayData.Rows.Count - 1
+            For a As Integer = 60 To Math.Min(69, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 60).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 60).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 60).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 60 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 60 To Math.Min(69, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 60).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 60).Text = Val(txt賞与金額A月(a - 60).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 60).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 60).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 60).Text) * 0.005
+                    txt賞与所得C月(a - 60).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 60).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 60).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 60).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 60).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 60).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 60).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton8.Checked = True Then
 
-            For a As Integer = 70 To PayData.Rows.Count - 1
+            For a As Integer = 70 To Math.Min(79, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 70).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 70).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 70).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 70 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 70 To Math.Min(79, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 70).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 70).Text = Val(txt賞与金額A月(a - 70).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 70).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 70).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 70).Text) * 0.005
+                    txt賞与所得C月(a - 70).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 70).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 70).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 70).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 70).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 70).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 70).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton9.Checked = True Then
 
-            For a As Integer = 80 To PayData.Rows.Count - 1
+            For a As Integer = 80 To Math.Min(89, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 80).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 80).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 80).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 80 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 80 To Math.Min(89, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 80).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 80).Text = Val(txt賞与金額A月(a - 80).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 80).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 80).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 80).Text) * 0.005
+                    txt賞与所得C月(a - 80).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 80).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 80).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 80).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 80).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 80).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 80).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If
 
         If RadioButton10.Checked = True Then
 
-            For a As Integer = 90 To PayData.Rows.Count - 1
+            For a As Integer = 90 To Math.Min(99, PayData.Rows.Count - 1)
                 If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
                      Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a).Text = PayData(a)("源泉所得税").ToString()
+                    txt賞与金額A月(a - 90).Text = PayData(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 90).Text = PayData(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 90).Text = PayData(a)("源泉所得税").ToString()
                 End If
             Next
 
-            For a As Integer = 90 To PayData.Rows.Count - 1
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 12 And _
-                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額C月(a).Text = Pay7(a)("総支給額").ToString()
+            For a As Integer = 90 To Math.Min(99, Pay12.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay12(a)("支給年月").ToString, 2)) = 12 And _
+                     Microsoft.VisualBasic.Val(Pay12(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額C月(a - 90).Text = Pay12(a)("総支給額").ToString()
                     ' Same derived insurance as on page 3, based on column A.
-                    txt賞与社保C月(a).Text = Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
-                                              Val(txt賞与金額A月(a).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a).Text) * 0.005
-                    txt賞与所得C月(a).Text = Pay7(a)("源泉所得税").ToString()
+                    txt賞与社保C月(a - 90).Text = Val(txt賞与金額A月(a - 90).Text) * Val(賞与計算関連.txt介護保険非該当健康保険料率.Text) / 100 + Val(txt賞与金額A月(a - 90).Text) * Val(賞与計算関連.txt介護保険料率.Text) / 100 + _
+                                              Val(txt賞与金額A月(a - 90).Text) * Val(賞与計算関連.txt厚生年金保険料率.Text) / 100 + Val(txt賞与金額A月(a - 90).Text) * 0.005
+                    txt賞与所得C月(a - 90).Text = Pay12(a)("源泉所得税").ToString()
                 End If
-                txt賞与金額B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得B月(a).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
-                txt賞与金額D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
-                txt賞与社保D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
-                txt賞与所得D月(a).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額B月(a - 90).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保B月(a - 90).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得B月(a - 90).Text = IIf(txt賞与月2.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
+                txt賞与金額D月(a - 90).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("総支給額").ToString))
+                txt賞与社保D月(a - 90).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("社会保険料控除額の合計").ToString))
+                txt賞与所得D月(a - 90).Text = IIf(txt賞与月4.Text = "", "", Microsoft.VisualBasic.Val(PayData(a)("源泉所得税").ToString))
             Next
             合計2()
         End If

@@ -5,6 +5,14 @@ Partial Public Class 給与データ入力
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' 1～10 人目の表示に戻る。
+    ''' </summary>
+    Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
+        RefreshData1()
+        RefreshData2()
+    End Sub
+
+    ''' <summary>
     ''' Shows the 11–20 block. The table is reread on every click, so rows added since the last
     ''' click are counted.
     ''' </summary>

@@ -49,10 +49,10 @@ Partial Public Class 給与データ入力
             .Cells(3, 8) = ds2(0).Item("所在地").ToString
 
             .Cells(27, 4) = 7
-            ' The loop count comes from the number of サービス実施者 rows, but each text box array below
-            ' holds exactly ten entries. An eleventh row makes txt氏名(i) throw. With fewer rows,
-            ' the remaining slots on the form are not exported.
-            For i As Integer = 0 To ds.Rows.Count - 1 Step 1
+            ' The loop count comes from the number of サービス実施者 rows, up to the ten entries each text
+            ' box array below holds. With fewer rows, the remaining slots on the form are not
+            ' exported.
+            For i As Integer = 0 To Math.Min(9, ds.Rows.Count - 1) Step 1
 
                 Dim txt氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
                 Dim txt住所() As TextBox = {txt住所1, txt住所2, txt住所3, txt住所4, txt住所5, txt住所6, txt住所7, txt住所8, txt住所9, txt住所10}

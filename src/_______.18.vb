@@ -600,9 +600,8 @@ Partial Public Class 給与明細書
 
 
         ' The employee table is read only for its row count. The control arrays hold ten slots, so
-        ' with more than ten rows a code above 10 indexes past slot 9 and throws
-        ' IndexOutOfRangeException.
-        For i = 0 To Dtyain.Rows.Count - 1               '社員リストを読み込む
+        ' the loop stops at slot 9 and a code above 10 matches no pass.
+        For i = 0 To Math.Min(9, Dtyain.Rows.Count - 1)               '社員リストを読み込む
 
             ' Employees are matched by position, not by 整理番号. Slot i is taken as employee code
             ' i+1, so codes must run 1, 2, 3… in the same order as the list slots. When the code

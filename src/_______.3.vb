@@ -122,87 +122,91 @@ Partial Module 月別給与一覧表表示
 
             ' Unless RadioButton3 is checked, this method only loads the tables and changes
             ' nothing on the form.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", myConnection)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton3.Checked = True Then
 
 
                 ' Page three starts at row 20 of the month's records. When the month has 20
                 ' records or fewer, the loop body never runs and the rows keep whatever they
                 ' showed before.
-                For i = 20 To dt.Rows.Count - 1
+                For i = 20 To Math.Min(29, dt.Rows.Count - 1)
                     ' Row i of the staff table is paired with row i of the pay records by
                     ' position. One is ordered by 整理番号 and the other by WoID, so both orders must
                     ' list the staff the same way.
-                    txt氏名(i).Text = DataTable2(i)("氏名").ToString
-                    txt就業日数(i).Text = dt(i)("就業日数").ToString
-                    txt出勤日数(i).Text = dt(i)("出勤日数").ToString
-                    txt有給休暇日数(i).Text = dt(i)("有給休暇日数").ToString
-                    txt特別日数(i).Text = dt(i)("特別日数").ToString
-                    txt欠勤日数(i).Text = dt(i)("欠勤日数").ToString
-                    txt遅刻(i).Text = dt(i)("遅刻日数").ToString
+                    txt氏名(i - 20).Text = DataTable2(i)("氏名").ToString
+                    txt就業日数(i - 20).Text = dt(i)("就業日数").ToString
+                    txt出勤日数(i - 20).Text = dt(i)("出勤日数").ToString
+                    txt有給休暇日数(i - 20).Text = dt(i)("有給休暇日数").ToString
+                    txt特別日数(i - 20).Text = dt(i)("特別日数").ToString
+                    txt欠勤日数(i - 20).Text = dt(i)("欠勤日数").ToString
+                    txt遅刻(i - 20).Text = dt(i)("遅刻日数").ToString
                     ' Val turns an empty value into 0 here, unlike the plain copies around it,
                     ' which leave empty text.
-                    txt出勤時間(i).Text = Val(dt(i)("出勤時間").ToString)
-                    txt残業時間(i).Text = dt(i)("残業時間").ToString
-                    txt深夜残業時間(i).Text = dt(i)("深夜残業時間").ToString
-                    txt休日出勤時間(i).Text = dt(i)("休日出勤時間").ToString
+                    txt出勤時間(i - 20).Text = Val(dt(i)("出勤時間").ToString)
+                    txt残業時間(i - 20).Text = dt(i)("残業時間").ToString
+                    txt深夜残業時間(i - 20).Text = dt(i)("深夜残業時間").ToString
+                    txt休日出勤時間(i - 20).Text = dt(i)("休日出勤時間").ToString
                     ' The three pay bases are checked in turn, and the last nonzero one wins: a
                     ' daily rate overrides an hourly rate, which overrides 基本給. With an hourly
                     ' rate, 160 hours × 1,000 gives 160,000.
                     If Val(dt(i)("基本給").ToString) <> 0 Then
-                        txt基本給(i).Text = Int(dt(i)("基本給").ToString)
+                        txt基本給(i - 20).Text = Int(dt(i)("基本給").ToString)
                     End If
                     If Val(dt(i)("時給").ToString) <> 0 Then
-                        txt基本給(i).Text = Val(dt(i)("出勤時間").ToString) * Int(dt(i)("時給").ToString)
+                        txt基本給(i - 20).Text = Val(dt(i)("出勤時間").ToString) * Int(dt(i)("時給").ToString)
                     End If
                     If Val(dt(i)("日給").ToString) <> 0 Then
-                        txt基本給(i).Text = Val(dt(i)("出勤日数").ToString) * Int(dt(i)("日給").ToString)
+                        txt基本給(i - 20).Text = Val(dt(i)("出勤日数").ToString) * Int(dt(i)("日給").ToString)
                     End If
                     ' The three overtime products are summed first and then truncated. For
                     ' example, 1,250 × 10 + 1,500 × 2 + 1,350 × 0 gives 15,500.
-                    txt時間外手当(i).Text = Int(Val(dt(i)("残業単価").ToString) * Val(txt残業時間(i).Text) + Val(dt(i)("深夜残業単価").ToString) * Val(txt深夜残業時間(i).Text) + Val(dt(i)("休日残業単価").ToString) * Val(txt休日出勤時間(i).Text))
-                    txt賞与(i).Text = dt(i)("賞与").ToString
-                    txt家族手当(i).Text = dt(i)("家族手当").ToString
-                    txt業務手当(i).Text = dt(i)("業務手当").ToString
-                    txt皆勤手当(i).Text = dt(i)("皆勤手当").ToString
-                    txt役職手当(i).Text = dt(i)("役職手当").ToString
-                    txt課税分交通費(i).Text = dt(i)("課税分交通費").ToString
-                    txt基本給及び諸手当の合計(i).Text = Val(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Val(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Val(txt業務手当(i).Text) + Val(txt皆勤手当(i).Text) + Val(txt役職手当(i).Text) + Val(txt課税分交通費(i).Text)
+                    txt時間外手当(i - 20).Text = Int(Val(dt(i)("残業単価").ToString) * Val(txt残業時間(i - 20).Text) + Val(dt(i)("深夜残業単価").ToString) * Val(txt深夜残業時間(i - 20).Text) + Val(dt(i)("休日残業単価").ToString) * Val(txt休日出勤時間(i - 20).Text))
+                    txt賞与(i - 20).Text = dt(i)("賞与").ToString
+                    txt家族手当(i - 20).Text = dt(i)("家族手当").ToString
+                    txt業務手当(i - 20).Text = dt(i)("業務手当").ToString
+                    txt皆勤手当(i - 20).Text = dt(i)("皆勤手当").ToString
+                    txt役職手当(i - 20).Text = dt(i)("役職手当").ToString
+                    txt課税分交通費(i - 20).Text = dt(i)("課税分交通費").ToString
+                    txt基本給及び諸手当の合計(i - 20).Text = Val(txt基本給(i - 20).Text) + Int(txt時間外手当(i - 20).Text) + Val(txt賞与(i - 20).Text) + Val(txt家族手当(i - 20).Text) + Val(txt業務手当(i - 20).Text) + Val(txt皆勤手当(i - 20).Text) + Val(txt役職手当(i - 20).Text) + Val(txt課税分交通費(i - 20).Text)
 
                     ' The non-taxable commuting cost is cut down to a multiple of 10, so 12,345
                     ' shows as 12,340.
-                    txt非課税分交通費(i).Text = Int(Val(dt(i)("非課税分交通費").ToString) / 10) * 10
+                    txt非課税分交通費(i - 20).Text = Int(Val(dt(i)("非課税分交通費").ToString) / 10) * 10
                     ' An empty database value becomes 0 here so that the later Int and Decimal
                     ' conversions of this text have a number to read.
                     If dt(i)("その他の非課税分").ToString <> "" Then
-                        txtその他の非課税分(i).Text = dt(i)("その他の非課税分").ToString
+                        txtその他の非課税分(i - 20).Text = dt(i)("その他の非課税分").ToString
                     Else
-                        txtその他の非課税分(i).Text = 0
+                        txtその他の非課税分(i - 20).Text = 0
                     End If
 
                     If dt(i)("社会保険料調整額").ToString <> "" Then
-                        txt社会保険料調整額(i).Text = Int(dt(i)("社会保険料調整額").ToString)
+                        txt社会保険料調整額(i - 20).Text = Int(dt(i)("社会保険料調整額").ToString)
                     Else
-                        txt社会保険料調整額(i).Text = 0
+                        txt社会保険料調整額(i - 20).Text = 0
                     End If
                     ' The premium boxes are filled only in the second loop, so this sum is
                     ' replaced there.
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
+                    txt社会保険料控除額の合計(i - 20).Text = Val(txt健康保険料(i - 20).Text) + Val(txt介護保険料(i - 20).Text) + Val(txt厚生年金保険料(i - 20).Text) + Val(txt雇用保険料(i - 20).Text) + Val(txt社会保険料調整額(i - 20).Text)
                     ' The resident tax shown is the amount for the second and later months.
-                    txt住民税(i).Text = dt(i)("住民税第２回目以降").ToString
+                    txt住民税(i - 20).Text = dt(i)("住民税第２回目以降").ToString
                     If dt(i)("積立金").ToString <> "" Then
-                        txt積立金(i).Text = dt(i)("積立金").ToString
+                        txt積立金(i - 20).Text = dt(i)("積立金").ToString
                     Else
-                        txt積立金(i).Text = 0
+                        txt積立金(i - 20).Text = 0
                     End If
                     If dt(i)("税還付").ToString <> "" Then
-                        txt税還付(i).Text = dt(i)("税還付").ToString
+                        txt税還付(i - 20).Text = dt(i)("税還付").ToString
                     Else
-                        txt税還付(i).Text = 0
+                        txt税還付(i - 20).Text = 0
                     End If
                     If dt(i)("年末調整不足額").ToString <> "" Then
-                        txt年末調整不足額(i).Text = dt(i)("年末調整不足額").ToString
+                        txt年末調整不足額(i - 20).Text = dt(i)("年末調整不足額").ToString
                     Else
-                        txt年末調整不足額(i).Text = 0
+                        txt年末調整不足額(i - 20).Text = 0
                     End If
 
                 Next
@@ -243,139 +247,140 @@ Partial Module 月別給与一覧表表示
                 'データセットの作成とデータセットへのデータ抽出
                 Dim Dt5 As New System.Data.DataTable()
                 Adapt5.Fill(Dt5)
-                For i = 20 To dt.Rows.Count - 1
+                For i = 20 To Math.Min(29, dt.Rows.Count - 1)
 
 
                     ' The rate table is read only for a positive standard monthly amount, so a
                     ' zero amount needs no matching 健康保険料額表 row. A positive amount must match a
                     ' row exactly.
                     If Val(DtMain(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        txt健康保険料(i).Text = Dt4(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        txt健康保険料(i - 20).Text = Dt4(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        txt健康保険料(i).Text = 0
+                        txt健康保険料(i - 20).Text = 0
                     End If
                     ' The care premium is the standard monthly amount × 10 / 1000, so 300,000
                     ' gives 3,000. An empty amount gives 0 through Val.
-                    txt介護保険料(i).Text = IIf(IsDBNull(DtMain(0)("健康保険標準報酬月額").ToString), 0, Val(DtMain(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    txt介護保険料(i - 20).Text = IIf(IsDBNull(DtMain(0)("健康保険標準報酬月額").ToString), 0, Val(DtMain(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
                     ' The same rule applies as for health insurance: a positive amount must have
                     ' an exact row in 厚生年金保険料額表.
                     If Val(DtMain(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        txt厚生年金保険料(i).Text = Dt5(0)("被保険者負担額").ToString
+                        txt厚生年金保険料(i - 20).Text = Dt5(0)("被保険者負担額").ToString
                     Else
-                        txt厚生年金保険料(i).Text = 0
+                        txt厚生年金保険料(i - 20).Text = 0
                     End If
                     ' The taxable total is recomputed here. Int fails on empty text, so 基本給, 賞与,
                     ' 業務手当, 皆勤手当 and 課税分交通費 must hold numbers at this point. 家族手当 and 役職手当 go
                     ' through Val and accept empty text.
-                    txt基本給及び諸手当の合計(i).Text = Int(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Int(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Int(txt業務手当(i).Text) + Int(txt皆勤手当(i).Text) + Val(txt役職手当(i).Text) + Int(txt課税分交通費(i).Text)
-                    txt非課税分賃金の合計(i).Text = Int(txt非課税分交通費(i).Text) + Int(txtその他の非課税分(i).Text)
+                    txt基本給及び諸手当の合計(i - 20).Text = Int(txt基本給(i - 20).Text) + Int(txt時間外手当(i - 20).Text) + Int(txt賞与(i - 20).Text) + Val(txt家族手当(i - 20).Text) + Int(txt業務手当(i - 20).Text) + Int(txt皆勤手当(i - 20).Text) + Val(txt役職手当(i - 20).Text) + Int(txt課税分交通費(i - 20).Text)
+                    txt非課税分賃金の合計(i - 20).Text = Int(txt非課税分交通費(i - 20).Text) + Int(txtその他の非課税分(i - 20).Text)
                     ' Total pay is the taxable total plus the non-taxable total.
-                    txt総支給額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) + Val(txt非課税分賃金の合計(i).Text)
+                    txt総支給額(i - 20).Text = Int(txt基本給及び諸手当の合計(i - 20).Text) + Val(txt非課税分賃金の合計(i - 20).Text)
                     ' The 雇用保険料 box is not filled in this method, so its current text is used as
                     ' it stands.
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
+                    txt雇用保険料(i - 20).Text = Int(txt基本給及び諸手当の合計(i - 20).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    txt社会保険料控除額の合計(i - 20).Text = Val(txt健康保険料(i - 20).Text) + Val(txt介護保険料(i - 20).Text) + Val(txt厚生年金保険料(i - 20).Text) + Val(txt雇用保険料(i - 20).Text) + Val(txt社会保険料調整額(i - 20).Text)
                     ' Only the taxable total, less social insurance, is taxed. The non-taxable
                     ' wages are left out.
-                    txt課税対象額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) - Val(txt社会保険料控除額の合計(i).Text)
+                    txt課税対象額(i - 20).Text = Int(txt基本給及び諸手当の合計(i - 20).Text) - Val(txt社会保険料控除額の合計(i - 20).Text)
                     ' Withholding tax for this table: in each band, take the taxable amount times
                     ' the rate, minus the band's deduction, then round half up to 10 yen. For
                     ' example, 200,000 falls in the second band: 200,000 × 0.1021 − 8,296 =
                     ' 12,124, which rounds to 12,120. A value that falls in no band gives empty
                     ' text.
-                    txt源泉所得税(i).Text = IIf(Val(txt課税対象額(i).Text) <= 162500, Int(Val(txt課税対象額(i).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 162501 And Val(txt課税対象額(i).Text) <= 275000, Int((Val(txt課税対象額(i).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 275001 And Val(txt課税対象額(i).Text) <= 579166, Int((Val(txt課税対象額(i).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 579167 And Val(txt課税対象額(i).Text) <= 750000, Int((Val(txt課税対象額(i).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 750001 And Val(txt課税対象額(i).Text) <= 1500000, Int((Val(txt課税対象額(i).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 1500001, Int((Val(txt課税対象額(i).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    txt源泉所得税(i - 20).Text = IIf(Val(txt課税対象額(i - 20).Text) <= 162500, Int(Val(txt課税対象額(i - 20).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 20).Text) >= 162501 And Val(txt課税対象額(i - 20).Text) <= 275000, Int((Val(txt課税対象額(i - 20).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 20).Text) >= 275001 And Val(txt課税対象額(i - 20).Text) <= 579166, Int((Val(txt課税対象額(i - 20).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 20).Text) >= 579167 And Val(txt課税対象額(i - 20).Text) <= 750000, Int((Val(txt課税対象額(i - 20).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 20).Text) >= 750001 And Val(txt課税対象額(i - 20).Text) <= 1500000, Int((Val(txt課税対象額(i - 20).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 20).Text) >= 1500001, Int((Val(txt課税対象額(i - 20).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
                     ' The tax refund and the year-end shortfall are not part of this total. They
                     ' change the net pay directly instead.
-                    txt税金等控除額の合計(i).Text = Val(txt源泉所得税(i).Text) + Val(txt住民税(i).Text) + Val(txt積立金(i).Text)
-                    txt総控除額(i).Text = Val(txt社会保険料控除額の合計(i).Text) + Val(txt税金等控除額の合計(i).Text)
+                    txt税金等控除額の合計(i - 20).Text = Val(txt源泉所得税(i - 20).Text) + Val(txt住民税(i - 20).Text) + Val(txt積立金(i - 20).Text)
+                    txt総控除額(i - 20).Text = Val(txt社会保険料控除額の合計(i - 20).Text) + Val(txt税金等控除額の合計(i - 20).Text)
                     ' Net pay is total pay minus total deductions, plus the tax refund, minus the
                     ' year-end shortfall. For example, 300,000 − 60,000 + 2,000 − 0 gives 242,000.
-                    txt差引支給額(i).Text = Int(txt総支給額(i).Text) - Int(txt総控除額(i).Text) + Val(txt税還付(i).Text) - Val(txt年末調整不足額(i).Text)
+                    txt差引支給額(i - 20).Text = Int(txt総支給額(i - 20).Text) - Int(txt総控除額(i - 20).Text) + Val(txt税還付(i - 20).Text) - Val(txt年末調整不足額(i - 20).Text)
                 Next
 
                 合計()
 
 
-                For i = 20 To dt.Rows.Count - 1
+                For i = 20 To Math.Min(29, dt.Rows.Count - 1)
                     ' Each box must hold a number for the conversion to Decimal. Empty text makes
                     ' the conversion fail.
-                    Dim dec就業日数 As Decimal = txt就業日数(i).Text
-                    Dim dec出勤日数 As Decimal = txt出勤日数(i).Text
-                    Dim dec有給休暇日数 As Decimal = txt有給休暇日数(i).Text
-                    Dim dec特別日数 As Decimal = txt特別日数(i).Text
-                    Dim dec欠勤日数 As Decimal = txt欠勤日数(i).Text
-                    Dim dec遅刻 As Decimal = txt遅刻(i).Text
-                    Dim dec出勤時間 As Decimal = txt出勤時間(i).Text
-                    Dim dec残業時間 As Decimal = txt残業時間(i).Text
-                    Dim dec深夜残業時間 As Decimal = txt深夜残業時間(i).Text
-                    Dim dec休日出勤時間 As Decimal = txt休日出勤時間(i).Text
-                    Dim dec基本給 As Decimal = txt基本給(i).Text
-                    Dim dec時間外手当 As Decimal = txt時間外手当(i).Text
-                    Dim dec家族手当 As Decimal = txt家族手当(i).Text
-                    Dim dec業務手当 As Decimal = txt業務手当(i).Text
-                    Dim dec皆勤手当 As Decimal = txt皆勤手当(i).Text
-                    Dim dec役職手当 As Decimal = txt役職手当(i).Text
-                    Dim dec課税分交通費 As Decimal = txt課税分交通費(i).Text
-                    Dim dec非課税分交通費 As Decimal = txt非課税分交通費(i).Text
-                    Dim decその他の非課税分 As Decimal = txtその他の非課税分(i).Text
-                    Dim dec健康保険料 As Decimal = txt健康保険料(i).Text
-                    Dim dec介護保険料 As Decimal = txt介護保険料(i).Text
-                    Dim dec厚生年金保険料 As Decimal = txt厚生年金保険料(i).Text
-                    Dim dec雇用保険料 As Decimal = txt雇用保険料(i).Text
-                    Dim dec社会保険料調整額 As Decimal = txt社会保険料調整額(i).Text
-                    Dim dec源泉所得税 As Decimal = txt源泉所得税(i).Text
-                    Dim dec住民税 As Decimal = txt住民税(i).Text
-                    Dim dec積立金 As Decimal = txt積立金(i).Text
-                    Dim dec税還付 As Decimal = txt税還付(i).Text
-                    Dim dec年末調整不足額 As Decimal = txt年末調整不足額(i).Text
-                    Dim dec課税対象額 As Decimal = txt課税対象額(i).Text
-                    Dim dec総支給額 As Decimal = txt総支給額(i).Text
-                    Dim dec税金等控除額の合計 As Decimal = txt税金等控除額の合計(i).Text
-                    Dim dec総控除額 As Decimal = txt総控除額(i).Text
-                    Dim dec社会保険料控除額の合計 As Decimal = txt社会保険料控除額の合計(i).Text
-                    Dim dec差引支給額 As Decimal = txt差引支給額(i).Text
-                    Dim dec基本給及び諸手当の合計 As Decimal = txt基本給及び諸手当の合計(i).Text
-                    Dim dec非課税分賃金の合計 As Decimal = txt非課税分賃金の合計(i).Text
+                    Dim dec就業日数 As Decimal = txt就業日数(i - 20).Text
+                    Dim dec出勤日数 As Decimal = txt出勤日数(i - 20).Text
+                    Dim dec有給休暇日数 As Decimal = txt有給休暇日数(i - 20).Text
+                    Dim dec特別日数 As Decimal = txt特別日数(i - 20).Text
+                    Dim dec欠勤日数 As Decimal = txt欠勤日数(i - 20).Text
+                    Dim dec遅刻 As Decimal = txt遅刻(i - 20).Text
+                    Dim dec出勤時間 As Decimal = txt出勤時間(i - 20).Text
+                    Dim dec残業時間 As Decimal = txt残業時間(i - 20).Text
+                    Dim dec深夜残業時間 As Decimal = txt深夜残業時間(i - 20).Text
+                    Dim dec休日出勤時間 As Decimal = txt休日出勤時間(i - 20).Text
+                    Dim dec基本給 As Decimal = txt基本給(i - 20).Text
+                    Dim dec時間外手当 As Decimal = txt時間外手当(i - 20).Text
+                    Dim dec家族手当 As Decimal = txt家族手当(i - 20).Text
+                    Dim dec業務手当 As Decimal = txt業務手当(i - 20).Text
+                    Dim dec皆勤手当 As Decimal = txt皆勤手当(i - 20).Text
+                    Dim dec役職手当 As Decimal = txt役職手当(i - 20).Text
+                    Dim dec課税分交通費 As Decimal = txt課税分交通費(i - 20).Text
+                    Dim dec非課税分交通費 As Decimal = txt非課税分交通費(i - 20).Text
+                    Dim decその他の非課税分 As Decimal = txtその他の非課税分(i - 20).Text
+                    Dim dec健康保険料 As Decimal = txt健康保険料(i - 20).Text
+                    Dim dec介護保険料 As Decimal = txt介護保険料(i - 20).Text
+                    Dim dec厚生年金保険料 As Decimal = txt厚生年金保険料(i - 20).Text
+                    Dim dec雇用保険料 As Decimal = txt雇用保険料(i - 20).Text
+                    Dim dec社会保険料調整額 As Decimal = txt社会保険料調整額(i - 20).Text
+                    Dim dec源泉所得税 As Decimal = txt源泉所得税(i - 20).Text
+                    Dim dec住民税 As Decimal = txt住民税(i - 20).Text
+                    Dim dec積立金 As Decimal = txt積立金(i - 20).Text
+                    Dim dec税還付 As Decimal = txt税還付(i - 20).Text
+                    Dim dec年末調整不足額 As Decimal = txt年末調整不足額(i - 20).Text
+                    Dim dec課税対象額 As Decimal = txt課税対象額(i - 20).Text
+                    Dim dec総支給額 As Decimal = txt総支給額(i - 20).Text
+                    Dim dec税金等控除額の合計 As Decimal = txt税金等控除額の合計(i - 20).Text
+                    Dim dec総控除額 As Decimal = txt総控除額(i - 20).Text
+                    Dim dec社会保険料控除額の合計 As Decimal = txt社会保険料控除額の合計(i - 20).Text
+                    Dim dec差引支給額 As Decimal = txt差引支給額(i - 20).Text
+                    Dim dec基本給及び諸手当の合計 As Decimal = txt基本給及び諸手当の合計(i - 20).Text
+                    Dim dec非課税分賃金の合計 As Decimal = txt非課税分賃金の合計(i - 20).Text
 
 
                     ' "#,##0" shows whole numbers with thousands separators, so days or hours with
                     ' fractions are shown rounded: 7.5 shows as 8, and 12,345.6 shows as 12,346.
-                    txt就業日数(i).Text = dec就業日数.ToString("#,##0")
-                    txt出勤日数(i).Text = dec出勤日数.ToString("#,##0")
-                    txt有給休暇日数(i).Text = dec有給休暇日数.ToString("#,##0")
-                    txt特別日数(i).Text = dec特別日数.ToString("#,##0")
-                    txt欠勤日数(i).Text = dec欠勤日数.ToString("#,##0")
-                    txt遅刻(i).Text = dec遅刻.ToString("#,##0")
-                    txt出勤時間(i).Text = dec出勤時間.ToString("#,##0")
-                    txt残業時間(i).Text = dec残業時間.ToString("#,##0")
-                    txt深夜残業時間(i).Text = dec深夜残業時間.ToString("#,##0")
-                    txt休日出勤時間(i).Text = dec休日出勤時間.ToString("#,##0")
-                    txt基本給(i).Text = dec基本給.ToString("#,##0")
-                    txt時間外手当(i).Text = dec時間外手当.ToString("#,##0")
-                    txt家族手当(i).Text = dec家族手当.ToString("#,##0")
-                    txt業務手当(i).Text = dec業務手当.ToString("#,##0")
-                    txt皆勤手当(i).Text = dec皆勤手当.ToString("#,##0")
-                    txt役職手当(i).Text = dec役職手当.ToString("#,##0")
-                    txt課税分交通費(i).Text = dec課税分交通費.ToString("#,##0")
-                    txt非課税分交通費(i).Text = dec非課税分交通費.ToString("#,##0")
-                    txtその他の非課税分(i).Text = decその他の非課税分.ToString("#,##0")
-                    txt健康保険料(i).Text = dec健康保険料.ToString("#,##0")
-                    txt介護保険料(i).Text = dec介護保険料.ToString("#,##0")
-                    txt厚生年金保険料(i).Text = dec厚生年金保険料.ToString("#,##0")
-                    txt雇用保険料(i).Text = dec雇用保険料.ToString("#,##0")
-                    txt社会保険料調整額(i).Text = dec社会保険料調整額.ToString("#,##0")
-                    txt源泉所得税(i).Text = dec源泉所得税.ToString("#,##0")
-                    txt住民税(i).Text = dec住民税.ToString("#,##0")
-                    txt積立金(i).Text = dec積立金.ToString("#,##0")
-                    txt税還付(i).Text = dec税還付.ToString("#,##0")
-                    txt年末調整不足額(i).Text = dec年末調整不足額.ToString("#,##0")
-                    txt課税対象額(i).Text = dec課税対象額.ToString("#,##0")
-                    txt総支給額(i).Text = dec総支給額.ToString("#,##0")
-                    txt税金等控除額の合計(i).Text = dec税金等控除額の合計.ToString("#,##0")
-                    txt総控除額(i).Text = dec総控除額.ToString("#,##0")
-                    txt社会保険料控除額の合計(i).Text = dec社会保険料控除額の合計.ToString("#,##0")
-                    txt差引支給額(i).Text = dec差引支給額.ToString("#,##0")
-                    txt基本給及び諸手当の合計(i).Text = dec基本給及び諸手当の合計.ToString("#,##0")
-                    txt非課税分賃金の合計(i).Text = dec非課税分賃金の合計.ToString("#,##0")
+                    txt就業日数(i - 20).Text = dec就業日数.ToString("#,##0")
+                    txt出勤日数(i - 20).Text = dec出勤日数.ToString("#,##0")
+                    txt有給休暇日数(i - 20).Text = dec有給休暇日数.ToString("#,##0")
+                    txt特別日数(i - 20).Text = dec特別日数.ToString("#,##0")
+                    txt欠勤日数(i - 20).Text = dec欠勤日数.ToString("#,##0")
+                    txt遅刻(i - 20).Text = dec遅刻.ToString("#,##0")
+                    txt出勤時間(i - 20).Text = dec出勤時間.ToString("#,##0")
+                    txt残業時間(i - 20).Text = dec残業時間.ToString("#,##0")
+                    txt深夜残業時間(i - 20).Text = dec深夜残業時間.ToString("#,##0")
+                    txt休日出勤時間(i - 20).Text = dec休日出勤時間.ToString("#,##0")
+                    txt基本給(i - 20).Text = dec基本給.ToString("#,##0")
+                    txt時間外手当(i - 20).Text = dec時間外手当.ToString("#,##0")
+                    txt家族手当(i - 20).Text = dec家族手当.ToString("#,##0")
+                    txt業務手当(i - 20).Text = dec業務手当.ToString("#,##0")
+                    txt皆勤手当(i - 20).Text = dec皆勤手当.ToString("#,##0")
+                    txt役職手当(i - 20).Text = dec役職手当.ToString("#,##0")
+                    txt課税分交通費(i - 20).Text = dec課税分交通費.ToString("#,##0")
+                    txt非課税分交通費(i - 20).Text = dec非課税分交通費.ToString("#,##0")
+                    txtその他の非課税分(i - 20).Text = decその他の非課税分.ToString("#,##0")
+                    txt健康保険料(i - 20).Text = dec健康保険料.ToString("#,##0")
+                    txt介護保険料(i - 20).Text = dec介護保険料.ToString("#,##0")
+                    txt厚生年金保険料(i - 20).Text = dec厚生年金保険料.ToString("#,##0")
+                    txt雇用保険料(i - 20).Text = dec雇用保険料.ToString("#,##0")
+                    txt社会保険料調整額(i - 20).Text = dec社会保険料調整額.ToString("#,##0")
+                    txt源泉所得税(i - 20).Text = dec源泉所得税.ToString("#,##0")
+                    txt住民税(i - 20).Text = dec住民税.ToString("#,##0")
+                    txt積立金(i - 20).Text = dec積立金.ToString("#,##0")
+                    txt税還付(i - 20).Text = dec税還付.ToString("#,##0")
+                    txt年末調整不足額(i - 20).Text = dec年末調整不足額.ToString("#,##0")
+                    txt課税対象額(i - 20).Text = dec課税対象額.ToString("#,##0")
+                    txt総支給額(i - 20).Text = dec総支給額.ToString("#,##0")
+                    txt税金等控除額の合計(i - 20).Text = dec税金等控除額の合計.ToString("#,##0")
+                    txt総控除額(i - 20).Text = dec総控除額.ToString("#,##0")
+                    txt社会保険料控除額の合計(i - 20).Text = dec社会保険料控除額の合計.ToString("#,##0")
+                    txt差引支給額(i - 20).Text = dec差引支給額.ToString("#,##0")
+                    txt基本給及び諸手当の合計(i - 20).Text = dec基本給及び諸手当の合計.ToString("#,##0")
+                    txt非課税分賃金の合計(i - 20).Text = dec非課税分賃金の合計.ToString("#,##0")
                 Next
 
                 ' The total boxes get the same whole-number format as the rows, and they must also

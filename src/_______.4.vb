@@ -67,7 +67,7 @@ Partial Module 月別給与一覧表表示
         Dim vbosinnen_差引支給額 As System.Windows.Forms.TextBox()
         With 月別給与一覧表
             ' Each control array holds the ten lines of the sheet at indices 0 to 9. The loop
-            ' variable is used both as the DataTable row position and as this index.
+            ' variable is the DataTable row position; less the page start, it is this index.
             vbosinnen_氏名 = New System.Windows.Forms.TextBox() {.txt氏名1, .txt氏名2, .txt氏名3, .txt氏名4, .txt氏名5, .txt氏名6, .txt氏名7, .txt氏名8, .txt氏名9, .txt氏名10}
             vbosinnen_就業日数 = New System.Windows.Forms.TextBox() {.txt就業1, .txt就業2, .txt就業3, .txt就業4, .txt就業5, .txt就業6, .txt就業7, .txt就業8, .txt就業9, .txt就業10}
             vbosinnen_出勤日数 = New System.Windows.Forms.TextBox() {.txt出勤1, .txt出勤2, .txt出勤3, .txt出勤4, .txt出勤5, .txt出勤6, .txt出勤7, .txt出勤8, .txt出勤9, .txt出勤10}
@@ -109,58 +109,62 @@ Partial Module 月別給与一覧表表示
             vbosinnen_差引支給額 = New System.Windows.Forms.TextBox() {.txt差引支給額1, .txt差引支給額2, .txt差引支給額3, .txt差引支給額4, .txt差引支給額5, .txt差引支給額6, .txt差引支給額7, .txt差引支給額8, .txt差引支給額9, .txt差引支給額10}
             ' Everything below, including all the calculations, runs only when the fourth page is
             ' selected. Otherwise the method only reads the tables.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", cn)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton4.Checked Then
-                For WOID = &H1E To dt1.Rows.Count - 1
+                For WOID = &H1E To Math.Min(&H27, dt1.Rows.Count - 1)
                     ' Names are matched to pay rows by position only. Row i of サービス実施者, ordered by
                     ' 整理番号, goes with row i of 給与, ordered by WoID. The two orderings must line
                     ' up, or a name is shown beside another person's figures.
-                    vbosinnen_氏名(WOID).Text = dt5.AsEnumerable()(WOID).Item("氏名").ToString
-                    vbosinnen_就業日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("就業日数").ToString
-                    vbosinnen_出勤日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("出勤日数").ToString
-                    vbosinnen_有給休暇日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("有給休暇日数").ToString
-                    vbosinnen_特別日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("特別日数").ToString
-                    vbosinnen_欠勤日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("欠勤日数").ToString
-                    vbosinnen_遅刻日数(WOID).Text = dt1.AsEnumerable()(WOID).Item("遅刻日数").ToString
+                    vbosinnen_氏名(WOID - &H1E).Text = dt5.AsEnumerable()(WOID).Item("氏名").ToString
+                    vbosinnen_就業日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("就業日数").ToString
+                    vbosinnen_出勤日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("出勤日数").ToString
+                    vbosinnen_有給休暇日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("有給休暇日数").ToString
+                    vbosinnen_特別日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("特別日数").ToString
+                    vbosinnen_欠勤日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("欠勤日数").ToString
+                    vbosinnen_遅刻日数(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("遅刻日数").ToString
                     ' Working hours go through Val, so an empty value shows as 0. The other raw
                     ' columns keep their text as is.
-                    vbosinnen_出勤時間(WOID).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤時間").ToString)
-                    vbosinnen_残業時間(WOID).Text = dt1.AsEnumerable()(WOID).Item("残業時間").ToString
-                    vbosinnen_深夜残業時間(WOID).Text = dt1.AsEnumerable()(WOID).Item("深夜残業時間").ToString
-                    vbosinnen_休日出勤時間(WOID).Text = dt1.AsEnumerable()(WOID).Item("休日出勤時間").ToString
+                    vbosinnen_出勤時間(WOID - &H1E).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤時間").ToString)
+                    vbosinnen_残業時間(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("残業時間").ToString
+                    vbosinnen_深夜残業時間(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("深夜残業時間").ToString
+                    vbosinnen_休日出勤時間(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("休日出勤時間").ToString
                     ' Base pay can come from three sources, checked in order: monthly base pay,
                     ' then hourly rate × hours, then daily rate × days. Any later non-zero rate
                     ' overwrites an earlier one, so the daily rate wins when several are set. For
                     ' example, a rate of 1,000 per hour × 120 hours gives 120,000. When all three
                     ' are zero, the box is not written at all.
-                    If Val(dt1.AsEnumerable()(WOID).Item("基本給").ToString) <> 0 Then vbosinnen_基本給(WOID).Text = Int(dt1.AsEnumerable()(WOID).Item("基本給").ToString)
-                    If Val(dt1.AsEnumerable()(WOID).Item("時給").ToString) <> 0 Then vbosinnen_基本給(WOID).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤時間").ToString) * Int(dt1.AsEnumerable()(WOID).Item("時給").ToString)
-                    If Val(dt1.AsEnumerable()(WOID).Item("日給").ToString) <> 0 Then vbosinnen_基本給(WOID).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤日数").ToString) * Int(dt1.AsEnumerable()(WOID).Item("日給").ToString)
+                    If Val(dt1.AsEnumerable()(WOID).Item("基本給").ToString) <> 0 Then vbosinnen_基本給(WOID - &H1E).Text = Int(dt1.AsEnumerable()(WOID).Item("基本給").ToString)
+                    If Val(dt1.AsEnumerable()(WOID).Item("時給").ToString) <> 0 Then vbosinnen_基本給(WOID - &H1E).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤時間").ToString) * Int(dt1.AsEnumerable()(WOID).Item("時給").ToString)
+                    If Val(dt1.AsEnumerable()(WOID).Item("日給").ToString) <> 0 Then vbosinnen_基本給(WOID - &H1E).Text = Val(dt1.AsEnumerable()(WOID).Item("出勤日数").ToString) * Int(dt1.AsEnumerable()(WOID).Item("日給").ToString)
                     ' Overtime pay is rate × hours for regular overtime, late-night overtime and
                     ' holiday work, truncated to whole yen. For example, 1,500 × 10 + 1,875 × 2 +
                     ' 1,800 × 0 = 18,750.
-                    vbosinnen_時間外手当(WOID).Text = Int(Val(dt1.AsEnumerable()(WOID).Item("残業単価").ToString) * Val(vbosinnen_残業時間(WOID).Text) + Val(dt1.AsEnumerable()(WOID).Item("深夜残業単価").ToString) * Val(vbosinnen_深夜残業時間(WOID).Text) + Val(dt1.AsEnumerable()(WOID).Item("休日残業単価").ToString) * Val(vbosinnen_休日出勤時間(WOID).Text))
-                    vbosinnen_賞与(WOID).Text = dt1.AsEnumerable()(WOID).Item("賞与").ToString
-                    vbosinnen_家族手当(WOID).Text = dt1.AsEnumerable()(WOID).Item("家族手当").ToString
-                    vbosinnen_業務手当(WOID).Text = dt1.AsEnumerable()(WOID).Item("業務手当").ToString
-                    vbosinnen_皆勤手当(WOID).Text = dt1.AsEnumerable()(WOID).Item("皆勤手当").ToString
-                    vbosinnen_役職手当(WOID).Text = dt1.AsEnumerable()(WOID).Item("役職手当").ToString
-                    vbosinnen_課税分交通費(WOID).Text = dt1.AsEnumerable()(WOID).Item("課税分交通費").ToString
-                    vbosinnen_基本給及び諸手当の合計(WOID).Text = Val(vbosinnen_基本給(WOID).Text) + Int(vbosinnen_時間外手当(WOID).Text) + Val(vbosinnen_賞与(WOID).Text) + Val(vbosinnen_家族手当(WOID).Text) + Val(vbosinnen_業務手当(WOID).Text) + Val(vbosinnen_皆勤手当(WOID).Text) + Val(vbosinnen_役職手当(WOID).Text) + Val(vbosinnen_課税分交通費(WOID).Text)
+                    vbosinnen_時間外手当(WOID - &H1E).Text = Int(Val(dt1.AsEnumerable()(WOID).Item("残業単価").ToString) * Val(vbosinnen_残業時間(WOID - &H1E).Text) + Val(dt1.AsEnumerable()(WOID).Item("深夜残業単価").ToString) * Val(vbosinnen_深夜残業時間(WOID - &H1E).Text) + Val(dt1.AsEnumerable()(WOID).Item("休日残業単価").ToString) * Val(vbosinnen_休日出勤時間(WOID - &H1E).Text))
+                    vbosinnen_賞与(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("賞与").ToString
+                    vbosinnen_家族手当(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("家族手当").ToString
+                    vbosinnen_業務手当(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("業務手当").ToString
+                    vbosinnen_皆勤手当(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("皆勤手当").ToString
+                    vbosinnen_役職手当(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("役職手当").ToString
+                    vbosinnen_課税分交通費(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("課税分交通費").ToString
+                    vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text = Val(vbosinnen_基本給(WOID - &H1E).Text) + Int(vbosinnen_時間外手当(WOID - &H1E).Text) + Val(vbosinnen_賞与(WOID - &H1E).Text) + Val(vbosinnen_家族手当(WOID - &H1E).Text) + Val(vbosinnen_業務手当(WOID - &H1E).Text) + Val(vbosinnen_皆勤手当(WOID - &H1E).Text) + Val(vbosinnen_役職手当(WOID - &H1E).Text) + Val(vbosinnen_課税分交通費(WOID - &H1E).Text)
                     ' Non-taxable commuting pay is cut down to whole tens, for example 12,345
                     ' becomes 12,340.
-                    vbosinnen_非課税分交通費(WOID).Text = Int(Val(dt1.AsEnumerable()(WOID).Item("非課税分交通費").ToString) / 10) * 10
+                    vbosinnen_非課税分交通費(WOID - &H1E).Text = Int(Val(dt1.AsEnumerable()(WOID).Item("非課税分交通費").ToString) / 10) * 10
                     ' An empty column is written as 0 rather than left blank. Int and the later
                     ' Decimal conversions fail on empty text, while Val would not.
-                    If dt1.AsEnumerable()(WOID).Item("その他の非課税分").ToString <> "" Then vbosinnen_その他の非課税分(WOID).Text = dt1.AsEnumerable()(WOID).Item("その他の非課税分").ToString Else vbosinnen_その他の非課税分(WOID).Text = 0
-                    If dt1.AsEnumerable()(WOID).Item("社会保険料調整額").ToString <> "" Then vbosinnen_社会保険料調整額(WOID).Text = Int(dt1.AsEnumerable()(WOID).Item("社会保険料調整額").ToString) Else vbosinnen_社会保険料調整額(WOID).Text = 0
+                    If dt1.AsEnumerable()(WOID).Item("その他の非課税分").ToString <> "" Then vbosinnen_その他の非課税分(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("その他の非課税分").ToString Else vbosinnen_その他の非課税分(WOID - &H1E).Text = 0
+                    If dt1.AsEnumerable()(WOID).Item("社会保険料調整額").ToString <> "" Then vbosinnen_社会保険料調整額(WOID - &H1E).Text = Int(dt1.AsEnumerable()(WOID).Item("社会保険料調整額").ToString) Else vbosinnen_社会保険料調整額(WOID - &H1E).Text = 0
                     ' The premium boxes are not filled until the second loop, so this total is
                     ' provisional. It is recomputed after the premiums are set.
-                    vbosinnen_社会保険料控除額の合計(WOID).Text = Val(vbosinnen_健康保険料(WOID).Text) + Val(vbosinnen_介護保険料(WOID).Text) + Val(vbosinnen_厚生年金保険料(WOID).Text) + Val(vbosinnen_雇用保険料(WOID).Text) + Val(vbosinnen_社会保険料調整額(WOID).Text)
+                    vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text = Val(vbosinnen_健康保険料(WOID - &H1E).Text) + Val(vbosinnen_介護保険料(WOID - &H1E).Text) + Val(vbosinnen_厚生年金保険料(WOID - &H1E).Text) + Val(vbosinnen_雇用保険料(WOID - &H1E).Text) + Val(vbosinnen_社会保険料調整額(WOID - &H1E).Text)
                     ' Resident tax is taken from the column for the second and later instalments.
-                    vbosinnen_住民税(WOID).Text = dt1.AsEnumerable()(WOID).Item("住民税第２回目以降").ToString
-                    If dt1.AsEnumerable()(WOID).Item("積立金").ToString <> "" Then vbosinnen_積立金(WOID).Text = dt1.AsEnumerable()(WOID).Item("積立金").ToString Else vbosinnen_積立金(WOID).Text = 0
-                    If dt1.AsEnumerable()(WOID).Item("税還付").ToString <> "" Then vbosinnen_税還付(WOID).Text = dt1.AsEnumerable()(WOID).Item("税還付").ToString Else vbosinnen_税還付(WOID).Text = 0
-                    If dt1.AsEnumerable()(WOID).Item("年末調整不足額").ToString <> "" Then vbosinnen_年末調整不足額(WOID).Text = dt1.AsEnumerable()(WOID).Item("年末調整不足額").ToString Else vbosinnen_年末調整不足額(WOID).Text = 0
+                    vbosinnen_住民税(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("住民税第２回目以降").ToString
+                    If dt1.AsEnumerable()(WOID).Item("積立金").ToString <> "" Then vbosinnen_積立金(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("積立金").ToString Else vbosinnen_積立金(WOID - &H1E).Text = 0
+                    If dt1.AsEnumerable()(WOID).Item("税還付").ToString <> "" Then vbosinnen_税還付(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("税還付").ToString Else vbosinnen_税還付(WOID - &H1E).Text = 0
+                    If dt1.AsEnumerable()(WOID).Item("年末調整不足額").ToString <> "" Then vbosinnen_年末調整不足額(WOID - &H1E).Text = dt1.AsEnumerable()(WOID).Item("年末調整不足額").ToString Else vbosinnen_年末調整不足額(WOID - &H1E).Text = 0
                 Next WOID
 
                 Dim da4 As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 WHERE 整理番号=?", cn)
@@ -185,28 +189,29 @@ Partial Module 月別給与一覧表表示
                 Dim da8 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(dt2.AsEnumerable()(0).Item("厚生年金保険標準報酬月額").ToString), cn)
                 Dim dt8 As New DataTable()
                 da8.Fill(dt8)
-                For WOID = &H1E To dt1.Rows.Count - 1
+                For WOID = &H1E To Math.Min(&H27, dt1.Rows.Count - 1)
                     ' The health premium is the employee's share for an insured person who is not
                     ' a category-2 insured for nursing care. A remuneration of zero or less sets
                     ' it to 0 without reading dt7.
-                    If Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString) > 0 Then vbosinnen_健康保険料(WOID).Text = dt7.AsEnumerable()(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString Else vbosinnen_健康保険料(WOID).Text = 0
+                    If Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString) > 0 Then vbosinnen_健康保険料(WOID - &H1E).Text = dt7.AsEnumerable()(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString Else vbosinnen_健康保険料(WOID - &H1E).Text = 0
                     ' The nursing-care premium is 10/1000 of the health insurance standard monthly
                     ' remuneration. For example, 300,000 gives 3,000, and 123,456 gives 1,234.56,
                     ' which is only rounded when it is formatted for display. An empty
                     ' remuneration gives 0 through Val.
-                    vbosinnen_介護保険料(WOID).Text = (IIf(IsDBNull(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString), 0, Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString)) * 10) / 1000
-                    If Val(dt2.AsEnumerable()(0).Item("厚生年金保険標準報酬月額").ToString) > 0 Then vbosinnen_厚生年金保険料(WOID).Text = dt8.AsEnumerable()(0).Item("被保険者負担額").ToString Else vbosinnen_厚生年金保険料(WOID).Text = 0
+                    vbosinnen_介護保険料(WOID - &H1E).Text = (IIf(IsDBNull(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString), 0, Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    If Val(dt2.AsEnumerable()(0).Item("厚生年金保険標準報酬月額").ToString) > 0 Then vbosinnen_厚生年金保険料(WOID - &H1E).Text = dt8.AsEnumerable()(0).Item("被保険者負担額").ToString Else vbosinnen_厚生年金保険料(WOID - &H1E).Text = 0
                     ' This recomputes the total now that every part is known. Int fails on empty
                     ' text, so the base pay, overtime, business and perfect-attendance boxes must
                     ' already hold numbers here.
-                    vbosinnen_基本給及び諸手当の合計(WOID).Text = Int(vbosinnen_基本給(WOID).Text) + Int(vbosinnen_時間外手当(WOID).Text) + Val(vbosinnen_賞与(WOID).Text) + Val(vbosinnen_家族手当(WOID).Text) + Int(vbosinnen_業務手当(WOID).Text) + Int(vbosinnen_皆勤手当(WOID).Text) + Val(vbosinnen_役職手当(WOID).Text) + Val(vbosinnen_課税分交通費(WOID).Text)
-                    vbosinnen_非課税分賃金の合計(WOID).Text = Val(vbosinnen_非課税分交通費(WOID).Text) + Val(vbosinnen_その他の非課税分(WOID).Text)
+                    vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text = Int(vbosinnen_基本給(WOID - &H1E).Text) + Int(vbosinnen_時間外手当(WOID - &H1E).Text) + Val(vbosinnen_賞与(WOID - &H1E).Text) + Val(vbosinnen_家族手当(WOID - &H1E).Text) + Int(vbosinnen_業務手当(WOID - &H1E).Text) + Int(vbosinnen_皆勤手当(WOID - &H1E).Text) + Val(vbosinnen_役職手当(WOID - &H1E).Text) + Val(vbosinnen_課税分交通費(WOID - &H1E).Text)
+                    vbosinnen_非課税分賃金の合計(WOID - &H1E).Text = Val(vbosinnen_非課税分交通費(WOID - &H1E).Text) + Val(vbosinnen_その他の非課税分(WOID - &H1E).Text)
                     ' Gross pay is taxable pay plus non-taxable pay.
-                    vbosinnen_総支給額(WOID).Text = Int(vbosinnen_基本給及び諸手当の合計(WOID).Text) + Val(vbosinnen_非課税分賃金の合計(WOID).Text)
-                    vbosinnen_社会保険料控除額の合計(WOID).Text = Val(vbosinnen_健康保険料(WOID).Text) + Val(vbosinnen_介護保険料(WOID).Text) + Val(vbosinnen_厚生年金保険料(WOID).Text) + Val(vbosinnen_雇用保険料(WOID).Text) + Val(vbosinnen_社会保険料調整額(WOID).Text)
+                    vbosinnen_総支給額(WOID - &H1E).Text = Int(vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text) + Val(vbosinnen_非課税分賃金の合計(WOID - &H1E).Text)
+                    vbosinnen_雇用保険料(WOID - &H1E).Text = Int(vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text = Val(vbosinnen_健康保険料(WOID - &H1E).Text) + Val(vbosinnen_介護保険料(WOID - &H1E).Text) + Val(vbosinnen_厚生年金保険料(WOID - &H1E).Text) + Val(vbosinnen_雇用保険料(WOID - &H1E).Text) + Val(vbosinnen_社会保険料調整額(WOID - &H1E).Text)
                     ' Taxable pay leaves out non-taxable pay and subtracts the social insurance
                     ' total. For example, 250,000 − 35,000 = 215,000.
-                    vbosinnen_課税対象額(WOID).Text = Int(vbosinnen_基本給及び諸手当の合計(WOID).Text) - Val(vbosinnen_社会保険料控除額の合計(WOID).Text)
+                    vbosinnen_課税対象額(WOID - &H1E).Text = Int(vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text) - Val(vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text)
                     ' Withholding tax is taken from six bands of taxable pay, each a rate minus a
                     ' fixed deduction, then rounded half up to the nearest 10 yen by dividing by
                     ' 10, adding 0.5, truncating and multiplying back. For example, 200,000 gives
@@ -214,99 +219,99 @@ Partial Module 月別給与一覧表表示
                     ' the tax is 12,120. In the first band, 100,000 × 0.05105 = 5,105 becomes
                     ' 510.5 + 0.5 = 511, so the tax is 5,110. A taxable amount below zero falls in
                     ' the first band and gives a negative tax, for example −10,000 gives −510.
-                    vbosinnen_源泉所得税(WOID).Text = IIf(Val(vbosinnen_課税対象額(WOID).Text) <= 162500, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.05105) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID).Text) >= 162501 And Val(vbosinnen_課税対象額(WOID).Text) <= 275000, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID).Text) >= 275001 And Val(vbosinnen_課税対象額(WOID).Text) <= 579166, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID).Text) >= 579167 And Val(vbosinnen_課税対象額(WOID).Text) <= 750000, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID).Text) >= 750001 And Val(vbosinnen_課税対象額(WOID).Text) <= 1500000, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID).Text) >= 1500001, Int((Val(vbosinnen_課税対象額(WOID).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
-                    vbosinnen_税金等控除額の合計(WOID).Text = Val(vbosinnen_源泉所得税(WOID).Text) + Val(vbosinnen_住民税(WOID).Text) + Val(vbosinnen_積立金(WOID).Text)
-                    vbosinnen_総控除額(WOID).Text = Val(vbosinnen_社会保険料控除額の合計(WOID).Text) + Val(vbosinnen_税金等控除額の合計(WOID).Text)
+                    vbosinnen_源泉所得税(WOID - &H1E).Text = IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) <= 162500, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.05105) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) >= 162501 And Val(vbosinnen_課税対象額(WOID - &H1E).Text) <= 275000, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) >= 275001 And Val(vbosinnen_課税対象額(WOID - &H1E).Text) <= 579166, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) >= 579167 And Val(vbosinnen_課税対象額(WOID - &H1E).Text) <= 750000, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) >= 750001 And Val(vbosinnen_課税対象額(WOID - &H1E).Text) <= 1500000, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(vbosinnen_課税対象額(WOID - &H1E).Text) >= 1500001, Int((Val(vbosinnen_課税対象額(WOID - &H1E).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    vbosinnen_税金等控除額の合計(WOID - &H1E).Text = Val(vbosinnen_源泉所得税(WOID - &H1E).Text) + Val(vbosinnen_住民税(WOID - &H1E).Text) + Val(vbosinnen_積立金(WOID - &H1E).Text)
+                    vbosinnen_総控除額(WOID - &H1E).Text = Val(vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text) + Val(vbosinnen_税金等控除額の合計(WOID - &H1E).Text)
                     ' Net pay is gross pay minus all deductions, plus any tax refund, minus any
                     ' year-end adjustment shortfall. For example, 280,000 − 60,000 + 0 − 2,000 =
                     ' 218,000.
-                    vbosinnen_差引支給額(WOID).Text = Int(vbosinnen_総支給額(WOID).Text) - Int(vbosinnen_総控除額(WOID).Text) + Val(vbosinnen_税還付(WOID).Text) - Val(vbosinnen_年末調整不足額(WOID).Text)
+                    vbosinnen_差引支給額(WOID - &H1E).Text = Int(vbosinnen_総支給額(WOID - &H1E).Text) - Int(vbosinnen_総控除額(WOID - &H1E).Text) + Val(vbosinnen_税還付(WOID - &H1E).Text) - Val(vbosinnen_年末調整不足額(WOID - &H1E).Text)
                 Next WOID
                 合計()
 
-                For WOID = &H1E To dt1.Rows.Count - 1
+                For WOID = &H1E To Math.Min(&H27, dt1.Rows.Count - 1)
                     Dim tk0, tk1, tk3, tk8, tk11, tk12, tk13, tk14, tk15, tk18, tk19, tk20, tk22, tk23, tk24, tk25, tk26, tk28, tk29, tk2, tk4, tk5, tk6, tk7, tk9, tk10, tk16, tk17, tk27, tk30, tk31, tk32, tk35, tk39, tk40, tk41, tk42 As Decimal
                     ' Each box text is converted implicitly to Decimal. An empty or non-numeric
                     ' box throws here, so every column copied raw from the table must hold a
                     ' value.
-                    tk1 = vbosinnen_就業日数(WOID).Text
-                    tk0 = vbosinnen_出勤日数(WOID).Text
-                    tk3 = vbosinnen_有給休暇日数(WOID).Text
-                    tk8 = vbosinnen_特別日数(WOID).Text
-                    tk11 = vbosinnen_欠勤日数(WOID).Text
-                    tk12 = vbosinnen_遅刻日数(WOID).Text
-                    tk13 = vbosinnen_出勤時間(WOID).Text
-                    tk14 = vbosinnen_残業時間(WOID).Text
-                    tk15 = vbosinnen_深夜残業時間(WOID).Text
-                    tk18 = vbosinnen_休日出勤時間(WOID).Text
-                    tk19 = vbosinnen_基本給(WOID).Text
-                    tk20 = vbosinnen_時間外手当(WOID).Text
-                    tk22 = vbosinnen_家族手当(WOID).Text
-                    tk23 = vbosinnen_業務手当(WOID).Text
-                    tk24 = vbosinnen_皆勤手当(WOID).Text
-                    tk25 = vbosinnen_役職手当(WOID).Text
-                    tk26 = vbosinnen_課税分交通費(WOID).Text
-                    tk27 = vbosinnen_非課税分交通費(WOID).Text
-                    tk28 = vbosinnen_その他の非課税分(WOID).Text
-                    tk29 = vbosinnen_健康保険料(WOID).Text
-                    tk2 = vbosinnen_介護保険料(WOID).Text
-                    tk4 = vbosinnen_厚生年金保険料(WOID).Text
-                    tk5 = vbosinnen_雇用保険料(WOID).Text
-                    tk6 = vbosinnen_社会保険料調整額(WOID).Text
-                    tk7 = vbosinnen_源泉所得税(WOID).Text
-                    tk9 = vbosinnen_住民税(WOID).Text
-                    tk10 = vbosinnen_積立金(WOID).Text
-                    tk16 = vbosinnen_税還付(WOID).Text
-                    tk17 = vbosinnen_年末調整不足額(WOID).Text
-                    tk30 = vbosinnen_課税対象額(WOID).Text
-                    tk31 = vbosinnen_総支給額(WOID).Text
-                    tk32 = vbosinnen_税金等控除額の合計(WOID).Text
-                    tk35 = vbosinnen_総控除額(WOID).Text
-                    tk39 = vbosinnen_社会保険料控除額の合計(WOID).Text
-                    tk40 = vbosinnen_差引支給額(WOID).Text
-                    tk41 = vbosinnen_基本給及び諸手当の合計(WOID).Text
-                    tk42 = vbosinnen_非課税分賃金の合計(WOID).Text
+                    tk1 = vbosinnen_就業日数(WOID - &H1E).Text
+                    tk0 = vbosinnen_出勤日数(WOID - &H1E).Text
+                    tk3 = vbosinnen_有給休暇日数(WOID - &H1E).Text
+                    tk8 = vbosinnen_特別日数(WOID - &H1E).Text
+                    tk11 = vbosinnen_欠勤日数(WOID - &H1E).Text
+                    tk12 = vbosinnen_遅刻日数(WOID - &H1E).Text
+                    tk13 = vbosinnen_出勤時間(WOID - &H1E).Text
+                    tk14 = vbosinnen_残業時間(WOID - &H1E).Text
+                    tk15 = vbosinnen_深夜残業時間(WOID - &H1E).Text
+                    tk18 = vbosinnen_休日出勤時間(WOID - &H1E).Text
+                    tk19 = vbosinnen_基本給(WOID - &H1E).Text
+                    tk20 = vbosinnen_時間外手当(WOID - &H1E).Text
+                    tk22 = vbosinnen_家族手当(WOID - &H1E).Text
+                    tk23 = vbosinnen_業務手当(WOID - &H1E).Text
+                    tk24 = vbosinnen_皆勤手当(WOID - &H1E).Text
+                    tk25 = vbosinnen_役職手当(WOID - &H1E).Text
+                    tk26 = vbosinnen_課税分交通費(WOID - &H1E).Text
+                    tk27 = vbosinnen_非課税分交通費(WOID - &H1E).Text
+                    tk28 = vbosinnen_その他の非課税分(WOID - &H1E).Text
+                    tk29 = vbosinnen_健康保険料(WOID - &H1E).Text
+                    tk2 = vbosinnen_介護保険料(WOID - &H1E).Text
+                    tk4 = vbosinnen_厚生年金保険料(WOID - &H1E).Text
+                    tk5 = vbosinnen_雇用保険料(WOID - &H1E).Text
+                    tk6 = vbosinnen_社会保険料調整額(WOID - &H1E).Text
+                    tk7 = vbosinnen_源泉所得税(WOID - &H1E).Text
+                    tk9 = vbosinnen_住民税(WOID - &H1E).Text
+                    tk10 = vbosinnen_積立金(WOID - &H1E).Text
+                    tk16 = vbosinnen_税還付(WOID - &H1E).Text
+                    tk17 = vbosinnen_年末調整不足額(WOID - &H1E).Text
+                    tk30 = vbosinnen_課税対象額(WOID - &H1E).Text
+                    tk31 = vbosinnen_総支給額(WOID - &H1E).Text
+                    tk32 = vbosinnen_税金等控除額の合計(WOID - &H1E).Text
+                    tk35 = vbosinnen_総控除額(WOID - &H1E).Text
+                    tk39 = vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text
+                    tk40 = vbosinnen_差引支給額(WOID - &H1E).Text
+                    tk41 = vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text
+                    tk42 = vbosinnen_非課税分賃金の合計(WOID - &H1E).Text
 
                     ' "#,##0" adds thousands separators and drops the fraction, for example
                     ' 1234.56 becomes "1,235". Once this runs, Val on these boxes would stop at
                     ' the first comma, so no arithmetic on them may follow.
-                    vbosinnen_就業日数(WOID).Text = tk1.ToString("#,##0")
-                    vbosinnen_出勤日数(WOID).Text = tk0.ToString("#,##0")
-                    vbosinnen_有給休暇日数(WOID).Text = tk3.ToString("#,##0")
-                    vbosinnen_特別日数(WOID).Text = tk8.ToString("#,##0")
-                    vbosinnen_欠勤日数(WOID).Text = tk11.ToString("#,##0")
-                    vbosinnen_遅刻日数(WOID).Text = tk12.ToString("#,##0")
-                    vbosinnen_出勤時間(WOID).Text = tk13.ToString("#,##0")
-                    vbosinnen_残業時間(WOID).Text = tk14.ToString("#,##0")
-                    vbosinnen_深夜残業時間(WOID).Text = tk15.ToString("#,##0")
-                    vbosinnen_休日出勤時間(WOID).Text = tk18.ToString("#,##0")
-                    vbosinnen_基本給(WOID).Text = tk19.ToString("#,##0")
-                    vbosinnen_時間外手当(WOID).Text = tk20.ToString("#,##0")
-                    vbosinnen_家族手当(WOID).Text = tk22.ToString("#,##0")
-                    vbosinnen_業務手当(WOID).Text = tk23.ToString("#,##0")
-                    vbosinnen_皆勤手当(WOID).Text = tk24.ToString("#,##0")
-                    vbosinnen_役職手当(WOID).Text = tk25.ToString("#,##0")
-                    vbosinnen_課税分交通費(WOID).Text = tk26.ToString("#,##0")
-                    vbosinnen_非課税分交通費(WOID).Text = tk27.ToString("#,##0")
-                    vbosinnen_その他の非課税分(WOID).Text = tk28.ToString("#,##0")
-                    vbosinnen_健康保険料(WOID).Text = tk29.ToString("#,##0")
-                    vbosinnen_介護保険料(WOID).Text = tk2.ToString("#,##0")
-                    vbosinnen_厚生年金保険料(WOID).Text = tk4.ToString("#,##0")
-                    vbosinnen_雇用保険料(WOID).Text = tk5.ToString("#,##0")
-                    vbosinnen_社会保険料調整額(WOID).Text = tk6.ToString("#,##0")
-                    vbosinnen_源泉所得税(WOID).Text = tk7.ToString("#,##0")
-                    vbosinnen_住民税(WOID).Text = tk9.ToString("#,##0")
-                    vbosinnen_積立金(WOID).Text = tk10.ToString("#,##0")
-                    vbosinnen_税還付(WOID).Text = tk16.ToString("#,##0")
-                    vbosinnen_年末調整不足額(WOID).Text = tk17.ToString("#,##0")
-                    vbosinnen_課税対象額(WOID).Text = tk30.ToString("#,##0")
-                    vbosinnen_総支給額(WOID).Text = tk31.ToString("#,##0")
-                    vbosinnen_税金等控除額の合計(WOID).Text = tk32.ToString("#,##0")
-                    vbosinnen_総控除額(WOID).Text = tk35.ToString("#,##0")
-                    vbosinnen_社会保険料控除額の合計(WOID).Text = tk39.ToString("#,##0")
-                    vbosinnen_差引支給額(WOID).Text = tk40.ToString("#,##0")
-                    vbosinnen_基本給及び諸手当の合計(WOID).Text = tk41.ToString("#,##0")
-                    vbosinnen_非課税分賃金の合計(WOID).Text = tk42.ToString("#,##0")
+                    vbosinnen_就業日数(WOID - &H1E).Text = tk1.ToString("#,##0")
+                    vbosinnen_出勤日数(WOID - &H1E).Text = tk0.ToString("#,##0")
+                    vbosinnen_有給休暇日数(WOID - &H1E).Text = tk3.ToString("#,##0")
+                    vbosinnen_特別日数(WOID - &H1E).Text = tk8.ToString("#,##0")
+                    vbosinnen_欠勤日数(WOID - &H1E).Text = tk11.ToString("#,##0")
+                    vbosinnen_遅刻日数(WOID - &H1E).Text = tk12.ToString("#,##0")
+                    vbosinnen_出勤時間(WOID - &H1E).Text = tk13.ToString("#,##0")
+                    vbosinnen_残業時間(WOID - &H1E).Text = tk14.ToString("#,##0")
+                    vbosinnen_深夜残業時間(WOID - &H1E).Text = tk15.ToString("#,##0")
+                    vbosinnen_休日出勤時間(WOID - &H1E).Text = tk18.ToString("#,##0")
+                    vbosinnen_基本給(WOID - &H1E).Text = tk19.ToString("#,##0")
+                    vbosinnen_時間外手当(WOID - &H1E).Text = tk20.ToString("#,##0")
+                    vbosinnen_家族手当(WOID - &H1E).Text = tk22.ToString("#,##0")
+                    vbosinnen_業務手当(WOID - &H1E).Text = tk23.ToString("#,##0")
+                    vbosinnen_皆勤手当(WOID - &H1E).Text = tk24.ToString("#,##0")
+                    vbosinnen_役職手当(WOID - &H1E).Text = tk25.ToString("#,##0")
+                    vbosinnen_課税分交通費(WOID - &H1E).Text = tk26.ToString("#,##0")
+                    vbosinnen_非課税分交通費(WOID - &H1E).Text = tk27.ToString("#,##0")
+                    vbosinnen_その他の非課税分(WOID - &H1E).Text = tk28.ToString("#,##0")
+                    vbosinnen_健康保険料(WOID - &H1E).Text = tk29.ToString("#,##0")
+                    vbosinnen_介護保険料(WOID - &H1E).Text = tk2.ToString("#,##0")
+                    vbosinnen_厚生年金保険料(WOID - &H1E).Text = tk4.ToString("#,##0")
+                    vbosinnen_雇用保険料(WOID - &H1E).Text = tk5.ToString("#,##0")
+                    vbosinnen_社会保険料調整額(WOID - &H1E).Text = tk6.ToString("#,##0")
+                    vbosinnen_源泉所得税(WOID - &H1E).Text = tk7.ToString("#,##0")
+                    vbosinnen_住民税(WOID - &H1E).Text = tk9.ToString("#,##0")
+                    vbosinnen_積立金(WOID - &H1E).Text = tk10.ToString("#,##0")
+                    vbosinnen_税還付(WOID - &H1E).Text = tk16.ToString("#,##0")
+                    vbosinnen_年末調整不足額(WOID - &H1E).Text = tk17.ToString("#,##0")
+                    vbosinnen_課税対象額(WOID - &H1E).Text = tk30.ToString("#,##0")
+                    vbosinnen_総支給額(WOID - &H1E).Text = tk31.ToString("#,##0")
+                    vbosinnen_税金等控除額の合計(WOID - &H1E).Text = tk32.ToString("#,##0")
+                    vbosinnen_総控除額(WOID - &H1E).Text = tk35.ToString("#,##0")
+                    vbosinnen_社会保険料控除額の合計(WOID - &H1E).Text = tk39.ToString("#,##0")
+                    vbosinnen_差引支給額(WOID - &H1E).Text = tk40.ToString("#,##0")
+                    vbosinnen_基本給及び諸手当の合計(WOID - &H1E).Text = tk41.ToString("#,##0")
+                    vbosinnen_非課税分賃金の合計(WOID - &H1E).Text = tk42.ToString("#,##0")
                 Next WOID
 
                 ' The total boxes are read back as Decimal. Each one must hold a plain number at

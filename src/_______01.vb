@@ -37,8 +37,8 @@ Partial Module 月別給与一覧表表示
 
         Dim ds As 月別給与一覧表 = 月別給与一覧表
 
-        ' Each array holds the ten on-screen rows, with index 0 for the controls ending in 1. More
-        ' than ten employees or records makes the loops below index past the end and throw.
+        ' Each array holds the ten on-screen rows, with index 0 for the controls ending in 1. The
+        ' loops below stop at the tenth employee or record; later ones are on the other pages.
         Dim txt氏名() As TextBox = {ds.txt氏名1, ds.txt氏名2, ds.txt氏名3, ds.txt氏名4, ds.txt氏名5, ds.txt氏名6, ds.txt氏名7, ds.txt氏名8, ds.txt氏名9, ds.txt氏名10}
         Dim txt就業() As TextBox = {ds.txt就業1, ds.txt就業2, ds.txt就業3, ds.txt就業4, ds.txt就業5, ds.txt就業6, ds.txt就業7, ds.txt就業8, ds.txt就業9, ds.txt就業10}
         Dim txt出勤() As TextBox = {ds.txt出勤1, ds.txt出勤2, ds.txt出勤3, ds.txt出勤4, ds.txt出勤5, ds.txt出勤6, ds.txt出勤7, ds.txt出勤8, ds.txt出勤9, ds.txt出勤10}
@@ -85,7 +85,7 @@ Partial Module 月別給与一覧表表示
         ' never clears it.
         If 月別給与一覧表.cmd保護.Text = "保　護" Then
 
-            For i = 0 To データテーブル2.Rows.Count - 1
+            For i = 0 To Math.Min(9, データテーブル2.Rows.Count - 1)
                 txt氏名(i).ReadOnly = True
                 txt就業(i).ReadOnly = True
                 txt出勤(i).ReadOnly = True
@@ -127,7 +127,7 @@ Partial Module 月別給与一覧表表示
         End If
 
         ' Only rows up to the employee count are cleared; rows beyond keep their earlier text.
-        For i = 0 To データテーブル2.Rows.Count - 1
+        For i = 0 To Math.Min(9, データテーブル2.Rows.Count - 1)
             txt氏名(i).Text = ""
 
             txt就業(i).Text = ""
@@ -171,7 +171,7 @@ Partial Module 月別給与一覧表表示
         If データテーブル2.Rows.Count > 0 Then
 
 
-            For i = 0 To データテーブル2.Rows.Count - 1
+            For i = 0 To Math.Min(9, データテーブル2.Rows.Count - 1)
                 txt氏名(i).Text = データテーブル2(i)("氏名").ToString
 
             Next
@@ -182,7 +182,7 @@ Partial Module 月別給与一覧表表示
         If ds.RadioButton1.Checked = True Then
             ' Pay record i is paired with name row i, so 給与 (by WoID) and サービス実施者 (by 整理番号) must
             ' list the employees in the same order, with one record per employee for the month.
-            For i = 0 To データテーブル1.Rows.Count - 1
+            For i = 0 To Math.Min(9, データテーブル1.Rows.Count - 1)
 
 
                 txt就業(i).Text = データテーブル1(i)("就業日数").ToString
@@ -271,7 +271,7 @@ Partial Module 月別給与一覧表表示
 
             '-----------------------------------------------------------------------------------------------------------------------------
             Dim データ取得先3 As New OleDbDataAdapter("SELECT * FROM サービス実施者 WHERE 氏名=? ORDER BY 整理番号;", 接続オブジェクト)  'サービス実施者テーブルを指定
-            データ取得先3.SelectCommand.Parameters.AddWithValue("@氏名", txt氏名(i).Text)
+            データ取得先3.SelectCommand.Parameters.AddWithValue("@氏名", txt氏名(Math.Min(i, 9)).Text)
             Dim データテーブル3 As New DataTable
             データ取得先3.Fill(データテーブル3)
 
@@ -298,7 +298,7 @@ Partial Module 月別給与一覧表表示
                 ' Premiums, tax and net pay are filled only when 雇用保険料率 has a row; row 0 supplies
                 ' the employee share.
                 If データテーブル6.Rows.Count > 0 Then
-                    For i = 0 To データテーブル4.Rows.Count - 1
+                    For i = 0 To Math.Min(9, データテーブル4.Rows.Count - 1)
 
                         ' One checkbox on 基本データ decides care insurance for every employee in this
                         ' loop.
@@ -321,7 +321,7 @@ Partial Module 月別給与一覧表表示
 
                     ' This loop counts employees but indexes データテーブル1, so every employee needs a
                     ' pay record for the month or the row lookup throws.
-                    For i = 0 To データテーブル2.Rows.Count - 1
+                    For i = 0 To Math.Min(9, データテーブル2.Rows.Count - 1)
                         ' Recomputes the taxable total with the same precedence as the base pay
                         ' above, so the two must be changed together.
                         If Val(データテーブル1(i)("基本給").ToString) <> 0 Then
@@ -479,7 +479,7 @@ Partial Module 月別給与一覧表表示
             ' This pass rewrites every row field as "#,##0" text, so it must stay after all
             ' arithmetic and after 合計(). Val stops at the first comma, so a formatted box read
             ' again with Val gives 1 for "1,234".
-            For i = 0 To データテーブル1.Rows.Count - 1
+            For i = 0 To Math.Min(9, データテーブル1.Rows.Count - 1)
 
                 Dim 就業値 As Decimal = Val(txt就業(i).Text)
                 Dim 出勤値 As Decimal = Val(txt出勤(i).Text)

@@ -421,106 +421,110 @@ Partial Module 月別給与一覧表表示
                                                .txt差引支給額10}
             ' Everything below runs only when RadioButton7 is checked; otherwise no box on the
             ' page is touched.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", cn)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton7.Checked = True Then
-                For i As Integer = 60 To ds.Rows.Count - 1
+                For i As Integer = 60 To Math.Min(69, ds.Rows.Count - 1)
                     ' The name comes from the provider table, not from the salary row, so row i of
                     ' each query must describe the same person for names and figures to match.
-                    arrayName(i).Text = dsa(i).Item("氏名").ToString                             '名前と就業日数
-                    arrayWorking(i).Text = ds(i).Item("就業日数").ToString
-                    arrayAttendance(i).Text = ds(i).Item("出勤日数").ToString
-                    arrayPaidLeave(i).Text = ds(i).Item("有給休暇日数").ToString
-                    arraySpecial(i).Text = ds(i).Item("特別日数").ToString
-                    arrayAbsence(i).Text = ds(i).Item("欠勤日数").ToString
-                    arrayLate(i).Text = ds(i).Item("遅刻日数").ToString
+                    arrayName(i - 60).Text = dsa(i).Item("氏名").ToString                             '名前と就業日数
+                    arrayWorking(i - 60).Text = ds(i).Item("就業日数").ToString
+                    arrayAttendance(i - 60).Text = ds(i).Item("出勤日数").ToString
+                    arrayPaidLeave(i - 60).Text = ds(i).Item("有給休暇日数").ToString
+                    arraySpecial(i - 60).Text = ds(i).Item("特別日数").ToString
+                    arrayAbsence(i - 60).Text = ds(i).Item("欠勤日数").ToString
+                    arrayLate(i - 60).Text = ds(i).Item("遅刻日数").ToString
                     ' Val turns the stored hours into plain numeric text, so an empty or null
                     ' column shows as 0 here. The other day and hour columns are copied as raw
                     ' text.
-                    arrayWorkingTime(i).Text = Val(ds(i).Item("出勤時間").ToString)                 '出勤時間から総支給
-                    arrayOverTime(i).Text = ds(i).Item("残業時間").ToString
-                    arrayNightOverTime(i).Text = ds(i).Item("深夜残業時間").ToString
-                    arrayHoliday(i).Text = ds(i).Item("休日出勤時間").ToString
+                    arrayWorkingTime(i - 60).Text = Val(ds(i).Item("出勤時間").ToString)                 '出勤時間から総支給
+                    arrayOverTime(i - 60).Text = ds(i).Item("残業時間").ToString
+                    arrayNightOverTime(i - 60).Text = ds(i).Item("深夜残業時間").ToString
+                    arrayHoliday(i - 60).Text = ds(i).Item("休日出勤時間").ToString
                     ' Pay basis: a nonzero daily rate overrides a nonzero hourly rate, which
                     ' overrides a monthly base. If all three are zero, the base box keeps whatever
                     ' text it already held.
                     If Val(ds(i).Item("基本給").ToString) <> 0 Then
                         ' Int is reached only after Val found a nonzero value, so the text here is
                         ' never empty.
-                        arrayBase(i).Text = Int(ds(i).Item("基本給").ToString)
+                        arrayBase(i - 60).Text = Int(ds(i).Item("基本給").ToString)
                     End If
                     If Val(ds(i).Item("時給").ToString) <> 0 Then
                         ' Hourly pay is hours times rate, for example 120 hours at 1,000 gives
                         ' 120,000.
-                        arrayBase(i).Text = Val(ds(i).Item("出勤時間").ToString) * Int(ds(i).Item("時給").ToString)
+                        arrayBase(i - 60).Text = Val(ds(i).Item("出勤時間").ToString) * Int(ds(i).Item("時給").ToString)
                     End If
                     If Val(ds(i).Item("日給").ToString) <> 0 Then
                         ' Daily pay is attendance days times rate, for example 20 days at 9,000
                         ' gives 180,000.
-                        arrayBase(i).Text = Val(ds(i).Item("出勤日数").ToString) * Int(ds(i).Item("日給").ToString)
+                        arrayBase(i - 60).Text = Val(ds(i).Item("出勤日数").ToString) * Int(ds(i).Item("日給").ToString)
                     End If
                     ' Overtime allowance adds rate times hours for ordinary, late-night and
                     ' holiday work, then Int drops the fraction. For example 1,250 x 2.5 + 1,562.5
                     ' x 1 + 0 = 4,687.5, which becomes 4,687.
-                    arrayOverTimeAllowance(i).Text = Int(Val(ds(i).Item("残業単価").ToString) * Val(arrayOverTime(i).Text) +
-                                                        Val(ds(i).Item("深夜残業単価").ToString) * Val(arrayNightOverTime(i).Text) +
-                                                        Val(ds(i).Item("休日残業単価").ToString) * Val(arrayHoliday(i).Text))
-                    arrayBonus(i).Text = ds(i).Item("賞与").ToString
-                    arrayFamilyAllowance(i).Text = ds(i).Item("家族手当").ToString
-                    arrayBusinessAllowance(i).Text = ds(i).Item("業務手当").ToString
-                    arrayPerfectAttendanceAllowance(i).Text = ds(i).Item("皆勤手当").ToString
-                    arrayPositionAllowance(i).Text = ds(i).Item("役職手当").ToString
-                    arrayTax(i).Text = ds(i).Item("課税分交通費").ToString
+                    arrayOverTimeAllowance(i - 60).Text = Int(Val(ds(i).Item("残業単価").ToString) * Val(arrayOverTime(i - 60).Text) +
+                                                        Val(ds(i).Item("深夜残業単価").ToString) * Val(arrayNightOverTime(i - 60).Text) +
+                                                        Val(ds(i).Item("休日残業単価").ToString) * Val(arrayHoliday(i - 60).Text))
+                    arrayBonus(i - 60).Text = ds(i).Item("賞与").ToString
+                    arrayFamilyAllowance(i - 60).Text = ds(i).Item("家族手当").ToString
+                    arrayBusinessAllowance(i - 60).Text = ds(i).Item("業務手当").ToString
+                    arrayPerfectAttendanceAllowance(i - 60).Text = ds(i).Item("皆勤手当").ToString
+                    arrayPositionAllowance(i - 60).Text = ds(i).Item("役職手当").ToString
+                    arrayTax(i - 60).Text = ds(i).Item("課税分交通費").ToString
                     ' This sum includes the perfect-attendance and position allowances. The second
                     ' loop overwrites this box with its own shorter sum, and that is the figure
                     ' used for tax and shown on screen.
-                    arrayBaseAndAllowance(i).Text = Val(arrayBase(i).Text) +
-                          Int(arrayOverTimeAllowance(i).Text) +
-                          Val(arrayBonus(i).Text) +
-                          Val(arrayFamilyAllowance(i).Text) +
-                          Val(arrayBusinessAllowance(i).Text) +
-                          Val(arrayPerfectAttendanceAllowance(i).Text) +
-                          Val(arrayPositionAllowance(i).Text) +
-                          Val(arrayTax(i).Text)
+                    arrayBaseAndAllowance(i - 60).Text = Val(arrayBase(i - 60).Text) +
+                          Int(arrayOverTimeAllowance(i - 60).Text) +
+                          Val(arrayBonus(i - 60).Text) +
+                          Val(arrayFamilyAllowance(i - 60).Text) +
+                          Val(arrayBusinessAllowance(i - 60).Text) +
+                          Val(arrayPerfectAttendanceAllowance(i - 60).Text) +
+                          Val(arrayPositionAllowance(i - 60).Text) +
+                          Val(arrayTax(i - 60).Text)
                     ' Non-taxable commuting pay is cut down to whole tens, for example 12,345
                     ' becomes 12,340. Int floors, so -15 becomes -20.
-                    arrayNonTaxablePaidOvertimeAllowance(i).Text = Int(Val(ds(i).Item("非課税分交通費").ToString) / 10) * 10
+                    arrayNonTaxablePaidOvertimeAllowance(i - 60).Text = Int(Val(ds(i).Item("非課税分交通費").ToString) / 10) * 10
                     ' A null column gives "" from ToString. Writing "0" instead keeps the later
                     ' Val and Decimal conversions working on a number.
                     If ds(i).Item("その他の非課税分").ToString <> "" Then
-                        arrayNonTaxablePaidOthersAllowance(i).Text = ds(i).Item("その他の非課税分").ToString
+                        arrayNonTaxablePaidOthersAllowance(i - 60).Text = ds(i).Item("その他の非課税分").ToString
                     Else
-                        arrayNonTaxablePaidOthersAllowance(i).Text = CStr(0)
+                        arrayNonTaxablePaidOthersAllowance(i - 60).Text = CStr(0)
                     End If
                     If ds(i).Item("社会保険料調整額").ToString <> "" Then
                         ' Int needs numeric text here; a non-empty value that is not a number
                         ' makes it throw.
-                        arraySocialInsurance(i).Text = Int(ds(i).Item("社会保険料調整額").ToString)
+                        arraySocialInsurance(i - 60).Text = Int(ds(i).Item("社会保険料調整額").ToString)
                     Else
-                        arraySocialInsurance(i).Text = CStr(0)
+                        arraySocialInsurance(i - 60).Text = CStr(0)
                     End If
                     ' Health, care and pension boxes are filled only in the second loop, so this
                     ' total is computed again there once they are set.
-                    arraySocialInsuranceTotal(i).Text = Val(arrayHealthInsuranceUnpaid(i).Text) +
-                                                         Val(arraycareInsurance(i).Text) +
-                                                         Val(arrayWelfarePension(i).Text) +
-                                                        Val(arrayEmploymentInsurance(i).Text) +
-                                                         Val(arraySocialInsurance(i).Text)
+                    arraySocialInsuranceTotal(i - 60).Text = Val(arrayHealthInsuranceUnpaid(i - 60).Text) +
+                                                         Val(arraycareInsurance(i - 60).Text) +
+                                                         Val(arrayWelfarePension(i - 60).Text) +
+                                                        Val(arrayEmploymentInsurance(i - 60).Text) +
+                                                         Val(arraySocialInsurance(i - 60).Text)
                     ' Only the resident tax for the second and later instalments is shown, and an
                     ' empty value is left empty rather than replaced with "0".
-                    arrayImhabitantTax(i).Text = ds(i).Item("住民税第２回目以降").ToString
+                    arrayImhabitantTax(i - 60).Text = ds(i).Item("住民税第２回目以降").ToString
                     If ds(i).Item("積立金").ToString <> "" Then
-                        arrayDeposit(i).Text = ds(i).Item("積立金").ToString
+                        arrayDeposit(i - 60).Text = ds(i).Item("積立金").ToString
                     Else
-                        arrayDeposit(i).Text = CStr(0)
+                        arrayDeposit(i - 60).Text = CStr(0)
                     End If
                     If ds(i).Item("税還付").ToString <> "" Then
-                        arrayTaxRefund(i).Text = ds(i).Item("税還付").ToString
+                        arrayTaxRefund(i - 60).Text = ds(i).Item("税還付").ToString
                     Else
-                        arrayTaxRefund(i).Text = CStr(0)
+                        arrayTaxRefund(i - 60).Text = CStr(0)
                     End If
                     If ds(i).Item("年末調整不足額").ToString <> "" Then
-                        arrayYearlyAdjustmentShortage(i).Text = ds(i).Item("年末調整不足額").ToString
+                        arrayYearlyAdjustmentShortage(i - 60).Text = ds(i).Item("年末調整不足額").ToString
                     Else
-                        arrayYearlyAdjustmentShortage(i).Text = CStr(0)
+                        arrayYearlyAdjustmentShortage(i - 60).Text = CStr(0)
                     End If
                 Next
                 '****************************************************************************************************賞与以外
@@ -547,43 +551,44 @@ Partial Module 月別給与一覧表表示
                 Dim adp4 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(ds21(0).Item("厚生年金保険標準報酬月額").ToString), cn)
                 Dim ds4 As New DataTable
                 adp4.Fill(ds4)
-                For i As Integer = 60 To ds.Rows.Count - 1
+                For i As Integer = 60 To Math.Min(69, ds.Rows.Count - 1)
                     ' Health insurance comes from the table column for insured persons not liable
                     ' for care insurance, because the care premium is worked out separately on its
                     ' own line.
                     If Val(ds21(0).Item("健康保険標準報酬月額").ToString) > 0 Then
-                        arrayHealthInsuranceUnpaid(i).Text = ds3(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        arrayHealthInsuranceUnpaid(i - 60).Text = ds3(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        arrayHealthInsuranceUnpaid(i).Text = CStr(0)
+                        arrayHealthInsuranceUnpaid(i - 60).Text = CStr(0)
                     End If
                     ' The care premium is 10/1000 of the health standard remuneration, for example
                     ' 300,000 gives 3,000. The result is not rounded here, so 58,850 gives 588.5,
                     ' which the display formatting later rounds.
-                    arraycareInsurance(i).Text = IIf(IsDBNull(ds21(0).Item("健康保険標準報酬月額").ToString), 0, Val(ds21(0).Item("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    arraycareInsurance(i - 60).Text = IIf(IsDBNull(ds21(0).Item("健康保険標準報酬月額").ToString), 0, Val(ds21(0).Item("健康保険標準報酬月額").ToString)) * 10 / 1000
                     If Val(ds21(0).Item("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        arrayWelfarePension(i).Text = ds4(0).Item("被保険者負担額").ToString
+                        arrayWelfarePension(i - 60).Text = ds4(0).Item("被保険者負担額").ToString
                     Else
-                        arrayWelfarePension(i).Text = CStr(0)
+                        arrayWelfarePension(i - 60).Text = CStr(0)
                     End If
                     ' Taxable pay is recomputed from base, overtime, bonus, family, business and
                     ' taxable commuting pay; the perfect-attendance and position allowances are
                     ' not part of this sum. Int throws on empty text, so the base and
                     ' business-allowance boxes must hold numbers, unlike the Val terms.
-                    arrayBaseAndAllowance(i).Text = Int(arrayBase(i).Text) + Int(arrayOverTimeAllowance(i).Text) + Val(arrayBonus(i).Text) + Val(arrayFamilyAllowance(i).Text) + Int(arrayBusinessAllowance(i).Text) + Val(arrayTax(i).Text)
-                    arrayDeductionALL2(i).Text = Val(arrayNonTaxablePaidOvertimeAllowance(i).Text) + Val(arrayNonTaxablePaidOthersAllowance(i).Text)
+                    arrayBaseAndAllowance(i - 60).Text = Int(arrayBase(i - 60).Text) + Int(arrayOverTimeAllowance(i - 60).Text) + Val(arrayBonus(i - 60).Text) + Val(arrayFamilyAllowance(i - 60).Text) + Int(arrayBusinessAllowance(i - 60).Text) + Val(arrayTax(i - 60).Text)
+                    arrayDeductionALL2(i - 60).Text = Val(arrayNonTaxablePaidOvertimeAllowance(i - 60).Text) + Val(arrayNonTaxablePaidOthersAllowance(i - 60).Text)
                     ' Total pay is taxable pay plus non-taxable pay, for example 250,000 + 12,340
                     ' = 262,340.
-                    arrayTotalSupplie(i).Text = Int(arrayBaseAndAllowance(i).Text) + Val(arrayDeductionALL2(i).Text)
+                    arrayTotalSupplie(i - 60).Text = Int(arrayBaseAndAllowance(i - 60).Text) + Val(arrayDeductionALL2(i - 60).Text)
                     ' This recomputation runs after health, care and pension are set above, so the
                     ' total now includes them.
-                    arraySocialInsuranceTotal(i).Text = Val(arrayHealthInsuranceUnpaid(i).Text) +
-                                                        Val(arraycareInsurance(i).Text) +
-                                                        Val(arrayWelfarePension(i).Text) +
-                                                        Int(arrayEmploymentInsurance(i).Text) +
-                                                         Val(arraySocialInsurance(i).Text)
+                    arrayEmploymentInsurance(i - 60).Text = Int(arrayBaseAndAllowance(i - 60).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    arraySocialInsuranceTotal(i - 60).Text = Val(arrayHealthInsuranceUnpaid(i - 60).Text) +
+                                                        Val(arraycareInsurance(i - 60).Text) +
+                                                        Val(arrayWelfarePension(i - 60).Text) +
+                                                        Int(arrayEmploymentInsurance(i - 60).Text) +
+                                                         Val(arraySocialInsurance(i - 60).Text)
                     ' The amount subject to income tax is taxable pay minus social insurance, for
                     ' example 250,000 - 36,000 = 214,000.
-                    arrayIncomeTaxObject(i).Text = Int(arrayBaseAndAllowance(i).Text) - Val(arraySocialInsuranceTotal(i).Text)
+                    arrayIncomeTaxObject(i - 60).Text = Int(arrayBaseAndAllowance(i - 60).Text) - Val(arraySocialInsuranceTotal(i - 60).Text)
                     ' Income tax applies a rate and a subtraction per bracket, then rounds to the
                     ' nearest ten through Int(x / 10 + 0.5) * 10. For example 214,000 x 0.1021 -
                     ' 8,296 = 13,553.4, which rounds to 13,550, and 100,000 x 0.05105 = 5,105,
@@ -591,106 +596,106 @@ Partial Module 月別給与一覧表表示
                     ' gives a negative tax: -10,000 gives -510. IIf evaluates every branch, but
                     ' only the first matching bound supplies the value. An amount lying between
                     ' two bounds, such as 162,500.5, matches none of them and yields "".
-                    arrayIncomeTax(i).Text = IIf(Val(arrayIncomeTaxObject(i).Text) <= 162500, Int((Val(arrayIncomeTaxObject(i).Text) * 0.05105) / 10 + 0.5) * 10,
-                                            IIf(Val(arrayIncomeTaxObject(i).Text) >= 162501 And Val(arrayIncomeTaxObject(i).Text) <= 275000, Int(((Val(arrayIncomeTaxObject(i).Text) * 0.1021) - 8296) / 10 + 0.5) * 10,
-                                            IIf(Val(arrayIncomeTaxObject(i).Text) >= 275001 And Val(arrayIncomeTaxObject(i).Text) <= 579166, Int(((Val(arrayIncomeTaxObject(i).Text) * 0.2042) - 36374) / 10 + 0.5) * 10,
-                                            IIf(Val(arrayIncomeTaxObject(i).Text) >= 579167 And Val(arrayIncomeTaxObject(i).Text) <= 750000, Int(((Val(arrayIncomeTaxObject(i).Text) * 0.23483) - 54113) / 10 + 0.5) * 10,
-                                            IIf(Val(arrayIncomeTaxObject(i).Text) >= 750001 And Val(arrayIncomeTaxObject(i).Text) <= 1500000, Int(((Val(arrayIncomeTaxObject(i).Text) * 0.33693) - 130668) / 10 + 0.5) * 10,
-                                            IIf(Val(arrayIncomeTaxObject(i).Text) >= 1500001, Int(((Val(arrayIncomeTaxObject(i).Text) * 0.4084) - 237893) / 10 + 0.5) * 10, ""))))))
+                    arrayIncomeTax(i - 60).Text = IIf(Val(arrayIncomeTaxObject(i - 60).Text) <= 162500, Int((Val(arrayIncomeTaxObject(i - 60).Text) * 0.05105) / 10 + 0.5) * 10,
+                                            IIf(Val(arrayIncomeTaxObject(i - 60).Text) >= 162501 And Val(arrayIncomeTaxObject(i - 60).Text) <= 275000, Int(((Val(arrayIncomeTaxObject(i - 60).Text) * 0.1021) - 8296) / 10 + 0.5) * 10,
+                                            IIf(Val(arrayIncomeTaxObject(i - 60).Text) >= 275001 And Val(arrayIncomeTaxObject(i - 60).Text) <= 579166, Int(((Val(arrayIncomeTaxObject(i - 60).Text) * 0.2042) - 36374) / 10 + 0.5) * 10,
+                                            IIf(Val(arrayIncomeTaxObject(i - 60).Text) >= 579167 And Val(arrayIncomeTaxObject(i - 60).Text) <= 750000, Int(((Val(arrayIncomeTaxObject(i - 60).Text) * 0.23483) - 54113) / 10 + 0.5) * 10,
+                                            IIf(Val(arrayIncomeTaxObject(i - 60).Text) >= 750001 And Val(arrayIncomeTaxObject(i - 60).Text) <= 1500000, Int(((Val(arrayIncomeTaxObject(i - 60).Text) * 0.33693) - 130668) / 10 + 0.5) * 10,
+                                            IIf(Val(arrayIncomeTaxObject(i - 60).Text) >= 1500001, Int(((Val(arrayIncomeTaxObject(i - 60).Text) * 0.4084) - 237893) / 10 + 0.5) * 10, ""))))))
                     ' Tax and other deductions are income tax plus resident tax plus the savings
                     ' deposit; Val counts an empty box as 0.
-                    arrayTaxTotal(i).Text = Val(arrayIncomeTax(i).Text) + Val(arrayImhabitantTax(i).text) + Val(arrayDeposit(i).Text)
+                    arrayTaxTotal(i - 60).Text = Val(arrayIncomeTax(i - 60).Text) + Val(arrayImhabitantTax(i - 60).text) + Val(arrayDeposit(i - 60).Text)
                     ' Total deductions are social insurance plus the tax group, for example 36,000
                     ' + 23,550 = 59,550.
-                    arrayItemized(i).Text = Val(arraySocialInsuranceTotal(i).Text) + Val(arrayTaxTotal(i).Text)
+                    arrayItemized(i - 60).Text = Val(arraySocialInsuranceTotal(i - 60).Text) + Val(arrayTaxTotal(i - 60).Text)
                     ' Net pay is total pay minus total deductions, plus any tax refund, minus any
                     ' year-end shortfall. For example 262,340 - 59,550 + 0 - 0 = 202,790.
-                    arrayDeduction(i).Text = Int(arrayTotalSupplie(i).Text) - Int(arrayItemized(i).Text) + Val(arrayTaxRefund(i).Text) - Val(arrayYearlyAdjustmentShortage(i).Text)
+                    arrayDeduction(i - 60).Text = Int(arrayTotalSupplie(i - 60).Text) - Int(arrayItemized(i - 60).Text) + Val(arrayTaxRefund(i - 60).Text) - Val(arrayYearlyAdjustmentShortage(i - 60).Text)
                 Next
                 ' 合計 runs while every box still holds plain numbers, before the comma formatting
                 ' below is applied.
                 Call 合計()
-                For i As Integer = 60 To ds.Rows.Count - 1
+                For i As Integer = 60 To Math.Min(69, ds.Rows.Count - 1)
                     ' Each box is converted to Decimal implicitly using the current culture, and
                     ' empty text throws. That means every box must hold a number by this point.
-                    Dim number As Decimal = arrayWorking(i).Text
-                    Dim number2 As Decimal = arrayAttendance(i).Text
-                    Dim number3 As Decimal = arrayPaidLeave(i).Text
-                    Dim number4 As Decimal = arraySpecial(i).Text
-                    Dim number5 As Decimal = arrayAbsence(i).Text
-                    Dim number6 As Decimal = arrayLate(i).Text
-                    Dim number7 As Decimal = arrayWorkingTime(i).Text
-                    Dim number8 As Decimal = arrayOverTime(i).Text
-                    Dim number9 As Decimal = arrayNightOverTime(i).Text
-                    Dim number10 As Decimal = arrayHoliday(i).Text
-                    Dim number11 As Decimal = arrayBase(i).Text
-                    Dim number12 As Decimal = arrayOverTimeAllowance(i).Text
+                    Dim number As Decimal = arrayWorking(i - 60).Text
+                    Dim number2 As Decimal = arrayAttendance(i - 60).Text
+                    Dim number3 As Decimal = arrayPaidLeave(i - 60).Text
+                    Dim number4 As Decimal = arraySpecial(i - 60).Text
+                    Dim number5 As Decimal = arrayAbsence(i - 60).Text
+                    Dim number6 As Decimal = arrayLate(i - 60).Text
+                    Dim number7 As Decimal = arrayWorkingTime(i - 60).Text
+                    Dim number8 As Decimal = arrayOverTime(i - 60).Text
+                    Dim number9 As Decimal = arrayNightOverTime(i - 60).Text
+                    Dim number10 As Decimal = arrayHoliday(i - 60).Text
+                    Dim number11 As Decimal = arrayBase(i - 60).Text
+                    Dim number12 As Decimal = arrayOverTimeAllowance(i - 60).Text
                     ' There is no step for the bonus box, so it keeps the text read from the
                     ' database, without separators.
-                    Dim number14 As Decimal = arrayFamilyAllowance(i).Text
-                    Dim number15 As Decimal = arrayBusinessAllowance(i).Text
-                    Dim number16 As Decimal = arrayPerfectAttendanceAllowance(i).Text
-                    Dim number17 As Decimal = arrayPositionAllowance(i).Text
-                    Dim number18 As Decimal = arrayTax(i).Text
-                    Dim number19 As Decimal = arrayNonTaxablePaidOvertimeAllowance(i).Text
-                    Dim number20 As Decimal = arrayNonTaxablePaidOthersAllowance(i).Text
-                    Dim number21 As Decimal = arrayHealthInsuranceUnpaid(i).Text
-                    Dim number22 As Decimal = arraycareInsurance(i).Text
-                    Dim number23 As Decimal = arrayWelfarePension(i).Text
-                    Dim number24 As Decimal = arrayEmploymentInsurance(i).Text
-                    Dim number25 As Decimal = arraySocialInsurance(i).Text
-                    Dim number27 As Decimal = arrayIncomeTax(i).Text
-                    Dim number28 As Decimal = arrayImhabitantTax(i).Text
-                    Dim number29 As Decimal = arrayDeposit(i).Text
-                    Dim number30 As Decimal = arrayTaxRefund(i).Text
-                    Dim number31 As Decimal = arrayYearlyAdjustmentShortage(i).Text
-                    Dim number32 As Decimal = arrayIncomeTaxObject(i).Text
-                    Dim number33 As Decimal = arrayTotalSupplie(i).Text
-                    Dim number34 As Decimal = arrayTaxTotal(i).Text
-                    Dim number35 As Decimal = arrayItemized(i).Text
-                    Dim number26 As Decimal = arraySocialInsuranceTotal(i).Text
-                    Dim number36 As Decimal = arrayDeduction(i).Text
-                    Dim number37 As Decimal = arrayBaseAndAllowance(i).Text
-                    Dim number38 As Decimal = arrayDeductionALL2(i).Text
+                    Dim number14 As Decimal = arrayFamilyAllowance(i - 60).Text
+                    Dim number15 As Decimal = arrayBusinessAllowance(i - 60).Text
+                    Dim number16 As Decimal = arrayPerfectAttendanceAllowance(i - 60).Text
+                    Dim number17 As Decimal = arrayPositionAllowance(i - 60).Text
+                    Dim number18 As Decimal = arrayTax(i - 60).Text
+                    Dim number19 As Decimal = arrayNonTaxablePaidOvertimeAllowance(i - 60).Text
+                    Dim number20 As Decimal = arrayNonTaxablePaidOthersAllowance(i - 60).Text
+                    Dim number21 As Decimal = arrayHealthInsuranceUnpaid(i - 60).Text
+                    Dim number22 As Decimal = arraycareInsurance(i - 60).Text
+                    Dim number23 As Decimal = arrayWelfarePension(i - 60).Text
+                    Dim number24 As Decimal = arrayEmploymentInsurance(i - 60).Text
+                    Dim number25 As Decimal = arraySocialInsurance(i - 60).Text
+                    Dim number27 As Decimal = arrayIncomeTax(i - 60).Text
+                    Dim number28 As Decimal = arrayImhabitantTax(i - 60).Text
+                    Dim number29 As Decimal = arrayDeposit(i - 60).Text
+                    Dim number30 As Decimal = arrayTaxRefund(i - 60).Text
+                    Dim number31 As Decimal = arrayYearlyAdjustmentShortage(i - 60).Text
+                    Dim number32 As Decimal = arrayIncomeTaxObject(i - 60).Text
+                    Dim number33 As Decimal = arrayTotalSupplie(i - 60).Text
+                    Dim number34 As Decimal = arrayTaxTotal(i - 60).Text
+                    Dim number35 As Decimal = arrayItemized(i - 60).Text
+                    Dim number26 As Decimal = arraySocialInsuranceTotal(i - 60).Text
+                    Dim number36 As Decimal = arrayDeduction(i - 60).Text
+                    Dim number37 As Decimal = arrayBaseAndAllowance(i - 60).Text
+                    Dim number38 As Decimal = arrayDeductionALL2(i - 60).Text
                     ' "#,##0" shows no decimals, so fractional hours or premiums such as 7.5 or
                     ' 588.5 appear rounded to whole numbers.
-                    arrayWorking(i).Text = number.ToString("#,##0")
-                    arrayAttendance(i).Text = number2.ToString("#,##0")
-                    arrayPaidLeave(i).Text = number3.ToString("#,##0")
-                    arraySpecial(i).Text = number4.ToString("#,##0")
-                    arrayAbsence(i).Text = number5.ToString("#,##0")
-                    arrayLate(i).Text = number6.ToString("#,##0")
-                    arrayWorkingTime(i).Text = number7.ToString("#,##0")
-                    arrayOverTime(i).Text = number8.ToString("#,##0")
-                    arrayNightOverTime(i).Text = number9.ToString("#,##0")
-                    arrayHoliday(i).Text = number10.ToString("#,##0")
-                    arrayBase(i).Text = number11.ToString("#,##0")
-                    arrayOverTimeAllowance(i).Text = number12.ToString("#,##0")
-                    arrayFamilyAllowance(i).Text = number14.ToString("#,##0")
-                    arrayBusinessAllowance(i).Text = number15.ToString("#,##0")
-                    arrayPerfectAttendanceAllowance(i).Text = number16.ToString("#,##0")
-                    arrayPositionAllowance(i).Text = number17.ToString("#,##0")
-                    arrayTax(i).Text = number18.ToString("#,##0")
-                    arrayNonTaxablePaidOvertimeAllowance(i).Text = number19.ToString("#,##0")
-                    arrayNonTaxablePaidOthersAllowance(i).Text = number20.ToString("#,##0")
-                    arrayHealthInsuranceUnpaid(i).Text = number21.ToString("#,##0")
-                    arraycareInsurance(i).Text = number22.ToString("#,##0")
-                    arrayWelfarePension(i).Text = number23.ToString("#,##0")
-                    arrayEmploymentInsurance(i).Text = number24.ToString("#,##0")
-                    arraySocialInsurance(i).Text = number25.ToString("#,##0")
-                    arrayIncomeTax(i).Text = number27.ToString("#,##0")
-                    arrayImhabitantTax(i).Text = number28.ToString("#,##0")
-                    arrayDeposit(i).Text = number29.ToString("#,##0")
-                    arrayTaxRefund(i).Text = number30.ToString("#,##0")
-                    arrayYearlyAdjustmentShortage(i).Text = number31.ToString("#,##0")
-                    arrayIncomeTaxObject(i).Text = number32.ToString("#,##0")
-                    arrayTotalSupplie(i).Text = number33.ToString("#,##0")
-                    arrayTaxTotal(i).Text = number34.ToString("#,##0")
-                    arrayItemized(i).Text = number35.ToString("#,##0")
-                    arraySocialInsuranceTotal(i).Text = number26.ToString("#,##0")
-                    arrayDeduction(i).Text = number36.ToString("#,##0")
-                    arrayBaseAndAllowance(i).Text = number37.ToString("#,##0")
-                    arrayDeductionALL2(i).Text = number38.ToString("#,##0")
+                    arrayWorking(i - 60).Text = number.ToString("#,##0")
+                    arrayAttendance(i - 60).Text = number2.ToString("#,##0")
+                    arrayPaidLeave(i - 60).Text = number3.ToString("#,##0")
+                    arraySpecial(i - 60).Text = number4.ToString("#,##0")
+                    arrayAbsence(i - 60).Text = number5.ToString("#,##0")
+                    arrayLate(i - 60).Text = number6.ToString("#,##0")
+                    arrayWorkingTime(i - 60).Text = number7.ToString("#,##0")
+                    arrayOverTime(i - 60).Text = number8.ToString("#,##0")
+                    arrayNightOverTime(i - 60).Text = number9.ToString("#,##0")
+                    arrayHoliday(i - 60).Text = number10.ToString("#,##0")
+                    arrayBase(i - 60).Text = number11.ToString("#,##0")
+                    arrayOverTimeAllowance(i - 60).Text = number12.ToString("#,##0")
+                    arrayFamilyAllowance(i - 60).Text = number14.ToString("#,##0")
+                    arrayBusinessAllowance(i - 60).Text = number15.ToString("#,##0")
+                    arrayPerfectAttendanceAllowance(i - 60).Text = number16.ToString("#,##0")
+                    arrayPositionAllowance(i - 60).Text = number17.ToString("#,##0")
+                    arrayTax(i - 60).Text = number18.ToString("#,##0")
+                    arrayNonTaxablePaidOvertimeAllowance(i - 60).Text = number19.ToString("#,##0")
+                    arrayNonTaxablePaidOthersAllowance(i - 60).Text = number20.ToString("#,##0")
+                    arrayHealthInsuranceUnpaid(i - 60).Text = number21.ToString("#,##0")
+                    arraycareInsurance(i - 60).Text = number22.ToString("#,##0")
+                    arrayWelfarePension(i - 60).Text = number23.ToString("#,##0")
+                    arrayEmploymentInsurance(i - 60).Text = number24.ToString("#,##0")
+                    arraySocialInsurance(i - 60).Text = number25.ToString("#,##0")
+                    arrayIncomeTax(i - 60).Text = number27.ToString("#,##0")
+                    arrayImhabitantTax(i - 60).Text = number28.ToString("#,##0")
+                    arrayDeposit(i - 60).Text = number29.ToString("#,##0")
+                    arrayTaxRefund(i - 60).Text = number30.ToString("#,##0")
+                    arrayYearlyAdjustmentShortage(i - 60).Text = number31.ToString("#,##0")
+                    arrayIncomeTaxObject(i - 60).Text = number32.ToString("#,##0")
+                    arrayTotalSupplie(i - 60).Text = number33.ToString("#,##0")
+                    arrayTaxTotal(i - 60).Text = number34.ToString("#,##0")
+                    arrayItemized(i - 60).Text = number35.ToString("#,##0")
+                    arraySocialInsuranceTotal(i - 60).Text = number26.ToString("#,##0")
+                    arrayDeduction(i - 60).Text = number36.ToString("#,##0")
+                    arrayBaseAndAllowance(i - 60).Text = number37.ToString("#,##0")
+                    arrayDeductionALL2(i - 60).Text = number38.ToString("#,##0")
                 Next
                 ' The totals written by 合計 are read back as Decimal and rewritten with separators,
                 ' so each total box must hold numeric text at this point.

@@ -64,76 +64,80 @@ Partial Module 月別給与一覧表表示
             Dim ary_総控除額 As TextBox() = {.txt総控除額1, .txt総控除額2, .txt総控除額3, .txt総控除額4, .txt総控除額5, .txt総控除額6, .txt総控除額7, .txt総控除額8, .txt総控除額9, .txt総控除額10}
             Dim ary_差引支給額 As TextBox() = {.txt差引支給額1, .txt差引支給額2, .txt差引支給額3, .txt差引支給額4, .txt差引支給額5, .txt差引支給額6, .txt差引支給額7, .txt差引支給額8, .txt差引支給額9, .txt差引支給額10}
 
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", myconnection)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton8.Checked = True Then
-                For i的 = 70 To dt_給与.Rows.Count - 1
-                    ary_名前(i的).Text = dt_サービス実施者(i的)("氏名").ToString
-                    ary_就業日数(i的).Text = dt_給与(i的)("就業日数").ToString
-                    ary_出勤日数(i的).Text = dt_給与(i的)("出勤日数").ToString
-                    ary_有給休暇日数(i的).Text = dt_給与(i的)("有給休暇日数").ToString
-                    ary_特別日数(i的).Text = dt_給与(i的)("特別日数").ToString
-                    ary_欠勤日数(i的).Text = dt_給与(i的)("欠勤日数").ToString
-                    ary_遅刻日数(i的).Text = dt_給与(i的)("遅刻日数").ToString
+                For i的 = 70 To Math.Min(79, dt_給与.Rows.Count - 1)
+                    ary_名前(i的 - 70).Text = dt_サービス実施者(i的)("氏名").ToString
+                    ary_就業日数(i的 - 70).Text = dt_給与(i的)("就業日数").ToString
+                    ary_出勤日数(i的 - 70).Text = dt_給与(i的)("出勤日数").ToString
+                    ary_有給休暇日数(i的 - 70).Text = dt_給与(i的)("有給休暇日数").ToString
+                    ary_特別日数(i的 - 70).Text = dt_給与(i的)("特別日数").ToString
+                    ary_欠勤日数(i的 - 70).Text = dt_給与(i的)("欠勤日数").ToString
+                    ary_遅刻日数(i的 - 70).Text = dt_給与(i的)("遅刻日数").ToString
                     ' Val turns an empty or non-numeric value into 0, so this box always holds a
                     ' number.
-                    ary_出勤時間(i的).Text = Val(dt_給与(i的)("出勤時間").ToString)
-                    ary_残業時間(i的).Text = dt_給与(i的)("残業時間").ToString
-                    ary_深夜残業時間(i的).Text = dt_給与(i的)("深夜残業時間").ToString
-                    ary_休日出勤時間(i的).Text = dt_給与(i的)("休日出勤時間").ToString
+                    ary_出勤時間(i的 - 70).Text = Val(dt_給与(i的)("出勤時間").ToString)
+                    ary_残業時間(i的 - 70).Text = dt_給与(i的)("残業時間").ToString
+                    ary_深夜残業時間(i的 - 70).Text = dt_給与(i的)("深夜残業時間").ToString
+                    ary_休日出勤時間(i的 - 70).Text = dt_給与(i的)("休日出勤時間").ToString
                     ' The three pay bases are checked in order and a later one overwrites an
                     ' earlier one: daily beats hourly, hourly beats monthly. The Val check keeps
                     ' Int away from empty values. Example: 120.5 hours at a 時給 of 1000 gives
                     ' 120500.
-                    If Val(dt_給与(i的)("基本給").ToString) <> 0 Then ary_基本給(i的).Text = Int(dt_給与(i的)("基本給").ToString)
-                    If Val(dt_給与(i的)("時給").ToString) <> 0 Then ary_基本給(i的).Text = Val(dt_給与(i的)("出勤時間").ToString) * Int(dt_給与(i的)("時給").ToString)
-                    If Val(dt_給与(i的)("日給").ToString) <> 0 Then ary_基本給(i的).Text = Val(dt_給与(i的)("出勤日数").ToString) * Int(dt_給与(i的)("日給").ToString)
+                    If Val(dt_給与(i的)("基本給").ToString) <> 0 Then ary_基本給(i的 - 70).Text = Int(dt_給与(i的)("基本給").ToString)
+                    If Val(dt_給与(i的)("時給").ToString) <> 0 Then ary_基本給(i的 - 70).Text = Val(dt_給与(i的)("出勤時間").ToString) * Int(dt_給与(i的)("時給").ToString)
+                    If Val(dt_給与(i的)("日給").ToString) <> 0 Then ary_基本給(i的 - 70).Text = Val(dt_給与(i的)("出勤日数").ToString) * Int(dt_給与(i的)("日給").ToString)
                     ' Each rate is multiplied by its hours, the three products are summed and the
                     ' sum is floored. Example: 1562.5 × 3 late-night hours gives 4687.5, shown as
                     ' 4687.
-                    ary_時間外手当(i的).Text = Int(Val(dt_給与(i的)("残業単価").ToString) * Val(ary_残業時間(i的).Text) + Val(dt_給与(i的)("深夜残業単価").ToString) * Val(ary_深夜残業時間(i的).Text) + Val(dt_給与(i的)("休日残業単価").ToString) * Val(ary_休日出勤時間(i的).Text))
-                    ary_賞与(i的).Text = dt_給与(i的)("賞与").ToString
-                    ary_家族手当(i的).Text = dt_給与(i的)("家族手当").ToString
-                    ary_業務手当(i的).Text = dt_給与(i的)("業務手当").ToString
-                    ary_皆勤手当(i的).Text = dt_給与(i的)("皆勤手当").ToString
-                    ary_役職手当(i的).Text = dt_給与(i的)("役職手当").ToString
-                    ary_課税分交通費(i的).Text = dt_給与(i的)("課税分交通費").ToString
+                    ary_時間外手当(i的 - 70).Text = Int(Val(dt_給与(i的)("残業単価").ToString) * Val(ary_残業時間(i的 - 70).Text) + Val(dt_給与(i的)("深夜残業単価").ToString) * Val(ary_深夜残業時間(i的 - 70).Text) + Val(dt_給与(i的)("休日残業単価").ToString) * Val(ary_休日出勤時間(i的 - 70).Text))
+                    ary_賞与(i的 - 70).Text = dt_給与(i的)("賞与").ToString
+                    ary_家族手当(i的 - 70).Text = dt_給与(i的)("家族手当").ToString
+                    ary_業務手当(i的 - 70).Text = dt_給与(i的)("業務手当").ToString
+                    ary_皆勤手当(i的 - 70).Text = dt_給与(i的)("皆勤手当").ToString
+                    ary_役職手当(i的 - 70).Text = dt_給与(i的)("役職手当").ToString
+                    ary_課税分交通費(i的 - 70).Text = dt_給与(i的)("課税分交通費").ToString
                     ' This total is recalculated later, after the insurance boxes are set, so only
                     ' that later value is final.
-                    ary_基本給及び諸手当の合計(i的).Text = Val(ary_基本給(i的).Text) + Int(ary_時間外手当(i的).Text) + Val(ary_賞与(i的).Text) + Val(ary_家族手当(i的).Text) + Val(ary_業務手当(i的).Text) + Val(ary_皆勤手当(i的).Text) + Val(ary_役職手当(i的).Text) + Val(ary_課税分交通費(i的).Text)
+                    ary_基本給及び諸手当の合計(i的 - 70).Text = Val(ary_基本給(i的 - 70).Text) + Int(ary_時間外手当(i的 - 70).Text) + Val(ary_賞与(i的 - 70).Text) + Val(ary_家族手当(i的 - 70).Text) + Val(ary_業務手当(i的 - 70).Text) + Val(ary_皆勤手当(i的 - 70).Text) + Val(ary_役職手当(i的 - 70).Text) + Val(ary_課税分交通費(i的 - 70).Text)
                     ' Floors to a multiple of 10: 1234 becomes 1230. Int rounds toward minus
                     ' infinity, so -1234 becomes -1240.
-                    ary_非課税分交通費(i的).Text = Int(Val(dt_給与(i的)("非課税分交通費").ToString) / 10) * 10
+                    ary_非課税分交通費(i的 - 70).Text = Int(Val(dt_給与(i的)("非課税分交通費").ToString) / 10) * 10
                     ' A DBNull field's ToString is "", which is replaced by 0 so the CDec calls
                     ' further down can parse the box.
                     If dt_給与(i的)("その他の非課税分").ToString <> "" Then
-                        ary_その他の非課税分(i的).Text = dt_給与(i的)("その他の非課税分").ToString
+                        ary_その他の非課税分(i的 - 70).Text = dt_給与(i的)("その他の非課税分").ToString
                     Else
-                        ary_その他の非課税分(i的).Text = 0
+                        ary_その他の非課税分(i的 - 70).Text = 0
                     End If
                     If dt_給与(i的)("社会保険料調整額").ToString <> "" Then
                         ' Int floors a fractional adjustment, for example 12.7 to 12 and -12.3 to
                         ' -13.
-                        ary_社会保険料調整額(i的).Text = Int(dt_給与(i的)("社会保険料調整額").ToString)
+                        ary_社会保険料調整額(i的 - 70).Text = Int(dt_給与(i的)("社会保険料調整額").ToString)
                     Else
-                        ary_社会保険料調整額(i的).Text = 0
+                        ary_社会保険料調整額(i的 - 70).Text = 0
                     End If
                     ' The health, care and pension boxes are not filled until the next loop, so
                     ' this sum is recalculated there.
-                    ary_社会保険料控除額の合計(i的).Text = Val(ary_健康保険料(i的).Text) + Val(ary_介護保険料(i的).Text) + Val(ary_厚生年金保険料(i的).Text) + Val(ary_雇用保険料(i的).Text) + Val(ary_社会保険料調整額(i的).Text)
-                    ary_住民税(i的).Text = dt_給与(i的)("住民税第２回目以降").ToString
+                    ary_社会保険料控除額の合計(i的 - 70).Text = Val(ary_健康保険料(i的 - 70).Text) + Val(ary_介護保険料(i的 - 70).Text) + Val(ary_厚生年金保険料(i的 - 70).Text) + Val(ary_雇用保険料(i的 - 70).Text) + Val(ary_社会保険料調整額(i的 - 70).Text)
+                    ary_住民税(i的 - 70).Text = dt_給与(i的)("住民税第２回目以降").ToString
                     If dt_給与(i的)("積立金").ToString <> "" Then
-                        ary_積立金(i的).Text = dt_給与(i的)("積立金").ToString
+                        ary_積立金(i的 - 70).Text = dt_給与(i的)("積立金").ToString
                     Else
-                        ary_積立金(i的).Text = 0
+                        ary_積立金(i的 - 70).Text = 0
                     End If
                     If dt_給与(i的)("税還付").ToString <> "" Then
-                        ary_税還付(i的).Text = dt_給与(i的)("税還付").ToString
+                        ary_税還付(i的 - 70).Text = dt_給与(i的)("税還付").ToString
                     Else
-                        ary_税還付(i的).Text = 0
+                        ary_税還付(i的 - 70).Text = 0
                     End If
                     If dt_給与(i的)("年末調整不足額").ToString <> "" Then
-                        ary_年末調整不足額(i的).Text = dt_給与(i的)("年末調整不足額").ToString
+                        ary_年末調整不足額(i的 - 70).Text = dt_給与(i的)("年末調整不足額").ToString
                     Else
-                        ary_年末調整不足額(i的).Text = 0
+                        ary_年末調整不足額(i的 - 70).Text = 0
                     End If
                 Next
 
@@ -162,51 +166,52 @@ Partial Module 月別給与一覧表表示
                 Dim dt_厚生年金保険料額表 As New DataTable
                 da_厚生年金保険料額表.Fill(dt_厚生年金保険料額表)
 
-                For i的 = 70 To dt_給与.Rows.Count - 1
+                For i的 = 70 To Math.Min(79, dt_給与.Rows.Count - 1)
                     ' A zero or empty standard monthly amount gives a premium of 0 and skips
                     ' reading the rate table. A positive amount with no matching table row throws
                     ' at (0).
                     If Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        ary_健康保険料(i的).Text = dt_健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        ary_健康保険料(i的 - 70).Text = dt_健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        ary_健康保険料(i的).Text = 0
+                        ary_健康保険料(i的 - 70).Text = 0
                     End If
                     ' Care premium is 10/1000 of the health standard monthly amount: 300000 gives
                     ' 3000. A fraction is left in place here and is only rounded when the box is
                     ' formatted.
-                    ary_介護保険料(i的).Text = IIf(IsDBNull(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString), 0, Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    ary_介護保険料(i的 - 70).Text = IIf(IsDBNull(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString), 0, Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
                     If Val(dt_基本データ_個人(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        ary_厚生年金保険料(i的).Text = dt_厚生年金保険料額表(0)("被保険者負担額").ToString
+                        ary_厚生年金保険料(i的 - 70).Text = dt_厚生年金保険料額表(0)("被保険者負担額").ToString
                     Else
-                        ary_厚生年金保険料(i的).Text = 0
+                        ary_厚生年金保険料(i的 - 70).Text = 0
                     End If
-                    ary_基本給及び諸手当の合計(i的).Text = Int(ary_基本給(i的).Text) + Int(ary_時間外手当(i的).Text) + Val(ary_賞与(i的).Text) + Val(ary_家族手当(i的).Text) + Val(ary_業務手当(i的).Text) + Val(ary_皆勤手当(i的).Text) + Val(ary_役職手当(i的).Text) + Val(ary_課税分交通費(i的).Text)
+                    ary_基本給及び諸手当の合計(i的 - 70).Text = Int(ary_基本給(i的 - 70).Text) + Int(ary_時間外手当(i的 - 70).Text) + Val(ary_賞与(i的 - 70).Text) + Val(ary_家族手当(i的 - 70).Text) + Val(ary_業務手当(i的 - 70).Text) + Val(ary_皆勤手当(i的 - 70).Text) + Val(ary_役職手当(i的 - 70).Text) + Val(ary_課税分交通費(i的 - 70).Text)
                     ' Non-taxable pay is kept out of the taxable base below but is added into
                     ' gross pay.
-                    ary_非課税分賃金の合計(i的).Text = Val(ary_非課税分交通費(i的).Text) + Val(ary_その他の非課税分(i的).Text)
-                    ary_総支給額(i的).Text = Int(ary_基本給及び諸手当の合計(i的).Text) + Val(ary_非課税分賃金の合計(i的).Text)
-                    ary_社会保険料控除額の合計(i的).Text = Val(ary_健康保険料(i的).Text) + Val(ary_介護保険料(i的).Text) + Val(ary_厚生年金保険料(i的).Text) + Val(ary_雇用保険料(i的).Text) + Val(ary_社会保険料調整額(i的).Text)
+                    ary_非課税分賃金の合計(i的 - 70).Text = Val(ary_非課税分交通費(i的 - 70).Text) + Val(ary_その他の非課税分(i的 - 70).Text)
+                    ary_総支給額(i的 - 70).Text = Int(ary_基本給及び諸手当の合計(i的 - 70).Text) + Val(ary_非課税分賃金の合計(i的 - 70).Text)
+                    ary_雇用保険料(i的 - 70).Text = Int(ary_基本給及び諸手当の合計(i的 - 70).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    ary_社会保険料控除額の合計(i的 - 70).Text = Val(ary_健康保険料(i的 - 70).Text) + Val(ary_介護保険料(i的 - 70).Text) + Val(ary_厚生年金保険料(i的 - 70).Text) + Val(ary_雇用保険料(i的 - 70).Text) + Val(ary_社会保険料調整額(i的 - 70).Text)
                     ' Taxable amount is taxable pay minus social insurance deductions. Example:
                     ' 280000 − 40000 = 240000.
-                    ary_課税対象額(i的).Text = Int(ary_基本給及び諸手当の合計(i的).Text) - Val(ary_社会保険料控除額の合計(i的).Text)
+                    ary_課税対象額(i的 - 70).Text = Int(ary_基本給及び諸手当の合計(i的 - 70).Text) - Val(ary_社会保険料控除額の合計(i的 - 70).Text)
                     ' Each bracket applies a rate and subtracts a fixed amount, then rounds to the
                     ' nearest 10 through Int(x / 10 + 0.5) * 10. Example: 200000 × 0.1021 − 8296 =
                     ' 12124, giving 12120. Below 162501 the rate is 0.05105 with nothing
                     ' subtracted: 100000 gives 5105, which rounds to 5110.
-                    ary_源泉所得税(i的).Text = IIf(Val(ary_課税対象額(i的).Text) <= 162500, Int(Val(ary_課税対象額(i的).Text) * 0.05105 / 10 + 0.5) * 10, _
-                                               IIf(Val(ary_課税対象額(i的).Text) >= 162501 And Val(ary_課税対象額(i的).Text) <= 275000, Int((Val(ary_課税対象額(i的).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
-                                               IIf(Val(ary_課税対象額(i的).Text) >= 275001 And Val(ary_課税対象額(i的).Text) <= 579166, Int((Val(ary_課税対象額(i的).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
-                                               IIf(Val(ary_課税対象額(i的).Text) >= 579167 And Val(ary_課税対象額(i的).Text) <= 750000, Int((Val(ary_課税対象額(i的).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
-                                               IIf(Val(ary_課税対象額(i的).Text) >= 750001 And Val(ary_課税対象額(i的).Text) <= 1500000, Int((Val(ary_課税対象額(i的).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
-                                               IIf(Val(ary_課税対象額(i的).Text) >= 1500001, Int((Val(ary_課税対象額(i的).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    ary_源泉所得税(i的 - 70).Text = IIf(Val(ary_課税対象額(i的 - 70).Text) <= 162500, Int(Val(ary_課税対象額(i的 - 70).Text) * 0.05105 / 10 + 0.5) * 10, _
+                                               IIf(Val(ary_課税対象額(i的 - 70).Text) >= 162501 And Val(ary_課税対象額(i的 - 70).Text) <= 275000, Int((Val(ary_課税対象額(i的 - 70).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
+                                               IIf(Val(ary_課税対象額(i的 - 70).Text) >= 275001 And Val(ary_課税対象額(i的 - 70).Text) <= 579166, Int((Val(ary_課税対象額(i的 - 70).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
+                                               IIf(Val(ary_課税対象額(i的 - 70).Text) >= 579167 And Val(ary_課税対象額(i的 - 70).Text) <= 750000, Int((Val(ary_課税対象額(i的 - 70).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
+                                               IIf(Val(ary_課税対象額(i的 - 70).Text) >= 750001 And Val(ary_課税対象額(i的 - 70).Text) <= 1500000, Int((Val(ary_課税対象額(i的 - 70).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
+                                               IIf(Val(ary_課税対象額(i的 - 70).Text) >= 1500001, Int((Val(ary_課税対象額(i的 - 70).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
 
                     ' Resident tax and 積立金 are grouped with income tax, apart from social
                     ' insurance.
-                    ary_税金等控除額の合計(i的).Text = Val(ary_源泉所得税(i的).Text) + Val(ary_住民税(i的).Text) + Val(ary_積立金(i的).Text)
-                    ary_総控除額(i的).Text = Val(ary_社会保険料控除額の合計(i的).Text) + Val(ary_税金等控除額の合計(i的).Text)
+                    ary_税金等控除額の合計(i的 - 70).Text = Val(ary_源泉所得税(i的 - 70).Text) + Val(ary_住民税(i的 - 70).Text) + Val(ary_積立金(i的 - 70).Text)
+                    ary_総控除額(i的 - 70).Text = Val(ary_社会保険料控除額の合計(i的 - 70).Text) + Val(ary_税金等控除額の合計(i的 - 70).Text)
                     ' Refund is added and year-end shortfall is subtracted after all deductions.
                     ' Example: 300000 − 60000 + 2000 − 1000 = 241000.
-                    ary_差引支給額(i的).Text = Val(ary_総支給額(i的).Text) - Val(ary_総控除額(i的).Text) + Val(ary_税還付(i的).Text) - Val(ary_年末調整不足額(i的).Text)
+                    ary_差引支給額(i的 - 70).Text = Val(ary_総支給額(i的 - 70).Text) - Val(ary_総控除額(i的 - 70).Text) + Val(ary_税還付(i的 - 70).Text) - Val(ary_年末調整不足額(i的 - 70).Text)
 
                 Next
 
@@ -215,87 +220,87 @@ Partial Module 月別給与一覧表表示
                 ' Runs only after every row figure is final and after 合計(), because the separators
                 ' are added here. CDec needs each box to hold numeric text, so an empty box
                 ' throws.
-                For i的 = 70 To dt_給与.Rows.Count - 1
+                For i的 = 70 To Math.Min(79, dt_給与.Rows.Count - 1)
                     ' These reads must all finish before any box is rewritten, although no value
                     ' here depends on another box.
-                    Dim aaa As Decimal = CDec(ary_就業日数(i的).Text)
-                    Dim bbb As Decimal = CDec(ary_出勤日数(i的).Text)
-                    Dim ccc As Decimal = CDec(ary_有給休暇日数(i的).Text)
-                    Dim ddd As Decimal = CDec(ary_特別日数(i的).Text)
-                    Dim eee As Decimal = CDec(ary_欠勤日数(i的).Text)
-                    Dim fff As Decimal = CDec(ary_遅刻日数(i的).Text)
-                    Dim ggg As Decimal = CDec(ary_出勤時間(i的).Text)
-                    Dim hhh As Decimal = CDec(ary_残業時間(i的).Text)
-                    Dim iii As Decimal = CDec(ary_深夜残業時間(i的).Text)
-                    Dim jjj As Decimal = CDec(ary_休日出勤時間(i的).Text)
-                    Dim kkk As Decimal = CDec(ary_基本給(i的).Text)
-                    Dim lll As Decimal = CDec(ary_時間外手当(i的).Text)
-                    Dim nnn As Decimal = CDec(ary_家族手当(i的).Text)
-                    Dim ooo As Decimal = CDec(ary_業務手当(i的).Text)
-                    Dim ppp As Decimal = CDec(ary_皆勤手当(i的).Text)
-                    Dim qqq As Decimal = CDec(ary_役職手当(i的).Text)
-                    Dim rrr As Decimal = CDec(ary_課税分交通費(i的).Text)
-                    Dim ttt As Decimal = CDec(ary_非課税分交通費(i的).Text)
-                    Dim uuu As Decimal = CDec(ary_その他の非課税分(i的).Text)
-                    Dim www As Decimal = CDec(ary_健康保険料(i的).Text)
-                    Dim xxx As Decimal = CDec(ary_介護保険料(i的).Text)
-                    Dim yyy As Decimal = CDec(ary_厚生年金保険料(i的).Text)
-                    Dim zzz As Decimal = CDec(ary_雇用保険料(i的).Text)
-                    Dim aaaa As Decimal = CDec(ary_社会保険料調整額(i的).Text)
-                    Dim cccc As Decimal = CDec(ary_源泉所得税(i的).Text)
-                    Dim dddd As Decimal = CDec(ary_住民税(i的).Text)
-                    Dim eeee As Decimal = CDec(ary_積立金(i的).Text)
-                    Dim gggg As Decimal = CDec(ary_税還付(i的).Text)
-                    Dim hhhh As Decimal = CDec(ary_年末調整不足額(i的).Text)
-                    Dim iiii As Decimal = CDec(ary_課税対象額(i的).Text)
-                    Dim jjjj As Decimal = CDec(ary_総支給額(i的).Text)
-                    Dim ffff As Decimal = CDec(ary_税金等控除額の合計(i的).Text)
-                    Dim kkkk As Decimal = CDec(ary_総控除額(i的).Text)
-                    Dim bbbb As Decimal = CDec(ary_社会保険料控除額の合計(i的).Text)
-                    Dim llll As Decimal = CDec(ary_差引支給額(i的).Text)
-                    Dim sss As Decimal = CDec(ary_基本給及び諸手当の合計(i的).Text)
-                    Dim vvv As Decimal = CDec(ary_非課税分賃金の合計(i的).Text)
+                    Dim aaa As Decimal = CDec(ary_就業日数(i的 - 70).Text)
+                    Dim bbb As Decimal = CDec(ary_出勤日数(i的 - 70).Text)
+                    Dim ccc As Decimal = CDec(ary_有給休暇日数(i的 - 70).Text)
+                    Dim ddd As Decimal = CDec(ary_特別日数(i的 - 70).Text)
+                    Dim eee As Decimal = CDec(ary_欠勤日数(i的 - 70).Text)
+                    Dim fff As Decimal = CDec(ary_遅刻日数(i的 - 70).Text)
+                    Dim ggg As Decimal = CDec(ary_出勤時間(i的 - 70).Text)
+                    Dim hhh As Decimal = CDec(ary_残業時間(i的 - 70).Text)
+                    Dim iii As Decimal = CDec(ary_深夜残業時間(i的 - 70).Text)
+                    Dim jjj As Decimal = CDec(ary_休日出勤時間(i的 - 70).Text)
+                    Dim kkk As Decimal = CDec(ary_基本給(i的 - 70).Text)
+                    Dim lll As Decimal = CDec(ary_時間外手当(i的 - 70).Text)
+                    Dim nnn As Decimal = CDec(ary_家族手当(i的 - 70).Text)
+                    Dim ooo As Decimal = CDec(ary_業務手当(i的 - 70).Text)
+                    Dim ppp As Decimal = CDec(ary_皆勤手当(i的 - 70).Text)
+                    Dim qqq As Decimal = CDec(ary_役職手当(i的 - 70).Text)
+                    Dim rrr As Decimal = CDec(ary_課税分交通費(i的 - 70).Text)
+                    Dim ttt As Decimal = CDec(ary_非課税分交通費(i的 - 70).Text)
+                    Dim uuu As Decimal = CDec(ary_その他の非課税分(i的 - 70).Text)
+                    Dim www As Decimal = CDec(ary_健康保険料(i的 - 70).Text)
+                    Dim xxx As Decimal = CDec(ary_介護保険料(i的 - 70).Text)
+                    Dim yyy As Decimal = CDec(ary_厚生年金保険料(i的 - 70).Text)
+                    Dim zzz As Decimal = CDec(ary_雇用保険料(i的 - 70).Text)
+                    Dim aaaa As Decimal = CDec(ary_社会保険料調整額(i的 - 70).Text)
+                    Dim cccc As Decimal = CDec(ary_源泉所得税(i的 - 70).Text)
+                    Dim dddd As Decimal = CDec(ary_住民税(i的 - 70).Text)
+                    Dim eeee As Decimal = CDec(ary_積立金(i的 - 70).Text)
+                    Dim gggg As Decimal = CDec(ary_税還付(i的 - 70).Text)
+                    Dim hhhh As Decimal = CDec(ary_年末調整不足額(i的 - 70).Text)
+                    Dim iiii As Decimal = CDec(ary_課税対象額(i的 - 70).Text)
+                    Dim jjjj As Decimal = CDec(ary_総支給額(i的 - 70).Text)
+                    Dim ffff As Decimal = CDec(ary_税金等控除額の合計(i的 - 70).Text)
+                    Dim kkkk As Decimal = CDec(ary_総控除額(i的 - 70).Text)
+                    Dim bbbb As Decimal = CDec(ary_社会保険料控除額の合計(i的 - 70).Text)
+                    Dim llll As Decimal = CDec(ary_差引支給額(i的 - 70).Text)
+                    Dim sss As Decimal = CDec(ary_基本給及び諸手当の合計(i的 - 70).Text)
+                    Dim vvv As Decimal = CDec(ary_非課税分賃金の合計(i的 - 70).Text)
 
 
                     ' "#,##0" rounds to a whole number and inserts group separators: 1234567.5 is
                     ' shown as "1,234,568".
-                    ary_就業日数(i的).Text = aaa.ToString("#,##0")
-                    ary_出勤日数(i的).Text = bbb.ToString("#,##0")
-                    ary_有給休暇日数(i的).Text = ccc.ToString("#,##0")
-                    ary_特別日数(i的).Text = ddd.ToString("#,##0")
-                    ary_欠勤日数(i的).Text = eee.ToString("#,##0")
-                    ary_遅刻日数(i的).Text = fff.ToString("#,##0")
-                    ary_出勤時間(i的).Text = ggg.ToString("#,##0")
-                    ary_残業時間(i的).Text = hhh.ToString("#,##0")
-                    ary_深夜残業時間(i的).Text = iii.ToString("#,##0")
-                    ary_休日出勤時間(i的).Text = jjj.ToString("#,##0")
-                    ary_基本給(i的).Text = kkk.ToString("#,##0")
-                    ary_時間外手当(i的).Text = lll.ToString("#,##0")
-                    ary_家族手当(i的).Text = nnn.ToString("#,##0")
-                    ary_業務手当(i的).Text = ooo.ToString("#,##0")
-                    ary_皆勤手当(i的).Text = ppp.ToString("#,##0")
-                    ary_役職手当(i的).Text = qqq.ToString("#,##0")
-                    ary_課税分交通費(i的).Text = rrr.ToString("#,##0")
-                    ary_非課税分交通費(i的).Text = ttt.ToString("#,##0")
-                    ary_その他の非課税分(i的).Text = uuu.ToString("#,##0")
-                    ary_健康保険料(i的).Text = www.ToString("#,##0")
-                    ary_介護保険料(i的).Text = xxx.ToString("#,##0")
-                    ary_厚生年金保険料(i的).Text = yyy.ToString("#,##0")
-                    ary_雇用保険料(i的).Text = zzz.ToString("#,##0")
-                    ary_社会保険料調整額(i的).Text = aaaa.ToString("#,##0")
-                    ary_源泉所得税(i的).Text = cccc.ToString("#,##0")
-                    ary_住民税(i的).Text = dddd.ToString("#,##0")
-                    ary_積立金(i的).Text = eeee.ToString("#,##0")
-                    ary_税還付(i的).Text = gggg.ToString("#,##0")
-                    ary_年末調整不足額(i的).Text = hhhh.ToString("#,##0")
-                    ary_課税対象額(i的).Text = iiii.ToString("#,##0")
-                    ary_総支給額(i的).Text = jjjj.ToString("#,##0")
-                    ary_税金等控除額の合計(i的).Text = ffff.ToString("#,##0")
-                    ary_総控除額(i的).Text = kkkk.ToString("#,##0")
-                    ary_社会保険料控除額の合計(i的).Text = bbbb.ToString("#,##0")
-                    ary_差引支給額(i的).Text = llll.ToString("#,##0")
-                    ary_基本給及び諸手当の合計(i的).Text = sss.ToString("#,##0")
-                    ary_非課税分賃金の合計(i的).Text = vvv.ToString("#,##0")
+                    ary_就業日数(i的 - 70).Text = aaa.ToString("#,##0")
+                    ary_出勤日数(i的 - 70).Text = bbb.ToString("#,##0")
+                    ary_有給休暇日数(i的 - 70).Text = ccc.ToString("#,##0")
+                    ary_特別日数(i的 - 70).Text = ddd.ToString("#,##0")
+                    ary_欠勤日数(i的 - 70).Text = eee.ToString("#,##0")
+                    ary_遅刻日数(i的 - 70).Text = fff.ToString("#,##0")
+                    ary_出勤時間(i的 - 70).Text = ggg.ToString("#,##0")
+                    ary_残業時間(i的 - 70).Text = hhh.ToString("#,##0")
+                    ary_深夜残業時間(i的 - 70).Text = iii.ToString("#,##0")
+                    ary_休日出勤時間(i的 - 70).Text = jjj.ToString("#,##0")
+                    ary_基本給(i的 - 70).Text = kkk.ToString("#,##0")
+                    ary_時間外手当(i的 - 70).Text = lll.ToString("#,##0")
+                    ary_家族手当(i的 - 70).Text = nnn.ToString("#,##0")
+                    ary_業務手当(i的 - 70).Text = ooo.ToString("#,##0")
+                    ary_皆勤手当(i的 - 70).Text = ppp.ToString("#,##0")
+                    ary_役職手当(i的 - 70).Text = qqq.ToString("#,##0")
+                    ary_課税分交通費(i的 - 70).Text = rrr.ToString("#,##0")
+                    ary_非課税分交通費(i的 - 70).Text = ttt.ToString("#,##0")
+                    ary_その他の非課税分(i的 - 70).Text = uuu.ToString("#,##0")
+                    ary_健康保険料(i的 - 70).Text = www.ToString("#,##0")
+                    ary_介護保険料(i的 - 70).Text = xxx.ToString("#,##0")
+                    ary_厚生年金保険料(i的 - 70).Text = yyy.ToString("#,##0")
+                    ary_雇用保険料(i的 - 70).Text = zzz.ToString("#,##0")
+                    ary_社会保険料調整額(i的 - 70).Text = aaaa.ToString("#,##0")
+                    ary_源泉所得税(i的 - 70).Text = cccc.ToString("#,##0")
+                    ary_住民税(i的 - 70).Text = dddd.ToString("#,##0")
+                    ary_積立金(i的 - 70).Text = eeee.ToString("#,##0")
+                    ary_税還付(i的 - 70).Text = gggg.ToString("#,##0")
+                    ary_年末調整不足額(i的 - 70).Text = hhhh.ToString("#,##0")
+                    ary_課税対象額(i的 - 70).Text = iiii.ToString("#,##0")
+                    ary_総支給額(i的 - 70).Text = jjjj.ToString("#,##0")
+                    ary_税金等控除額の合計(i的 - 70).Text = ffff.ToString("#,##0")
+                    ary_総控除額(i的 - 70).Text = kkkk.ToString("#,##0")
+                    ary_社会保険料控除額の合計(i的 - 70).Text = bbbb.ToString("#,##0")
+                    ary_差引支給額(i的 - 70).Text = llll.ToString("#,##0")
+                    ary_基本給及び諸手当の合計(i的 - 70).Text = sss.ToString("#,##0")
+                    ary_非課税分賃金の合計(i的 - 70).Text = vvv.ToString("#,##0")
 
                 Next
 

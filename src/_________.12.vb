@@ -67,19 +67,23 @@ Partial Module 月別給与一覧表表示
 
             ' Rows are filled only when this option is selected. Otherwise the page is left as it
             ' was.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", Connection)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton9.Checked = True Then
-                For i = 80 To mTable.Rows.Count - 1
-                    txt氏名(i).Text = vTable.Rows(i)("氏名").ToString
-                    txt就業(i).Text = mTable.Rows(i)("就業日数").ToString
-                    txt出勤(i).Text = mTable.Rows(i)("出勤日数").ToString
-                    txt有給休暇(i).Text = mTable.Rows(i)("有給休暇日数").ToString
-                    txt特別(i).Text = mTable.Rows(i)("特別日数").ToString
-                    txt欠勤(i).Text = mTable.Rows(i)("欠勤日数").ToString
-                    txt遅刻(i).Text = mTable.Rows(i)("遅刻日数").ToString
-                    txt出勤時間(i).Text = Val(mTable.Rows(i)("出勤時間").ToString)
-                    txt残業(i).Text = mTable.Rows(i)("残業時間").ToString
-                    txt深夜(i).Text = mTable.Rows(i)("深夜残業時間").ToString
-                    txt休日(i).Text = mTable.Rows(i)("休日出勤時間").ToString
+                For i = 80 To Math.Min(89, mTable.Rows.Count - 1)
+                    txt氏名(i - 80).Text = vTable.Rows(i)("氏名").ToString
+                    txt就業(i - 80).Text = mTable.Rows(i)("就業日数").ToString
+                    txt出勤(i - 80).Text = mTable.Rows(i)("出勤日数").ToString
+                    txt有給休暇(i - 80).Text = mTable.Rows(i)("有給休暇日数").ToString
+                    txt特別(i - 80).Text = mTable.Rows(i)("特別日数").ToString
+                    txt欠勤(i - 80).Text = mTable.Rows(i)("欠勤日数").ToString
+                    txt遅刻(i - 80).Text = mTable.Rows(i)("遅刻日数").ToString
+                    txt出勤時間(i - 80).Text = Val(mTable.Rows(i)("出勤時間").ToString)
+                    txt残業(i - 80).Text = mTable.Rows(i)("残業時間").ToString
+                    txt深夜(i - 80).Text = mTable.Rows(i)("深夜残業時間").ToString
+                    txt休日(i - 80).Text = mTable.Rows(i)("休日出勤時間").ToString
                     ' Base pay checks run in order, and each later non-zero rate overwrites the
                     ' earlier result, so a daily rate wins over an hourly rate, which wins over a
                     ' fixed salary. With an hourly rate of 1000 and 160 hours, base pay is 160000.
@@ -87,59 +91,59 @@ Partial Module 月別給与一覧表表示
                     If Val(mTable.Rows(i)("基本給").ToString) <> 0 Then
                         ' Int is reached only when Val is non-zero, so an empty field never gets
                         ' here. Any fraction is dropped.
-                        txt基本給(i).Text = Int(mTable.Rows(i)("基本給").ToString)
+                        txt基本給(i - 80).Text = Int(mTable.Rows(i)("基本給").ToString)
                     End If
                     If Val(mTable.Rows(i)("時給").ToString) <> 0 Then
-                        txt基本給(i).Text = Val(mTable.Rows(i)("出勤時間").ToString) * Int(mTable.Rows(i)("時給").ToString)
+                        txt基本給(i - 80).Text = Val(mTable.Rows(i)("出勤時間").ToString) * Int(mTable.Rows(i)("時給").ToString)
                     End If
                     If Val(mTable.Rows(i)("日給").ToString) <> 0 Then
-                        txt基本給(i).Text = Val(mTable.Rows(i)("出勤日数").ToString) * Int(mTable.Rows(i)("日給").ToString)
+                        txt基本給(i - 80).Text = Val(mTable.Rows(i)("出勤日数").ToString) * Int(mTable.Rows(i)("日給").ToString)
                     End If
                     ' Overtime pay is the sum of rate times hours for regular, late-night and
                     ' holiday overtime, cut to whole yen. A rate of 1250 for 10.5 hours gives
                     ' 13125.
-                    txt時間外手当(i).Text = Int(Val(mTable.Rows(i)("残業単価").ToString) * Val(txt残業(i).Text) + Val(mTable.Rows(i)("深夜残業単価").ToString) * Val(txt深夜(i).Text) + Val(mTable.Rows(i)("休日残業単価").ToString) * Val(txt休日(i).Text))
-                    txt賞与(i).Text = mTable.Rows(i)("賞与").ToString
-                    txt家族手当(i).Text = mTable.Rows(i)("家族手当").ToString
-                    txt業務手当(i).Text = mTable.Rows(i)("業務手当").ToString
-                    txt皆勤手当(i).Text = mTable.Rows(i)("皆勤手当").ToString
-                    txt役職手当(i).Text = mTable.Rows(i)("役職手当").ToString
-                    txt課税分交通費(i).Text = mTable.Rows(i)("課税分交通費").ToString
-                    txt基本給及び諸手当の合計(i).Text = Val(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Val(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Val(txt業務手当(i).Text) + Val(txt皆勤手当(i).Text) + Val(txt役職手当(i).Text) + Val(txt課税分交通費(i).Text)
+                    txt時間外手当(i - 80).Text = Int(Val(mTable.Rows(i)("残業単価").ToString) * Val(txt残業(i - 80).Text) + Val(mTable.Rows(i)("深夜残業単価").ToString) * Val(txt深夜(i - 80).Text) + Val(mTable.Rows(i)("休日残業単価").ToString) * Val(txt休日(i - 80).Text))
+                    txt賞与(i - 80).Text = mTable.Rows(i)("賞与").ToString
+                    txt家族手当(i - 80).Text = mTable.Rows(i)("家族手当").ToString
+                    txt業務手当(i - 80).Text = mTable.Rows(i)("業務手当").ToString
+                    txt皆勤手当(i - 80).Text = mTable.Rows(i)("皆勤手当").ToString
+                    txt役職手当(i - 80).Text = mTable.Rows(i)("役職手当").ToString
+                    txt課税分交通費(i - 80).Text = mTable.Rows(i)("課税分交通費").ToString
+                    txt基本給及び諸手当の合計(i - 80).Text = Val(txt基本給(i - 80).Text) + Int(txt時間外手当(i - 80).Text) + Val(txt賞与(i - 80).Text) + Val(txt家族手当(i - 80).Text) + Val(txt業務手当(i - 80).Text) + Val(txt皆勤手当(i - 80).Text) + Val(txt役職手当(i - 80).Text) + Val(txt課税分交通費(i - 80).Text)
                     ' Non-taxable commuting pay is cut down to a multiple of 10 yen, so 12345
                     ' becomes 12340.
-                    txt非課税分交通費(i).Text = Int(Val(mTable.Rows(i)("非課税分交通費").ToString) / 10) * 10
+                    txt非課税分交通費(i - 80).Text = Int(Val(mTable.Rows(i)("非課税分交通費").ToString) / 10) * 10
                     ' Empty fields are set to 0 so the later CDec calls always get numeric text.
                     ' CDec of an empty string throws InvalidCastException.
                     If mTable.Rows(i)("その他の非課税分").ToString <> "" Then
-                        txtその他の非課税分(i).Text = mTable.Rows(i)("その他の非課税分").ToString
+                        txtその他の非課税分(i - 80).Text = mTable.Rows(i)("その他の非課税分").ToString
                     Else
-                        txtその他の非課税分(i).Text = 0
+                        txtその他の非課税分(i - 80).Text = 0
                     End If
                     If mTable.Rows(i)("社会保険料調整額").ToString <> "" Then
                         ' Int floors the adjustment to a whole number, so 100.7 becomes 100.
-                        txt社会保険料調整額(i).Text = Int(mTable.Rows(i)("社会保険料調整額").ToString)
+                        txt社会保険料調整額(i - 80).Text = Int(mTable.Rows(i)("社会保険料調整額").ToString)
                     Else
-                        txt社会保険料調整額(i).Text = 0
+                        txt社会保険料調整額(i - 80).Text = 0
                     End If
                     ' At this point the premium boxes still hold their earlier text. The total is
                     ' worked out again after the premiums are set in the next loop.
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
-                    txt住民税(i).Text = mTable.Rows(i)("住民税第２回目以降").ToString
+                    txt社会保険料控除額の合計(i - 80).Text = Val(txt健康保険料(i - 80).Text) + Val(txt介護保険料(i - 80).Text) + Val(txt厚生年金保険料(i - 80).Text) + Val(txt雇用保険料(i - 80).Text) + Val(txt社会保険料調整額(i - 80).Text)
+                    txt住民税(i - 80).Text = mTable.Rows(i)("住民税第２回目以降").ToString
                     If mTable.Rows(i)("積立金").ToString <> "" Then
-                        txt積立金(i).Text = mTable.Rows(i)("積立金").ToString
+                        txt積立金(i - 80).Text = mTable.Rows(i)("積立金").ToString
                     Else
-                        txt積立金(i).Text = 0
+                        txt積立金(i - 80).Text = 0
                     End If
                     If mTable.Rows(i)("税還付").ToString <> "" Then
-                        txt税還付(i).Text = mTable.Rows(i)("税還付").ToString
+                        txt税還付(i - 80).Text = mTable.Rows(i)("税還付").ToString
                     Else
-                        txt税還付(i).Text = 0
+                        txt税還付(i - 80).Text = 0
                     End If
                     If mTable.Rows(i)("年末調整不足額").ToString <> "" Then
-                        txt年末調整不足額(i).Text = mTable.Rows(i)("年末調整不足額").ToString
+                        txt年末調整不足額(i - 80).Text = mTable.Rows(i)("年末調整不足額").ToString
                     Else
-                        txt年末調整不足額(i).Text = 0
+                        txt年末調整不足額(i - 80).Text = 0
                     End If
                 Next
 
@@ -170,136 +174,137 @@ Partial Module 月別給与一覧表表示
                 Dim rTable5 As New DataTable
                 rAdapter5.Fill(rTable5)
 
-                For i = 80 To mTable.Rows.Count - 1
+                For i = 80 To Math.Min(89, mTable.Rows.Count - 1)
                     ' Rows(0) of the premium table is read only when the remuneration is above
                     ' zero, so a zero grade never needs a matching row.
                     If Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString) > 0 Then
                         ' This is the health premium share for an insured person outside
                         ' care-insurance category 2. The care premium is added separately just
                         ' below.
-                        txt健康保険料(i).Text = rTable4.Rows(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        txt健康保険料(i - 80).Text = rTable4.Rows(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        txt健康保険料(i).Text = 0
+                        txt健康保険料(i - 80).Text = 0
                     End If
                     ' The care premium is the health-insurance standard monthly remuneration * 10
                     ' / 1000, so 300000 gives 3000. Val of an empty field gives 0, so a missing
                     ' remuneration gives a premium of 0.
-                    txt介護保険料(i).Text = (IIf(IsDBNull(rTable10.Rows(0)("健康保険標準報酬月額").ToString), 0, Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    txt介護保険料(i - 80).Text = (IIf(IsDBNull(rTable10.Rows(0)("健康保険標準報酬月額").ToString), 0, Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
                     If Val(rTable10.Rows(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        txt厚生年金保険料(i).Text = rTable5.Rows(0)("被保険者負担額").ToString
+                        txt厚生年金保険料(i - 80).Text = rTable5.Rows(0)("被保険者負担額").ToString
                     Else
-                        txt厚生年金保険料(i).Text = 0
+                        txt厚生年金保険料(i - 80).Text = 0
                     End If
                     ' This recomputation replaces the total from the first loop, so the figure
                     ' shown is this one. It adds base pay, overtime, bonus, family, duty and
                     ' taxable commuting allowances only.
-                    txt基本給及び諸手当の合計(i).Text = Int(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Val(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Val(txt業務手当(i).Text) + Val(txt課税分交通費(i).Text)
-                    txt非課税分賃金の合計(i).Text = Val(txt非課税分交通費(i).Text) + Val(txtその他の非課税分(i).Text)
+                    txt基本給及び諸手当の合計(i - 80).Text = Int(txt基本給(i - 80).Text) + Int(txt時間外手当(i - 80).Text) + Val(txt賞与(i - 80).Text) + Val(txt家族手当(i - 80).Text) + Val(txt業務手当(i - 80).Text) + Val(txt課税分交通費(i - 80).Text)
+                    txt非課税分賃金の合計(i - 80).Text = Val(txt非課税分交通費(i - 80).Text) + Val(txtその他の非課税分(i - 80).Text)
                     ' Total pay is the taxable total plus the non-taxable total.
-                    txt総支給額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) + Val(txt非課税分賃金の合計(i).Text)
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
+                    txt総支給額(i - 80).Text = Int(txt基本給及び諸手当の合計(i - 80).Text) + Val(txt非課税分賃金の合計(i - 80).Text)
+                    txt雇用保険料(i - 80).Text = Int(txt基本給及び諸手当の合計(i - 80).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    txt社会保険料控除額の合計(i - 80).Text = Val(txt健康保険料(i - 80).Text) + Val(txt介護保険料(i - 80).Text) + Val(txt厚生年金保険料(i - 80).Text) + Val(txt雇用保険料(i - 80).Text) + Val(txt社会保険料調整額(i - 80).Text)
                     ' The taxable amount is the taxable pay total less all social insurance
                     ' deductions.
-                    txt課税対象額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) - Val(txt社会保険料控除額の合計(i).Text)
+                    txt課税対象額(i - 80).Text = Int(txt基本給及び諸手当の合計(i - 80).Text) - Val(txt社会保険料控除額の合計(i - 80).Text)
                     ' Withholding tax by income band: the taxable amount times the band rate, less
                     ' the band deduction, rounded to the nearest 10 yen by Int(x / 10 + 0.5) * 10.
                     ' For example, 200000 falls in the second band: 200000 * 0.1021 - 8296 =
                     ' 12124, then 1212.4 + 0.5 gives Int 1212, so the tax is 12120. In the first
                     ' band, 100000 * 0.05105 = 5105, then 510.5 + 0.5 = 511, so the tax is 5110.
                     ' Zero and negative amounts take the first band.
-                    txt源泉所得税(i).Text = IIf(Val(txt課税対象額(i).Text) <= 162500, Int(Val(txt課税対象額(i).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 162501 And Val(txt課税対象額(i).Text) <= 275000, Int((Val(txt課税対象額(i).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 275001 And Val(txt課税対象額(i).Text) <= 579166, Int((Val(txt課税対象額(i).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 579167 And Val(txt課税対象額(i).Text) <= 750000, Int((Val(txt課税対象額(i).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 750001 And Val(txt課税対象額(i).Text) <= 1500000, Int((Val(txt課税対象額(i).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i).Text) >= 1500001, Int((Val(txt課税対象額(i).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    txt源泉所得税(i - 80).Text = IIf(Val(txt課税対象額(i - 80).Text) <= 162500, Int(Val(txt課税対象額(i - 80).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 80).Text) >= 162501 And Val(txt課税対象額(i - 80).Text) <= 275000, Int((Val(txt課税対象額(i - 80).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 80).Text) >= 275001 And Val(txt課税対象額(i - 80).Text) <= 579166, Int((Val(txt課税対象額(i - 80).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 80).Text) >= 579167 And Val(txt課税対象額(i - 80).Text) <= 750000, Int((Val(txt課税対象額(i - 80).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 80).Text) >= 750001 And Val(txt課税対象額(i - 80).Text) <= 1500000, Int((Val(txt課税対象額(i - 80).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(txt課税対象額(i - 80).Text) >= 1500001, Int((Val(txt課税対象額(i - 80).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
                     ' Tax refunds and year-end shortfalls are not part of this total. They are
                     ' applied only to net pay below.
-                    txt税金等控除額の合計(i).Text = Val(txt源泉所得税(i).Text) + Val(txt住民税(i).Text) + Val(txt積立金(i).Text)
-                    txt総控除額(i).Text = Val(txt社会保険料控除額の合計(i).Text) + Val(txt税金等控除額の合計(i).Text)
+                    txt税金等控除額の合計(i - 80).Text = Val(txt源泉所得税(i - 80).Text) + Val(txt住民税(i - 80).Text) + Val(txt積立金(i - 80).Text)
+                    txt総控除額(i - 80).Text = Val(txt社会保険料控除額の合計(i - 80).Text) + Val(txt税金等控除額の合計(i - 80).Text)
                     ' Net pay = total pay - total deductions + tax refund - year-end adjustment
                     ' shortfall.
-                    txt差引支給額(i).Text = Val(txt総支給額(i).Text) - Val(txt総控除額(i).Text) + Val(txt税還付(i).Text) - Val(txt年末調整不足額(i).Text)
+                    txt差引支給額(i - 80).Text = Val(txt総支給額(i - 80).Text) - Val(txt総控除額(i - 80).Text) + Val(txt税還付(i - 80).Text) - Val(txt年末調整不足額(i - 80).Text)
                 Next
 
                 合計()
 
                 ' 合計() has already run, so it read these figures as plain numbers before thousands
                 ' separators were added.
-                For i = 80 To mTable.Rows.Count - 1
+                For i = 80 To Math.Min(89, mTable.Rows.Count - 1)
                     ' Every box must hold numeric text here, or CDec throws.
-                    Dim vtxt就業 = CDec(txt就業(i).Text)
-                    Dim vtxt出勤 = CDec(txt出勤(i).Text)
-                    Dim vtxt有給休暇 = CDec(txt有給休暇(i).Text)
-                    Dim vtxt特別 = CDec(txt特別(i).Text)
-                    Dim vtxt欠勤 = CDec(txt欠勤(i).Text)
-                    Dim vtxt遅刻 = CDec(txt遅刻(i).Text)
-                    Dim vtxt出勤時間 = CDec(txt出勤時間(i).Text)
-                    Dim vtxt残業 = CDec(txt残業(i).Text)
-                    Dim vtxt深夜 = CDec(txt深夜(i).Text)
-                    Dim vtxt休日 = CDec(txt休日(i).Text)
-                    Dim vtxt基本給 = CDec(txt基本給(i).Text)
-                    Dim vtxt時間外手当 = CDec(txt時間外手当(i).Text)
-                    Dim vtxt家族手当 = CDec(txt家族手当(i).Text)
-                    Dim vtxt業務手当 = CDec(txt業務手当(i).Text)
-                    Dim vtxt皆勤手当 = CDec(txt皆勤手当(i).Text)
-                    Dim vtxt役職手当 = CDec(txt役職手当(i).Text)
-                    Dim vtxt課税分交通費 = CDec(txt課税分交通費(i).Text)
-                    Dim vtxt非課税分交通費 = CDec(txt非課税分交通費(i).Text)
-                    Dim vtxtその他の非課税分 = CDec(txtその他の非課税分(i).Text)
-                    Dim vtxt健康保険料 = CDec(txt健康保険料(i).Text)
-                    Dim vtxt介護保険料 = CDec(txt介護保険料(i).Text)
-                    Dim vtxt厚生年金保険料 = CDec(txt厚生年金保険料(i).Text)
-                    Dim vtxt雇用保険料 = CDec(txt雇用保険料(i).Text)
-                    Dim vtxt社会保険料調整額 = CDec(txt社会保険料調整額(i).Text)
-                    Dim vtxt源泉所得税 = CDec(txt源泉所得税(i).Text)
-                    Dim vtxt住民税 = CDec(txt住民税(i).Text)
-                    Dim vtxt積立金 = CDec(txt積立金(i).Text)
-                    Dim vtxt税還付 = CDec(txt税還付(i).Text)
-                    Dim vtxt年末調整不足額 = CDec(txt年末調整不足額(i).Text)
-                    Dim vtxt課税対象額 = CDec(txt課税対象額(i).Text)
-                    Dim vtxt総支給額 = CDec(txt総支給額(i).Text)
-                    Dim vtxt総控除額 = CDec(txt総控除額(i).Text)
-                    Dim vtxt税金等控除額の合計 = CDec(txt税金等控除額の合計(i).Text)
-                    Dim vtxt社会保険料控除額の合計 = CDec(txt社会保険料控除額の合計(i).Text)
-                    Dim vtxt差引支給額 = CDec(txt差引支給額(i).Text)
-                    Dim vtxt基本給及び諸手当の合計 = CDec(txt基本給及び諸手当の合計(i).Text)
-                    Dim vtxt非課税分賃金の合計 = CDec(txt非課税分賃金の合計(i).Text)
+                    Dim vtxt就業 = CDec(txt就業(i - 80).Text)
+                    Dim vtxt出勤 = CDec(txt出勤(i - 80).Text)
+                    Dim vtxt有給休暇 = CDec(txt有給休暇(i - 80).Text)
+                    Dim vtxt特別 = CDec(txt特別(i - 80).Text)
+                    Dim vtxt欠勤 = CDec(txt欠勤(i - 80).Text)
+                    Dim vtxt遅刻 = CDec(txt遅刻(i - 80).Text)
+                    Dim vtxt出勤時間 = CDec(txt出勤時間(i - 80).Text)
+                    Dim vtxt残業 = CDec(txt残業(i - 80).Text)
+                    Dim vtxt深夜 = CDec(txt深夜(i - 80).Text)
+                    Dim vtxt休日 = CDec(txt休日(i - 80).Text)
+                    Dim vtxt基本給 = CDec(txt基本給(i - 80).Text)
+                    Dim vtxt時間外手当 = CDec(txt時間外手当(i - 80).Text)
+                    Dim vtxt家族手当 = CDec(txt家族手当(i - 80).Text)
+                    Dim vtxt業務手当 = CDec(txt業務手当(i - 80).Text)
+                    Dim vtxt皆勤手当 = CDec(txt皆勤手当(i - 80).Text)
+                    Dim vtxt役職手当 = CDec(txt役職手当(i - 80).Text)
+                    Dim vtxt課税分交通費 = CDec(txt課税分交通費(i - 80).Text)
+                    Dim vtxt非課税分交通費 = CDec(txt非課税分交通費(i - 80).Text)
+                    Dim vtxtその他の非課税分 = CDec(txtその他の非課税分(i - 80).Text)
+                    Dim vtxt健康保険料 = CDec(txt健康保険料(i - 80).Text)
+                    Dim vtxt介護保険料 = CDec(txt介護保険料(i - 80).Text)
+                    Dim vtxt厚生年金保険料 = CDec(txt厚生年金保険料(i - 80).Text)
+                    Dim vtxt雇用保険料 = CDec(txt雇用保険料(i - 80).Text)
+                    Dim vtxt社会保険料調整額 = CDec(txt社会保険料調整額(i - 80).Text)
+                    Dim vtxt源泉所得税 = CDec(txt源泉所得税(i - 80).Text)
+                    Dim vtxt住民税 = CDec(txt住民税(i - 80).Text)
+                    Dim vtxt積立金 = CDec(txt積立金(i - 80).Text)
+                    Dim vtxt税還付 = CDec(txt税還付(i - 80).Text)
+                    Dim vtxt年末調整不足額 = CDec(txt年末調整不足額(i - 80).Text)
+                    Dim vtxt課税対象額 = CDec(txt課税対象額(i - 80).Text)
+                    Dim vtxt総支給額 = CDec(txt総支給額(i - 80).Text)
+                    Dim vtxt総控除額 = CDec(txt総控除額(i - 80).Text)
+                    Dim vtxt税金等控除額の合計 = CDec(txt税金等控除額の合計(i - 80).Text)
+                    Dim vtxt社会保険料控除額の合計 = CDec(txt社会保険料控除額の合計(i - 80).Text)
+                    Dim vtxt差引支給額 = CDec(txt差引支給額(i - 80).Text)
+                    Dim vtxt基本給及び諸手当の合計 = CDec(txt基本給及び諸手当の合計(i - 80).Text)
+                    Dim vtxt非課税分賃金の合計 = CDec(txt非課税分賃金の合計(i - 80).Text)
 
                     ' "#,##0" rounds to whole units, so 7.5 hours shows as 8 and a care premium of
                     ' 1234.5 shows as 1,235.
-                    txt就業(i).Text = vtxt就業.ToString("#,##0")
-                    txt出勤(i).Text = vtxt出勤.ToString("#,##0")
-                    txt有給休暇(i).Text = vtxt有給休暇.ToString("#,##0")
-                    txt特別(i).Text = vtxt特別.ToString("#,##0")
-                    txt欠勤(i).Text = vtxt欠勤.ToString("#,##0")
-                    txt遅刻(i).Text = vtxt遅刻.ToString("#,##0")
-                    txt出勤時間(i).Text = vtxt出勤時間.ToString("#,##0")
-                    txt残業(i).Text = vtxt残業.ToString("#,##0")
-                    txt深夜(i).Text = vtxt深夜.ToString("#,##0")
-                    txt休日(i).Text = vtxt休日.ToString("#,##0")
-                    txt基本給(i).Text = vtxt基本給.ToString("#,##0")
-                    txt時間外手当(i).Text = vtxt時間外手当.ToString("#,##0")
-                    txt家族手当(i).Text = vtxt家族手当.ToString("#,##0")
-                    txt業務手当(i).Text = vtxt業務手当.ToString("#,##0")
-                    txt皆勤手当(i).Text = vtxt皆勤手当.ToString("#,##0")
-                    txt役職手当(i).Text = vtxt役職手当.ToString("#,##0")
-                    txt課税分交通費(i).Text = vtxt課税分交通費.ToString("#,##0")
-                    txt非課税分交通費(i).Text = vtxt非課税分交通費.ToString("#,##0")
-                    txtその他の非課税分(i).Text = vtxtその他の非課税分.ToString("#,##0")
-                    txt健康保険料(i).Text = vtxt健康保険料.ToString("#,##0")
-                    txt介護保険料(i).Text = vtxt介護保険料.ToString("#,##0")
-                    txt厚生年金保険料(i).Text = vtxt厚生年金保険料.ToString("#,##0")
-                    txt雇用保険料(i).Text = vtxt雇用保険料.ToString("#,##0")
-                    txt社会保険料調整額(i).Text = vtxt社会保険料調整額.ToString("#,##0")
-                    txt源泉所得税(i).Text = vtxt源泉所得税.ToString("#,##0")
-                    txt住民税(i).Text = vtxt住民税.ToString("#,##0")
-                    txt積立金(i).Text = vtxt積立金.ToString("#,##0")
-                    txt税還付(i).Text = vtxt税還付.ToString("#,##0")
-                    txt年末調整不足額(i).Text = vtxt年末調整不足額.ToString("#,##0")
-                    txt課税対象額(i).Text = vtxt課税対象額.ToString("#,##0")
-                    txt総支給額(i).Text = vtxt総支給額.ToString("#,##0")
-                    txt総控除額(i).Text = vtxt総控除額.ToString("#,##0")
-                    txt税金等控除額の合計(i).Text = vtxt税金等控除額の合計.ToString("#,##0")
-                    txt社会保険料控除額の合計(i).Text = vtxt社会保険料控除額の合計.ToString("#,##0")
-                    txt差引支給額(i).Text = vtxt差引支給額.ToString("#,##0")
-                    txt基本給及び諸手当の合計(i).Text = vtxt基本給及び諸手当の合計.ToString("#,##0")
-                    txt非課税分賃金の合計(i).Text = vtxt非課税分賃金の合計.ToString("#,##0")
+                    txt就業(i - 80).Text = vtxt就業.ToString("#,##0")
+                    txt出勤(i - 80).Text = vtxt出勤.ToString("#,##0")
+                    txt有給休暇(i - 80).Text = vtxt有給休暇.ToString("#,##0")
+                    txt特別(i - 80).Text = vtxt特別.ToString("#,##0")
+                    txt欠勤(i - 80).Text = vtxt欠勤.ToString("#,##0")
+                    txt遅刻(i - 80).Text = vtxt遅刻.ToString("#,##0")
+                    txt出勤時間(i - 80).Text = vtxt出勤時間.ToString("#,##0")
+                    txt残業(i - 80).Text = vtxt残業.ToString("#,##0")
+                    txt深夜(i - 80).Text = vtxt深夜.ToString("#,##0")
+                    txt休日(i - 80).Text = vtxt休日.ToString("#,##0")
+                    txt基本給(i - 80).Text = vtxt基本給.ToString("#,##0")
+                    txt時間外手当(i - 80).Text = vtxt時間外手当.ToString("#,##0")
+                    txt家族手当(i - 80).Text = vtxt家族手当.ToString("#,##0")
+                    txt業務手当(i - 80).Text = vtxt業務手当.ToString("#,##0")
+                    txt皆勤手当(i - 80).Text = vtxt皆勤手当.ToString("#,##0")
+                    txt役職手当(i - 80).Text = vtxt役職手当.ToString("#,##0")
+                    txt課税分交通費(i - 80).Text = vtxt課税分交通費.ToString("#,##0")
+                    txt非課税分交通費(i - 80).Text = vtxt非課税分交通費.ToString("#,##0")
+                    txtその他の非課税分(i - 80).Text = vtxtその他の非課税分.ToString("#,##0")
+                    txt健康保険料(i - 80).Text = vtxt健康保険料.ToString("#,##0")
+                    txt介護保険料(i - 80).Text = vtxt介護保険料.ToString("#,##0")
+                    txt厚生年金保険料(i - 80).Text = vtxt厚生年金保険料.ToString("#,##0")
+                    txt雇用保険料(i - 80).Text = vtxt雇用保険料.ToString("#,##0")
+                    txt社会保険料調整額(i - 80).Text = vtxt社会保険料調整額.ToString("#,##0")
+                    txt源泉所得税(i - 80).Text = vtxt源泉所得税.ToString("#,##0")
+                    txt住民税(i - 80).Text = vtxt住民税.ToString("#,##0")
+                    txt積立金(i - 80).Text = vtxt積立金.ToString("#,##0")
+                    txt税還付(i - 80).Text = vtxt税還付.ToString("#,##0")
+                    txt年末調整不足額(i - 80).Text = vtxt年末調整不足額.ToString("#,##0")
+                    txt課税対象額(i - 80).Text = vtxt課税対象額.ToString("#,##0")
+                    txt総支給額(i - 80).Text = vtxt総支給額.ToString("#,##0")
+                    txt総控除額(i - 80).Text = vtxt総控除額.ToString("#,##0")
+                    txt税金等控除額の合計(i - 80).Text = vtxt税金等控除額の合計.ToString("#,##0")
+                    txt社会保険料控除額の合計(i - 80).Text = vtxt社会保険料控除額の合計.ToString("#,##0")
+                    txt差引支給額(i - 80).Text = vtxt差引支給額.ToString("#,##0")
+                    txt基本給及び諸手当の合計(i - 80).Text = vtxt基本給及び諸手当の合計.ToString("#,##0")
+                    txt非課税分賃金の合計(i - 80).Text = vtxt非課税分賃金の合計.ToString("#,##0")
                 Next
 
 

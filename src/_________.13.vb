@@ -80,55 +80,59 @@ Partial Module 月別給与一覧表表示
 
             ' The whole page is filled only when the tenth-page option is selected. Otherwise this
             ' routine changes nothing on the form.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", DB)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton10.Checked = True Then
 
                 ' The tenth page starts at row index 90 of the month's 給与 rows. Each page has ten
                 ' rows of boxes.
-                For i = 90 To dt給与.Rows.Count - 1
+                For i = 90 To Math.Min(99, dt給与.Rows.Count - 1)
 
-                    txt氏名(i).Text = dtu利用者(i)("氏名").ToString
-                    txt就業(i).Text = dt給与(i)("就業日数").ToString
-                    txt出勤(i).Text = dt給与(i)("出勤日数").ToString
-                    txt有給休暇(i).Text = dt給与(i)("有給休暇日数").ToString
-                    txt特別(i).Text = dt給与(i)("特別日数").ToString
-                    txt欠勤(i).Text = dt給与(i)("欠勤日数").ToString
-                    txt遅刻(i).Text = dt給与(i)("遅刻日数").ToString
-                    txt出勤時間(i).Text = Val(dt給与(i)("出勤時間").ToString)
-                    txt残業(i).Text = dt給与(i)("残業時間").ToString
-                    txt深夜(i).Text = dt給与(i)("深夜残業時間").ToString
-                    txt休日(i).Text = dt給与(i)("休日出勤時間").ToString
+                    txt氏名(i - 90).Text = dtu利用者(i)("氏名").ToString
+                    txt就業(i - 90).Text = dt給与(i)("就業日数").ToString
+                    txt出勤(i - 90).Text = dt給与(i)("出勤日数").ToString
+                    txt有給休暇(i - 90).Text = dt給与(i)("有給休暇日数").ToString
+                    txt特別(i - 90).Text = dt給与(i)("特別日数").ToString
+                    txt欠勤(i - 90).Text = dt給与(i)("欠勤日数").ToString
+                    txt遅刻(i - 90).Text = dt給与(i)("遅刻日数").ToString
+                    txt出勤時間(i - 90).Text = Val(dt給与(i)("出勤時間").ToString)
+                    txt残業(i - 90).Text = dt給与(i)("残業時間").ToString
+                    txt深夜(i - 90).Text = dt給与(i)("深夜残業時間").ToString
+                    txt休日(i - 90).Text = dt給与(i)("休日出勤時間").ToString
                     ' The three pay bases are checked in order, and the last non-zero one wins: 日給
                     ' overrides 時給, and 時給 overrides 基本給. For example, 出勤時間 160 × 時給 1,000 =
                     ' 160,000. If all three are zero, the box keeps whatever text it already had.
-                    If Val(dt給与(i)("基本給").ToString) <> 0 Then txt基本給(i).Text = Int(dt給与(i)("基本給").ToString)
-                    If Val(dt給与(i)("時給").ToString) <> 0 Then txt基本給(i).Text = Val(dt給与(i)("出勤時間").ToString) * Int(dt給与(i)("時給").ToString)
-                    If Val(dt給与(i)("日給").ToString) <> 0 Then txt基本給(i).Text = Val(dt給与(i)("出勤日数").ToString) * Int(dt給与(i)("日給").ToString)
+                    If Val(dt給与(i)("基本給").ToString) <> 0 Then txt基本給(i - 90).Text = Int(dt給与(i)("基本給").ToString)
+                    If Val(dt給与(i)("時給").ToString) <> 0 Then txt基本給(i - 90).Text = Val(dt給与(i)("出勤時間").ToString) * Int(dt給与(i)("時給").ToString)
+                    If Val(dt給与(i)("日給").ToString) <> 0 Then txt基本給(i - 90).Text = Val(dt給与(i)("出勤日数").ToString) * Int(dt給与(i)("日給").ToString)
                     ' Overtime pay is the sum of rate × hours for normal, late-night and holiday
                     ' overtime, with the fraction dropped by Int. For example, 1,250 × 10 + 1,500
                     ' × 2 = 15,500.
-                    txt時間外手当(i).Text = Int(Val(dt給与(i)("残業単価").ToString) * Val(txt残業(i).Text) + Val(dt給与(i)("深夜残業単価").ToString) * Val(txt深夜(i).Text) + Val(dt給与(i)("休日残業単価").ToString) * Val(txt休日(i).Text))
-                    txt賞与(i).Text = dt給与(i)("賞与").ToString
-                    txt家族手当(i).Text = dt給与(i)("家族手当").ToString
-                    txt業務手当(i).Text = dt給与(i)("業務手当").ToString
-                    txt皆勤手当(i).Text = dt給与(i)("皆勤手当").ToString
-                    txt役職手当(i).Text = dt給与(i)("役職手当").ToString
-                    txt課税分交通費(i).Text = dt給与(i)("課税分交通費").ToString
-                    txt基本給及び諸手当の合計(i).Text = Val(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Val(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Val(txt業務手当(i).Text) + Val(txt皆勤手当(i).Text) + Val(txt役職手当(i).Text) + Val(txt課税分交通費(i).Text)
+                    txt時間外手当(i - 90).Text = Int(Val(dt給与(i)("残業単価").ToString) * Val(txt残業(i - 90).Text) + Val(dt給与(i)("深夜残業単価").ToString) * Val(txt深夜(i - 90).Text) + Val(dt給与(i)("休日残業単価").ToString) * Val(txt休日(i - 90).Text))
+                    txt賞与(i - 90).Text = dt給与(i)("賞与").ToString
+                    txt家族手当(i - 90).Text = dt給与(i)("家族手当").ToString
+                    txt業務手当(i - 90).Text = dt給与(i)("業務手当").ToString
+                    txt皆勤手当(i - 90).Text = dt給与(i)("皆勤手当").ToString
+                    txt役職手当(i - 90).Text = dt給与(i)("役職手当").ToString
+                    txt課税分交通費(i - 90).Text = dt給与(i)("課税分交通費").ToString
+                    txt基本給及び諸手当の合計(i - 90).Text = Val(txt基本給(i - 90).Text) + Int(txt時間外手当(i - 90).Text) + Val(txt賞与(i - 90).Text) + Val(txt家族手当(i - 90).Text) + Val(txt業務手当(i - 90).Text) + Val(txt皆勤手当(i - 90).Text) + Val(txt役職手当(i - 90).Text) + Val(txt課税分交通費(i - 90).Text)
                     ' Non-taxable commuting pay is truncated to whole 10 yen. For example, 12,345
                     ' becomes 12,340.
-                    txt非課税分交通費(i).Text = Int(Val(dt給与(i)("非課税分交通費").ToString) / 10) * 10
+                    txt非課税分交通費(i - 90).Text = Int(Val(dt給与(i)("非課税分交通費").ToString) / 10) * 10
                     ' Blank database values become 0 here. This matters because CDec in the
                     ' formatting loop cannot convert empty text.
-                    If dt給与(i)("その他の非課税分").ToString <> "" Then txtその他の非課税分(i).Text = dt給与(i)("その他の非課税分").ToString Else txtその他の非課税分(i).Text = 0
-                    If dt給与(i)("社会保険料調整額").ToString <> "" Then txt社会保険料調整額(i).Text = Int(dt給与(i)("社会保険料調整額").ToString) Else txt社会保険料調整額(i).Text = 0
+                    If dt給与(i)("その他の非課税分").ToString <> "" Then txtその他の非課税分(i - 90).Text = dt給与(i)("その他の非課税分").ToString Else txtその他の非課税分(i - 90).Text = 0
+                    If dt給与(i)("社会保険料調整額").ToString <> "" Then txt社会保険料調整額(i - 90).Text = Int(dt給与(i)("社会保険料調整額").ToString) Else txt社会保険料調整額(i - 90).Text = 0
                     ' At this point the premium boxes have not been filled yet. That is why this
                     ' sum is computed again after the premiums are set in the next loop.
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
+                    txt社会保険料控除額の合計(i - 90).Text = Val(txt健康保険料(i - 90).Text) + Val(txt介護保険料(i - 90).Text) + Val(txt厚生年金保険料(i - 90).Text) + Val(txt雇用保険料(i - 90).Text) + Val(txt社会保険料調整額(i - 90).Text)
                     ' Resident tax is taken from the 住民税第２回目以降 column.
-                    txt住民税(i).Text = dt給与(i)("住民税第２回目以降").ToString
-                    If dt給与(i)("積立金").ToString <> "" Then txt積立金(i).Text = dt給与(i)("積立金").ToString Else txt積立金(i).Text = 0
-                    If dt給与(i)("税還付").ToString <> "" Then txt税還付(i).Text = dt給与(i)("税還付").ToString Else txt税還付(i).Text = 0
-                    If dt給与(i)("年末調整不足額").ToString <> "" Then txt年末調整不足額(i).Text = dt給与(i)("年末調整不足額").ToString Else txt年末調整不足額(i).Text = 0
+                    txt住民税(i - 90).Text = dt給与(i)("住民税第２回目以降").ToString
+                    If dt給与(i)("積立金").ToString <> "" Then txt積立金(i - 90).Text = dt給与(i)("積立金").ToString Else txt積立金(i - 90).Text = 0
+                    If dt給与(i)("税還付").ToString <> "" Then txt税還付(i - 90).Text = dt給与(i)("税還付").ToString Else txt税還付(i - 90).Text = 0
+                    If dt給与(i)("年末調整不足額").ToString <> "" Then txt年末調整不足額(i - 90).Text = dt給与(i)("年末調整不足額").ToString Else txt年末調整不足額(i - 90).Text = 0
 
                 Next
 
@@ -159,53 +163,54 @@ Partial Module 月別給与一覧表表示
                 Dim dt厚生年金 As New DataTable
                 da厚生年金.Fill(dt厚生年金)
 
-                For i = 90 To dt給与.Rows.Count - 1
+                For i = 90 To Math.Min(99, dt給与.Rows.Count - 1)
 
                     ' The health premium is the employee share from the rate-table row for the
                     ' standard monthly amount. When that amount is zero or blank, the premium is
                     ' 0.
-                    If Val(dt基本文書(0)("健康保険標準報酬月額").ToString) > 0 Then txt健康保険料(i).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString Else txt健康保険料(i).Text = 0
+                    If Val(dt基本文書(0)("健康保険標準報酬月額").ToString) > 0 Then txt健康保険料(i - 90).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString Else txt健康保険料(i - 90).Text = 0
 
                     ' The care premium is 1% of the health-insurance standard monthly amount. For
                     ' example, 300,000 × 10 / 1000 = 3,000.
-                    txt介護保険料(i).Text = IIf(IsDBNull(dt基本文書(0)("健康保険標準報酬月額").ToString) = True, 0, Val(dt基本文書(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    txt介護保険料(i - 90).Text = IIf(IsDBNull(dt基本文書(0)("健康保険標準報酬月額").ToString) = True, 0, Val(dt基本文書(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
 
 
                     ' The pension premium is the insured person's share for the pension standard
                     ' monthly amount. When that amount is zero or blank, the premium is 0.
-                    If Val(dt基本文書(0)("厚生年金保険標準報酬月額").ToString) > 0 Then txt厚生年金保険料(i).Text = dt厚生年金(0)("被保険者負担額").ToString Else txt厚生年金保険料(i).Text = 0
+                    If Val(dt基本文書(0)("厚生年金保険標準報酬月額").ToString) > 0 Then txt厚生年金保険料(i - 90).Text = dt厚生年金(0)("被保険者負担額").ToString Else txt厚生年金保険料(i - 90).Text = 0
 
                     ' The gross is recalculated after the premiums so that every total below uses
                     ' the same pass. The order is gross, then non-taxable sum, total pay,
                     ' social-insurance sum, taxable amount, tax, and finally net pay. Each step
                     ' reads the box written just before it.
-                    txt基本給及び諸手当の合計(i).Text = Int(txt基本給(i).Text) + Int(txt時間外手当(i).Text) + Val(txt賞与(i).Text) + Val(txt家族手当(i).Text) + Val(txt業務手当(i).Text) + Val(txt皆勤手当(i).Text) + Val(txt役職手当(i).Text) + Val(txt課税分交通費(i).Text)
-                    txt非課税分賃金の合計(i).Text = Val(txt非課税分交通費(i).Text) + Val(txtその他の非課税分(i).Text)
+                    txt基本給及び諸手当の合計(i - 90).Text = Int(txt基本給(i - 90).Text) + Int(txt時間外手当(i - 90).Text) + Val(txt賞与(i - 90).Text) + Val(txt家族手当(i - 90).Text) + Val(txt業務手当(i - 90).Text) + Val(txt皆勤手当(i - 90).Text) + Val(txt役職手当(i - 90).Text) + Val(txt課税分交通費(i - 90).Text)
+                    txt非課税分賃金の合計(i - 90).Text = Val(txt非課税分交通費(i - 90).Text) + Val(txtその他の非課税分(i - 90).Text)
                     ' Total pay is the gross of base pay and allowances plus the non-taxable
                     ' wages.
-                    txt総支給額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) + Val(txt非課税分賃金の合計(i).Text)
-                    txt社会保険料控除額の合計(i).Text = Val(txt健康保険料(i).Text) + Val(txt介護保険料(i).Text) + Val(txt厚生年金保険料(i).Text) + Val(txt雇用保険料(i).Text) + Val(txt社会保険料調整額(i).Text)
+                    txt総支給額(i - 90).Text = Int(txt基本給及び諸手当の合計(i - 90).Text) + Val(txt非課税分賃金の合計(i - 90).Text)
+                    txt雇用保険料(i - 90).Text = Int(txt基本給及び諸手当の合計(i - 90).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    txt社会保険料控除額の合計(i - 90).Text = Val(txt健康保険料(i - 90).Text) + Val(txt介護保険料(i - 90).Text) + Val(txt厚生年金保険料(i - 90).Text) + Val(txt雇用保険料(i - 90).Text) + Val(txt社会保険料調整額(i - 90).Text)
                     ' The taxable amount excludes the non-taxable wages and subtracts the
                     ' social-insurance deductions. For example, 250,000 − 35,000 = 215,000.
-                    txt課税対象額(i).Text = Int(txt基本給及び諸手当の合計(i).Text) - Val(txt社会保険料控除額の合計(i).Text)
+                    txt課税対象額(i - 90).Text = Int(txt基本給及び諸手当の合計(i - 90).Text) - Val(txt社会保険料控除額の合計(i - 90).Text)
                     ' Withholding tax is the taxable amount times the band rate, minus the band
                     ' deduction, rounded to the nearest 10 yen by adding 0.5 before Int. For
                     ' example, 200,000 gives 200,000 × 0.1021 − 8,296 = 12,124, and 1,212.4 + 0.5
                     ' truncates to 1,212, so the tax is 12,120. Likewise 100,000 × 0.05105 =
                     ' 5,105, which gives 5,110.
-                    txt源泉所得税(i).Text = IIf(Val(txt課税対象額(i).Text) <= 162500, Int(Val(txt課税対象額(i).Text) * 0.05105 / 10 + 0.5) * 10, _
-                                            IIf(Val(txt課税対象額(i).Text) >= 162501 And Val(txt課税対象額(i).Text) <= 275000, Int((Val(txt課税対象額(i).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
-                                            IIf(Val(txt課税対象額(i).Text) >= 275001 And Val(txt課税対象額(i).Text) <= 579166, Int((Val(txt課税対象額(i).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
-                                            IIf(Val(txt課税対象額(i).Text) >= 579167 And Val(txt課税対象額(i).Text) <= 750000, Int((Val(txt課税対象額(i).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
-                                            IIf(Val(txt課税対象額(i).Text) >= 750001 And Val(txt課税対象額(i).Text) <= 1500000, Int((Val(txt課税対象額(i).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
-                                            IIf(Val(txt課税対象額(i).Text) >= 1500001, Int((Val(txt課税対象額(i).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    txt源泉所得税(i - 90).Text = IIf(Val(txt課税対象額(i - 90).Text) <= 162500, Int(Val(txt課税対象額(i - 90).Text) * 0.05105 / 10 + 0.5) * 10, _
+                                            IIf(Val(txt課税対象額(i - 90).Text) >= 162501 And Val(txt課税対象額(i - 90).Text) <= 275000, Int((Val(txt課税対象額(i - 90).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
+                                            IIf(Val(txt課税対象額(i - 90).Text) >= 275001 And Val(txt課税対象額(i - 90).Text) <= 579166, Int((Val(txt課税対象額(i - 90).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
+                                            IIf(Val(txt課税対象額(i - 90).Text) >= 579167 And Val(txt課税対象額(i - 90).Text) <= 750000, Int((Val(txt課税対象額(i - 90).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
+                                            IIf(Val(txt課税対象額(i - 90).Text) >= 750001 And Val(txt課税対象額(i - 90).Text) <= 1500000, Int((Val(txt課税対象額(i - 90).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
+                                            IIf(Val(txt課税対象額(i - 90).Text) >= 1500001, Int((Val(txt課税対象額(i - 90).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
                     ' Tax-type deductions are the withholding tax, resident tax and savings.
-                    txt税金等控除額の合計(i).Text = Val(txt源泉所得税(i).Text) + Val(txt住民税(i).Text) + Val(txt積立金(i).Text)
+                    txt税金等控除額の合計(i - 90).Text = Val(txt源泉所得税(i - 90).Text) + Val(txt住民税(i - 90).Text) + Val(txt積立金(i - 90).Text)
                     ' Total deductions are the social-insurance total plus the tax-type total.
-                    txt総控除額(i).Text = Val(txt社会保険料控除額の合計(i).Text) + Val(txt税金等控除額の合計(i).Text)
+                    txt総控除額(i - 90).Text = Val(txt社会保険料控除額の合計(i - 90).Text) + Val(txt税金等控除額の合計(i - 90).Text)
                     ' Net pay is total pay minus all deductions, plus any tax refund, minus any
                     ' year-end adjustment shortfall.
-                    txt差引支給額(i).Text = Val(txt総支給額(i).Text) - Val(txt総控除額(i).Text) + Val(txt税還付(i).Text) - Val(txt年末調整不足額(i).Text)
+                    txt差引支給額(i - 90).Text = Val(txt総支給額(i - 90).Text) - Val(txt総控除額(i - 90).Text) + Val(txt税還付(i - 90).Text) - Val(txt年末調整不足額(i - 90).Text)
 
                 Next
 
@@ -220,82 +225,82 @@ Partial Module 月別給与一覧表表示
                 ' which shows no decimals. For example, 1234567.4 is shown as 1,234,567. Every box
                 ' in this list must hold numeric text, or CDec throws. 賞与 is not in the list and
                 ' keeps its text as read.
-                For i = 90 To dt給与.Rows.Count - 1
-                    計28 = CDec(txt就業(i).Text)
-                    計29 = CDec(txt出勤(i).Text)
-                    計30 = CDec(txt有給休暇(i).Text)
-                    計31 = CDec(txt特別(i).Text)
-                    計32 = CDec(txt欠勤(i).Text)
-                    計33 = CDec(txt遅刻(i).Text)
-                    計34 = CDec(txt出勤時間(i).Text)
-                    計35 = CDec(txt残業(i).Text)
-                    計36 = CDec(txt深夜(i).Text)
-                    計37 = CDec(txt休日(i).Text)
-                    計38 = CDec(txt基本給(i).Text)
-                    計39 = CDec(txt時間外手当(i).Text)
-                    計40 = CDec(txt家族手当(i).Text)
-                    計41 = CDec(txt業務手当(i).Text)
-                    計42 = CDec(txt皆勤手当(i).Text)
-                    計43 = CDec(txt役職手当(i).Text)
-                    計44 = CDec(txt課税分交通費(i).Text)
-                    計45 = CDec(txt非課税分交通費(i).Text)
-                    計46 = CDec(txtその他の非課税分(i).Text)
-                    計47 = CDec(txt健康保険料(i).Text)
-                    計48 = CDec(txt介護保険料(i).Text)
-                    計49 = CDec(txt厚生年金保険料(i).Text)
-                    計50 = CDec(txt雇用保険料(i).Text)
-                    計51 = CDec(txt社会保険料調整額(i).Text)
-                    計52 = CDec(txt源泉所得税(i).Text)
-                    計53 = CDec(txt住民税(i).Text)
-                    計54 = CDec(txt積立金(i).Text)
-                    計55 = CDec(txt税還付(i).Text)
-                    計56 = CDec(txt年末調整不足額(i).Text)
-                    計57 = CDec(txt課税対象額(i).Text)
-                    計58 = CDec(txt総支給額(i).Text)
-                    計59 = CDec(txt税金等控除額の合計(i).Text)
-                    計60 = CDec(txt総控除額(i).Text)
-                    計61 = CDec(txt社会保険料控除額の合計(i).Text)
-                    計62 = CDec(txt差引支給額(i).Text)
-                    計63 = CDec(txt基本給及び諸手当の合計(i).Text)
-                    計64 = CDec(txt非課税分賃金の合計(i).Text)
+                For i = 90 To Math.Min(99, dt給与.Rows.Count - 1)
+                    計28 = CDec(txt就業(i - 90).Text)
+                    計29 = CDec(txt出勤(i - 90).Text)
+                    計30 = CDec(txt有給休暇(i - 90).Text)
+                    計31 = CDec(txt特別(i - 90).Text)
+                    計32 = CDec(txt欠勤(i - 90).Text)
+                    計33 = CDec(txt遅刻(i - 90).Text)
+                    計34 = CDec(txt出勤時間(i - 90).Text)
+                    計35 = CDec(txt残業(i - 90).Text)
+                    計36 = CDec(txt深夜(i - 90).Text)
+                    計37 = CDec(txt休日(i - 90).Text)
+                    計38 = CDec(txt基本給(i - 90).Text)
+                    計39 = CDec(txt時間外手当(i - 90).Text)
+                    計40 = CDec(txt家族手当(i - 90).Text)
+                    計41 = CDec(txt業務手当(i - 90).Text)
+                    計42 = CDec(txt皆勤手当(i - 90).Text)
+                    計43 = CDec(txt役職手当(i - 90).Text)
+                    計44 = CDec(txt課税分交通費(i - 90).Text)
+                    計45 = CDec(txt非課税分交通費(i - 90).Text)
+                    計46 = CDec(txtその他の非課税分(i - 90).Text)
+                    計47 = CDec(txt健康保険料(i - 90).Text)
+                    計48 = CDec(txt介護保険料(i - 90).Text)
+                    計49 = CDec(txt厚生年金保険料(i - 90).Text)
+                    計50 = CDec(txt雇用保険料(i - 90).Text)
+                    計51 = CDec(txt社会保険料調整額(i - 90).Text)
+                    計52 = CDec(txt源泉所得税(i - 90).Text)
+                    計53 = CDec(txt住民税(i - 90).Text)
+                    計54 = CDec(txt積立金(i - 90).Text)
+                    計55 = CDec(txt税還付(i - 90).Text)
+                    計56 = CDec(txt年末調整不足額(i - 90).Text)
+                    計57 = CDec(txt課税対象額(i - 90).Text)
+                    計58 = CDec(txt総支給額(i - 90).Text)
+                    計59 = CDec(txt税金等控除額の合計(i - 90).Text)
+                    計60 = CDec(txt総控除額(i - 90).Text)
+                    計61 = CDec(txt社会保険料控除額の合計(i - 90).Text)
+                    計62 = CDec(txt差引支給額(i - 90).Text)
+                    計63 = CDec(txt基本給及び諸手当の合計(i - 90).Text)
+                    計64 = CDec(txt非課税分賃金の合計(i - 90).Text)
 
-                    txt就業(i).Text = 計28.ToString("#,##0")
-                    txt出勤(i).Text = 計29.ToString("#,##0")
-                    txt有給休暇(i).Text = 計30.ToString("#,##0")
-                    txt特別(i).Text = 計31.ToString("#,##0")
-                    txt欠勤(i).Text = 計32.ToString("#,##0")
-                    txt遅刻(i).Text = 計33.ToString("#,##0")
-                    txt出勤時間(i).Text = 計34.ToString("#,##0")
-                    txt残業(i).Text = 計35.ToString("#,##0")
-                    txt深夜(i).Text = 計36.ToString("#,##0")
-                    txt休日(i).Text = 計37.ToString("#,##0")
-                    txt基本給(i).Text = 計38.ToString("#,##0")
-                    txt時間外手当(i).Text = 計39.ToString("#,##0")
-                    txt家族手当(i).Text = 計40.ToString("#,##0")
-                    txt業務手当(i).Text = 計41.ToString("#,##0")
-                    txt皆勤手当(i).Text = 計42.ToString("#,##0")
-                    txt役職手当(i).Text = 計43.ToString("#,##0")
-                    txt課税分交通費(i).Text = 計44.ToString("#,##0")
-                    txt非課税分交通費(i).Text = 計45.ToString("#,##0")
-                    txtその他の非課税分(i).Text = 計46.ToString("#,##0")
-                    txt健康保険料(i).Text = 計47.ToString("#,##0")
-                    txt介護保険料(i).Text = 計48.ToString("#,##0")
-                    txt厚生年金保険料(i).Text = 計49.ToString("#,##0")
-                    txt雇用保険料(i).Text = 計50.ToString("#,##0")
-                    txt社会保険料調整額(i).Text = 計51.ToString("#,##0")
-                    txt源泉所得税(i).Text = 計52.ToString("#,##0")
-                    txt住民税(i).Text = 計53.ToString("#,##0")
-                    txt積立金(i).Text = 計54.ToString("#,##0")
-                    txt税還付(i).Text = 計55.ToString("#,##0")
-                    txt年末調整不足額(i).Text = 計56.ToString("#,##0")
-                    txt課税対象額(i).Text = 計57.ToString("#,##0")
-                    txt総支給額(i).Text = 計58.ToString("#,##0")
-                    txt税金等控除額の合計(i).Text = 計59.ToString("#,##0")
-                    txt総控除額(i).Text = 計60.ToString("#,##0")
-                    txt社会保険料控除額の合計(i).Text = 計61.ToString("#,##0")
-                    txt差引支給額(i).Text = 計62.ToString("#,##0")
-                    txt基本給及び諸手当の合計(i).Text = 計63.ToString("#,##0")
-                    txt非課税分賃金の合計(i).Text = 計64.ToString("#,##0")
+                    txt就業(i - 90).Text = 計28.ToString("#,##0")
+                    txt出勤(i - 90).Text = 計29.ToString("#,##0")
+                    txt有給休暇(i - 90).Text = 計30.ToString("#,##0")
+                    txt特別(i - 90).Text = 計31.ToString("#,##0")
+                    txt欠勤(i - 90).Text = 計32.ToString("#,##0")
+                    txt遅刻(i - 90).Text = 計33.ToString("#,##0")
+                    txt出勤時間(i - 90).Text = 計34.ToString("#,##0")
+                    txt残業(i - 90).Text = 計35.ToString("#,##0")
+                    txt深夜(i - 90).Text = 計36.ToString("#,##0")
+                    txt休日(i - 90).Text = 計37.ToString("#,##0")
+                    txt基本給(i - 90).Text = 計38.ToString("#,##0")
+                    txt時間外手当(i - 90).Text = 計39.ToString("#,##0")
+                    txt家族手当(i - 90).Text = 計40.ToString("#,##0")
+                    txt業務手当(i - 90).Text = 計41.ToString("#,##0")
+                    txt皆勤手当(i - 90).Text = 計42.ToString("#,##0")
+                    txt役職手当(i - 90).Text = 計43.ToString("#,##0")
+                    txt課税分交通費(i - 90).Text = 計44.ToString("#,##0")
+                    txt非課税分交通費(i - 90).Text = 計45.ToString("#,##0")
+                    txtその他の非課税分(i - 90).Text = 計46.ToString("#,##0")
+                    txt健康保険料(i - 90).Text = 計47.ToString("#,##0")
+                    txt介護保険料(i - 90).Text = 計48.ToString("#,##0")
+                    txt厚生年金保険料(i - 90).Text = 計49.ToString("#,##0")
+                    txt雇用保険料(i - 90).Text = 計50.ToString("#,##0")
+                    txt社会保険料調整額(i - 90).Text = 計51.ToString("#,##0")
+                    txt源泉所得税(i - 90).Text = 計52.ToString("#,##0")
+                    txt住民税(i - 90).Text = 計53.ToString("#,##0")
+                    txt積立金(i - 90).Text = 計54.ToString("#,##0")
+                    txt税還付(i - 90).Text = 計55.ToString("#,##0")
+                    txt年末調整不足額(i - 90).Text = 計56.ToString("#,##0")
+                    txt課税対象額(i - 90).Text = 計57.ToString("#,##0")
+                    txt総支給額(i - 90).Text = 計58.ToString("#,##0")
+                    txt税金等控除額の合計(i - 90).Text = 計59.ToString("#,##0")
+                    txt総控除額(i - 90).Text = 計60.ToString("#,##0")
+                    txt社会保険料控除額の合計(i - 90).Text = 計61.ToString("#,##0")
+                    txt差引支給額(i - 90).Text = 計62.ToString("#,##0")
+                    txt基本給及び諸手当の合計(i - 90).Text = 計63.ToString("#,##0")
+                    txt非課税分賃金の合計(i - 90).Text = 計64.ToString("#,##0")
 
                 Next
 

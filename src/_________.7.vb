@@ -65,79 +65,83 @@ Partial Module 月別給与一覧表表示
             Dim 差引支給額1 As TextBox() = {.txt差引支給額1, .txt差引支給額2, .txt差引支給額3, .txt差引支給額4, .txt差引支給額5, .txt差引支給額6, .txt差引支給額7, .txt差引支給額8, .txt差引支給額9, .txt差引支給額10}
             ' Only the second-page option fills anything. With it unchecked the method only loads
             ' the data.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", CN)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton2.Checked Then
                 ' First pass copies days, hours and allowances from the pay record. Overtime pay
                 ' is each hour count times its own unit rate, cut to a whole number. Non-taxable
                 ' commuting pay is cut down to tens, so 1234 becomes 1230. With ten or fewer pay
                 ' records this loop does not run at all.
-                For NumOfRow1 = 10 To DT_kyuyo.Rows.Count - 1
-                    氏名1(NumOfRow1).Text = DT_fujun(NumOfRow1)("氏名").ToString
-                    就業1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("就業日数").ToString
-                    出勤1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("出勤日数").ToString
-                    有給休暇1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("有給休暇日数").ToString
-                    特別1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("特別日数").ToString
-                    欠勤1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("欠勤日数").ToString
-                    遅刻1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("遅刻日数").ToString
-                    出勤時間1(NumOfRow1).Text = Val(DT_kyuyo(NumOfRow1)("出勤時間").ToString)
-                    残業1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("残業時間").ToString
-                    深夜1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("深夜残業時間").ToString
-                    休日1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("休日出勤時間").ToString
+                For NumOfRow1 = 10 To Math.Min(19, DT_kyuyo.Rows.Count - 1)
+                    氏名1(NumOfRow1 - 10).Text = DT_fujun(NumOfRow1)("氏名").ToString
+                    就業1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("就業日数").ToString
+                    出勤1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("出勤日数").ToString
+                    有給休暇1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("有給休暇日数").ToString
+                    特別1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("特別日数").ToString
+                    欠勤1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("欠勤日数").ToString
+                    遅刻1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("遅刻日数").ToString
+                    出勤時間1(NumOfRow1 - 10).Text = Val(DT_kyuyo(NumOfRow1)("出勤時間").ToString)
+                    残業1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("残業時間").ToString
+                    深夜1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("深夜残業時間").ToString
+                    休日1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("休日出勤時間").ToString
 
                     ' When more than one pay basis is nonzero, the last one applied wins: monthly
                     ' salary, then hourly, then daily. With all three zero, the box keeps whatever
                     ' text it already held.
                     If Val(DT_kyuyo(NumOfRow1)("基本給").ToString) <> 0 Then
-                        基本給1(NumOfRow1).Text = Int(DT_kyuyo(NumOfRow1)("基本給").ToString)
+                        基本給1(NumOfRow1 - 10).Text = Int(DT_kyuyo(NumOfRow1)("基本給").ToString)
                     End If
                     ' Hourly pay is hours worked times the hourly rate, so 160 hours at 1000 gives
                     ' 160000.
                     If Val(DT_kyuyo(NumOfRow1)("時給").ToString) <> 0 Then
-                        基本給1(NumOfRow1).Text = Val(DT_kyuyo(NumOfRow1)("出勤時間").ToString) * Int(DT_kyuyo(NumOfRow1)("時給").ToString)
+                        基本給1(NumOfRow1 - 10).Text = Val(DT_kyuyo(NumOfRow1)("出勤時間").ToString) * Int(DT_kyuyo(NumOfRow1)("時給").ToString)
                     End If
                     ' Daily pay is days worked times the daily rate, so 20 days at 8000 gives
                     ' 160000.
                     If Val(DT_kyuyo(NumOfRow1)("日給").ToString) <> 0 Then
-                        基本給1(NumOfRow1).Text = Val(DT_kyuyo(NumOfRow1)("出勤日数").ToString) * Int(DT_kyuyo(NumOfRow1)("日給").ToString)
+                        基本給1(NumOfRow1 - 10).Text = Val(DT_kyuyo(NumOfRow1)("出勤日数").ToString) * Int(DT_kyuyo(NumOfRow1)("日給").ToString)
                     End If
-                    時間外手当1(NumOfRow1).Text = Int(Val(DT_kyuyo(NumOfRow1)("残業単価").ToString) * Val(残業1(NumOfRow1).Text) + Val(DT_kyuyo(NumOfRow1)("深夜残業単価").ToString) * Val(深夜1(NumOfRow1).Text) + Val(DT_kyuyo(NumOfRow1)("休日残業単価").ToString) * Val(休日1(NumOfRow1).Text))
-                    賞与1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("賞与").ToString
-                    家族手当1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("家族手当").ToString
-                    業務手当1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("業務手当").ToString
-                    皆勤手当1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("皆勤手当").ToString
-                    役職手当1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("役職手当").ToString
-                    課税分交通費1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("課税分交通費").ToString
-                    基本給及び諸手当の合計1(NumOfRow1).Text = Val(基本給1(NumOfRow1).Text) + Int(時間外手当1(NumOfRow1).Text) + Val(賞与1(NumOfRow1).Text) + Val(家族手当1(NumOfRow1).Text) + Val(業務手当1(NumOfRow1).Text) + Val(皆勤手当1(NumOfRow1).Text) + Val(役職手当1(NumOfRow1).Text) + Val(課税分交通費1(NumOfRow1).Text)
-                    非課税分交通費1(NumOfRow1).Text = Int(Val(DT_kyuyo(NumOfRow1)("非課税分交通費").ToString) / 10) * 10
+                    時間外手当1(NumOfRow1 - 10).Text = Int(Val(DT_kyuyo(NumOfRow1)("残業単価").ToString) * Val(残業1(NumOfRow1 - 10).Text) + Val(DT_kyuyo(NumOfRow1)("深夜残業単価").ToString) * Val(深夜1(NumOfRow1 - 10).Text) + Val(DT_kyuyo(NumOfRow1)("休日残業単価").ToString) * Val(休日1(NumOfRow1 - 10).Text))
+                    賞与1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("賞与").ToString
+                    家族手当1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("家族手当").ToString
+                    業務手当1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("業務手当").ToString
+                    皆勤手当1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("皆勤手当").ToString
+                    役職手当1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("役職手当").ToString
+                    課税分交通費1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("課税分交通費").ToString
+                    基本給及び諸手当の合計1(NumOfRow1 - 10).Text = Val(基本給1(NumOfRow1 - 10).Text) + Int(時間外手当1(NumOfRow1 - 10).Text) + Val(賞与1(NumOfRow1 - 10).Text) + Val(家族手当1(NumOfRow1 - 10).Text) + Val(業務手当1(NumOfRow1 - 10).Text) + Val(皆勤手当1(NumOfRow1 - 10).Text) + Val(役職手当1(NumOfRow1 - 10).Text) + Val(課税分交通費1(NumOfRow1 - 10).Text)
+                    非課税分交通費1(NumOfRow1 - 10).Text = Int(Val(DT_kyuyo(NumOfRow1)("非課税分交通費").ToString) / 10) * 10
                     ' A null column comes back from ToString as an empty string. Writing 0 here
                     ' keeps a number in the box for the sums and Decimal conversions later on.
                     If DT_kyuyo(NumOfRow1)("その他の非課税分").ToString <> "" Then
-                        その他の非課税分1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("その他の非課税分").ToString
+                        その他の非課税分1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("その他の非課税分").ToString
                     Else
-                        その他の非課税分1(NumOfRow1).Text = 0
+                        その他の非課税分1(NumOfRow1 - 10).Text = 0
                     End If
                     ' Int rounds toward negative infinity, so an adjustment of −12.5 becomes −13.
                     If DT_kyuyo(NumOfRow1)("社会保険料調整額").ToString <> "" Then
-                        社会保険料調整額1(NumOfRow1).Text = Int(DT_kyuyo(NumOfRow1)("社会保険料調整額").ToString)
+                        社会保険料調整額1(NumOfRow1 - 10).Text = Int(DT_kyuyo(NumOfRow1)("社会保険料調整額").ToString)
                     Else
-                        社会保険料調整額1(NumOfRow1).Text = 0
+                        社会保険料調整額1(NumOfRow1 - 10).Text = 0
                     End If
-                    社会保険料控除額の合計1(NumOfRow1).Text = Val(健康保険料1(NumOfRow1).Text) + Val(介護保険料1(NumOfRow1).Text) + Val(厚生年金保険料1(NumOfRow1).Text) + Val(雇用保険料1(NumOfRow1).Text) + Val(社会保険料調整額1(NumOfRow1).Text)
-                    住民税1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("住民税第２回目以降").ToString
+                    社会保険料控除額の合計1(NumOfRow1 - 10).Text = Val(健康保険料1(NumOfRow1 - 10).Text) + Val(介護保険料1(NumOfRow1 - 10).Text) + Val(厚生年金保険料1(NumOfRow1 - 10).Text) + Val(雇用保険料1(NumOfRow1 - 10).Text) + Val(社会保険料調整額1(NumOfRow1 - 10).Text)
+                    住民税1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("住民税第２回目以降").ToString
 
                     If DT_kyuyo(NumOfRow1)("積立金").ToString <> "" Then
-                        積立金1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("積立金").ToString
+                        積立金1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("積立金").ToString
                     Else
-                        積立金1(NumOfRow1).Text = 0
+                        積立金1(NumOfRow1 - 10).Text = 0
                     End If
                     If DT_kyuyo(NumOfRow1)("税還付").ToString <> "" Then
-                        税還付1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("税還付").ToString
+                        税還付1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("税還付").ToString
                     Else
-                        税還付1(NumOfRow1).Text = 0
+                        税還付1(NumOfRow1 - 10).Text = 0
                     End If
                     If DT_kyuyo(NumOfRow1)("年末調整不足額").ToString <> "" Then
-                        年末調整不足額1(NumOfRow1).Text = DT_kyuyo(NumOfRow1)("年末調整不足額").ToString
+                        年末調整不足額1(NumOfRow1 - 10).Text = DT_kyuyo(NumOfRow1)("年末調整不足額").ToString
                     Else
-                        年末調整不足額1(NumOfRow1).Text = 0
+                        年末調整不足額1(NumOfRow1 - 10).Text = 0
                     End If
                 Next
 
@@ -171,49 +175,50 @@ Partial Module 月別給与一覧表表示
                 ' For example, 200000 gives 200000 × 0.1021 − 8296 = 12124, which becomes 12120,
                 ' and 100000 gives 5105, which becomes 5110. Net pay is gross pay minus total
                 ' deductions, plus the tax refund, minus the year-end shortfall.
-                For NumOfRow1 = 10 To DT_kyuyo.Rows.Count - 1
+                For NumOfRow1 = 10 To Math.Min(19, DT_kyuyo.Rows.Count - 1)
 
                     ' Row 0 of the rate table is read only when a standard monthly amount is set.
                     ' The health figure is the employee share for someone not in the nursing-care
                     ' category. Nursing care is the standard monthly amount × 10 / 1000, so 300000
                     ' gives 3000.
                     If Val(DT_kihondata(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        健康保険料1(NumOfRow1).Text = DT_kenkou(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        健康保険料1(NumOfRow1 - 10).Text = DT_kenkou(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        健康保険料1(NumOfRow1).Text = 0
+                        健康保険料1(NumOfRow1 - 10).Text = 0
                     End If
 
-                    介護保険料1(NumOfRow1).Text = IIf(IsDBNull(DT_kihondata(0)("健康保険標準報酬月額").ToString), 0, Val(DT_kihondata(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料1(NumOfRow1 - 10).Text = IIf(IsDBNull(DT_kihondata(0)("健康保険標準報酬月額").ToString), 0, Val(DT_kihondata(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
 
                     ' Same guard as for health insurance. With no pension grade, the pension table
                     ' is never indexed and 0 is shown.
                     If Val(DT_kihondata(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        厚生年金保険料1(NumOfRow1).Text = DT_kousei(0)("被保険者負担額").ToString
+                        厚生年金保険料1(NumOfRow1 - 10).Text = DT_kousei(0)("被保険者負担額").ToString
                     Else
-                        厚生年金保険料1(NumOfRow1).Text = 0
+                        厚生年金保険料1(NumOfRow1 - 10).Text = 0
                     End If
 
-                    基本給及び諸手当の合計1(NumOfRow1).Text = Int(基本給1(NumOfRow1).Text) + Int(時間外手当1(NumOfRow1).Text) + Val(賞与1(NumOfRow1).Text) + Val(家族手当1(NumOfRow1).Text) + Int(業務手当1(NumOfRow1).Text) + Int(皆勤手当1(NumOfRow1).Text) + Val(役職手当1(NumOfRow1).Text) + Val(課税分交通費1(NumOfRow1).Text)
-                    非課税分賃金の合計1(NumOfRow1).Text = Val(非課税分交通費1(NumOfRow1).Text) + Val(その他の非課税分1(NumOfRow1).Text)
-                    総支給額1(NumOfRow1).Text = Int(基本給及び諸手当の合計1(NumOfRow1).Text) + Val(非課税分賃金の合計1(NumOfRow1).Text)
-                    社会保険料控除額の合計1(NumOfRow1).Text = Val(健康保険料1(NumOfRow1).Text) + Val(介護保険料1(NumOfRow1).Text) + Val(厚生年金保険料1(NumOfRow1).Text) + Int(雇用保険料1(NumOfRow1).Text) + Val(社会保険料調整額1(NumOfRow1).Text)
-                    課税対象額1(NumOfRow1).Text = Int(基本給及び諸手当の合計1(NumOfRow1).Text) - Val(社会保険料控除額の合計1(NumOfRow1).Text)
-                    源泉所得税1(NumOfRow1).Text = IIf(Val(課税対象額1(NumOfRow1).Text) <= 162500, Int(Val(課税対象額1(NumOfRow1).Text) * 0.05105 / 10 + 0.5) * 10, _
-                                IIf(Val(課税対象額1(NumOfRow1).Text) >= 162501 And Val(課税対象額1(NumOfRow1).Text) <= 275000, Int((Val(課税対象額1(NumOfRow1).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
-                                IIf(Val(課税対象額1(NumOfRow1).Text) >= 275001 And Val(課税対象額1(NumOfRow1).Text) <= 579166, Int((Val(課税対象額1(NumOfRow1).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
-                                IIf(Val(課税対象額1(NumOfRow1).Text) >= 579167 And Val(課税対象額1(NumOfRow1).Text) <= 750000, Int((Val(課税対象額1(NumOfRow1).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
-                                IIf(Val(課税対象額1(NumOfRow1).Text) >= 750001 And Val(課税対象額1(NumOfRow1).Text) <= 1500000, Int((Val(課税対象額1(NumOfRow1).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
-                                IIf(Val(課税対象額1(NumOfRow1).Text) >= 1500001, Int((Val(課税対象額1(NumOfRow1).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, _
+                    基本給及び諸手当の合計1(NumOfRow1 - 10).Text = Int(基本給1(NumOfRow1 - 10).Text) + Int(時間外手当1(NumOfRow1 - 10).Text) + Val(賞与1(NumOfRow1 - 10).Text) + Val(家族手当1(NumOfRow1 - 10).Text) + Int(業務手当1(NumOfRow1 - 10).Text) + Int(皆勤手当1(NumOfRow1 - 10).Text) + Val(役職手当1(NumOfRow1 - 10).Text) + Val(課税分交通費1(NumOfRow1 - 10).Text)
+                    非課税分賃金の合計1(NumOfRow1 - 10).Text = Val(非課税分交通費1(NumOfRow1 - 10).Text) + Val(その他の非課税分1(NumOfRow1 - 10).Text)
+                    総支給額1(NumOfRow1 - 10).Text = Int(基本給及び諸手当の合計1(NumOfRow1 - 10).Text) + Val(非課税分賃金の合計1(NumOfRow1 - 10).Text)
+                    雇用保険料1(NumOfRow1 - 10).Text = Int(基本給及び諸手当の合計1(NumOfRow1 - 10).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    社会保険料控除額の合計1(NumOfRow1 - 10).Text = Val(健康保険料1(NumOfRow1 - 10).Text) + Val(介護保険料1(NumOfRow1 - 10).Text) + Val(厚生年金保険料1(NumOfRow1 - 10).Text) + Int(雇用保険料1(NumOfRow1 - 10).Text) + Val(社会保険料調整額1(NumOfRow1 - 10).Text)
+                    課税対象額1(NumOfRow1 - 10).Text = Int(基本給及び諸手当の合計1(NumOfRow1 - 10).Text) - Val(社会保険料控除額の合計1(NumOfRow1 - 10).Text)
+                    源泉所得税1(NumOfRow1 - 10).Text = IIf(Val(課税対象額1(NumOfRow1 - 10).Text) <= 162500, Int(Val(課税対象額1(NumOfRow1 - 10).Text) * 0.05105 / 10 + 0.5) * 10, _
+                                IIf(Val(課税対象額1(NumOfRow1 - 10).Text) >= 162501 And Val(課税対象額1(NumOfRow1 - 10).Text) <= 275000, Int((Val(課税対象額1(NumOfRow1 - 10).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, _
+                                IIf(Val(課税対象額1(NumOfRow1 - 10).Text) >= 275001 And Val(課税対象額1(NumOfRow1 - 10).Text) <= 579166, Int((Val(課税対象額1(NumOfRow1 - 10).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, _
+                                IIf(Val(課税対象額1(NumOfRow1 - 10).Text) >= 579167 And Val(課税対象額1(NumOfRow1 - 10).Text) <= 750000, Int((Val(課税対象額1(NumOfRow1 - 10).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, _
+                                IIf(Val(課税対象額1(NumOfRow1 - 10).Text) >= 750001 And Val(課税対象額1(NumOfRow1 - 10).Text) <= 1500000, Int((Val(課税対象額1(NumOfRow1 - 10).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, _
+                                IIf(Val(課税対象額1(NumOfRow1 - 10).Text) >= 1500001, Int((Val(課税対象額1(NumOfRow1 - 10).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, _
                                 ""))))))
-                    税金等控除額の合計1(NumOfRow1).Text = Val(源泉所得税1(NumOfRow1).Text) + Val(住民税1(NumOfRow1).Text) + Val(積立金1(NumOfRow1).Text)
-                    総控除額1(NumOfRow1).Text = Val(社会保険料控除額の合計1(NumOfRow1).Text) + Val(税金等控除額の合計1(NumOfRow1).Text)
-                    差引支給額1(NumOfRow1).Text = Int(総支給額1(NumOfRow1).Text) - Int(総控除額1(NumOfRow1).Text) + Val(税還付1(NumOfRow1).Text) - Val(年末調整不足額1(NumOfRow1).Text)
+                    税金等控除額の合計1(NumOfRow1 - 10).Text = Val(源泉所得税1(NumOfRow1 - 10).Text) + Val(住民税1(NumOfRow1 - 10).Text) + Val(積立金1(NumOfRow1 - 10).Text)
+                    総控除額1(NumOfRow1 - 10).Text = Val(社会保険料控除額の合計1(NumOfRow1 - 10).Text) + Val(税金等控除額の合計1(NumOfRow1 - 10).Text)
+                    差引支給額1(NumOfRow1 - 10).Text = Int(総支給額1(NumOfRow1 - 10).Text) - Int(総控除額1(NumOfRow1 - 10).Text) + Val(税還付1(NumOfRow1 - 10).Text) - Val(年末調整不足額1(NumOfRow1 - 10).Text)
 
                 Next
                 合計()
                 ' Formatting runs only after every row is computed and 合計() has run. Each box must
                 ' then hold a number, because it is converted to Decimal with the current culture.
-                For NumOfRow1 = 10 To DT_kyuyo.Rows.Count - 1
+                For NumOfRow1 = 10 To Math.Min(19, DT_kyuyo.Rows.Count - 1)
                     ' "#,##0" adds thousands separators and rounds to whole units, away from zero
                     ' at the midpoint. So 152.5 hours shows as "153" and 1234567 shows as
                     ' "1,234,567". The rounded text replaces the box contents.
@@ -221,81 +226,81 @@ Partial Module 月別給与一覧表表示
                        非課税分交通費1_d, その他の非課税分1_d, 健康保険料1_d, 介護保険料1_d, 厚生年金保険料1_d, 雇用保険料1_d, 社会保険料調整額1_d, 源泉所得税1_d, 住民税1_d, 積立金1_d, 税還付1_d, 年末調整不足額1_d, _
                        課税対象額1_d, 総支給額1_d, 税金等控除額の合計1_d, 総控除額1_d, 社会保険料控除額の合計1_d, 差引支給額1_d, 基本給及び諸手当の合計1_d, 非課税分賃金の合計1_d As Decimal
 
-                    就業1_d = 就業1(NumOfRow1).Text
-                    出勤1_d = 出勤1(NumOfRow1).Text
-                    有給休暇1_d = 有給休暇1(NumOfRow1).Text
-                    特別1_d = 特別1(NumOfRow1).Text
-                    欠勤1_d = 欠勤1(NumOfRow1).Text
-                    遅刻1_d = 遅刻1(NumOfRow1).Text
-                    出勤時間1_d = 出勤時間1(NumOfRow1).Text
-                    残業1_d = 残業1(NumOfRow1).Text
-                    深夜1_d = 深夜1(NumOfRow1).Text
-                    休日1_d = 休日1(NumOfRow1).Text
-                    基本給1_d = 基本給1(NumOfRow1).Text
-                    時間外手当1_d = 時間外手当1(NumOfRow1).Text
-                    家族手当1_d = 家族手当1(NumOfRow1).Text
-                    業務手当1_d = 業務手当1(NumOfRow1).Text
-                    皆勤手当1_d = 皆勤手当1(NumOfRow1).Text
-                    役職手当1_d = 役職手当1(NumOfRow1).Text
-                    課税分交通費1_d = 課税分交通費1(NumOfRow1).Text
-                    非課税分交通費1_d = 非課税分交通費1(NumOfRow1).Text
-                    その他の非課税分1_d = その他の非課税分1(NumOfRow1).Text
-                    健康保険料1_d = 健康保険料1(NumOfRow1).Text
-                    介護保険料1_d = 介護保険料1(NumOfRow1).Text
-                    厚生年金保険料1_d = 厚生年金保険料1(NumOfRow1).Text
-                    雇用保険料1_d = 雇用保険料1(NumOfRow1).Text
-                    社会保険料調整額1_d = 社会保険料調整額1(NumOfRow1).Text
-                    源泉所得税1_d = 源泉所得税1(NumOfRow1).Text
-                    住民税1_d = 住民税1(NumOfRow1).Text
-                    積立金1_d = 積立金1(NumOfRow1).Text
-                    税還付1_d = 税還付1(NumOfRow1).Text
-                    年末調整不足額1_d = 年末調整不足額1(NumOfRow1).Text
-                    課税対象額1_d = 課税対象額1(NumOfRow1).Text
-                    総支給額1_d = 総支給額1(NumOfRow1).Text
-                    税金等控除額の合計1_d = 税金等控除額の合計1(NumOfRow1).Text
-                    総控除額1_d = 総控除額1(NumOfRow1).Text
-                    社会保険料控除額の合計1_d = 社会保険料控除額の合計1(NumOfRow1).Text
-                    差引支給額1_d = 差引支給額1(NumOfRow1).Text
-                    基本給及び諸手当の合計1_d = 基本給及び諸手当の合計1(NumOfRow1).Text
-                    非課税分賃金の合計1_d = 非課税分賃金の合計1(NumOfRow1).Text
+                    就業1_d = 就業1(NumOfRow1 - 10).Text
+                    出勤1_d = 出勤1(NumOfRow1 - 10).Text
+                    有給休暇1_d = 有給休暇1(NumOfRow1 - 10).Text
+                    特別1_d = 特別1(NumOfRow1 - 10).Text
+                    欠勤1_d = 欠勤1(NumOfRow1 - 10).Text
+                    遅刻1_d = 遅刻1(NumOfRow1 - 10).Text
+                    出勤時間1_d = 出勤時間1(NumOfRow1 - 10).Text
+                    残業1_d = 残業1(NumOfRow1 - 10).Text
+                    深夜1_d = 深夜1(NumOfRow1 - 10).Text
+                    休日1_d = 休日1(NumOfRow1 - 10).Text
+                    基本給1_d = 基本給1(NumOfRow1 - 10).Text
+                    時間外手当1_d = 時間外手当1(NumOfRow1 - 10).Text
+                    家族手当1_d = 家族手当1(NumOfRow1 - 10).Text
+                    業務手当1_d = 業務手当1(NumOfRow1 - 10).Text
+                    皆勤手当1_d = 皆勤手当1(NumOfRow1 - 10).Text
+                    役職手当1_d = 役職手当1(NumOfRow1 - 10).Text
+                    課税分交通費1_d = 課税分交通費1(NumOfRow1 - 10).Text
+                    非課税分交通費1_d = 非課税分交通費1(NumOfRow1 - 10).Text
+                    その他の非課税分1_d = その他の非課税分1(NumOfRow1 - 10).Text
+                    健康保険料1_d = 健康保険料1(NumOfRow1 - 10).Text
+                    介護保険料1_d = 介護保険料1(NumOfRow1 - 10).Text
+                    厚生年金保険料1_d = 厚生年金保険料1(NumOfRow1 - 10).Text
+                    雇用保険料1_d = 雇用保険料1(NumOfRow1 - 10).Text
+                    社会保険料調整額1_d = 社会保険料調整額1(NumOfRow1 - 10).Text
+                    源泉所得税1_d = 源泉所得税1(NumOfRow1 - 10).Text
+                    住民税1_d = 住民税1(NumOfRow1 - 10).Text
+                    積立金1_d = 積立金1(NumOfRow1 - 10).Text
+                    税還付1_d = 税還付1(NumOfRow1 - 10).Text
+                    年末調整不足額1_d = 年末調整不足額1(NumOfRow1 - 10).Text
+                    課税対象額1_d = 課税対象額1(NumOfRow1 - 10).Text
+                    総支給額1_d = 総支給額1(NumOfRow1 - 10).Text
+                    税金等控除額の合計1_d = 税金等控除額の合計1(NumOfRow1 - 10).Text
+                    総控除額1_d = 総控除額1(NumOfRow1 - 10).Text
+                    社会保険料控除額の合計1_d = 社会保険料控除額の合計1(NumOfRow1 - 10).Text
+                    差引支給額1_d = 差引支給額1(NumOfRow1 - 10).Text
+                    基本給及び諸手当の合計1_d = 基本給及び諸手当の合計1(NumOfRow1 - 10).Text
+                    非課税分賃金の合計1_d = 非課税分賃金の合計1(NumOfRow1 - 10).Text
 
-                    就業1(NumOfRow1).Text = 就業1_d.ToString("#,##0")
-                    出勤1(NumOfRow1).Text = 出勤1_d.ToString("#,##0")
-                    有給休暇1(NumOfRow1).Text = 有給休暇1_d.ToString("#,##0")
-                    特別1(NumOfRow1).Text = 特別1_d.ToString("#,##0")
-                    欠勤1(NumOfRow1).Text = 欠勤1_d.ToString("#,##0")
-                    遅刻1(NumOfRow1).Text = 遅刻1_d.ToString("#,##0")
-                    出勤時間1(NumOfRow1).Text = 出勤時間1_d.ToString("#,##0")
-                    残業1(NumOfRow1).Text = 残業1_d.ToString("#,##0")
-                    深夜1(NumOfRow1).Text = 深夜1_d.ToString("#,##0")
-                    休日1(NumOfRow1).Text = 休日1_d.ToString("#,##0")
-                    基本給1(NumOfRow1).Text = 基本給1_d.ToString("#,##0")
-                    時間外手当1(NumOfRow1).Text = 時間外手当1_d.ToString("#,##0")
-                    家族手当1(NumOfRow1).Text = 家族手当1_d.ToString("#,##0")
-                    業務手当1(NumOfRow1).Text = 業務手当1_d.ToString("#,##0")
-                    皆勤手当1(NumOfRow1).Text = 皆勤手当1_d.ToString("#,##0")
-                    役職手当1(NumOfRow1).Text = 役職手当1_d.ToString("#,##0")
-                    課税分交通費1(NumOfRow1).Text = 課税分交通費1_d.ToString("#,##0")
-                    非課税分交通費1(NumOfRow1).Text = 非課税分交通費1_d.ToString("#,##0")
-                    その他の非課税分1(NumOfRow1).Text = その他の非課税分1_d.ToString("#,##0")
-                    健康保険料1(NumOfRow1).Text = 健康保険料1_d.ToString("#,##0")
-                    介護保険料1(NumOfRow1).Text = 介護保険料1_d.ToString("#,##0")
-                    厚生年金保険料1(NumOfRow1).Text = 厚生年金保険料1_d.ToString("#,##0")
-                    雇用保険料1(NumOfRow1).Text = 雇用保険料1_d.ToString("#,##0")
-                    社会保険料調整額1(NumOfRow1).Text = 社会保険料調整額1_d.ToString("#,##0")
-                    源泉所得税1(NumOfRow1).Text = 源泉所得税1_d.ToString("#,##0")
-                    住民税1(NumOfRow1).Text = 住民税1_d.ToString("#,##0")
-                    積立金1(NumOfRow1).Text = 積立金1_d.ToString("#,##0")
-                    税還付1(NumOfRow1).Text = 税還付1_d.ToString("#,##0")
-                    年末調整不足額1(NumOfRow1).Text = 年末調整不足額1_d.ToString("#,##0")
-                    課税対象額1(NumOfRow1).Text = 課税対象額1_d.ToString("#,##0")
-                    総支給額1(NumOfRow1).Text = 総支給額1_d.ToString("#,##0")
-                    税金等控除額の合計1(NumOfRow1).Text = 税金等控除額の合計1_d.ToString("#,##0")
-                    総控除額1(NumOfRow1).Text = 総控除額1_d.ToString("#,##0")
-                    社会保険料控除額の合計1(NumOfRow1).Text = 社会保険料控除額の合計1_d.ToString("#,##0")
-                    差引支給額1(NumOfRow1).Text = 差引支給額1_d.ToString("#,##0")
-                    基本給及び諸手当の合計1(NumOfRow1).Text = 基本給及び諸手当の合計1_d.ToString("#,##0")
-                    非課税分賃金の合計1(NumOfRow1).Text = 非課税分賃金の合計1_d.ToString("#,##0")
+                    就業1(NumOfRow1 - 10).Text = 就業1_d.ToString("#,##0")
+                    出勤1(NumOfRow1 - 10).Text = 出勤1_d.ToString("#,##0")
+                    有給休暇1(NumOfRow1 - 10).Text = 有給休暇1_d.ToString("#,##0")
+                    特別1(NumOfRow1 - 10).Text = 特別1_d.ToString("#,##0")
+                    欠勤1(NumOfRow1 - 10).Text = 欠勤1_d.ToString("#,##0")
+                    遅刻1(NumOfRow1 - 10).Text = 遅刻1_d.ToString("#,##0")
+                    出勤時間1(NumOfRow1 - 10).Text = 出勤時間1_d.ToString("#,##0")
+                    残業1(NumOfRow1 - 10).Text = 残業1_d.ToString("#,##0")
+                    深夜1(NumOfRow1 - 10).Text = 深夜1_d.ToString("#,##0")
+                    休日1(NumOfRow1 - 10).Text = 休日1_d.ToString("#,##0")
+                    基本給1(NumOfRow1 - 10).Text = 基本給1_d.ToString("#,##0")
+                    時間外手当1(NumOfRow1 - 10).Text = 時間外手当1_d.ToString("#,##0")
+                    家族手当1(NumOfRow1 - 10).Text = 家族手当1_d.ToString("#,##0")
+                    業務手当1(NumOfRow1 - 10).Text = 業務手当1_d.ToString("#,##0")
+                    皆勤手当1(NumOfRow1 - 10).Text = 皆勤手当1_d.ToString("#,##0")
+                    役職手当1(NumOfRow1 - 10).Text = 役職手当1_d.ToString("#,##0")
+                    課税分交通費1(NumOfRow1 - 10).Text = 課税分交通費1_d.ToString("#,##0")
+                    非課税分交通費1(NumOfRow1 - 10).Text = 非課税分交通費1_d.ToString("#,##0")
+                    その他の非課税分1(NumOfRow1 - 10).Text = その他の非課税分1_d.ToString("#,##0")
+                    健康保険料1(NumOfRow1 - 10).Text = 健康保険料1_d.ToString("#,##0")
+                    介護保険料1(NumOfRow1 - 10).Text = 介護保険料1_d.ToString("#,##0")
+                    厚生年金保険料1(NumOfRow1 - 10).Text = 厚生年金保険料1_d.ToString("#,##0")
+                    雇用保険料1(NumOfRow1 - 10).Text = 雇用保険料1_d.ToString("#,##0")
+                    社会保険料調整額1(NumOfRow1 - 10).Text = 社会保険料調整額1_d.ToString("#,##0")
+                    源泉所得税1(NumOfRow1 - 10).Text = 源泉所得税1_d.ToString("#,##0")
+                    住民税1(NumOfRow1 - 10).Text = 住民税1_d.ToString("#,##0")
+                    積立金1(NumOfRow1 - 10).Text = 積立金1_d.ToString("#,##0")
+                    税還付1(NumOfRow1 - 10).Text = 税還付1_d.ToString("#,##0")
+                    年末調整不足額1(NumOfRow1 - 10).Text = 年末調整不足額1_d.ToString("#,##0")
+                    課税対象額1(NumOfRow1 - 10).Text = 課税対象額1_d.ToString("#,##0")
+                    総支給額1(NumOfRow1 - 10).Text = 総支給額1_d.ToString("#,##0")
+                    税金等控除額の合計1(NumOfRow1 - 10).Text = 税金等控除額の合計1_d.ToString("#,##0")
+                    総控除額1(NumOfRow1 - 10).Text = 総控除額1_d.ToString("#,##0")
+                    社会保険料控除額の合計1(NumOfRow1 - 10).Text = 社会保険料控除額の合計1_d.ToString("#,##0")
+                    差引支給額1(NumOfRow1 - 10).Text = 差引支給額1_d.ToString("#,##0")
+                    基本給及び諸手当の合計1(NumOfRow1 - 10).Text = 基本給及び諸手当の合計1_d.ToString("#,##0")
+                    非課税分賃金の合計1(NumOfRow1 - 10).Text = 非課税分賃金の合計1_d.ToString("#,##0")
                 Next
                 ' The column totals are read back as Decimal and rewritten with separators. The 小計
                 ' numbers are not in column order (小計7 is the perfect-attendance total, 小計6 the

@@ -454,11 +454,15 @@ Partial Module 月別給与一覧表表示
 
             ' Everything below runs only when RadioButton5 is checked; otherwise the form's boxes
             ' keep whatever they already held.
+            ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+            Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", データ接続)
+            Dim dt雇用保険料率 As New DataTable
+            da雇用保険料率.Fill(dt雇用保険料率)
             If .RadioButton5.Checked = True Then
 
-                ' This page starts at record index 40, and i is used unchanged both as the row
-                ' index and as the textbox slot.
-                For i = 40 To データテーブル1.Rows.Count - 1
+                ' This page starts at record index 40; i is the row index and i - 40 the textbox
+                ' slot.
+                For i = 40 To Math.Min(49, データテーブル1.Rows.Count - 1)
 
                     Dim data2 = データテーブル1(i)
                     ' data3 is taken by position from the unfiltered staff table, not looked up by
@@ -468,101 +472,101 @@ Partial Module 月別給与一覧表表示
                     '【 ＝＝＝ データ表示 ＝＝＝ 】
 
                     '●氏名
-                    氏名(i).Text = data3("氏名").ToString
+                    氏名(i - 40).Text = data3("氏名").ToString
 
                     '●就業他
-                    就業日数(i).Text = (data2("就業日数").ToString)
-                    出勤日数(i).Text = data2("出勤日数").ToString
-                    有給日数(i).Text = data2("有給休暇日数").ToString
-                    特別日数(i).Text = data2("特別日数").ToString
-                    欠勤日数(i).Text = data2("欠勤日数").ToString
-                    遅刻日数(i).Text = data2("遅刻日数").ToString
-                    出勤時間(i).Text = Val(data2("出勤時間").ToString)
-                    残業(i).Text = data2("残業時間").ToString
-                    深夜(i).Text = data2("深夜残業時間").ToString
-                    休日(i).Text = data2("休日出勤時間").ToString
+                    就業日数(i - 40).Text = (data2("就業日数").ToString)
+                    出勤日数(i - 40).Text = data2("出勤日数").ToString
+                    有給日数(i - 40).Text = data2("有給休暇日数").ToString
+                    特別日数(i - 40).Text = data2("特別日数").ToString
+                    欠勤日数(i - 40).Text = data2("欠勤日数").ToString
+                    遅刻日数(i - 40).Text = data2("遅刻日数").ToString
+                    出勤時間(i - 40).Text = Val(data2("出勤時間").ToString)
+                    残業(i - 40).Text = data2("残業時間").ToString
+                    深夜(i - 40).Text = data2("深夜残業時間").ToString
+                    休日(i - 40).Text = data2("休日出勤時間").ToString
 
                     '●基本給
                     '月給である場合、個人データが読み込まれる　or　時給制や日給月給の場合計算する
                     If Val(data2("基本給").ToString) <> 0 Then
-                        基本給(i).Text = Int(data2("基本給").ToString)
+                        基本給(i - 40).Text = Int(data2("基本給").ToString)
                     End If
                     ' The three rate checks run in order and a later match overwrites an earlier
                     ' one, so 日給 wins over 時給 and 時給 wins over 基本給. For example, 120 hours at 時給
                     ' 1,000 gives 120,000. If all three are zero, the box keeps its previous text,
                     ' and the later Int on it then needs that text to be numeric.
                     If Val(data2("時給").ToString) <> 0 Then
-                        基本給(i).Text = Val(data2("出勤時間").ToString) * Int(data2("時給").ToString)
+                        基本給(i - 40).Text = Val(data2("出勤時間").ToString) * Int(data2("時給").ToString)
                     End If
                     ' Example: 20 days at 日給 8,000 gives a base pay of 160,000.
                     If Val(data2("日給").ToString) <> 0 Then
-                        基本給(i).Text = Val(data2("出勤日数").ToString) * Int(data2("日給").ToString)
+                        基本給(i - 40).Text = Val(data2("出勤日数").ToString) * Int(data2("日給").ToString)
                     End If
 
                     '●時間外手当
                     '残業、深夜、休日の時間に単価を掛けて計算する
-                    残業額(i).Text = Int(Val(data2("残業単価").ToString) * Val(残業(i).Text) + Val(data2("深夜残業単価").ToString) * Val(深夜(i).Text) + Val(data2("休日残業単価").ToString) * Val(休日(i).Text))
+                    残業額(i - 40).Text = Int(Val(data2("残業単価").ToString) * Val(残業(i - 40).Text) + Val(data2("深夜残業単価").ToString) * Val(深夜(i - 40).Text) + Val(data2("休日残業単価").ToString) * Val(休日(i - 40).Text))
 
                     '●賞与
-                    賞与(i).Text = data2("賞与").ToString
+                    賞与(i - 40).Text = data2("賞与").ToString
 
                     '●手当
                     '家族手当
-                    家族手当(i).Text = data2("家族手当").ToString
+                    家族手当(i - 40).Text = data2("家族手当").ToString
                     '業務手当
-                    業務手当(i).Text = data2("業務手当").ToString
+                    業務手当(i - 40).Text = data2("業務手当").ToString
                     '皆勤手当
-                    皆勤手当(i).Text = data2("皆勤手当").ToString
+                    皆勤手当(i - 40).Text = data2("皆勤手当").ToString
                     '役職手当
-                    役職手当(i).Text = data2("役職手当").ToString
+                    役職手当(i - 40).Text = data2("役職手当").ToString
                     '課税分交通費
-                    課税分交通費(i).Text = data2("課税分交通費").ToString
+                    課税分交通費(i - 40).Text = data2("課税分交通費").ToString
 
                     '●基本給及び諸手当の合計（Ｃ）
-                    基本給及び(i).Text = Val(基本給(i).Text) + Int(残業額(i).Text) + Val(賞与(i).Text) + Val(家族手当(i).Text) + Val(業務手当(i).Text) + Val(皆勤手当(i).Text) + Val(役職手当(i).Text) + Val(課税分交通費(i).Text)
+                    基本給及び(i - 40).Text = Val(基本給(i - 40).Text) + Int(残業額(i - 40).Text) + Val(賞与(i - 40).Text) + Val(家族手当(i - 40).Text) + Val(業務手当(i - 40).Text) + Val(皆勤手当(i - 40).Text) + Val(役職手当(i - 40).Text) + Val(課税分交通費(i - 40).Text)
 
                     '【　非課税分賃金　】
 
                     '●非課税分交通費(Ｄ)
                     '金額の１の位を切り捨てて入れる
-                    非課税分交通費(i).Text = Int(Val(data2("非課税分交通費").ToString) / 10) * 10
+                    非課税分交通費(i - 40).Text = Int(Val(data2("非課税分交通費").ToString) / 10) * 10
                     '●その他の非課税分
                     'その他の非課税分に値がある場合挿入する
                     If data2("その他の非課税分").ToString <> "" Then
-                        その他の非課税分(i).Text = data2("その他の非課税分").ToString
+                        その他の非課税分(i - 40).Text = data2("その他の非課税分").ToString
                     Else
-                        その他の非課税分(i).Text = 0
+                        その他の非課税分(i - 40).Text = 0
                     End If
 
                     '●社会保険料調整額
                     If data2("社会保険料調整額").ToString <> "" Then
-                        社会保険料調整額(i).Text = Int(data2("社会保険料調整額").ToString)
+                        社会保険料調整額(i - 40).Text = Int(data2("社会保険料調整額").ToString)
                     Else
-                        社会保険料調整額(i).Text = 0
+                        社会保険料調整額(i - 40).Text = 0
                     End If
 
                     '●社会保険料控除額の合計
-                    社会保険料控除額の合計(i).Text = Val(健康保険料(i).Text) + Val(介護保険料(i).Text) + Val(厚生年金保険料(i).Text) + Val(雇用保険料(i).Text) + Val(社会保険料調整額(i).Text)
+                    社会保険料控除額の合計(i - 40).Text = Val(健康保険料(i - 40).Text) + Val(介護保険料(i - 40).Text) + Val(厚生年金保険料(i - 40).Text) + Val(雇用保険料(i - 40).Text) + Val(社会保険料調整額(i - 40).Text)
 
                     '●住民税
-                    住民税(i).Text = data2("住民税第２回目以降").ToString
+                    住民税(i - 40).Text = data2("住民税第２回目以降").ToString
                     '●積立金
                     If data2("積立金").ToString <> "" Then
-                        積立金(i).Text = data2("積立金").ToString
+                        積立金(i - 40).Text = data2("積立金").ToString
                     Else
-                        積立金(i).Text = 0
+                        積立金(i - 40).Text = 0
                     End If
                     '●税還付
                     If data2("税還付").ToString <> "" Then
-                        税還付(i).Text = data2("税還付").ToString
+                        税還付(i - 40).Text = data2("税還付").ToString
                     Else
-                        税還付(i).Text = 0
+                        税還付(i - 40).Text = 0
                     End If
                     '●年末調整不足額
                     If data2("年末調整不足額").ToString <> "" Then
-                        年末調整不足額(i).Text = data2("年末調整不足額").ToString
+                        年末調整不足額(i - 40).Text = data2("年末調整不足額").ToString
                     Else
-                        年末調整不足額(i).Text = 0
+                        年末調整不足額(i - 40).Text = 0
                     End If
 
                 Next
@@ -606,51 +610,52 @@ Partial Module 月別給与一覧表表示
                 ' the net pay include them. Int on 基本給, 残業額, 業務手当 and 皆勤手当 requires numeric text,
                 ' so a column read from a null field (empty text) makes the conversion fail,
                 ' unlike Val, which treats it as 0.
-                For i = 40 To データテーブル1.Rows.Count - 1
+                For i = 40 To Math.Min(49, データテーブル1.Rows.Count - 1)
 
                     '【　健康保険料　】
                     '健康保険料に値がある場合＞０　挿入する
                     If Val(データテーブル8(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        健康保険料(i).Text = データテーブル11(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        健康保険料(i - 40).Text = データテーブル11(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
-                        健康保険料(i).Text = 0
+                        健康保険料(i - 40).Text = 0
                     End If
 
                     '【　介護保険料　】
-                    介護保険料(i).Text = IIf(IsDBNull(データテーブル8(0)("健康保険標準報酬月額").ToString), 0, Val(データテーブル8(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料(i - 40).Text = IIf(IsDBNull(データテーブル8(0)("健康保険標準報酬月額").ToString), 0, Val(データテーブル8(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
 
                     '【　厚生年金保険料　】
                     '厚生年金保険料に値がある場合＞０　挿入する
                     If Val(データテーブル8(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        厚生年金保険料(i).Text = データテーブル9(0)("被保険者負担額").ToString
+                        厚生年金保険料(i - 40).Text = データテーブル9(0)("被保険者負担額").ToString
                     Else
-                        厚生年金保険料(i).Text = 0
+                        厚生年金保険料(i - 40).Text = 0
                     End If
 
                     '【　基本給及び諸手当の合計（Ｃ）　】
-                    基本給及び(i).Text = Int(基本給(i).Text) + Int(残業額(i).Text) + Val(賞与(i).Text) + Val(家族手当(i).Text) + Int(業務手当(i).Text) + Int(皆勤手当(i).Text) + Val(役職手当(i).Text) + Val(課税分交通費(i).Text)
+                    基本給及び(i - 40).Text = Int(基本給(i - 40).Text) + Int(残業額(i - 40).Text) + Val(賞与(i - 40).Text) + Val(家族手当(i - 40).Text) + Int(業務手当(i - 40).Text) + Int(皆勤手当(i - 40).Text) + Val(役職手当(i - 40).Text) + Val(課税分交通費(i - 40).Text)
 
                     '【　非課税分賃金の合計（Ｄ）　】
-                    非課税分賃金の合計(i).Text = Val(非課税分交通費(i).Text) + Val(その他の非課税分(i).Text)
+                    非課税分賃金の合計(i - 40).Text = Val(非課税分交通費(i - 40).Text) + Val(その他の非課税分(i - 40).Text)
 
                     '【　総支給額(Ｅ）　】
-                    総支給額(i).Text = Int(基本給及び(i).Text) + Val(非課税分賃金の合計(i).Text)
+                    総支給額(i - 40).Text = Int(基本給及び(i - 40).Text) + Val(非課税分賃金の合計(i - 40).Text)
 
                     '【　社会保険料控除額の合計（Ｆ）　】
-                    社会保険料控除額の合計(i).Text = Val(健康保険料(i).Text) + Val(介護保険料(i).Text) + Val(厚生年金保険料(i).Text) + Val(雇用保険料(i).Text) + Val(社会保険料調整額(i).Text)
+                    雇用保険料(i - 40).Text = Int(基本給及び(i - 40).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                    社会保険料控除額の合計(i - 40).Text = Val(健康保険料(i - 40).Text) + Val(介護保険料(i - 40).Text) + Val(厚生年金保険料(i - 40).Text) + Val(雇用保険料(i - 40).Text) + Val(社会保険料調整額(i - 40).Text)
 
                     '【　課税対象額(Ｃ−Ｆ）　】
-                    課税対象額(i).Text = Int(基本給及び(i).Text) - Val(社会保険料控除額の合計(i).Text)
+                    課税対象額(i - 40).Text = Int(基本給及び(i - 40).Text) - Val(社会保険料控除額の合計(i - 40).Text)
 
                     '【　源泉所得税　】
-                    源泉所得税(i).Text = IIf(Val(課税対象額(i).Text) <= 162500, Int(Val(課税対象額(i).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(課税対象額(i).Text) >= 162501 And Val(課税対象額(i).Text) <= 275000, Int((Val(課税対象額(i).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(課税対象額(i).Text) >= 275001 And Val(課税対象額(i).Text) <= 579166, Int((Val(課税対象額(i).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(課税対象額(i).Text) >= 579167 And Val(課税対象額(i).Text) <= 750000, Int((Val(課税対象額(i).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(課税対象額(i).Text) >= 750001 And Val(課税対象額(i).Text) <= 1500000, Int((Val(課税対象額(i).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(課税対象額(i).Text) >= 1500001, Int((Val(課税対象額(i).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
+                    源泉所得税(i - 40).Text = IIf(Val(課税対象額(i - 40).Text) <= 162500, Int(Val(課税対象額(i - 40).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(課税対象額(i - 40).Text) >= 162501 And Val(課税対象額(i - 40).Text) <= 275000, Int((Val(課税対象額(i - 40).Text) * 0.1021 - 8296) / 10 + 0.5) * 10, IIf(Val(課税対象額(i - 40).Text) >= 275001 And Val(課税対象額(i - 40).Text) <= 579166, Int((Val(課税対象額(i - 40).Text) * 0.2042 - 36374) / 10 + 0.5) * 10, IIf(Val(課税対象額(i - 40).Text) >= 579167 And Val(課税対象額(i - 40).Text) <= 750000, Int((Val(課税対象額(i - 40).Text) * 0.23483 - 54113) / 10 + 0.5) * 10, IIf(Val(課税対象額(i - 40).Text) >= 750001 And Val(課税対象額(i - 40).Text) <= 1500000, Int((Val(課税対象額(i - 40).Text) * 0.33693 - 130668) / 10 + 0.5) * 10, IIf(Val(課税対象額(i - 40).Text) >= 1500001, Int((Val(課税対象額(i - 40).Text) * 0.4084 - 237893) / 10 + 0.5) * 10, ""))))))
 
                     '【　税金等控除額の合計　】
-                    税金等控除額の合計(i).Text = Val(源泉所得税(i).Text) + Val(住民税(i).Text) + Val(積立金(i).Text)
+                    税金等控除額の合計(i - 40).Text = Val(源泉所得税(i - 40).Text) + Val(住民税(i - 40).Text) + Val(積立金(i - 40).Text)
                     '【　総控除額　】
-                    総控除額(i).Text = Val(社会保険料控除額の合計(i).Text) + Val(税金等控除額の合計(i).Text)
+                    総控除額(i - 40).Text = Val(社会保険料控除額の合計(i - 40).Text) + Val(税金等控除額の合計(i - 40).Text)
                     '【　差引支給額　】
-                    差引支給額(i).Text = Int(総支給額(i).Text) - Int(総控除額(i).Text) + Val(税還付(i).Text) - Val(年末調整不足額(i).Text)
+                    差引支給額(i - 40).Text = Int(総支給額(i - 40).Text) - Int(総控除額(i - 40).Text) + Val(税還付(i - 40).Text) - Val(年末調整不足額(i - 40).Text)
 
                 Next
                 合計()
@@ -705,109 +710,109 @@ Partial Module 月別給与一覧表表示
                 ' Formatting must come after all the arithmetic above. Once a box reads "1,234",
                 ' Val stops at the comma and returns 1, so any later sum over the formatted text
                 ' would be wrong.
-                For i = 40 To データテーブル1.Rows.Count - 1
+                For i = 40 To Math.Min(49, データテーブル1.Rows.Count - 1)
 
-                    integer1 = 就業日数(i).Text
-                    integer2 = 出勤日数(i).Text
-                    integer3 = 有給日数(i).Text
-                    integer4 = 特別日数(i).Text
-                    integer5 = 欠勤日数(i).Text
-                    integer6 = 遅刻日数(i).Text
+                    integer1 = 就業日数(i - 40).Text
+                    integer2 = 出勤日数(i - 40).Text
+                    integer3 = 有給日数(i - 40).Text
+                    integer4 = 特別日数(i - 40).Text
+                    integer5 = 欠勤日数(i - 40).Text
+                    integer6 = 遅刻日数(i - 40).Text
                     ' 出勤時間 was written with Val, so fractional hours survive until here. "#,##0"
                     ' then shows them rounded to whole units, for example 7.5 becomes "8".
-                    integer7 = 出勤時間(i).Text
-                    integer8 = 残業(i).Text
-                    integer9 = 深夜(i).Text
+                    integer7 = 出勤時間(i - 40).Text
+                    integer8 = 残業(i - 40).Text
+                    integer9 = 深夜(i - 40).Text
                     '休日
-                    integer10 = 休日(i).Text
+                    integer10 = 休日(i - 40).Text
 
-                    integer11 = 基本給(i).Text
-                    integer12 = 残業額(i).Text
-                    integer13 = 家族手当(i).Text
-                    integer14 = 業務手当(i).Text
-                    integer15 = 皆勤手当(i).Text
-                    integer16 = 役職手当(i).Text
-                    integer17 = 課税分交通費(i).Text
+                    integer11 = 基本給(i - 40).Text
+                    integer12 = 残業額(i - 40).Text
+                    integer13 = 家族手当(i - 40).Text
+                    integer14 = 業務手当(i - 40).Text
+                    integer15 = 皆勤手当(i - 40).Text
+                    integer16 = 役職手当(i - 40).Text
+                    integer17 = 課税分交通費(i - 40).Text
                     ' The non-taxable commuting amount was already cut to a multiple of 10 yen in
                     ' the first pass, for example 12,345 became 12,340, so formatting adds only
                     ' the separators.
-                    integer18 = 非課税分交通費(i).Text
+                    integer18 = 非課税分交通費(i - 40).Text
 
                     ' Empty database values were replaced with 0 in the first pass. That keeps
                     ' this conversion, and those for 積立金, 税還付 and 年末調整不足額, from failing.
-                    integer19 = その他の非課税分(i).Text
+                    integer19 = その他の非課税分(i - 40).Text
 
-                    integer20 = 健康保険料(i).Text
+                    integer20 = 健康保険料(i - 40).Text
                     ' The care premium is the health standard amount times 10/1000, for example
                     ' 280,000 becomes 2,800. A standard amount that is not a multiple of 100
                     ' leaves a fraction, which is rounded only on display.
-                    integer21 = 介護保険料(i).Text
-                    integer22 = 厚生年金保険料(i).Text
-                    integer23 = 雇用保険料(i).Text
+                    integer21 = 介護保険料(i - 40).Text
+                    integer22 = 厚生年金保険料(i - 40).Text
+                    integer23 = 雇用保険料(i - 40).Text
                     ' 社会保険料調整額 was passed through Int only when the field was non-empty, and set
                     ' to 0 otherwise. That guard keeps Int from ever seeing empty text.
-                    integer24 = 社会保険料調整額(i).Text
+                    integer24 = 社会保険料調整額(i - 40).Text
 
                     ' Withholding tax uses six brackets on 課税対象額, each rounded half up to 10 yen.
                     ' Example: 200,000 falls in the 162,501–275,000 bracket, so 200,000 × 0.1021 −
                     ' 8,296 = 12,124, and (12,124 / 10 + 0.5) truncated times 10 gives 12,120.
-                    integer25 = 源泉所得税(i).Text
-                    integer26 = 住民税(i).Text
-                    integer27 = 積立金(i).Text
-                    integer28 = 税還付(i).Text
-                    integer29 = 年末調整不足額(i).Text
+                    integer25 = 源泉所得税(i - 40).Text
+                    integer26 = 住民税(i - 40).Text
+                    integer27 = 積立金(i - 40).Text
+                    integer28 = 税還付(i - 40).Text
+                    integer29 = 年末調整不足額(i - 40).Text
 
                     ' 課税対象額 is (C) minus (F). It can be negative when deductions exceed pay, and
                     ' "#,##0" then shows it with a leading minus sign.
-                    integer30 = 課税対象額(i).Text
-                    integer31 = 総支給額(i).Text
-                    integer32 = 税金等控除額の合計(i).Text
-                    integer33 = 総控除額(i).Text
-                    integer34 = 社会保険料控除額の合計(i).Text
+                    integer30 = 課税対象額(i - 40).Text
+                    integer31 = 総支給額(i - 40).Text
+                    integer32 = 税金等控除額の合計(i - 40).Text
+                    integer33 = 総控除額(i - 40).Text
+                    integer34 = 社会保険料控除額の合計(i - 40).Text
                     ' 差引支給額 is 総支給額 minus 総控除額, plus 税還付, minus 年末調整不足額. Example: 300,000 − 60,000
                     ' + 2,000 − 0 = 242,000.
-                    integer35 = 差引支給額(i).Text
-                    integer36 = 基本給及び(i).Text
-                    integer37 = 非課税分賃金の合計(i).Text
+                    integer35 = 差引支給額(i - 40).Text
+                    integer36 = 基本給及び(i - 40).Text
+                    integer37 = 非課税分賃金の合計(i - 40).Text
 
-                    就業日数(i).Text = integer1.ToString(一)
-                    出勤日数(i).Text = integer2.ToString(一)
-                    有給日数(i).Text = integer3.ToString(一)
-                    特別日数(i).Text = integer4.ToString(一)
-                    欠勤日数(i).Text = integer5.ToString(一)
-                    遅刻日数(i).Text = integer6.ToString(一)
-                    出勤時間(i).Text = integer7.ToString(一)
-                    残業(i).Text = integer8.ToString(一)
-                    深夜(i).Text = integer9.ToString(一)
-                    休日(i).Text = integer10.ToString(一)
-                    基本給(i).Text = integer11.ToString(一)
-                    残業額(i).Text = integer12.ToString(一)
-                    家族手当(i).Text = integer13.ToString(一)
-                    業務手当(i).Text = integer14.ToString(一)
-                    皆勤手当(i).Text = integer15.ToString(一)
-                    役職手当(i).Text = integer16.ToString(一)
-                    課税分交通費(i).Text = integer17.ToString(一)
-                    非課税分交通費(i).Text = integer18.ToString(一)
-                    その他の非課税分(i).Text = integer19.ToString(一)
-                    健康保険料(i).Text = integer20.ToString(一)
-                    介護保険料(i).Text = integer21.ToString(一)
-                    厚生年金保険料(i).Text = integer22.ToString(一)
-                    雇用保険料(i).Text = integer23.ToString(一)
-                    社会保険料調整額(i).Text = integer24.ToString(一)
-                    源泉所得税(i).Text = integer25.ToString(一)
-                    住民税(i).Text = integer26.ToString(一)
-                    積立金(i).Text = integer27.ToString(一)
-                    税還付(i).Text = integer28.ToString(一)
-                    年末調整不足額(i).Text = integer29.ToString(一)
-                    課税対象額(i).Text = integer30.ToString(一)
-                    総支給額(i).Text = integer31.ToString(一)
-                    税金等控除額の合計(i).Text = integer32.ToString(一)
-                    総控除額(i).Text = integer33.ToString(一)
-                    社会保険料控除額の合計(i).Text = integer34.ToString(一)
-                    差引支給額(i).Text = integer35.ToString(一)
-                    基本給及び(i).Text = integer36.ToString(一)
+                    就業日数(i - 40).Text = integer1.ToString(一)
+                    出勤日数(i - 40).Text = integer2.ToString(一)
+                    有給日数(i - 40).Text = integer3.ToString(一)
+                    特別日数(i - 40).Text = integer4.ToString(一)
+                    欠勤日数(i - 40).Text = integer5.ToString(一)
+                    遅刻日数(i - 40).Text = integer6.ToString(一)
+                    出勤時間(i - 40).Text = integer7.ToString(一)
+                    残業(i - 40).Text = integer8.ToString(一)
+                    深夜(i - 40).Text = integer9.ToString(一)
+                    休日(i - 40).Text = integer10.ToString(一)
+                    基本給(i - 40).Text = integer11.ToString(一)
+                    残業額(i - 40).Text = integer12.ToString(一)
+                    家族手当(i - 40).Text = integer13.ToString(一)
+                    業務手当(i - 40).Text = integer14.ToString(一)
+                    皆勤手当(i - 40).Text = integer15.ToString(一)
+                    役職手当(i - 40).Text = integer16.ToString(一)
+                    課税分交通費(i - 40).Text = integer17.ToString(一)
+                    非課税分交通費(i - 40).Text = integer18.ToString(一)
+                    その他の非課税分(i - 40).Text = integer19.ToString(一)
+                    健康保険料(i - 40).Text = integer20.ToString(一)
+                    介護保険料(i - 40).Text = integer21.ToString(一)
+                    厚生年金保険料(i - 40).Text = integer22.ToString(一)
+                    雇用保険料(i - 40).Text = integer23.ToString(一)
+                    社会保険料調整額(i - 40).Text = integer24.ToString(一)
+                    源泉所得税(i - 40).Text = integer25.ToString(一)
+                    住民税(i - 40).Text = integer26.ToString(一)
+                    積立金(i - 40).Text = integer27.ToString(一)
+                    税還付(i - 40).Text = integer28.ToString(一)
+                    年末調整不足額(i - 40).Text = integer29.ToString(一)
+                    課税対象額(i - 40).Text = integer30.ToString(一)
+                    総支給額(i - 40).Text = integer31.ToString(一)
+                    税金等控除額の合計(i - 40).Text = integer32.ToString(一)
+                    総控除額(i - 40).Text = integer33.ToString(一)
+                    社会保険料控除額の合計(i - 40).Text = integer34.ToString(一)
+                    差引支給額(i - 40).Text = integer35.ToString(一)
+                    基本給及び(i - 40).Text = integer36.ToString(一)
                     '非課税分
-                    非課税分賃金の合計(i).Text = integer37.ToString(一)
+                    非課税分賃金の合計(i - 40).Text = integer37.ToString(一)
                 Next
 
                 '合計データ表示

@@ -483,76 +483,80 @@ Partial Module 月別給与一覧表表示
         配列差引支給額(9) = 月別給与一覧表.txt差引支給額10
 
         'ラジオボタンRadioButton6の処理
+        ' 雇用保険料は表示1と同じく、基本給及び諸手当の合計 × 雇用保険料率の労働者負担 / 1000。
+        Dim da雇用保険料率 As New OleDb.OleDbDataAdapter("SELECT * FROM 雇用保険料率", cn)
+        Dim dt雇用保険料率 As New DataTable
+        da雇用保険料率.Fill(dt雇用保険料率)
         If 月別給与一覧表.RadioButton6.Checked = True Then
             '本給与処理
-            For i = 50 To dt給与.Rows.Count - 1
-                配列氏名(i).Text = dtサービス実施者(i)("氏名").ToString
-                配列就業日数(i).Text = dt給与(i)("就業日数").ToString
-                配列出勤日数(i).Text = dt給与(i)("出勤日数").ToString
-                配列有給休暇日数(i).Text = dt給与(i)("有給休暇日数").ToString
-                配列特別日数(i).Text = dt給与(i)("特別日数").ToString
-                配列欠勤日数(i).Text = dt給与(i)("欠勤日数").ToString
-                配列遅刻日数(i).Text = dt給与(i)("遅刻日数").ToString
-                配列出勤時間(i).Text = Val(dt給与(i)("出勤時間").ToString)
-                配列残業時間(i).Text = dt給与(i)("残業時間").ToString
-                配列深夜時間(i).Text = dt給与(i)("深夜残業時間").ToString
-                配列休日時間(i).Text = dt給与(i)("休日出勤時間").ToString
+            For i = 50 To Math.Min(59, dt給与.Rows.Count - 1)
+                配列氏名(i - 50).Text = dtサービス実施者(i)("氏名").ToString
+                配列就業日数(i - 50).Text = dt給与(i)("就業日数").ToString
+                配列出勤日数(i - 50).Text = dt給与(i)("出勤日数").ToString
+                配列有給休暇日数(i - 50).Text = dt給与(i)("有給休暇日数").ToString
+                配列特別日数(i - 50).Text = dt給与(i)("特別日数").ToString
+                配列欠勤日数(i - 50).Text = dt給与(i)("欠勤日数").ToString
+                配列遅刻日数(i - 50).Text = dt給与(i)("遅刻日数").ToString
+                配列出勤時間(i - 50).Text = Val(dt給与(i)("出勤時間").ToString)
+                配列残業時間(i - 50).Text = dt給与(i)("残業時間").ToString
+                配列深夜時間(i - 50).Text = dt給与(i)("深夜残業時間").ToString
+                配列休日時間(i - 50).Text = dt給与(i)("休日出勤時間").ToString
                 ' The three pay bases are checked in order, and a later nonzero one overwrites an
                 ' earlier one, so 日給 wins over 時給 and 時給 wins over 基本給. If all three are zero, the
                 ' box keeps whatever text it already had. The Val check also keeps Int from being
                 ' handed a blank string.
                 If Val(dt給与(i)("基本給").ToString) <> 0 Then
-                    配列基本給(i).Text = Int(dt給与(i)("基本給").ToString)
+                    配列基本給(i - 50).Text = Int(dt給与(i)("基本給").ToString)
                 End If
                 ' Hourly pay is hours times the rate, with the rate cut to whole yen. Example:
                 ' 160.5 hours × 1,000 = 160,500.
                 If Val(dt給与(i)("時給").ToString) <> 0 Then
-                    配列基本給(i).Text = Val(dt給与(i)("出勤時間").ToString) * Int(dt給与(i)("時給").ToString)
+                    配列基本給(i - 50).Text = Val(dt給与(i)("出勤時間").ToString) * Int(dt給与(i)("時給").ToString)
                 End If
                 ' Daily pay is days worked times the rate. Example: 20 × 8,000 = 160,000.
                 If Val(dt給与(i)("日給").ToString) <> 0 Then
-                    配列基本給(i).Text = Val(dt給与(i)("出勤日数").ToString) * Int(dt給与(i)("日給").ToString)
+                    配列基本給(i - 50).Text = Val(dt給与(i)("出勤日数").ToString) * Int(dt給与(i)("日給").ToString)
                 End If
-                配列時間外手当(i).Text = Int(Val(dt給与(i)("残業単価").ToString) * Val(配列残業時間(i).Text) + Val(dt給与(i)("深夜残業単価").ToString) * Val(配列深夜時間(i).Text) + Val(dt給与(i)("休日残業単価").ToString) * Val(配列休日時間(i).Text))
-                配列賞与(i).Text = dt給与(i)("賞与").ToString
-                配列家族手当(i).Text = dt給与(i)("家族手当").ToString
-                配列業務手当(i).Text = dt給与(i)("業務手当").ToString
-                配列皆勤手当(i).Text = dt給与(i)("皆勤手当").ToString
-                配列役職手当(i).Text = dt給与(i)("役職手当").ToString
-                配列課税分交通費(i).Text = dt給与(i)("課税分交通費").ToString
-                配列基本給及び諸手当の合計(i).Text = Val(配列基本給(i).Text) + Int(配列時間外手当(i).Text) + Val(配列賞与(i).Text) + Val(配列家族手当(i).Text) + Val(配列業務手当(i).Text) + Val(配列皆勤手当(i).Text) + Val(配列役職手当(i).Text) + Val(配列課税分交通費(i).Text)
-                配列非課税分交通費(i).Text = Int(Val(dt給与(i)("非課税分交通費").ToString) / 10) * 10
+                配列時間外手当(i - 50).Text = Int(Val(dt給与(i)("残業単価").ToString) * Val(配列残業時間(i - 50).Text) + Val(dt給与(i)("深夜残業単価").ToString) * Val(配列深夜時間(i - 50).Text) + Val(dt給与(i)("休日残業単価").ToString) * Val(配列休日時間(i - 50).Text))
+                配列賞与(i - 50).Text = dt給与(i)("賞与").ToString
+                配列家族手当(i - 50).Text = dt給与(i)("家族手当").ToString
+                配列業務手当(i - 50).Text = dt給与(i)("業務手当").ToString
+                配列皆勤手当(i - 50).Text = dt給与(i)("皆勤手当").ToString
+                配列役職手当(i - 50).Text = dt給与(i)("役職手当").ToString
+                配列課税分交通費(i - 50).Text = dt給与(i)("課税分交通費").ToString
+                配列基本給及び諸手当の合計(i - 50).Text = Val(配列基本給(i - 50).Text) + Int(配列時間外手当(i - 50).Text) + Val(配列賞与(i - 50).Text) + Val(配列家族手当(i - 50).Text) + Val(配列業務手当(i - 50).Text) + Val(配列皆勤手当(i - 50).Text) + Val(配列役職手当(i - 50).Text) + Val(配列課税分交通費(i - 50).Text)
+                配列非課税分交通費(i - 50).Text = Int(Val(dt給与(i)("非課税分交通費").ToString) / 10) * 10
                 ' A null column comes back from ToString as an empty string, so it is replaced
                 ' with 0. Blank text would make the Decimal conversion in the formatting pass
                 ' throw.
                 If (dt給与(i)("その他の非課税分").ToString) <> "" Then
-                    配列その他の非課税分(i).Text = dt給与(i)("その他の非課税分").ToString
+                    配列その他の非課税分(i - 50).Text = dt給与(i)("その他の非課税分").ToString
                 Else
-                    配列その他の非課税分(i).Text = 0
+                    配列その他の非課税分(i - 50).Text = 0
                 End If
                 ' Int rounds toward negative infinity, so −12.5 becomes −13 and 12.5 becomes 12.
                 If (dt給与(i)("社会保険料調整額").ToString) <> "" Then
-                    配列社会保険料調整額(i).Text = Int(dt給与(i)("社会保険料調整額").ToString)
+                    配列社会保険料調整額(i - 50).Text = Int(dt給与(i)("社会保険料調整額").ToString)
                 Else
-                    配列社会保険料調整額(i).Text = 0
+                    配列社会保険料調整額(i - 50).Text = 0
                 End If
-                配列社会保険料控除額の合計(i).Text = Val(配列健康保険料(i).Text) + Val(配列介護保険料(i).Text) + Val(配列厚生年金保険料(i).Text) + Val(配列雇用保険料(i).Text) + Val(配列社会保険料調整額(i).Text)
-                配列住民税(i).Text = dt給与(i)("住民税第２回目以降").ToString
+                配列社会保険料控除額の合計(i - 50).Text = Val(配列健康保険料(i - 50).Text) + Val(配列介護保険料(i - 50).Text) + Val(配列厚生年金保険料(i - 50).Text) + Val(配列雇用保険料(i - 50).Text) + Val(配列社会保険料調整額(i - 50).Text)
+                配列住民税(i - 50).Text = dt給与(i)("住民税第２回目以降").ToString
                 ' Same blank-to-0 rule as above; the same applies to 税還付 and 年末調整不足額 below.
                 If (dt給与(i)("積立金").ToString) <> "" Then
-                    配列積立金(i).Text = dt給与(i)("積立金").ToString
+                    配列積立金(i - 50).Text = dt給与(i)("積立金").ToString
                 Else
-                    配列積立金(i).Text = 0
+                    配列積立金(i - 50).Text = 0
                 End If
                 If (dt給与(i)("税還付").ToString) <> "" Then
-                    配列税還付(i).Text = dt給与(i)("税還付").ToString
+                    配列税還付(i - 50).Text = dt給与(i)("税還付").ToString
                 Else
-                    配列税還付(i).Text = 0
+                    配列税還付(i - 50).Text = 0
                 End If
                 If (dt給与(i)("年末調整不足額").ToString) <> "" Then
-                    配列年末調整不足額(i).Text = dt給与(i)("年末調整不足額").ToString
+                    配列年末調整不足額(i - 50).Text = dt給与(i)("年末調整不足額").ToString
                 Else
-                    配列年末調整不足額(i).Text = 0
+                    配列年末調整不足額(i - 50).Text = 0
                 End If
             Next
             '登録　実施者処理
@@ -593,38 +597,39 @@ Partial Module 月別給与一覧表表示
             ' This second pass needs the first pass to have filled the boxes, because it reads
             ' them back as text. Withholding tax, on the line computing 源泉所得税, uses six bands of
             ' the taxable amount:
-            For i = 50 To dt給与.Rows.Count - 1
+            For i = 50 To Math.Min(59, dt給与.Rows.Count - 1)
                 ' The rate table is indexed only when the standard monthly amount is positive. A
                 ' zero or blank amount gives a fee of 0 and leaves the possibly empty table
                 ' untouched.
                 If Val(dt基本情報(0)("健康保険標準報酬月額").ToString) > 0 Then
-                    配列健康保険料(i).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    配列健康保険料(i - 50).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                 Else
-                    配列健康保険料(i).Text = 0
+                    配列健康保険料(i - 50).Text = 0
                 End If
-                配列介護保険料(i).Text = (IIf(IsDBNull(dt基本情報(0)("健康保険標準報酬月額").ToString), 0, Val(dt基本情報(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
+                配列介護保険料(i - 50).Text = (IIf(IsDBNull(dt基本情報(0)("健康保険標準報酬月額").ToString), 0, Val(dt基本情報(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
                 ' Same guard for the pension table: a zero or blank standard monthly amount gives
                 ' 0 without reading the table.
                 If Val(dt基本情報(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                    配列厚生年金保険料(i).Text = dt厚生年金保険料額表(0)("被保険者負担額").ToString
+                    配列厚生年金保険料(i - 50).Text = dt厚生年金保険料額表(0)("被保険者負担額").ToString
                 Else
-                    配列厚生年金保険料(i).Text = 0
+                    配列厚生年金保険料(i - 50).Text = 0
                 End If
-                配列基本給及び諸手当の合計(i).Text = Int(配列基本給(i).Text) + Int(配列時間外手当(i).Text) + Val(配列賞与(i).Text) + Val(配列家族手当(i).Text) + Int(配列業務手当(i).Text) + Val(配列課税分交通費(i).Text)
-                配列非課税分賃金の合計(i).Text = Val(配列非課税分交通費(i).Text) + Val(配列その他の非課税分(i).Text)
-                配列総支給額(i).Text = Int(配列基本給及び諸手当の合計(i).Text) + Val(配列非課税分賃金の合計(i).Text)
-                配列社会保険料控除額の合計(i).Text = Val(配列健康保険料(i).Text) + Val(配列介護保険料(i).Text) + Val(配列厚生年金保険料(i).Text) + Val(配列雇用保険料(i).Text) + Val(配列社会保険料調整額(i).Text)
-                配列課税対象額(i).Text = Int(配列基本給及び諸手当の合計(i).Text) - Val(配列社会保険料控除額の合計(i).Text)
-                配列源泉所得税(i).Text = IIf(Val(配列課税対象額(i).Text) <= 162500, Int(Val(配列課税対象額(i).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i).Text) >= 162501 And Val(配列課税対象額(i).Text) <= 275000, Int(((Val(配列課税対象額(i).Text) * 0.1021) - 8296) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i).Text) >= 275001 And Val(配列課税対象額(i).Text) <= 579166, Int(((Val(配列課税対象額(i).Text) * 0.2042) - 36374) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i).Text) >= 579167 And Val(配列課税対象額(i).Text) <= 750000, Int(((Val(配列課税対象額(i).Text) * 0.23483) - 54113) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i).Text) >= 750001 And Val(配列課税対象額(i).Text) <= 1500000, Int(((Val(配列課税対象額(i).Text) * 0.33693) - 130668) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i).Text) >= 1500001, Int(((Val(配列課税対象額(i).Text) * 0.4084) - 237893) / 10 + 0.5) * 10, ""))))))
-                配列税金等控除額の合計(i).Text = Val(配列源泉所得税(i).Text) + Val(配列住民税(i).Text) + Val(配列積立金(i).Text)
-                配列総控除額(i).Text = Val(配列社会保険料控除額の合計(i).Text) + Val(配列税金等控除額の合計(i).Text)
-                配列差引支給額(i).Text = Int(配列総支給額(i).Text) - Int(配列総控除額(i).Text) + Val(配列税還付(i).Text) - Val(配列年末調整不足額(i).Text)
+                配列基本給及び諸手当の合計(i - 50).Text = Int(配列基本給(i - 50).Text) + Int(配列時間外手当(i - 50).Text) + Val(配列賞与(i - 50).Text) + Val(配列家族手当(i - 50).Text) + Int(配列業務手当(i - 50).Text) + Val(配列課税分交通費(i - 50).Text)
+                配列非課税分賃金の合計(i - 50).Text = Val(配列非課税分交通費(i - 50).Text) + Val(配列その他の非課税分(i - 50).Text)
+                配列総支給額(i - 50).Text = Int(配列基本給及び諸手当の合計(i - 50).Text) + Val(配列非課税分賃金の合計(i - 50).Text)
+                配列雇用保険料(i - 50).Text = Int(配列基本給及び諸手当の合計(i - 50).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000
+                配列社会保険料控除額の合計(i - 50).Text = Val(配列健康保険料(i - 50).Text) + Val(配列介護保険料(i - 50).Text) + Val(配列厚生年金保険料(i - 50).Text) + Val(配列雇用保険料(i - 50).Text) + Val(配列社会保険料調整額(i - 50).Text)
+                配列課税対象額(i - 50).Text = Int(配列基本給及び諸手当の合計(i - 50).Text) - Val(配列社会保険料控除額の合計(i - 50).Text)
+                配列源泉所得税(i - 50).Text = IIf(Val(配列課税対象額(i - 50).Text) <= 162500, Int(Val(配列課税対象額(i - 50).Text) * 0.05105 / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i - 50).Text) >= 162501 And Val(配列課税対象額(i - 50).Text) <= 275000, Int(((Val(配列課税対象額(i - 50).Text) * 0.1021) - 8296) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i - 50).Text) >= 275001 And Val(配列課税対象額(i - 50).Text) <= 579166, Int(((Val(配列課税対象額(i - 50).Text) * 0.2042) - 36374) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i - 50).Text) >= 579167 And Val(配列課税対象額(i - 50).Text) <= 750000, Int(((Val(配列課税対象額(i - 50).Text) * 0.23483) - 54113) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i - 50).Text) >= 750001 And Val(配列課税対象額(i - 50).Text) <= 1500000, Int(((Val(配列課税対象額(i - 50).Text) * 0.33693) - 130668) / 10 + 0.5) * 10, IIf(Val(配列課税対象額(i - 50).Text) >= 1500001, Int(((Val(配列課税対象額(i - 50).Text) * 0.4084) - 237893) / 10 + 0.5) * 10, ""))))))
+                配列税金等控除額の合計(i - 50).Text = Val(配列源泉所得税(i - 50).Text) + Val(配列住民税(i - 50).Text) + Val(配列積立金(i - 50).Text)
+                配列総控除額(i - 50).Text = Val(配列社会保険料控除額の合計(i - 50).Text) + Val(配列税金等控除額の合計(i - 50).Text)
+                配列差引支給額(i - 50).Text = Int(配列総支給額(i - 50).Text) - Int(配列総控除額(i - 50).Text) + Val(配列税還付(i - 50).Text) - Val(配列年末調整不足額(i - 50).Text)
             Next
             合計()
             ' This pass must run after every calculation above. Val stops at the first comma, so
             ' Val("1,234") is 1, and any step that reads these boxes with Val has to come before
             ' they are formatted.
-            For i = 50 To dt給与.Rows.Count - 1
+            For i = 50 To Math.Min(59, dt給与.Rows.Count - 1)
                 ' Assigning the box text to a Decimal throws on blank or non-numeric text, which
                 ' is why the earlier steps put 0 in place of blanks. The "#,##0" format shows no
                 ' decimals and adds separators. Example: 1234567 becomes "1,234,567", and 0
@@ -634,80 +639,80 @@ Partial Module 月別給与一覧表表示
                 Dim 健康保険料変換, 介護保険料変換, 厚生年金保険料変換, 雇用保険料変換, 社会保険料調整額変換, 社会保険料控除額の合計変換, 源泉所得税変換, 住民税変換, 積立金変換, 税還付変換, 年末調整不足額変換 As Decimal
                 Dim 課税対象額変換, 総支給額変換, 税金等控除額の合計変換, 総控除額変換, 差引支給額変換 As Decimal
                 '給与のテキストボックスをカンマ付にする
-                就業日数変換 = 配列就業日数(i).Text
-                出勤日数変換 = 配列出勤日数(i).Text
-                有給休暇日数変換 = 配列有給休暇日数(i).Text
-                特別日数変換 = 配列特別日数(i).Text
-                欠勤日数変換 = 配列欠勤日数(i).Text
-                遅刻日数変換 = 配列遅刻日数(i).Text
-                出勤時間変換 = 配列出勤時間(i).Text
-                残業時間変換 = 配列残業時間(i).Text
-                深夜残業時間変換 = 配列深夜時間(i).Text
-                休日出勤時間変換 = 配列休日時間(i).Text
-                基本給変換 = 配列基本給(i).Text
-                時間外手当変換 = 配列時間外手当(i).Text
-                家族手当変換 = 配列家族手当(i).Text
-                業務手当変換 = 配列業務手当(i).Text
-                皆勤手当変換 = 配列皆勤手当(i).Text
-                役職手当変換 = 配列役職手当(i).Text
-                課税分交通費変換 = 配列課税分交通費(i).Text
-                非課税分交通費変換 = 配列非課税分交通費(i).Text
-                その他の非課税分変換 = 配列その他の非課税分(i).Text
-                健康保険料変換 = 配列健康保険料(i).Text
-                介護保険料変換 = 配列介護保険料(i).Text
-                厚生年金保険料変換 = 配列厚生年金保険料(i).Text
-                雇用保険料変換 = 配列雇用保険料(i).Text
-                社会保険料調整額変換 = 配列社会保険料調整額(i).Text
-                源泉所得税変換 = 配列源泉所得税(i).Text
-                住民税変換 = 配列住民税(i).Text
-                積立金変換 = 配列積立金(i).Text
-                税還付変換 = 配列税還付(i).Text
-                年末調整不足額変換 = 配列年末調整不足額(i).Text
-                課税対象額変換 = 配列課税対象額(i).Text
-                総支給額変換 = 配列総支給額(i).Text
-                税金等控除額の合計変換 = 配列税金等控除額の合計(i).Text
-                総控除額変換 = 配列総控除額(i).Text
-                社会保険料控除額の合計変換 = 配列社会保険料控除額の合計(i).Text
-                差引支給額変換 = 配列差引支給額(i).Text
-                基本給及び諸手当の合計変換 = 配列基本給及び諸手当の合計(i).Text
-                非課税分賃金の合計変換 = 配列非課税分賃金の合計(i).Text
-                配列就業日数(i).Text = 就業日数変換.ToString("#,##0")
-                配列出勤日数(i).Text = 出勤日数変換.ToString("#,##0")
-                配列有給休暇日数(i).Text = 有給休暇日数変換.ToString("#,##0")
-                配列特別日数(i).Text = 特別日数変換.ToString("#,##0")
-                配列欠勤日数(i).Text = 欠勤日数変換.ToString("#,##0")
-                配列遅刻日数(i).Text = 遅刻日数変換.ToString("#,##0")
-                配列出勤時間(i).Text = 出勤時間変換.ToString("#,##0")
-                配列残業時間(i).Text = 残業時間変換.ToString("#,##0")
-                配列深夜時間(i).Text = 深夜残業時間変換.ToString("#,##0")
-                配列休日時間(i).Text = 休日出勤時間変換.ToString("#,##0")
-                配列基本給(i).Text = 基本給変換.ToString("#,##0")
-                配列時間外手当(i).Text = 時間外手当変換.ToString("#,##0")
-                配列家族手当(i).Text = 家族手当変換.ToString("#,##0")
-                配列業務手当(i).Text = 業務手当変換.ToString("#,##0")
-                配列皆勤手当(i).Text = 皆勤手当変換.ToString("#,##0")
-                配列役職手当(i).Text = 役職手当変換.ToString("#,##0")
-                配列課税分交通費(i).Text = 課税分交通費変換.ToString("#,##0")
-                配列非課税分交通費(i).Text = 非課税分交通費変換.ToString("#,##0")
-                配列その他の非課税分(i).Text = その他の非課税分変換.ToString("#,##0")
-                配列健康保険料(i).Text = 健康保険料変換.ToString("#,##0")
-                配列介護保険料(i).Text = 介護保険料変換.ToString("#,##0")
-                配列厚生年金保険料(i).Text = 厚生年金保険料変換.ToString("#,##0")
-                配列雇用保険料(i).Text = 雇用保険料変換.ToString("#,##0")
-                配列社会保険料調整額(i).Text = 社会保険料調整額変換.ToString("#,##0")
-                配列源泉所得税(i).Text = 源泉所得税変換.ToString("#,##0")
-                配列住民税(i).Text = 住民税変換.ToString("#,##0")
-                配列積立金(i).Text = 積立金変換.ToString("#,##0")
-                配列税還付(i).Text = 税還付変換.ToString("#,##0")
-                配列年末調整不足額(i).Text = 年末調整不足額変換.ToString("#,##0")
-                配列課税対象額(i).Text = 課税対象額変換.ToString("#,##0")
-                配列総支給額(i).Text = 総支給額変換.ToString("#,##0")
-                配列税金等控除額の合計(i).Text = 税金等控除額の合計変換.ToString("#,##0")
-                配列総控除額(i).Text = 総控除額変換.ToString("#,##0")
-                配列社会保険料控除額の合計(i).Text = 社会保険料控除額の合計変換.ToString("#,##0")
-                配列差引支給額(i).Text = 差引支給額変換.ToString("#,##0")
-                配列基本給及び諸手当の合計(i).Text = 基本給及び諸手当の合計変換.ToString("#,##0")
-                配列非課税分賃金の合計(i).Text = 非課税分賃金の合計変換.ToString("#,##0")
+                就業日数変換 = 配列就業日数(i - 50).Text
+                出勤日数変換 = 配列出勤日数(i - 50).Text
+                有給休暇日数変換 = 配列有給休暇日数(i - 50).Text
+                特別日数変換 = 配列特別日数(i - 50).Text
+                欠勤日数変換 = 配列欠勤日数(i - 50).Text
+                遅刻日数変換 = 配列遅刻日数(i - 50).Text
+                出勤時間変換 = 配列出勤時間(i - 50).Text
+                残業時間変換 = 配列残業時間(i - 50).Text
+                深夜残業時間変換 = 配列深夜時間(i - 50).Text
+                休日出勤時間変換 = 配列休日時間(i - 50).Text
+                基本給変換 = 配列基本給(i - 50).Text
+                時間外手当変換 = 配列時間外手当(i - 50).Text
+                家族手当変換 = 配列家族手当(i - 50).Text
+                業務手当変換 = 配列業務手当(i - 50).Text
+                皆勤手当変換 = 配列皆勤手当(i - 50).Text
+                役職手当変換 = 配列役職手当(i - 50).Text
+                課税分交通費変換 = 配列課税分交通費(i - 50).Text
+                非課税分交通費変換 = 配列非課税分交通費(i - 50).Text
+                その他の非課税分変換 = 配列その他の非課税分(i - 50).Text
+                健康保険料変換 = 配列健康保険料(i - 50).Text
+                介護保険料変換 = 配列介護保険料(i - 50).Text
+                厚生年金保険料変換 = 配列厚生年金保険料(i - 50).Text
+                雇用保険料変換 = 配列雇用保険料(i - 50).Text
+                社会保険料調整額変換 = 配列社会保険料調整額(i - 50).Text
+                源泉所得税変換 = 配列源泉所得税(i - 50).Text
+                住民税変換 = 配列住民税(i - 50).Text
+                積立金変換 = 配列積立金(i - 50).Text
+                税還付変換 = 配列税還付(i - 50).Text
+                年末調整不足額変換 = 配列年末調整不足額(i - 50).Text
+                課税対象額変換 = 配列課税対象額(i - 50).Text
+                総支給額変換 = 配列総支給額(i - 50).Text
+                税金等控除額の合計変換 = 配列税金等控除額の合計(i - 50).Text
+                総控除額変換 = 配列総控除額(i - 50).Text
+                社会保険料控除額の合計変換 = 配列社会保険料控除額の合計(i - 50).Text
+                差引支給額変換 = 配列差引支給額(i - 50).Text
+                基本給及び諸手当の合計変換 = 配列基本給及び諸手当の合計(i - 50).Text
+                非課税分賃金の合計変換 = 配列非課税分賃金の合計(i - 50).Text
+                配列就業日数(i - 50).Text = 就業日数変換.ToString("#,##0")
+                配列出勤日数(i - 50).Text = 出勤日数変換.ToString("#,##0")
+                配列有給休暇日数(i - 50).Text = 有給休暇日数変換.ToString("#,##0")
+                配列特別日数(i - 50).Text = 特別日数変換.ToString("#,##0")
+                配列欠勤日数(i - 50).Text = 欠勤日数変換.ToString("#,##0")
+                配列遅刻日数(i - 50).Text = 遅刻日数変換.ToString("#,##0")
+                配列出勤時間(i - 50).Text = 出勤時間変換.ToString("#,##0")
+                配列残業時間(i - 50).Text = 残業時間変換.ToString("#,##0")
+                配列深夜時間(i - 50).Text = 深夜残業時間変換.ToString("#,##0")
+                配列休日時間(i - 50).Text = 休日出勤時間変換.ToString("#,##0")
+                配列基本給(i - 50).Text = 基本給変換.ToString("#,##0")
+                配列時間外手当(i - 50).Text = 時間外手当変換.ToString("#,##0")
+                配列家族手当(i - 50).Text = 家族手当変換.ToString("#,##0")
+                配列業務手当(i - 50).Text = 業務手当変換.ToString("#,##0")
+                配列皆勤手当(i - 50).Text = 皆勤手当変換.ToString("#,##0")
+                配列役職手当(i - 50).Text = 役職手当変換.ToString("#,##0")
+                配列課税分交通費(i - 50).Text = 課税分交通費変換.ToString("#,##0")
+                配列非課税分交通費(i - 50).Text = 非課税分交通費変換.ToString("#,##0")
+                配列その他の非課税分(i - 50).Text = その他の非課税分変換.ToString("#,##0")
+                配列健康保険料(i - 50).Text = 健康保険料変換.ToString("#,##0")
+                配列介護保険料(i - 50).Text = 介護保険料変換.ToString("#,##0")
+                配列厚生年金保険料(i - 50).Text = 厚生年金保険料変換.ToString("#,##0")
+                配列雇用保険料(i - 50).Text = 雇用保険料変換.ToString("#,##0")
+                配列社会保険料調整額(i - 50).Text = 社会保険料調整額変換.ToString("#,##0")
+                配列源泉所得税(i - 50).Text = 源泉所得税変換.ToString("#,##0")
+                配列住民税(i - 50).Text = 住民税変換.ToString("#,##0")
+                配列積立金(i - 50).Text = 積立金変換.ToString("#,##0")
+                配列税還付(i - 50).Text = 税還付変換.ToString("#,##0")
+                配列年末調整不足額(i - 50).Text = 年末調整不足額変換.ToString("#,##0")
+                配列課税対象額(i - 50).Text = 課税対象額変換.ToString("#,##0")
+                配列総支給額(i - 50).Text = 総支給額変換.ToString("#,##0")
+                配列税金等控除額の合計(i - 50).Text = 税金等控除額の合計変換.ToString("#,##0")
+                配列総控除額(i - 50).Text = 総控除額変換.ToString("#,##0")
+                配列社会保険料控除額の合計(i - 50).Text = 社会保険料控除額の合計変換.ToString("#,##0")
+                配列差引支給額(i - 50).Text = 差引支給額変換.ToString("#,##0")
+                配列基本給及び諸手当の合計(i - 50).Text = 基本給及び諸手当の合計変換.ToString("#,##0")
+                配列非課税分賃金の合計(i - 50).Text = 非課税分賃金の合計変換.ToString("#,##0")
             Next
             '合計のテキストボックスを全てカンマ付にする
             Dim 基本給合計変換, 時間外手当合計変換, 家族手当合計変換, 業務手当合計変換, 皆勤手当合計変換, 役職手当合計変換, 課税分交通費合計変換, 基本給及び諸手当の合計の合計変換, 非課税分交通費合計変換, その他の非課税分合計変換, 非課税分賃金の合計の合計変換 As Decimal

@@ -97,6 +97,43 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 六月の住民税は第1回目として保存する()
+        社員(1, "山田太郎", "H24.06")
+        実行("UPDATE 給与 SET 住民税第2回目以降=5000 WHERE WoID=1")
+        選ぶ("H24.06", 1)
+        画面.給与明細書.Show()
+        Pump()
+
+        画面.給与明細書.cmd保存.PerformClick()
+        Pump()
+
+        Assert.AreEqual(5000, CDec(値("SELECT 住民税第1回目 FROM 給与 WHERE WoID=1 AND 実施年月='H24.06'")))
+    End Sub
+
+    <Test>
+    Public Sub 十一人目からは月別給与一覧表の2ページ目に出る()
+        For n = 1 To 12
+            社員(n, "社員" & n, "H24.06")
+        Next
+        実行("UPDATE 給与 SET 有給休暇日数=0, 特別日数=0, 欠勤日数=0, 遅刻日数=0, 残業時間=0, 深夜残業時間=0, 休日出勤時間=0, 家族手当=0, 業務手当=0, 皆勤手当=0, 役職手当=0, 課税分交通費=0, 非課税分交通費=0, 住民税第2回目以降=0")
+        選ぶ("H24.06", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+        Assert.AreEqual("社員10", 画面.月別給与一覧表.txt氏名10.Text)
+
+        画面.月別給与一覧表.RadioButton2.PerformClick()
+        Pump()
+
+        With 画面.月別給与一覧表
+            Assert.AreEqual("社員11", .txt氏名1.Text)
+            Assert.AreEqual("社員12", .txt氏名2.Text)
+            Assert.AreEqual("1,500", .txt雇用保険料1.Text)
+            Assert.Greater(CDec(.txt差引支給額1.Text), 0D)
+        End With
+    End Sub
+
+    <Test>
     Public Sub 年の一覧に月の給与と社会保険と税が出る()
         Dim 年 = 一覧の年("H24.08")
         社員(1, "山田太郎", 年 & ".04")

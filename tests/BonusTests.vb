@@ -10,40 +10,8 @@ Imports System.IO
 Public Class BonusTests
     Inherits FormTest
 
-    Private Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
     Private ReadOnly 年 As String = "H" & (Year(Now) - 1988)
     Private ReadOnly 今月 As String = 年 & "." & Format(Month(Now), "00")
-
-    ''' <summary>プログラムの OleDb の代わりの型 (System.Data.OleDb の名前は System.Data.dll と重なるので名前で作る)</summary>
-    Private Shared Function 新規(ByVal 型名 As String, ByVal ParamArray 引数() As Object) As Object
-        Return Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb." & 型名, True), 引数)
-    End Function
-
-    Private Sub 実行(ByVal sql As String, ByVal ParamArray 値() As Object)
-        Using cn = CType(新規("OleDbConnection", 接続文字列), DbConnection)
-            cn.Open()
-            Dim cmd = cn.CreateCommand()
-            cmd.CommandText = sql
-            For Each v In 値
-                Dim p = cmd.CreateParameter()
-                p.Value = v
-                cmd.Parameters.Add(p)
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Function 読む(ByVal sql As String, ByVal ParamArray 値() As Object) As DataTable
-        Dim da = CType(新規("OleDbDataAdapter", sql, 新規("OleDbConnection", 接続文字列)), DbDataAdapter)
-        For Each v In 値
-            Dim p = da.SelectCommand.CreateParameter()
-            p.Value = v
-            da.SelectCommand.Parameters.Add(p)
-        Next
-        Dim dt As New DataTable
-        da.Fill(dt)
-        Return dt
-    End Function
 
     ''' <summary>社員 1 人 (扶養 0 人)、今年 12 月の給与 (課税対象 255,000 円)、7 月と 12 月の賞与の行</summary>
     Private Sub 社員と賞与の行を入れる()

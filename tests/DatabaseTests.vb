@@ -9,13 +9,6 @@ Imports System.IO
 Public Class DatabaseTests
     Inherits FormTest
 
-    Private Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
-
-    ''' <summary>プログラムの System.Data.OleDb.型名 を作る</summary>
-    Private Shared Function 新規(ByVal 型名 As String, ByVal ParamArray 引数() As Object) As Object
-        Return Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb." & 型名, True), 引数)
-    End Function
-
     <Test>
     Public Sub データベースがなければスキーマと参照表の行から作られる()
         Dim cn = 新規("OleDbConnection", 接続文字列)

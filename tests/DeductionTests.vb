@@ -16,9 +16,9 @@ Public Class DeductionTests
 
     <SetUp>
     Public Sub 一人()
-        Nencho.Exec("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
-        Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 6000)")
-        Nencho.Exec("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('テスト事業所', '東京都')")
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 6000)")
+        実行("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('テスト事業所', '東京都')")
         Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
         Forms.年末調整の事務手順.Show()
         Pump()
@@ -44,7 +44,7 @@ Public Class DeductionTests
         Answers.Enqueue("Yes")
         f.cmd登録.PerformClick()
         Pump()
-        Dim dt = Nencho.Query("SELECT * FROM 保険料控除申告書 WHERE WoID = 1")
+        Dim dt = 読む("SELECT * FROM 保険料控除申告書 WHERE WoID = 1")
         Assert.That(CInt(dt(0)("ト")), [Is].EqualTo(40000))
 
         f.cmd閉じる.PerformClick()
@@ -85,8 +85,8 @@ Public Class DeductionTests
 
     <Test>
     Public Sub 源泉徴収簿一覧は申告書の控除を所得控除合計に入れる()
-        Nencho.Exec("INSERT INTO 保険料控除申告書 (WoID, ト, チ, 社会保険料控除) VALUES (1, 40000, 20000, 5000)")
-        Nencho.Exec("INSERT INTO 配偶者特別控除申告書 (WoID, 配偶者氏名, 配偶者特別控除額) VALUES (1, '山田花子', 260000)")
+        実行("INSERT INTO 保険料控除申告書 (WoID, ト, チ, 社会保険料控除) VALUES (1, 40000, 20000, 5000)")
+        実行("INSERT INTO 配偶者特別控除申告書 (WoID, 配偶者氏名, 配偶者特別控除額) VALUES (1, '山田花子', 260000)")
         Nencho.Click(Forms.年末調整の事務手順.pnl源泉徴収簿一覧)
         Pump()
         Dim f = OpenForm(Of 源泉徴収簿一覧)()
@@ -118,7 +118,7 @@ Public Class DeductionTests
         f.控除限度額1.Text = "200000"
         f.cmd登録.PerformClick()
         Pump()
-        Dim dt = Nencho.Query("SELECT * FROM 住宅借入金特別控除")
+        Dim dt = 読む("SELECT * FROM 住宅借入金特別控除")
         Assert.That(dt.Rows.Count, [Is].EqualTo(1))
         Assert.That(CDbl(dt(0)("控除限度額1")), [Is].EqualTo(200000))
         Assert.That(dt(0)("居住の用に供した日1_1").ToString, [Is].EqualTo("H20.1.1"))
@@ -132,7 +132,7 @@ Public Class DeductionTests
         f.cmd登録.PerformClick()
         Pump()
         Assert.That(Messages.Count, [Is].EqualTo(2))
-        Assert.That(Nencho.Query("SELECT * FROM 住宅借入金特別控除").Rows.Count, [Is].EqualTo(0))
+        Assert.That(読む("SELECT * FROM 住宅借入金特別控除").Rows.Count, [Is].EqualTo(0))
     End Sub
 
     <Test>

@@ -7,30 +7,15 @@ Imports System.IO
 Public MustInherit Class 給与テスト
     Inherits FormTest
 
-    Protected Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
-
     Friend ReadOnly Property 画面 As PayrollAccountingTrial.My.MyProject.MyForms
         Get
             Return PayrollAccountingTrial.My.MyProject.Forms
         End Get
     End Property
 
-    ''' <summary>プログラムの OleDb の代わりの接続 (System.Data.OleDb の名前は System.Data.dll と重なるので型を名前で作る)</summary>
-    Private Function 接続() As DbConnection
-        Dim cn = CType(Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb.OleDbConnection", True), 接続文字列), DbConnection)
-        cn.Open()
-        Return cn
-    End Function
-
-    Protected Sub 実行(ByVal sql As String)
-        Using cn = 接続(), cmd = cn.CreateCommand()
-            cmd.CommandText = sql
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Protected Function 値(ByVal sql As String) As Object
-        Using cn = 接続(), cmd = cn.CreateCommand()
+        Using cn = CType(新規("OleDbConnection", 接続文字列), DbConnection), cmd = cn.CreateCommand()
+            cn.Open()
             cmd.CommandText = sql
             Return cmd.ExecuteScalar()
         End Using

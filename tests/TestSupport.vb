@@ -50,6 +50,41 @@ Public MustInherit Class FormTest
         Next
     End Sub
 
+    Protected Const 接続文字列 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
+
+    ''' <summary>プログラムの OleDb の代わりの型 (System.Data.OleDb の名前は System.Data.dll と重なるので名前で作る)</summary>
+    Protected Shared Function 新規(ByVal 型名 As String, ByVal ParamArray 引数() As Object) As Object
+        Return Activator.CreateInstance(GetType(PayrollAccountingTrial.My.MySettings).Assembly.GetType("System.Data.OleDb." & 型名, True), 引数)
+    End Function
+
+    ''' <summary>データベースに SQL を実行する (? の値を順に渡す)</summary>
+    Protected Sub 実行(ByVal sql As String, ByVal ParamArray 値() As Object)
+        Using cn = CType(新規("OleDbConnection", 接続文字列), Common.DbConnection)
+            cn.Open()
+            Dim cmd = cn.CreateCommand()
+            cmd.CommandText = sql
+            For Each v In 値
+                Dim p = cmd.CreateParameter()
+                p.Value = v
+                cmd.Parameters.Add(p)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>データベースから読む (? の値を順に渡す)</summary>
+    Protected Function 読む(ByVal sql As String, ByVal ParamArray 値() As Object) As DataTable
+        Dim da = CType(新規("OleDbDataAdapter", sql, 新規("OleDbConnection", 接続文字列)), Common.DbDataAdapter)
+        For Each v In 値
+            Dim p = da.SelectCommand.CreateParameter()
+            p.Value = v
+            da.SelectCommand.Parameters.Add(p)
+        Next
+        Dim dt As New DataTable
+        da.Fill(dt)
+        Return dt
+    End Function
+
     ''' <summary>開いているフォームのうち型が T のもの</summary>
     Protected Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()

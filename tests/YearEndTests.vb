@@ -10,10 +10,10 @@ Public Class YearEndTests
 
     ''' <summary>テスト用の 1 人: 1 月と 12 月の給与 200,000 円と 300,000 円 (源泉所得税 4,000 円と 6,000 円)、7 月の賞与 100,000 円 (3,000 円)。</summary>
     Private Sub 一人分の給与()
-        Nencho.Exec("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
-        Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".01', 200000, 200000, 4000)")
-        Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 300000, 6000)")
-        Nencho.Exec("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 賞与及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".07', 100000, 100000, 100000, 3000)")
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".01', 200000, 200000, 4000)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 300000, 6000)")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 賞与及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".07', 100000, 100000, 100000, 3000)")
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
     End Sub
 
@@ -48,7 +48,7 @@ Public Class YearEndTests
         Assert.That(f.txt差引超過不足額1.Text, [Is].EqualTo(過不足額))
         f.cmd閉じる.PerformClick()
         Pump()
-        Dim dt = Nencho.Query("SELECT * FROM 過不足金額 WHERE WoID = 1")
+        Dim dt = 読む("SELECT * FROM 過不足金額 WHERE WoID = 1")
         Assert.That(dt.Rows.Count, [Is].EqualTo(1))
         Assert.That(CInt(dt(0)("差引超過額または不足額")), [Is].EqualTo(CInt(Val(過不足額.Replace(",", "")))))
     End Sub
@@ -56,7 +56,7 @@ Public Class YearEndTests
     <Test>
     Public Sub 集計表と報酬は帳票のファイルを書く()
         一人分の給与()
-        Nencho.Exec("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('テスト事業所', '東京都')")
+        実行("INSERT INTO 事業者登録 (居宅サービス事業者, 所在地) VALUES ('テスト事業所', '東京都')")
         手順(Function(m) m.pnl集計表)
         Dim 集計 = OpenForm(Of 集計表)()
         Answers.Enqueue("No")
@@ -77,8 +77,8 @@ Public Class YearEndTests
     <Test>
     Public Sub 十一人目からは二ページ目に出て保存した値は開き直すと出る()
         For n = 1 To 12
-            Nencho.Exec("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
-            Nencho.Exec("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.年 & ".12', 300000, 300000, 6000)")
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
+            実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.年 & ".12', 300000, 300000, 6000)")
         Next
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
         手順(Function(m) m.pnl過不足一覧)
@@ -90,7 +90,7 @@ Public Class YearEndTests
         f.txt本年中に還付する金額2.Text = "777"
         f.cmd閉じる.PerformClick()
         Pump()
-        Assert.That(Nencho.Query("SELECT * FROM 過不足金額").Rows.Count, [Is].EqualTo(10))
+        Assert.That(読む("SELECT * FROM 過不足金額").Rows.Count, [Is].EqualTo(10))
         手順(Function(m) m.pnl過不足一覧)
         Assert.That(OpenForm(Of 過不足金額一覧)().txt本年中に還付する金額2.Text, [Is].EqualTo("777"))
     End Sub
@@ -107,35 +107,12 @@ End Class
 
 ''' <summary>年末調整のテストに共通の小道具</summary>
 Friend Module Nencho
-    Private Const 接続 As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb"
-
     ''' <summary>登録.cbo実施年月 の年 (平成表記)</summary>
     Public ReadOnly Property 年 As String
         Get
             Return "H" & (Year(Now) - 1988)
         End Get
     End Property
-
-    ''' <summary>プログラムの OleDb (SQLite に渡す代わり) で SQL を実行する</summary>
-    Public Sub Exec(sql As String)
-        Dim cn As Object = Activator.CreateInstance(OleDb("OleDbConnection"), 接続)
-        cn.Open()
-        Dim cmd As Object = cn.CreateCommand()
-        cmd.CommandText = sql
-        cmd.ExecuteNonQuery()
-        cn.Close()
-    End Sub
-
-    Public Function Query(sql As String) As DataTable
-        Dim dt As New DataTable
-        Dim da As Object = Activator.CreateInstance(OleDb("OleDbDataAdapter"), sql, Activator.CreateInstance(OleDb("OleDbConnection"), 接続))
-        da.Fill(dt)
-        Return dt
-    End Function
-
-    Private Function OleDb(name As String) As Type
-        Return GetType(LoginForm1).Assembly.GetType("System.Data.OleDb." & name)
-    End Function
 
     ''' <summary>帳票が保存されるファイル (マイドキュメントの 名前(H..FY).xlsx)</summary>
     Public Function 帳票(name As String) As String

@@ -204,7 +204,9 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
 
         Public Sub New()
             Shapes = New ShapeCollection(Me)
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint, True)
+            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
+            '親 (パネルやフォーム) の背景と Paint が図形の下に見えるよう、背景は透明
+            BackColor = Color.Transparent
         End Sub
 
         '図形は下敷き: ほかのコントロールを隠さないよう、いちばん奥に置く

@@ -128,7 +128,7 @@ Partial Public Class 給与明細書
                         課税対象額 = Val(DT(0)("課税対象額").ToString)
                         所得税 = Val(DT(0)("源泉所得税").ToString)
                         住民税 = Val(DT(0)("住民税第２回目以降").ToString)
-                        総控除額 = Val(txt社会保険料合計.Text) + Val(txt所得税.Text) + Val(txt住民税.Text)                        '総控除額
+                        総控除額 = Val(DT(0)("総控除額").ToString)
                         社会保険料調整額 = Val(DT(0)("社会保険料調整額").ToString)
                         積立金 = Val(DT(0)("積立金").ToString)
                         税還付 = Val(DT(0)("税還付").ToString)
@@ -171,10 +171,6 @@ Partial Public Class 給与明細書
                         txt課税対象額.Text = "\ " & 課税対象額.ToString("#,##0")
                         txt所得税.Text = "\ " & 所得税.ToString("#,##0")
                         txt住民税.Text = "\ " & 住民税.ToString("#,##0")
-                        ' In this branch 総控除額 was summed from txt社会保険料合計, txt所得税 and txt住民税 before
-                        ' they were refilled above, so it reflects their earlier text. Val reads
-                        ' text starting with "\ " as 0. The other branch takes the stored 総控除額
-                        ' column instead.
                         txt総控除額.Text = "\ " & 総控除額.ToString("#,##0")
                         txt社会保険料調整.Text = "\ " & 社会保険料調整額.ToString("#,##0")
                         txt積立金.Text = "\ " & 積立金.ToString("#,##0")

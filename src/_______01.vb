@@ -14,8 +14,8 @@ Partial Module 月別給与一覧表表示
         Dim データテーブル1 As New DataTable
         データ取得先1.Fill(データテーブル1)
 
-        ' Showing and hiding a form that is not visible raises its Load event before chk介護保険該当 and
-        ' the rate boxes on these forms are read below.
+        ' Showing and hiding a form that is not visible raises its Load event before the rate boxes
+        ' on these forms are read below.
         If 勤怠データ.Visible = False Then
             勤怠データ.Show()
             勤怠データ.Hide()
@@ -300,9 +300,7 @@ Partial Module 月別給与一覧表表示
                 If データテーブル6.Rows.Count > 0 Then
                     For i = 0 To Math.Min(9, データテーブル4.Rows.Count - 1)
 
-                        ' One checkbox on 基本データ decides care insurance for every employee in this
-                        ' loop.
-                        If 基本データ.chk介護保険該当.Checked <> True Then
+                        If データテーブル4(i)("介護保険40歳以上65歳未満に該当") <> True Then
                             ' The employee pays half the premium, truncated to whole yen. Example:
                             ' 300,000 at a rate of 10.0 gives 300,000 × 10.0 / 100 / 2 = 15,000.
                             txt健康保険料(i).Text = Int(Val(データテーブル4(i)("健康保険標準報酬月額").ToString) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2)
@@ -584,7 +582,7 @@ Partial Module 月別給与一覧表表示
             Dim 課税対象額合計 As Decimal = ds.txt課税対象額合計.Text
             Dim 総支給額合計 As Decimal = ds.txt総支給額合計.Text
             Dim 税金等控除額の合計の合計 As Decimal = ds.txt税金等控除額の合計の合計.Text
-            Dim 支給控除差引払計の合計 As Decimal = ds.txt税金等控除額の合計の合計.Text
+            Dim 支給控除差引払計の合計 As Decimal = ds.txt総控除額合計.Text
             Dim 社会保険料控除額の合計の合計 As Decimal = ds.txt社会保険料控除額の合計の合計.Text
             Dim 差引支給額合計 As Decimal = ds.txt差引支給額合計.Text
             Dim 基本給及び諸手当の合計の合計 As Decimal = ds.txt基本給及び諸手当の合計の合計.Text

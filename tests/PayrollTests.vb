@@ -119,6 +119,68 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 月別給与一覧表は介護保険を各人の該当で決め総控除額を合計する()
+        社員(1, "山田太郎", "H24.04")
+        社員(2, "鈴木花子", "H24.04")
+        実行("UPDATE 基本データ SET 介護保険40歳以上65歳未満に該当=1 WHERE WoID=1")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+
+        With 画面.月別給与一覧表
+            Assert.AreNotEqual("0", .txt介護保険料1.Text)
+            Assert.AreEqual("0", .txt介護保険料2.Text)
+            Assert.AreEqual(CDec(.txt総控除額1.Text) + CDec(.txt総控除額2.Text), CDec(.txt総控除額合計.Text))
+        End With
+    End Sub
+
+    <Test>
+    Public Sub 管理者パスワードで保護を押した画面だけが入力できるようになり残業が保存される()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        画面.給与計算関連.Button4.PerformClick()
+        Pump()
+        Dim 一覧 = 画面.月別給与一覧表
+        Assert.IsTrue(一覧.txt残業1.ReadOnly)
+
+        ' 保護のボタンを押すとそのボタンにフォーカスが移る
+        一覧.cmd保護.Focus()
+        一覧.cmd保護.PerformClick()
+        Pump()
+        Dim パスワード = OpenForm(Of PayrollAccountingTrial.管理者パスワード)()
+        パスワード.txtパスワード.Text = "admin"
+        パスワード.cmdOK.PerformClick()
+        Pump()
+        Assert.AreEqual("非保護", 一覧.cmd保護.Text)
+        Assert.AreEqual("保　護", 画面.給与データ入力.cmd保護.Text)
+        Assert.IsFalse(一覧.txt残業1.ReadOnly)
+
+        一覧.txt残業1.Text = "10"
+        画面.給与明細書.Show()
+        画面.給与明細書.cmd保存.PerformClick()
+        Pump()
+        Assert.AreEqual(10, CInt(値("SELECT 残業時間 FROM 給与 WHERE WoID=1 AND 実施年月='H24.04'")))
+    End Sub
+
+    <Test>
+    Public Sub 給与計算関連から開いた給与データ入力は閉じると給与計算関連に戻る()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button4.PerformClick()
+        Pump()
+
+        画面.給与データ入力.cmd閉じる.PerformClick()
+        Pump()
+
+        Assert.IsNull(OpenForm(Of PayrollAccountingTrial.年末調整の事務手順)())
+        Assert.IsTrue(画面.給与計算関連.Visible)
+    End Sub
+
+    <Test>
     Public Sub 年の一覧に月の給与と社会保険と税が出る()
         Dim 年 = 一覧の年("H24.08")
         社員(1, "山田太郎", 年 & ".04")

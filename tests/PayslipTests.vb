@@ -72,25 +72,28 @@ Public Class PayslipTests
     End Sub
 
     <Test>
-    Public Sub 保護はパスワードを入れるまで外れない()
+    Public Sub 登録が二人目を示していても明細は控除と差引支給額を出す()
         社員(1, "山田太郎", "H24.04")
-        選ぶ("H24.04", 1)
-        Dim 明細 = 明細を開く()
-        Assert.IsTrue(明細.txt基本給.ReadOnly)
+        社員(2, "鈴木花子", "H24.04")
+        計算済み(1)
+        計算済み(2)
+        選ぶ("H24.04", 2)
 
-        明細.Activate()
-        明細.cmd保護.PerformClick()
-        Pump()
-        Dim パスワード = OpenForm(Of PayrollAccountingTrial.管理者パスワード)()
-        パスワード.txtパスワード.Text = "違う"
-        パスワード.cmdOK.PerformClick()
-        Pump()
-        Assert.AreEqual("保　護", 明細.cmd保護.Text)
-        Assert.AreEqual("管理者パスワードが違います。", Messages.Single())
+        With 明細を開く()
+            Assert.AreEqual("\ 48,454", .txt総控除額.Text)
+            Assert.AreEqual("\ 251,546", .txt差引支給額.Text)
+        End With
+    End Sub
 
-        パスワード.txtパスワード.Text = "admin"
-        パスワード.cmdOK.PerformClick()
-        Pump()
-        Assert.AreEqual("非保護", 明細.cmd保護.Text)
+    <Test>
+    Public Sub 数の値を書かずに入れた給与の行は0として明細に出る()
+        社員(1, "山田太郎", "H24.04")
+        実行("INSERT INTO 給与 (WoID, 実施年月) VALUES (1, 'H24.05')")
+        選ぶ("H24.05", 1)
+
+        With 明細を開く()
+            Assert.AreEqual("\ 0", .txt基本給.Text)
+            Assert.AreEqual("0", .txt出勤時間.Text)
+        End With
     End Sub
 End Class

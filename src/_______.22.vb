@@ -226,6 +226,9 @@ Partial Public Class 過不足金額一覧
 
             Next
         End If
+
+        ' 箱は「,」付きの金額の表示になったので、閉じるときの検証でデータに戻さないよう連結を止める
+        Me.過不足金額BindingSource.SuspendBinding()
     End Sub
 
     ''' <summary>

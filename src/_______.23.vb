@@ -126,7 +126,7 @@ Partial Public Class 過不足金額一覧
                 .Cells(11, 5 + RecNum) = txt未払充当額(RecNum).Text
                 .Cells(13, 5 + RecNum) = txt当年還付(RecNum).Text
                 .Cells(14, 5 + RecNum) = txt翌年還付(RecNum).Text
-                .Cells(15, 5 + RecNum) = txt当年充当額(RecNum).Text
+                .Cells(15, 5 + RecNum) = txt当年徴収(RecNum).Text
                 .Cells(16, 5 + RecNum) = txt翌年徴収(RecNum).Text
             End With
         Next RecNum

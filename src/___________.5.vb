@@ -35,7 +35,7 @@ Partial Public Class 配偶者特別控除の申告書
     Friend WithEvents txt他所得収入4 As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Saves all five slots at once. If the joined query returns no rows, five new rows are
+    ''' Saves all five slots at once. If the joined query returns no rows, the named slots are
     ''' inserted with WoID 1 to 5. Otherwise five UPDATE statements run.
     ''' </summary>
     Private Sub cmd登録_Click(sender As Object, e As EventArgs) Handles cmd登録.Click
@@ -83,8 +83,9 @@ Partial Public Class 配偶者特別控除の申告書
             Dim Result As Integer = MsgBox("新規レコードとして登録します。", vbYesNo, "新規登録")
             If Result = vbYes Then
                 Try
-                    ' The loop always writes five rows, including slots whose controls are empty.
+                    ' The loop writes the slots that hold an employee's name.
                     For i = 0 To 4
+                        If 氏名テキストBox(i).Text = "" Then Exit For
                         ' The new row is detached until it is added to the table. The 25 fields
                         ' must be set before the add and save that follow.
                         myrow = 給与計算体験版DBDataSet.配偶者特別控除申告書.New配偶者特別控除申告書Row
@@ -190,11 +191,10 @@ Partial Public Class 配偶者特別控除の申告書
                                 ' before the WoID value that comes last.
                                 cms.Parameters.AddWithValue("?", 項目テキストBox(i).Text)
                             Next
-                            ' The WoID value is read from another form's text box on every pass.
-                            ' Val parses the leading digits and returns 0 for text that is not
-                            ' numeric. ExecuteNonQuery raises no error when no row matches, and
-                            ' the affected count is not checked.
-                            cms.Parameters.AddWithValue("?", Val(登録.txt介護支援事業者整理番号.Text))
+                            ' Slot i is saved under WoID i+1, as the insert does. ExecuteNonQuery
+                            ' raises no error when no row matches, and the affected count is not
+                            ' checked.
+                            cms.Parameters.AddWithValue("?", i + 1)
                             cms.ExecuteNonQuery()
                         Next i
                     Catch ex As Exception

@@ -78,6 +78,7 @@ Partial Public Class 配偶者特別控除の申告書
                 For sng1 = 0 To Math.Min(4, ds1.Rows.Count - 1)
                     ' Row i of the result goes into on-screen row i. DBNull values turn into an
                     ' empty string through ToString.
+                    SHIMEI(sng1).Text = ds1.Rows(sng1)("氏名").ToString
                     WIFE(sng1).Text = ds1.Rows(sng1)("配偶者氏名").ToString
                     WFEE(sng1).Text = ds1.Rows(sng1)("給与所得収入金額").ToString
                     WKENAS(sng1).Text = ds1.Rows(sng1)("給与所得必要経費等").ToString

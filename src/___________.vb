@@ -259,7 +259,7 @@ Partial Public Class 保険料控除申告書データ
 
 
         ' The count comes from an inner join, so declaration rows whose WoID has no matching
-        ' サービス実施者.整理番号 do not count here. Only when no joined row exists are all ten rows
+        ' サービス実施者.整理番号 do not count here. Only when no joined row exists are the named rows
         ' inserted; otherwise the update path runs.
         If tableName.Rows.Count = 0 Then
             intResult = MsgBox("新規レコードとして登録します。", MsgBoxStyle.YesNo, "新規登録")
@@ -268,6 +268,7 @@ Partial Public Class 保険料控除申告書データ
                     dtrNew = Me.給与計算体験版DBDataSet.保険料控除申告書.New保険料控除申告書Row
                     Try
                         For i = 0 To 9
+                            If 氏名(i).Text = "" Then Exit For
                             If i > 0 Then
                                 ' A row can be added to a table only once, so every pass after the
                                 ' first needs a fresh row; the row for pass 0 is created before

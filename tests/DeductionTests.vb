@@ -30,20 +30,19 @@ Public Class DeductionTests
     End Function
 
     <Test>
-    Public Sub 保険料控除は入力した保険料から出して保存する()
+    Public Sub 保険料控除は入力した保険料から出して人のいる欄だけ保存する()
         Nencho.Click(Forms.年末調整の事務手順.pnl保険料控除申請)
         Pump()
         Dim f = OpenForm(Of 保険料控除申告書データ)()
         For Each col In {"イ", "ロ", "ハ", "ニ", "ホ", "ヘ", "ト", "チ", "生命保険料控除額", "A", "B", "C", "D", "E", "損害保険料控除額", "社会保険料控除額", "共済協約", "掛金", "共済制度"}
-            For i = 1 To 10
-                欄(f, "txt" & col & i).Text = "0"
-            Next
+            欄(f, "txt" & col & "1").Text = "0"
         Next
         f.txtト1.Text = "40000"
         f.txtチ1.Text = "20000"
         Answers.Enqueue("Yes")
         f.cmd登録.PerformClick()
         Pump()
+        Assert.That(Messages, [Is].EqualTo({"新規レコードとして登録します。"}))
         Dim dt = 読む("SELECT * FROM 保険料控除申告書 WHERE WoID = 1")
         Assert.That(CInt(dt(0)("ト")), [Is].EqualTo(40000))
 
@@ -55,18 +54,17 @@ Public Class DeductionTests
     End Sub
 
     <Test>
-    Public Sub 配偶者の合計所得金額は所得の種類ごとの合計になる()
+    Public Sub 配偶者の合計所得金額は所得の種類ごとの合計になり開き直すと氏名が出て更新は欄ごとの人の行に入る()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (2, '鈴木一郎')")
         Nencho.Click(Forms.年末調整の事務手順.pnl配偶者特別控除)
         Pump()
         Dim f = OpenForm(Of 配偶者特別控除の申告書)()
-        For Each col In {"給与所得", "事業所得", "雑所得", "配当所得", "不動産所得", "退職所得", "他所得"}
-            For Each kind In {"収入", "必要経費", "所得金額"}
-                For i = 1 To 5
+        For i = 1 To 2
+            For Each col In {"給与所得", "事業所得", "雑所得", "配当所得", "不動産所得", "退職所得", "他所得"}
+                For Each kind In {"収入", "必要経費", "所得金額"}
                     欄(f, "txt" & col & kind & i).Text = "0"
                 Next
             Next
-        Next
-        For i = 1 To 5
             欄(f, "txt合計所得金額" & i).Text = "0"
             欄(f, "txt配偶者の特別控除額" & i).Text = "0"
         Next
@@ -76,11 +74,23 @@ Public Class DeductionTests
         Answers.Enqueue("Yes")
         f.cmd登録.PerformClick()
         Pump()
+        Assert.That(Messages, [Is].EqualTo({"新規レコードとして登録します。"}))
         f.cmd閉じる.PerformClick()
         Pump()
         Nencho.Click(Forms.年末調整の事務手順.pnl配偶者特別控除)
         Pump()
-        Assert.That(OpenForm(Of 配偶者特別控除の申告書)().txt合計所得金額1.Text, [Is].EqualTo("380,000"))
+        f = OpenForm(Of 配偶者特別控除の申告書)()
+        Assert.That({f.txt氏名1.Text, f.txt氏名2.Text, f.txt合計所得金額1.Text}, [Is].EqualTo({"山田太郎", "鈴木一郎", "380,000"}))
+
+        f.txt配偶者の特別控除額2.Text = "260000"
+        Answers.Enqueue("Yes")
+        f.cmd登録.PerformClick()
+        Pump()
+        Dim dt = 読む("SELECT 配偶者氏名, 配偶者特別控除額 FROM 配偶者特別控除申告書 ORDER BY WoID")
+        Assert.That({dt(0)(0), dt(1)(1)}, [Is].EqualTo({"山田花子", 260000}))
+        Answers.Enqueue("No")
+        f.cmd帳票作成.PerformClick()
+        Assert.That(Nencho.セル("配偶者特別控除の申告書"), [Is].SupersetOf({"B12" & vbTab & "山田太郎", "E12" & vbTab & "鈴木一郎"}))
     End Sub
 
     <Test>
@@ -131,7 +141,8 @@ Public Class DeductionTests
         Answers.Enqueue("Yes")
         f.cmd登録.PerformClick()
         Pump()
-        Assert.That(Messages.Count, [Is].EqualTo(2))
+        Assert.That(Messages(0), [Is].EqualTo("新規レコードとして登録します。"))
+        Assert.That(Messages(1), Does.Contain("""abc"""))
         Assert.That(読む("SELECT * FROM 住宅借入金特別控除").Rows.Count, [Is].EqualTo(0))
     End Sub
 

@@ -39,18 +39,28 @@ Public Class YearEndTests
     End Sub
 
     <Test>
-    Public Sub 過不足額は一覧に写り閉じると保存される()
+    Public Sub 過不足額は一覧に写り閉じると保存され開き直しても帳票に出て閉じる()
         一人分の給与()
         手順(Function(m) m.pnl過不足一覧)
         Dim f = OpenForm(Of 過不足金額一覧)()
         Assert.That(f, [Is].Not.Null)
         Dim 過不足額 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧.txt_20_1.Text
         Assert.That(f.txt差引超過不足額1.Text, [Is].EqualTo(過不足額))
+        f.txt本年度最後の給与から徴収する金額1.Text = "1000"
         f.cmd閉じる.PerformClick()
         Pump()
         Dim dt = 読む("SELECT * FROM 過不足金額 WHERE WoID = 1")
         Assert.That(dt.Rows.Count, [Is].EqualTo(1))
         Assert.That(CInt(dt(0)("差引超過額または不足額")), [Is].EqualTo(CInt(Val(過不足額.Replace(",", "")))))
+
+        手順(Function(m) m.pnl過不足一覧)
+        f = OpenForm(Of 過不足金額一覧)()
+        Answers.Enqueue("No")
+        f.cmd帳票作成.PerformClick()
+        Assert.That(Nencho.セル("過不足金額一覧"), Has.Member("E15" & vbTab & "1,000"))
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.That(f.IsDisposed, [Is].True)
     End Sub
 
     <Test>
@@ -61,7 +71,7 @@ Public Class YearEndTests
         Dim 集計 = OpenForm(Of 集計表)()
         Answers.Enqueue("No")
         集計.cmd帳票作成.PerformClick()
-        Assert.That(File.Exists(Nencho.帳票("集計表")), [Is].True)
+        Assert.That(Nencho.セル("集計表"), [Is].SupersetOf({"E8" & vbTab & "\200,000", "F8" & vbTab & "\4,000", "E19" & vbTab & "\300,000", "F19" & vbTab & "\6,000"}))
 
         集計.cmd閉じる.PerformClick()
         Pump()
@@ -117,6 +127,11 @@ Friend Module Nencho
     ''' <summary>帳票が保存されるファイル (マイドキュメントの 名前(H..FY).xlsx)</summary>
     Public Function 帳票(name As String) As String
         Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), name & "(H" & (Year(Now) - 1988) & "FY).xlsx")
+    End Function
+
+    ''' <summary>帳票のファイルの行 (セルの番地、タブ、値)</summary>
+    Public Function セル(name As String) As String()
+        Return File.ReadAllLines(帳票(name))
     End Function
 
     ''' <summary>パネルやラベルのクリック</summary>

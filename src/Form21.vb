@@ -58,32 +58,13 @@ Partial Public Class 基本データ一覧表
         ' The count comes from the staff table already loaded into 給与計算DBDataSet, not from the
         ' query result. More than ten rows means there is staff beyond the first range.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 10 Then
-            For i As Integer = 10 To Math.Min(19, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                ' A position past the end of the join result blanks the six fields.
-                If ws2Table.Rows.Count > i Then
-                    ' This branch writes only the name and the five rate columns. The other
-                    ' columns keep whatever text they showed before.
-                    shimei(i - 10).Text = ws2Table(i)("氏名").ToString
-                    whouryou(i - 10).Text = ws2Table(i)("基本給").ToString
-                    jikyuu(i - 10).Text = ws2Table(i)("時給").ToString
-                    zangyou(i - 10).Text = ws2Table(i)("残業単価").ToString
-                    houzangyou(i - 10).Text = ws2Table(i)("深夜残業単価").ToString
-                    kyuujituzangyou(i - 10).Text = ws2Table(i)("休日残業単価").ToString
-                Else
-                    shimei(i - 10).Text = ""
-                    whouryou(i - 10).Text = ""
-                    jikyuu(i - 10).Text = ""
-                    zangyou(i - 10).Text = ""
-                    houzangyou(i - 10).Text = ""
-                    kyuujituzangyou(i - 10).Text = ""
-                End If
-            Next
+            RefreshData(10)
         Else
             ' The message box is modal, so the old values stay visible until it is closed. The
             ' clearing below runs only after the user presses OK.
             MsgBox("11～20の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
-            ' Unlike the data branch, this clears all seventeen columns of the row, so no figures
-            ' from an earlier range remain.
+            ' This clears all seventeen columns of the row, so no figures from an earlier range
+            ' remain.
             For i As Integer = 10 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
                 shimei(i).Text = ""
                 whouryou(i).Text = ""
@@ -141,23 +122,7 @@ Partial Public Class 基本データ一覧表
         ws2Adapter.Fill(ws2Table)
 
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 20 Then
-            For i As Integer = 20 To Math.Min(29, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If ws2Table.Rows.Count > i Then
-                    shimei(i - 20).Text = ws2Table(i)("氏名").ToString
-                    whouryou(i - 20).Text = ws2Table(i)("基本給").ToString
-                    jikyuu(i - 20).Text = ws2Table(i)("時給").ToString
-                    zangyou(i - 20).Text = ws2Table(i)("残業単価").ToString
-                    houzangyou(i - 20).Text = ws2Table(i)("深夜残業単価").ToString
-                    kyuujituzangyou(i - 20).Text = ws2Table(i)("休日残業単価").ToString
-                Else
-                    shimei(i - 20).Text = ""
-                    whouryou(i - 20).Text = ""
-                    jikyuu(i - 20).Text = ""
-                    zangyou(i - 20).Text = ""
-                    houzangyou(i - 20).Text = ""
-                    kyuujituzangyou(i - 20).Text = ""
-                End If
-            Next
+            RefreshData(20)
         Else
             MsgBox("21～30の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
             For i As Integer = 20 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
@@ -216,23 +181,7 @@ Partial Public Class 基本データ一覧表
         ws2Adapter.Fill(ws2Table)
 
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 30 Then
-            For i As Integer = 30 To Math.Min(39, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If ws2Table.Rows.Count > i Then
-                    shimei(i - 30).Text = ws2Table(i)("氏名").ToString
-                    whouryou(i - 30).Text = ws2Table(i)("基本給").ToString
-                    jikyuu(i - 30).Text = ws2Table(i)("時給").ToString
-                    zangyou(i - 30).Text = ws2Table(i)("残業単価").ToString
-                    houzangyou(i - 30).Text = ws2Table(i)("深夜残業単価").ToString
-                    kyuujituzangyou(i - 30).Text = ws2Table(i)("休日残業単価").ToString
-                Else
-                    shimei(i - 30).Text = ""
-                    whouryou(i - 30).Text = ""
-                    jikyuu(i - 30).Text = ""
-                    zangyou(i - 30).Text = ""
-                    houzangyou(i - 30).Text = ""
-                    kyuujituzangyou(i - 30).Text = ""
-                End If
-            Next
+            RefreshData(30)
         Else
             MsgBox("31～40の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
             For i As Integer = 30 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1

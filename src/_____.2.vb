@@ -54,8 +54,8 @@ Partial Public Class 基本データ
                         ' Worked example: 支給金額 200000 + 役職 10000 + 皆勤 5000 + 家族 0 + 業務 3000 =
                         ' 218000. The pay amount comes from the 勤怠データ form, not from txt基本給_月給.
                         ' Val gives 0 for empty boxes.
-                        newrow給与.基本給及び諸手当の合計 = Val(勤怠データ.txt支給金額.Text) + Val(txt役職手当.Text) + Val(txt皆勤手当.Text) _
-                            + Val(txt家族手当.Text) + Val(txt業務手当.Text)
+                        newrow給与.基本給及び諸手当の合計 = Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) _
+                            + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", ""))
                         ' The period is read from the 登録 form's combo box.
                         newrow給与.実施年月 = 登録.cbo実施年月.Text
                         給与計算体験版DBDataSet.給与.Add給与Row(newrow給与)
@@ -97,8 +97,8 @@ Partial Public Class 基本データ
                         & ", 深夜残業単価 = ?" _
                         & ", 休日残業単価 = ?" _
                         & ", 基本給及び諸手当の合計 ='" _
-                        & Val(勤怠データ.txt支給金額.Text) + Val(txt役職手当.Text) + Val(txt皆勤手当.Text) _
-                            + Val(txt家族手当.Text) + Val(txt業務手当.Text) & "', 住民税第1回目 = ?" _
+                        & Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) _
+                            + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", "")) & "', 住民税第1回目 = ?" _
                         & ", 住民税第2回目以降 = ?" _
                         & ", 積立金 = ? WHERE WoID =" _
                         & Val(txt整理番号.Text)

@@ -117,6 +117,8 @@ Partial Public Class 基本データ
             Me.txt業務手当.Text = myTable(0).Item("業務手当").ToString
             Me.txt皆勤手当.Text = myTable(0).Item("皆勤手当").ToString
             Me.txt役職手当.Text = myTable(0).Item("役職手当").ToString
+            Me.txt課税分交通費.Text = myTable(0).Item("課税分交通費").ToString
+            Me.txt非課税分交通費.Text = myTable(0).Item("非課税分交通費").ToString
             Me.txt残業単価.Text = myTable(0).Item("残業単価").ToString
             Me.txt深夜残業単価.Text = myTable(0).Item("深夜残業単価").ToString
             Me.txt休日残業単価.Text = myTable(0).Item("休日残業単価").ToString
@@ -124,6 +126,8 @@ Partial Public Class 基本データ
             Me.txt住民税２回目以降.Text = myTable(0).Item("住民税第2回目以降").ToString
             Me.txt積立金.Text = myTable(0).Item("積立金").ToString
             Me.txt扶養家族数.Text = myTable(0).Item("扶養家族数").ToString
+            Me.メモ1.Text = myTable(0).Item("メモ1").ToString
+            Me.メモ2.Text = myTable(0).Item("メモ2").ToString
 
             ' Both boxes are cleared first so that exactly one of them ends up checked.
             Me.chk配偶者有.Checked = False

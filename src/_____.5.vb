@@ -45,10 +45,10 @@ Partial Public Class 基本データ
                 drs.非課税分交通費 = txt非課税分交通費.Text
                 drs.住民税第1回目 = txt住民税１回目.Text
                 drs.住民税第2回目以降 = txt住民税２回目以降.Text
-                ' Val turns an empty box into 0 and stops at the first non-digit. For example,
-                ' 支給金額 200000, 役職手当 10000, and empty 皆勤手当, 家族手当 and 業務手当 give 210000. "12,000"
-                ' counts as 12.
-                drs.基本給及び諸手当の合計 = Val(勤怠データ.txt支給金額.Text) + Val(txt役職手当.Text) + Val(txt皆勤手当.Text) + Val(txt家族手当.Text) + Val(txt業務手当.Text)
+                ' The allowances are read without their "\" and commas, so "\ 12,000" counts as 12000,
+                ' and Val turns an empty box into 0. For example, 支給金額 200000, 役職手当 10000, and empty
+                ' 皆勤手当, 家族手当 and 業務手当 give 210000.
+                drs.基本給及び諸手当の合計 = Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", ""))
                 drs.実施年月 = 登録.cbo実施年月.Text
 
                 Me.給与計算体験版DBDataSet.給与.Add給与Row(drs)
@@ -104,7 +104,7 @@ Partial Public Class 基本データ
                     cmd.Parameters.AddWithValue("@住民税第2回目以降", txt住民税２回目以降.Text)
                     ' Uses the same sum as the insert branch, so stored totals agree whichever
                     ' branch ran.
-                    cmd.Parameters.AddWithValue("@基本給及び諸手当の合計", Val(勤怠データ.txt支給金額.Text) + Val(txt役職手当.Text) + Val(txt皆勤手当.Text) + Val(txt家族手当.Text) + Val(txt業務手当.Text))
+                    cmd.Parameters.AddWithValue("@基本給及び諸手当の合計", Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", "")))
                     cmd.Parameters.AddWithValue("@積立金", txt積立金.Text)
                     cmd.Parameters.AddWithValue("@WoID", Val(txt整理番号.Text))
                     cmd.ExecuteNonQuery()
@@ -264,13 +264,15 @@ Partial Public Class 基本データ
 
     ''' <summary>
     ''' Enter in any of the four tax or remuneration fields runs the same sequence. It saves first,
-    ''' then calls the monthly and daily standard remuneration routines on 健康保険.
+    ''' then calls the monthly and daily standard remuneration routines on 健康保険 and 厚生年金.
     ''' </summary>
     Private Sub txt住民税１回目_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt住民税１回目.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call 保存()
             Call 健康保険.標準報酬月額()
             Call 健康保険.標準報酬日額()
+            Call 厚生年金.標準報酬月額()
+            Call 厚生年金.標準報酬日額()
         End If
     End Sub
 
@@ -279,6 +281,8 @@ Partial Public Class 基本データ
             Call 保存()
             Call 健康保険.標準報酬月額()
             Call 健康保険.標準報酬日額()
+            Call 厚生年金.標準報酬月額()
+            Call 厚生年金.標準報酬日額()
         End If
     End Sub
 
@@ -287,6 +291,8 @@ Partial Public Class 基本データ
             Call 保存()
             Call 健康保険.標準報酬月額()
             Call 健康保険.標準報酬日額()
+            Call 厚生年金.標準報酬月額()
+            Call 厚生年金.標準報酬日額()
         End If
     End Sub
 
@@ -295,6 +301,8 @@ Partial Public Class 基本データ
             Call 保存()
             Call 健康保険.標準報酬月額()
             Call 健康保険.標準報酬日額()
+            Call 厚生年金.標準報酬月額()
+            Call 厚生年金.標準報酬日額()
         End If
     End Sub
 

@@ -39,8 +39,8 @@ Partial Public Class 基本データ一覧表
         Dim array7 As TextBox() = New TextBox(9) {txtト1, txtト2, txtト3, txtト4, txtト5, txtト6, txtト7, txtト8, txtト9, txtト10}
         Dim array8 As TextBox() = New TextBox(9) {txtチ1, txtチ2, txtチ3, txtチ4, txtチ5, txtチ6, txtチ7, txtチ8, txtチ9, txtチ10}
         Dim array9 As TextBox() = New TextBox(9) {txtリ1, txtリ2, txtリ3, txtリ4, txtリ5, txtリ6, txtリ7, txtリ8, txtリ9, txtリ10}
-        ' Columns A to G and ヘ to リ are only blanked in the notice branch below. The fill branch
-        ' writes just the name and the five pay fields.
+        ' Columns A to G and ヘ to リ are only blanked in the notice branch below. RefreshData fills
+        ' every column.
         Dim array10 As TextBox() = New TextBox(9) {txtA1, txtA2, txtA3, txtA4, txtA5, txtA6, txtA7, txtA8, txtA9, txtA10}
         Dim array11 As TextBox() = New TextBox(9) {txtB1, txtB2, txtB3, txtB4, txtB5, txtB6, txtB7, txtB8, txtB9, txtB10}
         Dim array12 As TextBox() = New TextBox(9) {txtC1, txtC2, txtC3, txtC4, txtC5, txtC6, txtC7, txtC8, txtC9, txtC10}
@@ -53,34 +53,12 @@ Partial Public Class 基本データ一覧表
         ' therefore depends on how many staff that dataset holds, not on how many rows the join
         ' returned.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 40 Then
-            ' The upper bound is the end of this range or the dataset's row count, not from dt.
-            For idx = 40 To Math.Min(49, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                ' When the join has no row at this position, the fields are blanked instead of filled.
-                If dt.Rows.Count > idx Then
-                    ' Staff number idx + 1 is read from dt(idx) into box row idx - 40 + 1.
-                    flagArray(idx - 40).Text = dt(idx).Item("氏名").ToString()
-                    ' ToString on a DBNull column gives an empty string, so a missing pay value
-                    ' shows as a blank box instead of raising an error.
-                    array1(idx - 40).Text = dt(idx).Item("基本給").ToString()
-                    array2(idx - 40).Text = dt(idx).Item("時給").ToString()
-                    array3(idx - 40).Text = dt(idx).Item("残業単価").ToString()
-                    array4(idx - 40).Text = dt(idx).Item("深夜残業単価").ToString()
-                    array5(idx - 40).Text = dt(idx).Item("休日残業単価").ToString()
-                Else
-                    flagArray(idx - 40).Text = ""
-                    array1(idx - 40).Text = ""
-                    array2(idx - 40).Text = ""
-                    array3(idx - 40).Text = ""
-                    array4(idx - 40).Text = ""
-                    array5(idx - 40).Text = ""
-                End If
-            Next
+            RefreshData(40)
         Else
             ' The notice appears whenever the dataset holds 10 staff or fewer, before any fields
             ' are cleared.
             MsgBox("41～50の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            ' This branch clears all seventeen columns, including those the fill branch never
-            ' writes.
+            ' This branch clears all seventeen columns.
             For idx = 40 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
                 flagArray(idx).Text = ""
                 array1(idx).Text = ""
@@ -141,24 +119,7 @@ Partial Public Class 基本データ一覧表
 
         ' The same test as the 41 to 50 handler, tied to this range.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 50 Then
-            For idx = 50 To Math.Min(59, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If dt.Rows.Count > idx Then
-                    ' Here too staff number idx + 1 is read from dt(idx).
-                    flagArray(idx - 50).Text = dt(idx).Item("氏名").ToString()
-                    array1(idx - 50).Text = dt(idx).Item("基本給").ToString()
-                    array2(idx - 50).Text = dt(idx).Item("時給").ToString()
-                    array3(idx - 50).Text = dt(idx).Item("残業単価").ToString()
-                    array4(idx - 50).Text = dt(idx).Item("深夜残業単価").ToString()
-                    array5(idx - 50).Text = dt(idx).Item("休日残業単価").ToString()
-                Else
-                    flagArray(idx - 50).Text = ""
-                    array1(idx - 50).Text = ""
-                    array2(idx - 50).Text = ""
-                    array3(idx - 50).Text = ""
-                    array4(idx - 50).Text = ""
-                    array5(idx - 50).Text = ""
-                End If
-            Next
+            RefreshData(50)
         Else
             ' Same notice as the other handlers, with only the range text changed.
             MsgBox("51～60の範囲に該当する「サービス実施者」はいません。", , "該当者")
@@ -218,24 +179,7 @@ Partial Public Class 基本データ一覧表
 
         ' The same test as the other two handlers, tied to this range.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 60 Then
-            For idx = 60 To Math.Min(69, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If dt.Rows.Count > idx Then
-                    ' Here too staff number idx + 1 is read from dt(idx).
-                    flagArray(idx - 60).Text = dt(idx).Item("氏名").ToString()
-                    array1(idx - 60).Text = dt(idx).Item("基本給").ToString()
-                    array2(idx - 60).Text = dt(idx).Item("時給").ToString()
-                    array3(idx - 60).Text = dt(idx).Item("残業単価").ToString()
-                    array4(idx - 60).Text = dt(idx).Item("深夜残業単価").ToString()
-                    array5(idx - 60).Text = dt(idx).Item("休日残業単価").ToString()
-                Else
-                    flagArray(idx - 60).Text = ""
-                    array1(idx - 60).Text = ""
-                    array2(idx - 60).Text = ""
-                    array3(idx - 60).Text = ""
-                    array4(idx - 60).Text = ""
-                    array5(idx - 60).Text = ""
-                End If
-            Next
+            RefreshData(60)
         Else
             MsgBox("61～70の範囲に該当する「サービス実施者」はいません。", , "該当者")
             For idx = 60 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1

@@ -83,9 +83,10 @@ Partial Public Class 基本データ一覧表
     End Sub
     ''' <summary>
     ''' This loads every employee's basic data and fills the ten fixed rows, then the column totals.
-    ''' It shows the first ten matching rows and requires no NULL amounts except the two guarded ones.
+    ''' It shows the ten matching rows from 先頭 on (0 for the first page, 10 for the second, and so
+    ''' on) and requires no NULL amounts except the two guarded ones.
     ''' </summary>
-    Private Sub RefreshData()
+    Private Sub RefreshData(Optional ByVal 先頭 As Integer = 0)
         ' The connection is never opened here. Fill opens a closed connection and closes it again
         ' when it finishes.
         Dim MyConnection As OleDbConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -94,6 +95,10 @@ Partial Public Class 基本データ一覧表
         Dim myAdapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT " & "基本データ.*, サービス実施者.氏名 FROM 基本データ INNER JOIN サービス実施者 ON 基本データ.WoID = サービス実施者.整理番号 ORDER BY WoID", MyConnection)
         Dim myDataTable As DataTable = New DataTable
         myAdapter.Fill(myDataTable)
+        ' The rows before 先頭 belong to the earlier pages.
+        For n As Integer = 1 To Math.Min(先頭, myDataTable.Rows.Count)
+            myDataTable.Rows.RemoveAt(0)
+        Next
 
         '一覧表の表示
         Dim 合計1, 合計2, 合計3, 合計4, 合計5, 合計6, 合計7, 合計8, 合計9, 合計10, 合計11, 合計12, 合計13, 合計14, 合計15, 合計16 As Decimal
@@ -154,6 +159,14 @@ Partial Public Class 基本データ一覧表
 
         txt積立金(0) = txtG1 : txt積立金(1) = txtG2 : txt積立金(2) = txtG3 : txt積立金(3) = txtG4 : txt積立金(4) = txtG5
         txt積立金(5) = txtG6 : txt積立金(6) = txtG7 : txt積立金(7) = txtG8 : txt積立金(8) = txtG9 : txt積立金(9) = txtG10
+
+        ' Every row is cleared first, so no one from the page shown before is left, and the page's
+        ' button is checked, since 保存 writes to the people of the checked page.
+        For Each 列 As TextBox() In {txt氏名, txt基本給, txt時給, txt残業単価, txt深夜残業単価, txt休日残業単価, txt家族手当, txt業務手当, txt課税分交通費, txt非課税分交通費, txt標準報酬月額, txt該当, txt厚生年金保険標準報酬月額, txt雇用保険, txt扶養家族数, txt住民税, txt積立金}
+            For Each 欄 As TextBox In 列 : 欄.Text = "" : Next
+        Next
+        Dim ページ() As RadioButton = {RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}
+        ページ(先頭 \ 10).Checked = True
 
         '表示
         Dim Counter As Integer

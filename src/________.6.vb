@@ -43,30 +43,10 @@ Partial Public Class 基本データ一覧表
         ' dataset must be filled before this handler runs, or the warning is shown even when
         ' workers exist.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 70 Then
-            For i = 70 To Math.Min(79, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If dtb1.Rows.Count > i Then
-                    textboxes氏名(i - 70).Text = dtb1(i)("氏名").ToString()
-                    textboxesイ(i - 70).Text = dtb1(i)("基本給").ToString()
-                    textboxesロ(i - 70).Text = dtb1(i)("時給").ToString()
-                    textboxesハ(i - 70).Text = dtb1(i)("残業単価").ToString()
-                    textboxesニ(i - 70).Text = dtb1(i)("深夜残業単価").ToString()
-                    textboxesホ(i - 70).Text = dtb1(i)("休日残業単価").ToString()
-                Else
-                    ' When the join has no row here, the six fields are blanked so values from an
-                    ' earlier page are not left on screen.
-                    textboxes氏名(i - 70).Text = ""
-                    textboxesイ(i - 70).Text = ""
-                    textboxesロ(i - 70).Text = ""
-                    textboxesハ(i - 70).Text = ""
-                    textboxesニ(i - 70).Text = ""
-                    textboxesホ(i - 70).Text = ""
-                End If
-
-            Next
+            RefreshData(70)
         Else
             ' Reached when 70 or fewer workers are loaded. This branch clears all seventeen
-            ' columns, but the branch above only writes 氏名 and イ through ホ. Columns ヘ through G
-            ' keep whatever they last held.
+            ' columns.
             MsgBox("71～80の範囲に該当する「サービス実施者」はいません。", , "該当者")
             For i = 70 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
                 textboxes氏名(i).Text = ""
@@ -123,24 +103,7 @@ Partial Public Class 基本データ一覧表
 
         ' The same check as page 8, tied to 81 to 90.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 80 Then
-            For i = 80 To Math.Min(89, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If dtb1.Rows.Count > i Then
-                    textboxes氏名(i - 80).Text = dtb1(i)("氏名").ToString()
-                    textboxesイ(i - 80).Text = dtb1(i)("基本給").ToString()
-                    textboxesロ(i - 80).Text = dtb1(i)("時給").ToString()
-                    textboxesハ(i - 80).Text = dtb1(i)("残業単価").ToString()
-                    textboxesニ(i - 80).Text = dtb1(i)("深夜残業単価").ToString()
-                    textboxesホ(i - 80).Text = dtb1(i)("休日残業単価").ToString()
-                Else
-                    textboxes氏名(i - 80).Text = ""
-                    textboxesイ(i - 80).Text = ""
-                    textboxesロ(i - 80).Text = ""
-                    textboxesハ(i - 80).Text = ""
-                    textboxesニ(i - 80).Text = ""
-                    textboxesホ(i - 80).Text = ""
-                End If
-
-            Next
+            RefreshData(80)
         Else
             ' Shown before the fields are cleared, so the old values stay visible until the
             ' message box is closed.
@@ -199,24 +162,7 @@ Partial Public Class 基本データ一覧表
 
         ' The same check as the other pages, tied to 91 to 100.
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 90 Then
-            For i = 90 To Math.Min(99, 給与計算DBDataSet.サービス実施者.Rows.Count - 1)
-                If dtb1.Rows.Count > i Then
-                    textboxes氏名(i - 90).Text = dtb1(i)("氏名").ToString()
-                    textboxesイ(i - 90).Text = dtb1(i)("基本給").ToString()
-                    textboxesロ(i - 90).Text = dtb1(i)("時給").ToString()
-                    textboxesハ(i - 90).Text = dtb1(i)("残業単価").ToString()
-                    textboxesニ(i - 90).Text = dtb1(i)("深夜残業単価").ToString()
-                    textboxesホ(i - 90).Text = dtb1(i)("休日残業単価").ToString()
-                Else
-                    textboxes氏名(i - 90).Text = ""
-                    textboxesイ(i - 90).Text = ""
-                    textboxesロ(i - 90).Text = ""
-                    textboxesハ(i - 90).Text = ""
-                    textboxesニ(i - 90).Text = ""
-                    textboxesホ(i - 90).Text = ""
-                End If
-
-            Next
+            RefreshData(90)
         Else
             ' Shown before the fields are cleared, so the old values stay visible until the
             ' message box is closed.

@@ -11,7 +11,8 @@ Partial Public Class 基本データ一覧表
 
     ''' <summary>
     ''' Each column of boxes has a letter or kana prefix and rows run 1 to 10. 保存 pairs row n with
-    ''' the nth record of the WoID-ordered query, so the grid must be filled in that same order.
+    ''' the nth record of the checked page in the WoID-ordered query, so the grid must be filled in
+    ''' that same order.
     ''' </summary>
     Friend WithEvents txtイ10 As System.Windows.Forms.TextBox
     Friend WithEvents txtロ10 As System.Windows.Forms.TextBox
@@ -158,7 +159,7 @@ Partial Public Class 基本データ一覧表
 
 
         ' Each array gathers one column so that index i addresses grid row i+1. Row i must stay
-        ' aligned with dtsZ row i, or one employee's values are written under another's WoID.
+        ' aligned with the page's dtsZ row, or one employee's values are written under another's WoID.
         Dim イ(9) As TextBox
         イ(0) = txtイ1
         イ(1) = txtイ2
@@ -365,7 +366,10 @@ Partial Public Class 基本データ一覧表
         If dtsZ.Rows.Count > 0 Then
             '更新処理
             '10行繰り返し
-            For i As Integer = 0 To dtsZ.Rows.Count - 1
+            ' Screen row i holds the person at 先頭 + i, 先頭 being the first of the checked page (10
+            ' for RadioButton2, and so on).
+            Dim 先頭 As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+            For i As Integer = 0 To Math.Min(dtsZ.Rows.Count - 先頭, 10) - 1
 
                 '更新処理の実行
                 '接続先の設定　※この部分は接続するデータベース内容に応じて変更してください
@@ -401,7 +405,7 @@ Partial Public Class 基本データ一覧表
                                             "扶養家族数= '" & Int(E(i).Text) & "', " & _
                                             "住民税第2回目以降 = '" & Int(F(i).Text) & "', " & _
                                             "積立金 = '" & Int(G(i).Text) & "' " & _
-                                            " WHERE WoID=" & Val(dtsZ(i)("WoID").ToString))
+                                            " WHERE WoID=" & Val(dtsZ(先頭 + i)("WoID").ToString))
 
                         ' If no record has this WoID, no rows change and no error is raised.
                         cmd.ExecuteNonQuery()

@@ -226,6 +226,9 @@ Partial Public Class 登録
             txt勤務時間帯終了3.Text = ds(0).Item("勤務時間終了3").ToString
             txt勤務時間帯開始4.Text = ds(0).Item("勤務時間開始4").ToString
             txt勤務時間帯終了4.Text = ds(0).Item("勤務時間終了4").ToString
+            txt月給.Text = ds(0).Item("月給").ToString
+            txt時給.Text = ds(0).Item("時給").ToString
+            txt日給.Text = ds(0).Item("日給").ToString
         End If
     End Sub
 

@@ -51,9 +51,9 @@ Partial Public Class 登録
 
 			If dt.Rows.Count > 0 Then
 
-				' Spouse and pay-type settings are read from the table's first row, whatever
-				' number is displayed.
-				If dt(0)("配偶者氏名").ToString() <> "" Then
+				' The spouse setting is read from the row shown, the pay-type settings from the
+				' table's first row, whatever number is displayed.
+				If dt(算出 - 1)("配偶者氏名").ToString() <> "" Then
 
 					lbl配偶者名.Visible = True
 					txt配偶者名.Visible = True
@@ -165,9 +165,9 @@ Partial Public Class 登録
 
 			txt実施者整理番号.Text = 算出
 
-			If dt.Rows.Count > 0 Then
+			If dt.Rows.Count >= 算出 Then
 
-				If dt(0)("配偶者氏名").ToString() <> "" Then
+				If dt(算出 - 1)("配偶者氏名").ToString() <> "" Then
 
 					lbl配偶者名.Visible = True
 					txt配偶者名.Visible = True

@@ -47,6 +47,7 @@ Partial Public Class 登録
                 txtFAX.Text = dt(D - 1).Item("Fax").ToString
                 txt実施者メールアドレス.Text = dt(D - 1).Item("E-Mail").ToString
                 txt携帯電話番号.Text = dt(D - 1).Item("携帯電話番号").ToString
+                txt配偶者名.Text = dt(D - 1).Item("配偶者氏名").ToString
                 ' This builds the Heisei era label as year minus 1988, with the month zero-padded
                 ' to two digits. A year of 2010 and month 4 give "H22.04".
                 If Month(Now) < 10 Then

@@ -612,7 +612,7 @@ Module 登録保存
                         .給与計算体験版DBDataSet.サービス実施者.Addサービス実施者Row(row実施者)
 
                         'Adapter.Update を呼び出し、サービス実施者の単行をデータベースに更新
-                        .サービス実施者TableAdapter.Update(.給与計算体験版DBDataSet.サービス実施者)
+                        .サービス実施者TableAdapter.Update(row実施者)
 
                     Catch ex As Exception
                         '更新エラーの調査とユーザーへの通知

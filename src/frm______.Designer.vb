@@ -1845,7 +1845,7 @@ Partial Class 登録
         '
         'txt実施者整理番号
         '
-        Me.txt実施者整理番号.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource1, "整理番号", True))
+        Me.txt実施者整理番号.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.サービス実施者BindingSource1, "整理番号", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txt実施者整理番号.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt実施者整理番号.Location = New System.Drawing.Point(102, 9)
         Me.txt実施者整理番号.Name = "txt実施者整理番号"

@@ -17,8 +17,8 @@ Public Class RegistrationTests
         Return OpenForm(Of 登録)()
     End Function
 
-    ''' <summary>スタッフのタブで一人分を入力して登録ボタンを押す</summary>
-    Private Sub スタッフを登録(ByVal f As 登録, ByVal 番号 As Integer, ByVal 氏名 As String, ByVal 月給 As String)
+    ''' <summary>スタッフのタブで一人分を入力して登録ボタンを押す (確定: 利用者が Tab で欄を移るように各欄を検証させる)</summary>
+    Private Sub スタッフを登録(ByVal f As 登録, ByVal 番号 As Integer, ByVal 氏名 As String, ByVal 月給 As String, Optional ByVal 確定 As Boolean = False)
         f.txt実施者整理番号.Text = 番号
         f.txt実施者氏名.Text = 氏名
         f.cbo資格.Text = "看護師"
@@ -29,6 +29,7 @@ Public Class RegistrationTests
         f.chk出勤日月.Checked = True
         f.rdo月給.Checked = True
         f.txt月給.Text = 月給
+        If 確定 Then f.ValidateChildren()
         f.cmd登録.PerformClick()
         Pump()
     End Sub
@@ -83,6 +84,84 @@ Public Class RegistrationTests
         Assert.AreEqual("鈴木一郎", f.txt実施者氏名.Text)
         f.cmdPrevious.PerformClick()
         Assert.AreEqual("佐藤太郎", f.txt実施者氏名.Text)
+    End Sub
+
+    <Test>
+    Public Sub 続けて入力したスタッフはそれぞれの行になり登録後はその人の給与を表示する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        For Each s In {"1,山田花子,250000", "2,佐藤太郎,230000", "3,鈴木一郎,210000"}
+            Dim v = s.Split(","c)
+            スタッフを登録(f, v(0), v(1), v(2), True)
+            CollectionAssert.IsEmpty(Messages, v(1))
+            Assert.AreEqual(CDec(v(2)), CDec(f.txt月給.Text), v(1))
+        Next
+
+        For Each 表 In {"SELECT 整理番号, 氏名, 月給 FROM サービス実施者", "SELECT WoID, 氏名, 基本給 FROM tblWorkOrder"}
+            Dim dt = 読む(表 & " ORDER BY 1")
+            Assert.AreEqual("1 山田花子 250000|2 佐藤太郎 230000|3 鈴木一郎 210000",
+                String.Join("|", dt.AsEnumerable().Select(Function(r) String.Join(" ", r.ItemArray))), 表)
+        Next
+        Assert.AreEqual(3, 読む("SELECT WoID FROM 基本データ").Rows.Count)
+    End Sub
+
+    <Test>
+    Public Sub 二人目を表示中でも閉じるで閉じる()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 2, "佐藤太郎", "230000")
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.IsNull(OpenForm(Of 登録)())
+    End Sub
+
+    <Test>
+    Public Sub 移動するとその人の配偶者氏名を表示する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        f.chk配偶者有.Checked = True
+        ' 配偶者氏名は二度目の登録 (更新) で保存される
+        For Each 番号 In {2, 2, 3, 3}
+            f.txt配偶者名.Text = "配偶者" & 番号
+            スタッフを登録(f, 番号, "スタッフ" & 番号, "200000")
+        Next
+
+        f.cmdLast.PerformClick()
+        Assert.IsTrue(f.txt配偶者名.Visible)
+        f.cmdPrevious.PerformClick()
+        Assert.AreEqual("配偶者2", f.txt配偶者名.Text)
+        Assert.IsTrue(f.txt配偶者名.Visible)
+        f.cmdFirst.PerformClick()
+        Assert.AreEqual("", f.txt配偶者名.Text)
+        Assert.IsTrue(f.chk配偶者無.Checked)
+    End Sub
+
+    <Test>
+    Public Sub 勤怠データは登録画面に表示中のスタッフの氏名と給与を表示しその人の勤怠を保存する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 2, "佐藤太郎", "230000")
+        f.cmdFirst.PerformClick()
+        For Each 表示 In {"山田花子 250000", "佐藤太郎 230000"}
+            Answers.Enqueue("Yes") ' 「…さんの本画面のデータ及び基本データは登録されていますか？」
+            f.Button1.PerformClick()
+            Pump()
+            Dim k = OpenForm(Of 勤怠データ)()
+            Assert.AreEqual(表示, k.lbl氏名.Text & " " & k.txt支給金額.Text)
+            k.txt出勤時刻.Text = "09:00"
+            k.cmd登録.PerformClick()
+            Pump()
+            k.cmd閉じる.PerformClick()
+            f.cmdNext.PerformClick()
+        Next
+        Assert.AreEqual("1|2", String.Join("|", 読む("SELECT WoID FROM tblWorkOrderDetails ORDER BY WoID").AsEnumerable().Select(Function(r) r(0))))
     End Sub
 
     <Test>

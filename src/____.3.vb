@@ -586,6 +586,7 @@ Module 登録保存
                         If .rdo日給.Checked = True Then row実施者.WagesBasedOn = 2
                         If .rdo月給.Checked = True Then row実施者.WagesBasedOn = 3
                         row実施者.部署役職 = .txt部署役職.Text
+                        row実施者.配偶者氏名 = IIf(.chk配偶者有.Checked = True, .txt配偶者名.Text, "")
                         row実施者.土日祝祭日以外会社指定年間休日数 = VB.Val(.土日祝祭日以外会社指定休日.Text)
                         If .rdo時給.Checked = True Then row実施者.給与の種類 = 1
                         If .rdo日給.Checked = True Then row実施者.給与の種類 = 2
@@ -719,8 +720,7 @@ Module 登録保存
                         dbCommand.Parameters.AddWithValue("?", IIf(.txt月給.Enabled = True, .txt月給.Text, 0))
                         dbCommand.Parameters.AddWithValue("?", IIf(.txt時給.Enabled = True, .txt時給.Text, 0))
                         dbCommand.Parameters.AddWithValue("?", IIf(.txt日給.Enabled = True, .txt日給.Text, 0))
-                        ' 配偶者氏名 is written only by this update. The insert branch never sets it.
-                        ' When the checkbox is off, "" is written.
+                        ' When the checkbox is off, "" is written for 配偶者氏名.
                         dbCommand.Parameters.AddWithValue("?", IIf(.chk配偶者有.Checked = True, .txt配偶者名.Text, ""))
                         dbCommand.Parameters.AddWithValue("?", .cbo実施年月.Text)
                         dbCommand.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))

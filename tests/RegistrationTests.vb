@@ -125,8 +125,7 @@ Public Class RegistrationTests
         Pump()
         スタッフを登録(f, 1, "山田花子", "250000")
         f.chk配偶者有.Checked = True
-        ' 配偶者氏名は二度目の登録 (更新) で保存される
-        For Each 番号 In {2, 2, 3, 3}
+        For Each 番号 In {2, 3}
             f.txt配偶者名.Text = "配偶者" & 番号
             スタッフを登録(f, 番号, "スタッフ" & 番号, "200000")
         Next

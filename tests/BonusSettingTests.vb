@@ -11,6 +11,8 @@ Public Class BonusSettingTests
 
     Private ReadOnly 年 As String = "H" & (Year(Now) - 1988)
     Private ReadOnly 今月 As String = 年 & "." & Format(Month(Now), "00")
+    ''' <summary>プログラムと同じく今日の月から: 6～10 月は今年の 7 月分、11・12 月は今年の 12 月分、1～5 月は前年の 12 月分</summary>
+    Private ReadOnly 支給年月 As String = If(Month(Now) >= 6 And Month(Now) < 11, 年 & ".07", "H" & (Year(Now) - If(Month(Now) < 6, 1989, 1988)) & ".12")
 
     Private Sub Enterキー(ByVal box As Control)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
@@ -33,7 +35,6 @@ Public Class BonusSettingTests
 
     <Test>
     Public Sub 査定を入れて比例率でEnterを押すと社員ごとに合計して保存する()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         Dim f = 賞与の設定を開く()
         Assert.AreEqual("山田太郎", f.社員氏名.Text)
 
@@ -48,13 +49,13 @@ Public Class BonusSettingTests
 
         ' 基本給比例分 300,000 × 0.5 = 150,000、実績給比例分 600,000 − 150,000 = 450,000
         Assert.AreEqual("600000", f.賞与総額.Text)
-        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=1 AND 支給年月=?", 支給年月)
         Assert.AreEqual(1, dt.Rows.Count)
         Assert.AreEqual(15, CInt(dt(0)("査定ポイント計")))
         Assert.AreEqual(15, CInt(dt(0)("実績ポイント計")))
         Assert.AreEqual(150000, CInt(dt(0)("基本給比例賞与額")))
         Assert.AreEqual(600000, CInt(dt(0)("賞与総額")))
-        Dim 賞与 = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Dim 賞与 = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)
         Assert.AreEqual(600000D, CDec(賞与(0)("賞与額")))
         CollectionAssert.IsEmpty(Messages)
     End Sub
@@ -71,7 +72,6 @@ Public Class BonusSettingTests
 
     <Test>
     Public Sub 帳票作成はファイルを書く()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         Dim f = 賞与の設定を開く()
         f.勤務態度査定.Text = "5"
         f.賞与予算額.Text = "600000"

@@ -4,7 +4,8 @@ Imports System.IO
 ''' <summary>
 ''' 賞与一覧表・賞与明細書・個人別賞与一覧表: 賞与計算の画面から開き、賞与額の入力で保険料・税・差引支給額を
 ''' 計算して賞与に保存し、明細書と個人別の一覧に出し、帳票を書く。
-''' 支給年月はプログラムと同じく今日の日付から決まる (11・12 月は今年の 12 月分)。
+''' 支給年月はプログラムと同じく今日の月から決まる: 6～10 月は今年の 7 月分 (夏)、11・12 月は今年の 12 月分、
+''' 1～5 月は前年の 12 月分 (冬)。前月の課税対象額は今年のその月の給与から読む。
 ''' </summary>
 <TestFixture>
 Public Class BonusTests
@@ -12,27 +13,30 @@ Public Class BonusTests
 
     Private ReadOnly 年 As String = "H" & (Year(Now) - 1988)
     Private ReadOnly 今月 As String = 年 & "." & Format(Month(Now), "00")
+    Private ReadOnly 支給月 As String = If(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+    Private ReadOnly 支給年月 As String = "H" & (Year(Now) - If(Month(Now) < 6, 1989, 1988)) & 支給月
+    Private ReadOnly 実施月 As String = Val(Mid(支給月, 2)) & "月度"
 
-    ''' <summary>社員 1 人 (扶養 0 人)、今年 12 月の給与 (課税対象 255,000 円)、7 月と 12 月の賞与の行</summary>
+    ''' <summary>社員 1 人 (扶養 0 人)、今年の支給月の給与 (課税対象 255,000 円)、今年 7 月 (賞与額の Enter で読む) と支給年月の賞与の行</summary>
     Private Sub 社員と賞与の行を入れる()
         実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
         実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
-        実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (1, ?, 300000, 45000)", 年 & ".12")
-        For Each 月 In {".07", ".12"}
-            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, 1, 0, 0, 0, 0)", 年 & 月)
+        実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (1, ?, 300000, 45000)", 年 & 支給月)
+        For Each 支給 In {年 & ".07", 支給年月}.Distinct()
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, 1, 0, 0, 0, 0)", 支給)
         Next
         PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
         PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
     End Sub
 
-    ''' <summary>社員 12 人 (扶養 0 人)、今年 12 月の給与、7 月と 12 月の賞与の行</summary>
+    ''' <summary>社員 12 人 (扶養 0 人)、今年の支給月の給与、今年 7 月 (賞与額の Enter で読む) と支給年月の賞与の行</summary>
     Private Sub 社員12人と賞与の行を入れる()
         For i = 1 To 12
             実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
             実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
-            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & ".12")
-            For Each 月 In {".07", ".12"}
-                実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, 年 & 月)
+            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & 支給月)
+            For Each 支給 In {年 & ".07", 支給年月}.Distinct()
+                実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, 支給)
             Next
         Next
         PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
@@ -55,7 +59,7 @@ Public Class BonusTests
         End With
         Pump()
         Dim f = OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
-        f.実施月.Text = "12月度"
+        f.実施月.Text = 実施月
         f.RadioButton1.PerformClick()
         Pump()
         f.txt賞与額1.Text = 賞与額
@@ -65,7 +69,6 @@ Public Class BonusTests
 
     <Test>
     Public Sub 賞与額を入れると保険料と税と差引支給額を計算し保存で賞与に書く()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         社員と賞与の行を入れる()
 
         Dim f = 賞与額を入れる("510000")
@@ -86,7 +89,7 @@ Public Class BonusTests
         f.cmd保存ボ.PerformClick()
         Pump()
 
-        Dim dt = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 年 & ".12")
+        Dim dt = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)
         Assert.AreEqual(510000D, CDec(dt(0)("賞与額")))
         Assert.AreEqual(71237D, CDec(dt(0)("社会保険料控除額の合計")))
         Assert.AreEqual(6.126, CDbl(dt(0)("所得税率")))
@@ -96,7 +99,6 @@ Public Class BonusTests
 
     <Test>
     Public Sub 個人別賞与一覧表から開いた賞与明細書に入れた賞与が出る()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         社員と賞与の行を入れる()
         賞与額を入れる("510000")
 
@@ -108,7 +110,7 @@ Public Class BonusTests
         Pump()
 
         Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
-        Assert.AreEqual(年 & ".12の「賞与明細書」を表示します", Messages.Last())
+        Assert.AreEqual(支給年月 & "の「賞与明細書」を表示します", Messages.Last())
         Assert.AreEqual("山田太郎", slip.氏名.Text)
         Assert.AreEqual("\ 510,000", slip.総支給額.Text)
         Assert.AreEqual("\ 71,237", slip.社会保険料合計.Text)
@@ -119,7 +121,6 @@ Public Class BonusTests
 
     <Test>
     Public Sub 十一人目からは2ページ目に出て保存はそのページの人に書く()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         社員12人と賞与の行を入れる()
         Dim f = 賞与額を入れる("500000")
         f.txt賞与額2.Text = "510000"
@@ -136,7 +137,7 @@ Public Class BonusTests
         f.cmd保存ボ.PerformClick()
         Pump()
 
-        Dim dt = 読む("SELECT 賞与額 FROM 賞与 WHERE 支給年月=? ORDER BY WoID", 年 & ".12")
+        Dim dt = 読む("SELECT 賞与額 FROM 賞与 WHERE 支給年月=? ORDER BY WoID", 支給年月)
         CollectionAssert.AreEqual({500000D, 510000D, 610000D}, {CDec(dt(0)(0)), CDec(dt(1)(0)), CDec(dt(10)(0))})
         CollectionAssert.IsEmpty(Messages)
     End Sub
@@ -159,9 +160,8 @@ Public Class BonusTests
 
     <Test>
     Public Sub 個人別賞与一覧表は保存した賞与を年の合計に出す()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         社員と賞与の行を入れる()
-        実行("UPDATE 賞与 SET 前月の課税対象額=255000, 所得税率=6.126, 賞与額=500000, 賞与及び諸手当の合計=500000, 総支給額=500000, 健康保険料=24925, 厚生年金保険料=41915, 雇用保険料=3000, 社会保険料控除額の合計=69840, 課税対象額=430160, 源泉所得税=26352, 住民税=0, 税金等控除額の合計=26352, 総控除額=96192, 税還付=0, 年末調整不足額=0, 差引支給額=403808 WHERE 支給年月=?", 年 & ".12")
+        実行("UPDATE 賞与 SET 前月の課税対象額=255000, 所得税率=6.126, 賞与額=500000, 賞与及び諸手当の合計=500000, 総支給額=500000, 健康保険料=24925, 厚生年金保険料=41915, 雇用保険料=3000, 社会保険料控除額の合計=69840, 課税対象額=430160, 源泉所得税=26352, 住民税=0, 税金等控除額の合計=26352, 総控除額=96192, 税還付=0, 年末調整不足額=0, 差引支給額=403808 WHERE 支給年月=?", 支給年月)
 
         With PayrollAccountingTrial.My.MyProject.Forms
             .賞与計算.Show()
@@ -172,7 +172,7 @@ Public Class BonusTests
         f.cmdFirst.PerformClick()
         Pump()
 
-        Assert.AreEqual("今年度の「個人別賞与一覧表」を表示します。", Messages.Single())
+        StringAssert.EndsWith("の「個人別賞与一覧表」を表示します。", Messages.Single())
         Assert.AreEqual("山田太郎", f.氏名.Text)
         Assert.AreEqual("500,000", f.txt賞与額合計.Text)
         Assert.AreEqual("96,192", f.txt総控除額合計.Text)
@@ -181,12 +181,13 @@ Public Class BonusTests
 
     <Test>
     Public Sub 賞与一覧表の帳票作成はファイルを書く()
-        If Month(Now) < 11 Then Assert.Ignore("12 月分の賞与の手順 (11・12 月に実行)")
         社員と賞与の行を入れる()
         Dim f = 賞与額を入れる("510000")
-        Dim path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "賞与一覧表(12月度).xlsx")
+        Dim path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "賞与一覧表(" & 実施月 & ").xlsx")
         If File.Exists(path) Then File.Delete(path)
         Answers.Enqueue("No")
+        ' 帳票は登録で選んだ実施年月の賞与を書く
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 支給年月
 
         f.cmd帳票作成.PerformClick()
         Pump()

@@ -67,6 +67,16 @@ Public Class BonusTests
         Return f
     End Function
 
+    ''' <summary>賞与計算から個人別賞与一覧表を開く</summary>
+    Private Function 個人別賞与一覧表を開く() As PayrollAccountingTrial.個人別賞与一覧表
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .賞与計算.Show()
+            .賞与計算.cmd個人別賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Return OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+    End Function
+
     <Test>
     Public Sub 賞与額を入れると保険料と税と差引支給額を計算し保存で賞与に書く()
         社員と賞与の行を入れる()
@@ -145,12 +155,7 @@ Public Class BonusTests
     <Test>
     Public Sub 個人別賞与一覧表は最初へを押す前の次へで1人目を出し5人目以降へも進む()
         社員12人と賞与の行を入れる()
-        With PayrollAccountingTrial.My.MyProject.Forms
-            .賞与計算.Show()
-            .賞与計算.cmd個人別賞与一覧表.PerformClick()
-        End With
-        Pump()
-        Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+        Dim f = 個人別賞与一覧表を開く()
 
         f.cmdNext.PerformClick()
         Assert.AreEqual("社員1", f.氏名.Text)
@@ -163,12 +168,7 @@ Public Class BonusTests
         社員と賞与の行を入れる()
         実行("UPDATE 賞与 SET 前月の課税対象額=255000, 所得税率=6.126, 賞与額=500000, 賞与及び諸手当の合計=500000, 総支給額=500000, 健康保険料=24925, 厚生年金保険料=41915, 雇用保険料=3000, 社会保険料控除額の合計=69840, 課税対象額=430160, 源泉所得税=26352, 住民税=0, 税金等控除額の合計=26352, 総控除額=96192, 税還付=0, 年末調整不足額=0, 差引支給額=403808 WHERE 支給年月=?", 支給年月)
 
-        With PayrollAccountingTrial.My.MyProject.Forms
-            .賞与計算.Show()
-            .賞与計算.cmd個人別賞与一覧表.PerformClick()
-        End With
-        Pump()
-        Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+        Dim f = 個人別賞与一覧表を開く()
         f.cmdFirst.PerformClick()
         Pump()
 
@@ -177,6 +177,24 @@ Public Class BonusTests
         Assert.AreEqual("500,000", f.txt賞与額合計.Text)
         Assert.AreEqual("96,192", f.txt総控除額合計.Text)
         Assert.AreEqual("403,808", f.txt差引支給額合計.Text)
+    End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表の保存は加入と扶養家族数を基本データに書く()
+        社員と賞与の行を入れる()
+        Dim f = 個人別賞与一覧表を開く()
+        f.cmdFirst.PerformClick()
+        Pump()
+        ' 夏は 2 組目、冬は 4 組目の欄を保存する
+        f.chk健康保険厚生年金加入2.Checked = True : f.chk健康保険厚生年金加入4.Checked = True
+        f.txt扶養家族数2.Text = "2" : f.txt扶養家族数4.Text = "2"
+
+        f.cmd保存.PerformClick()
+        Pump()
+
+        Dim dt = 読む("SELECT * FROM 基本データ WHERE WoID=1")
+        Assert.AreEqual(True, dt(0)("健康保険・厚生年金の加入"))
+        Assert.AreEqual(2, CInt(dt(0)("扶養家族数")))
     End Sub
 
     <Test>

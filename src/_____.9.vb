@@ -349,10 +349,9 @@ Partial Public Class 給与明細書
                         ' This branch derives 基本給. A positive monthly 基本給 wins, else 時給 × 出勤時間,
                         ' else 日給 × 出勤日数, else 0. For example, 基本給 0, 時給 1,000 and 出勤時間 160.5 give
                         ' 1,000 × 160 = 160,000, since Int drops the fraction. IIf evaluates every
-                        ' argument and Int throws on blank text, so all six columns must hold
-                        ' numbers even when 基本給 alone is used.
+                        ' argument; Val reads a column left Null (as 基本データ's save leaves 出勤時間) as 0.
                         Dim 基本給 As Decimal
-                        基本給 = IIf(Int(DT(0)("基本給").ToString) > 0, Int(DT(0)("基本給").ToString), IIf(Int(DT(0)("時給").ToString) > 0, Int(DT(0)("時給").ToString) * Int(DT(0)("出勤時間").ToString), IIf(Int(DT(0)("日給").ToString) > 0, Int(DT(0)("日給").ToString) * Int(DT(0)("出勤日数").ToString), 0)))
+                        基本給 = IIf(Int(Val(DT(0)("基本給").ToString)) > 0, Int(Val(DT(0)("基本給").ToString)), IIf(Int(Val(DT(0)("時給").ToString)) > 0, Int(Val(DT(0)("時給").ToString)) * Int(Val(DT(0)("出勤時間").ToString)), IIf(Int(Val(DT(0)("日給").ToString)) > 0, Int(Val(DT(0)("日給").ToString)) * Int(Val(DT(0)("出勤日数").ToString)), 0)))
                         Dim 賞与 As Decimal
                         Dim 時間外手当 As Decimal
                         Dim 時間外手当切捨 As Decimal

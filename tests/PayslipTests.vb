@@ -86,14 +86,18 @@ Public Class PayslipTests
     End Sub
 
     <Test>
-    Public Sub 数の値を書かずに入れた給与の行は0として明細に出る()
-        社員(1, "山田太郎", "H24.04")
-        実行("INSERT INTO 給与 (WoID, 実施年月) VALUES (1, 'H24.05')")
+    Public Sub 基本データの保存で入った給与の行も明細に出る()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
+        実行("INSERT INTO 基本データ (WoID, 基本給) VALUES (1, 300000)")
         選ぶ("H24.05", 1)
+        画面.登録.txt所定労働時間数.Text = "160"
+        画面.基本データ.Show()
+        Pump()
+        画面.基本データ.txt健康保険標準報酬月額.Text = "300000"
+        Answers.Enqueue("Yes")
+        画面.基本データ.cmd登録.PerformClick()
+        Pump()
 
-        With 明細を開く()
-            Assert.AreEqual("\ 0", .txt基本給.Text)
-            Assert.AreEqual("0", .txt出勤時間.Text)
-        End With
+        Assert.AreEqual("\ 300,000", 明細を開く().txt基本給.Text)
     End Sub
 End Class

@@ -28,11 +28,11 @@ Partial Public Class 賞与一覧表
             Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 11 Or _
             Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             ' Characters 2 and 3 of the combo are its Heisei year; with late binding the string is
-            ' added as a number, so "27" + 1988 = 2015. Month(Now()) is appended with no zero
-            ' padding, so June in 2015 gives "H27.6". When the years differ, the combo text is
-            ' used unchanged.
+            ' added as a number, so "27" + 1988 = 2015. This year's bonus period is then used as
+            ' 保存 writes it (".07" up to October, ".12" in November and December). When the years
+            ' differ, the combo text is used unchanged.
             If Microsoft.VisualBasic.Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now()) Then
-                実施年月 = "H" & Year(Now()) - 1988 & "." & Month(Now())
+                実施年月 = "H" & Year(Now()) - 1988 & IIf(Month(Now()) < 11, ".07", ".12")
             Else
                 実施年月 = 登録.cbo実施年月.Text
             End If

@@ -16,11 +16,12 @@ Module 厚生年金
         Dim Ds厚生基本 As New DataTable
         Adp厚生基本.Fill(Ds厚生基本)
 
-        ' The era year is Year - 1988, so 2018 gives 'H30.04'. It is not zero-padded, so 1997
-        ' would give 'H9.04', and the stored 実施年月 text must match exactly. The .04 row goes into
-        ' the tables named 6月_1, .05 into 7月_1 and .06 into 8月_1.
+        ' As in 健康保険, January to June read last year's April to June (Year - 1989), July on
+        ' this year's (Year - 1988), so July 2018 gives 'H30.04'. The stored 実施年月 text must
+        ' match exactly. The .04 row goes into the tables named 6月_1, .05 into 7月_1 and .06 into
+        ' 8月_1.
         Dim Adp給与本人6月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                                       "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".04' And WoID=?",
+                                                       "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".04' And WoID=?",
                                                        OLECN給与計算)
         ' OleDb binds ? by position, not by the parameter name. The value comes from the form's
         ' text box, so it must hold a whole number for the Integer parameter.
@@ -29,14 +30,14 @@ Module 厚生年金
         Adp給与本人6月_1.Fill(Ds給与本人6月_1)
 
         Dim Adp給与本人7月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".05' And WoID=?",
+                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".05' And WoID=?",
                                                OLECN給与計算)
         Adp給与本人7月_1.SelectCommand.Parameters.Add("@WoID", OleDb.OleDbType.Integer).Value = 基本データ.txt整理番号.Text
         Dim Ds給与本人7月_1 As New DataTable
         Adp給与本人7月_1.Fill(Ds給与本人7月_1)
 
         Dim Adp給与本人8月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".06'  And WoID=?",
+                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".06'  And WoID=?",
                                                OLECN給与計算)
         Adp給与本人8月_1.SelectCommand.Parameters.Add("@WoID", OleDb.OleDbType.Integer).Value = 基本データ.txt整理番号.Text
         Dim Ds給与本人8月_1 As New DataTable

@@ -82,7 +82,7 @@ Partial Public Class 賞与一覧表
         End If
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
-                支給年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                支給年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 支給年月 = 登録.cbo実施年月.Text
             End If

@@ -28,10 +28,10 @@ Partial Public Class 賞与一覧表
         If flag = True Then
             ' Mid(text, 2, 2) assumes a one-letter prefix followed by a two-digit year, as in
             ' "H30.07". CDbl throws if those two characters are not numeric. When the year in the
-            ' combo is the current year, the key uses today's month. Month(Now) is not
-            ' zero-padded, so June 2018 yields "H30.6".
+            ' combo is the current year, the key is this year's bonus period that 保存 writes:
+            ' ".07" up to October, ".12" in November and December.
             If CDbl(Mid(登録.cbo実施年月.Text, 2, 2)) + 1988 = Year(Now) Then
-                旧実印字年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                旧実印字年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 旧実印字年月 = 登録.cbo実施年月.Text
             End If

@@ -43,9 +43,9 @@ Partial Public Class 賞与一覧表
             ' layout. With loose typing, the string plus 1988 is added as a number, giving the
             ' Western year to compare with the current one.
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
-                ' For the current year the key uses today's month. Month returns it without a
-                ' leading zero.
-                str支給年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                ' For the current year the key is the bonus period that 保存 writes: ".07" up to
+                ' October, ".12" in November and December.
+                str支給年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 ' For any other year the selected text is used unchanged as the key.
                 str支給年月 = 登録.cbo実施年月.Text

@@ -34,19 +34,17 @@ Partial Public Class 賞与一覧表
             年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
         End If
 
-        ' Months 6, 7, 11 and 12 are paid in the same year and month as the one chosen, not from a
-        ' fixed July.
+        ' Months 6, 7, 11 and 12 are paid in the bonus period of the year chosen.
         Dim 同年月 As Boolean = (Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12)
         If 同年月 Then '同年月に支給
             ' Mid takes the two characters after the first one, so "H24.06" gives "24", and VB
             ' adds 1988 numerically to get 2012. This needs a one-letter prefix and a two-digit
             ' year in the combo text.
             Dim 同年月条件 As Boolean = (Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now))
-            ' If the chosen year is the current year, the month comes from today's date rather
-            ' than the combo. Month(Now) is not zero-padded, so June gives "H24.6", and 支給年月 must
-            ' match that exact text for rows to be found.
+            ' If the chosen year is the current year, the period comes from today's date, as 保存
+            ' writes it: ".07" up to October, ".12" in November and December.
             If 同年月条件 Then
-                年月 = "H" & (Year(Now) - 1988) & "." & Month(Now)
+                年月 = "H" & (Year(Now) - 1988) & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 年月 = 登録.cbo実施年月.Text
             End If

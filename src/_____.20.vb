@@ -34,15 +34,15 @@ Partial Public Class 賞与一覧表
         End If
 
         ' This test runs after the other two and overrides them for months 6, 7, 11 and 12. In
-        ' those months the chosen month itself is used, or the current month when the chosen year
-        ' is this year.
+        ' those months the chosen month itself is used, or this year's bonus period when the
+        ' chosen year is this year.
         If Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 7 _
             Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             ' Mid returns text, and adding 1988 makes VB convert it to a number. A second or third
-            ' character that is not a digit throws InvalidCastException. Month(Now) is appended
-            ' without zero padding.
+            ' character that is not a digit throws InvalidCastException. The period is the one 保存
+            ' writes: ".07" up to October, ".12" in November and December.
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
-                strWareki実施年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                strWareki実施年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 strWareki実施年月 = 登録.cbo実施年月.Text
             End If

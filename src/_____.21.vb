@@ -34,11 +34,12 @@ Partial Public Class 賞与一覧表
 
         ' This block runs last and overrides both blocks above for months 6, 7, 11 and 12.
         ' Mid(...,2,2) plus 1988 turns the two year digits of the chosen text into a calendar
-        ' year, so "H27" gives 2015. When that is the current year, the period uses today's month.
+        ' year, so "H27" gives 2015. When that is the current year, the period is the one 保存
+        ' writes: ".07" up to October, ".12" in November and December.
         ' For any other year, the chosen text is used as it stands.
         If Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Strings.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             If CDbl(Mid(登録.cbo実施年月.Text, 2, 2)) + 1988 = Year(Now) Then
-                対象支給年月 = "H" & (Year(Now) - 1988) & "." & Month(Now)
+                対象支給年月 = "H" & (Year(Now) - 1988) & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 対象支給年月 = 登録.cbo実施年月.Text
             End If

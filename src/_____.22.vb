@@ -29,11 +29,12 @@ Partial Public Class 賞与一覧表
         ' above 12 matches no check here and keeps the July value from the first check.
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             ' Mid reads the two characters after "H", and adding 1988 turns them back into a
-            ' calendar year. When that equals the current year, the current month is used;
-            ' otherwise the selected text is kept unchanged. Non-numeric characters in that
+            ' calendar year. When that equals the current year, the bonus period that 保存 writes
+            ' is used (".07" up to October, ".12" in November and December); otherwise the
+            ' selected text is kept unchanged. Non-numeric characters in that
             ' position make the addition throw.
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
-                支給年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                支給年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 支給年月 = 登録.cbo実施年月.Text
             End If

@@ -32,9 +32,9 @@ Partial Public Class 賞与一覧表
             ' giving 2017. The branch is taken only when the selected Heisei year matches the
             ' current calendar year.
             If Microsoft.VisualBasic.Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) Then
-                ' The key is the current Heisei year plus Month(Now) with no leading zero. In
-                ' June 2017 this is "H29.6", so it only matches rows stored in exactly that form.
-                strJDate = "H" & CStr(Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) - 1988) & "." & Microsoft.VisualBasic.DateAndTime.Month(Microsoft.VisualBasic.Now())
+                ' The key is the current Heisei year's bonus period, as 保存 writes it: ".07" up
+                ' to October, ".12" in November and December.
+                strJDate = "H" & CStr(Microsoft.VisualBasic.DateAndTime.Year(Microsoft.VisualBasic.Now()) - 1988) & IIf(Microsoft.VisualBasic.DateAndTime.Month(Microsoft.VisualBasic.Now()) < 11, ".07", ".12")
             Else
                 ' For any other year, the selected text is used as the 支給年月 key as it stands.
                 strJDate = 登録.cbo実施年月.Text

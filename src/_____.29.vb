@@ -106,7 +106,7 @@ Partial Public Class 賞与明細書
 
         End If
 
-        If Month(Now) >= 1 And Month(Now) <= 6 Then
+        If Month(Now) >= 1 And Month(Now) < 6 Then
             Dim myDataAdapter As New OleDbDataAdapter _
             ("SELECT 賞与.*, サービス実施者.氏名, 賞与.支給年月 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 賞与.支給年月='H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12'", myConnection)
             Dim myDataTable As New DataTable
@@ -127,9 +127,6 @@ Partial Public Class 賞与明細書
             End If
         End If
 
-        ' June satisfies both this test and the January to June test. This block runs later, so
-        ' for June the July period set here is the one kept in 支給年月 and used by the query in the
-        ' loop.
         If Month(Now) >= 6 And Month(Now) < 11 Then
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
                 Dim myDataAdapter As New OleDbDataAdapter _

@@ -117,7 +117,7 @@ Partial Public Class 賞与の設定A
             等級.Text = データセット2(0).Item("等級").ToString
             基本給.Text = Int(データセット2(0).Item("基本給").ToString)
 
-            If Month(Date.Now) >= 7 And Month(Date.Now) <= 10 Then
+            If Month(Date.Now) >= 6 And Month(Date.Now) <= 10 Then
                 ' The first three characters are the era letter and two-digit year, e.g. "H27.05"
                 ' gives "H27.07".
                 cbo支給年月.Text = Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) + ".07"
@@ -127,8 +127,8 @@ Partial Public Class 賞与の設定A
                 cbo支給年月.Text = (Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) + ".12")
             End If
 
-            If Month(Date.Now) >= 1 And Month(Date.Now) <= 6 Then
-                ' January to June belong to the previous year's December period, e.g. "H28.03"
+            If Month(Date.Now) >= 1 And Month(Date.Now) < 6 Then
+                ' January to May belong to the previous year's December period, e.g. "H28.03"
                 ' gives 28 - 1 = 27, so "H27.12".
                 cbo支給年月.Text = "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12"
             End If

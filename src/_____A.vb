@@ -345,8 +345,8 @@ Partial Public Class 賞与の設定A
             等級.Text = dt3.AsEnumerable(0)("等級").ToString
             基本給.Text = dt3.AsEnumerable(0)("基本給").ToString
 
-            '今月が7~10月であれば、支給年月を7月に自動設定
-            If Month(Now()) >= 7 And Month(Now()) <= 10 Then
+            '今月が6~10月であれば、支給年月を7月に自動設定
+            If Month(Now()) >= 6 And Month(Now()) <= 10 Then
                 cbo支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".07" '今年の7月
 
             End If
@@ -355,7 +355,7 @@ Partial Public Class 賞与の設定A
                 cbo支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".12" '今年の12月
             End If
 
-            If Month(Now()) >= 1 And Month(Now()) <= 6 Then
+            If Month(Now()) >= 1 And Month(Now()) < 6 Then
                 cbo支給年月.Text = "H" & CType(Strings.Mid(登録.cbo実施年月.Text, 2, 2), Double) - 1 & ".12" '前年の12月
             End If
 

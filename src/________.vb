@@ -151,12 +151,11 @@ Partial Public Class 個人別賞与一覧表
             Dim da賞与 As New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM サービス実施者 INNER JOIN 賞与 ON サービス実施者.整理番号 = 賞与.WoID WHERE サービス実施者.氏名=? AND 支給年月=? " & "ORDER BY 賞与.WoID AND 支給年月;", cn)
             da賞与.SelectCommand.Parameters.AddWithValue("@氏名", 氏名.Text)
             ' The 支給年月 key follows today's month, not the branch taken above. November or December
-            ' gives "Hyy.12" of the selected year. January to June gives December of the year
-            ' before. July to October gives "Hyy.07". With "H30.04" selected, the key is "H29.12"
-            ' in March and "H30.07" in August. Month 6 meets both of the last two ranges and takes
-            ' the first. IIf evaluates every branch whatever the month, so characters 2 and 3 of
-            ' the selected text must be numeric.
-            da賞与.SelectCommand.Parameters.AddWithValue("@支給年月", CStr(IIf(Month(Now) = 11 Or Month(Now) = 12, Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) + ".12", IIf(Month(Now) >= 1 And Month(Now) <= 6, "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12", IIf(Month(Now) >= 6 And Month(Now) < 11, "H" & Mid(登録.cbo実施年月.Text, 2, 2) + ".07", "")))))
+            ' gives "Hyy.12" of the selected year. January to May gives December of the year
+            ' before. June to October gives "Hyy.07". With "H30.04" selected, the key is "H29.12"
+            ' in March and "H30.07" in August. IIf evaluates every branch whatever the month, so
+            ' characters 2 and 3 of the selected text must be numeric.
+            da賞与.SelectCommand.Parameters.AddWithValue("@支給年月", CStr(IIf(Month(Now) = 11 Or Month(Now) = 12, Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) + ".12", IIf(Month(Now) >= 1 And Month(Now) < 6, "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12", IIf(Month(Now) >= 6 And Month(Now) < 11, "H" & Mid(登録.cbo実施年月.Text, 2, 2) + ".07", "")))))
             Dim db賞与1 As New DataTable()
             da賞与.Fill(db賞与1)
 

@@ -27,15 +27,14 @@ Partial Public Class 賞与一覧表
 
         End If
         ' For months 6, 7, 11 and 12 this result wins over both earlier blocks. If the selected
-        ' era year is the current one, the current month is used. Otherwise the selected text is
-        ' used unchanged. Month(Now) is not zero-padded, so in September this yields "H29.9",
-        ' while the other branches give two-digit months. The string must match 賞与.支給年月 exactly
-        ' for the query below to return rows.
+        ' era year is the current one, this year's bonus period is used as 保存 writes it (".07"
+        ' up to October, ".12" in November and December). Otherwise the selected text is used
+        ' unchanged. The string must match 賞与.支給年月 exactly for the query below to return rows.
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 6 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 7 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 11 Or Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) = 12 Then
             ' Mid(…, 2, 2) assumes a one-letter era prefix followed by a two-digit year, as in
             ' "H29.12". Adding 1988 turns "29" into 2017 for comparison with the calendar year.
             If Mid(登録.cbo実施年月.Text, 2, 2) + 1988 = Year(Now) Then
-                支給年月 = "H" & Year(Now) - 1988 & "." & Month(Now)
+                支給年月 = "H" & Year(Now) - 1988 & IIf(Month(Now) < 11, ".07", ".12")
             Else
                 支給年月 = 登録.cbo実施年月.Text
             End If

@@ -120,7 +120,7 @@ Public Class BonusTests
         Pump()
 
         Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
-        Assert.AreEqual(支給年月 & "の「賞与明細書」を表示します", Messages.Last())
+        Assert.AreEqual(支給年月 & "の「賞与明細書」を表示します", Messages.Single())
         Assert.AreEqual("山田太郎", slip.氏名.Text)
         Assert.AreEqual("\ 510,000", slip.総支給額.Text)
         Assert.AreEqual("\ 71,237", slip.社会保険料合計.Text)

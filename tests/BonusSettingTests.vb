@@ -58,6 +58,13 @@ Public Class BonusSettingTests
         Dim 賞与 = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)
         Assert.AreEqual(600000D, CDec(賞与(0)("賞与額")))
         CollectionAssert.IsEmpty(Messages)
+
+        ' 次の社員へ移っても同じ支給年月のまま
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 年齢, 月給) VALUES (2, '佐藤花子', 30, 250000)")
+        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 能力給, 基本給) VALUES (2, ?, 30, 130000, 2, 120000, 250000)", 今月)
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("佐藤花子", f.社員氏名.Text)
+        Assert.AreEqual(支給年月, f.cbo支給年月.Text)
     End Sub
 
     <Test>

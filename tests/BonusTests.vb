@@ -120,7 +120,7 @@ Public Class BonusTests
         Pump()
 
         Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
-        Assert.AreEqual(支給年月 & "の「賞与明細書」を表示します", Messages.Single())
+        CollectionAssert.AreEqual({支給年月 & "の「賞与明細書」を表示します"}, Messages)
         Assert.AreEqual("山田太郎", slip.氏名.Text)
         Assert.AreEqual("\ 510,000", slip.総支給額.Text)
         Assert.AreEqual("\ 71,237", slip.社会保険料合計.Text)
@@ -132,6 +132,7 @@ Public Class BonusTests
     <Test>
     Public Sub 十一人目からは2ページ目に出て保存はそのページの人に書く()
         社員12人と賞与の行を入れる()
+        実行("UPDATE 賞与 SET 雇用保険の加入=0 WHERE WoID=11")
         Dim f = 賞与額を入れる("500000")
         f.txt賞与額2.Text = "510000"
         Enterキー(f.txt賞与額2)
@@ -142,6 +143,8 @@ Public Class BonusTests
         Pump()
         Assert.AreEqual("社員11", f.txt氏名1.Text)
         Assert.AreEqual("社員12", f.txt氏名2.Text)
+        ' 2 ページ目も保存する支給年月の賞与の行を読む
+        Assert.IsFalse(f.chk雇用保険に加入1.Checked)
         f.txt賞与額1.Text = "610000"
         Enterキー(f.txt賞与額1)
         f.cmd保存ボ.PerformClick()

@@ -11,9 +11,11 @@ Public Class YearEndTests
     ''' <summary>テスト用の 1 人: 1 月と 12 月の給与 200,000 円と 300,000 円 (源泉所得税 4,000 円と 6,000 円)、7 月の賞与 100,000 円 (3,000 円)。</summary>
     Private Sub 一人分の給与()
         実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
-        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".01', 200000, 200000, 4000)")
-        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".12', 300000, 300000, 6000)")
-        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 賞与及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.年 & ".07', 100000, 100000, 100000, 3000)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.対象年 & ".01', 200000, 200000, 4000)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.対象年 & ".12', 300000, 300000, 6000)")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 賞与及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.対象年 & ".07', 100000, 100000, 100000, 3000)")
+        ' 帳票の見出しは 登録.cbo実施年月 の行から取るので、1～5 月はその行 (金額なし) も置く
+        If Nencho.対象年 <> Nencho.年 Then 実行("INSERT INTO 給与 (WoID, 実施年月) VALUES (1, '" & Nencho.年 & ".12')")
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
     End Sub
 
@@ -121,6 +123,13 @@ Friend Module Nencho
     Public ReadOnly Property 年 As String
         Get
             Return "H" & (Year(Now) - 1988)
+        End Get
+    End Property
+
+    ''' <summary>年末調整の画面が集計する年: 1～5 月は 登録.cbo実施年月 の前の年、6 月からはその年</summary>
+    Public ReadOnly Property 対象年 As String
+        Get
+            Return "H" & (Year(Now) - 1988 - If(Month(Now) <= 5, 1, 0))
         End Get
     End Property
 

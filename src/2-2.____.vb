@@ -210,6 +210,8 @@ Partial Public Class 給与体系
                 End If
             Next
             '基本給にそれぞれの給与を足して代入
+            If DataGridView1.SelectedRows.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.SelectedRows(0).Cells(0)
+            If DataGridView2.SelectedRows.Count > 0 Then DataGridView2.CurrentCell = DataGridView2.SelectedRows(0).Cells(0)
             基本給.Text = (susAge + susAbility)
 
             ' The sum is read back from the text box as a Decimal for formatting. For example,

@@ -112,6 +112,8 @@ Partial Public Class 給与体系
                 End If
             Next
 
+            If DataGridView1.SelectedRows.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.SelectedRows(0).Cells(0)
+            If DataGridView2.SelectedRows.Count > 0 Then DataGridView2.CurrentCell = DataGridView2.SelectedRows(0).Cells(0)
             基本給.Text = 年齢給 + 能力給
             Dim ans As Decimal
 
@@ -149,6 +151,10 @@ Partial Public Class 給与体系
     End Sub
 
     Private Sub cmd登録_Click(sender As System.Object, e As System.EventArgs) Handles cmd登録.Click
+        年齢給BindingSource.EndEdit()
+        能力給BindingSource.EndEdit()
+        年齢給TableAdapter.Update(Me.給与計算体験版DBDataSet.年齢給)
+        能力給TableAdapter.Update(Me.給与計算体験版DBDataSet.能力給)
         Dim Conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         Dim Adap As OleDbDataAdapter
         Dim Table As DataTable

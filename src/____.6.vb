@@ -256,6 +256,8 @@ Partial Public Class 給与体系
 
                 End If
             Next
+            If DataGridView1.SelectedRows.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.SelectedRows(0).Cells(0)
+            If DataGridView2.SelectedRows.Count > 0 Then DataGridView2.CurrentCell = DataGridView2.SelectedRows(0).Cells(0)
             基本給.Text = nensou + cap
 
             ' Reads the sum back as Decimal so it can be shown with group separators, e.g. 150000

@@ -192,6 +192,8 @@ Partial Public Class 給与体系
                     End If
                 End If
             Next
+            If DataGridView1.SelectedRows.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.SelectedRows(0).Cells(0)
+            If DataGridView2.SelectedRows.Count > 0 Then DataGridView2.CurrentCell = DataGridView2.SelectedRows(0).Cells(0)
             基本給.Text = 年齢給 + 能力給
             ' The sum is written out and read back as a Decimal so it can be formatted. For
             ' example, 150000 + 30000 gives "180000", which is shown as "\180,000". The "\" shows

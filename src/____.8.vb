@@ -203,6 +203,8 @@ Partial Public Class 給与体系
                 End If
             Next
             '-----------------------------------------------------------------------------------------------能力給--------------------------------------------------------------------------ここまで
+            If DataGridView1.SelectedRows.Count > 0 Then DataGridView1.CurrentCell = DataGridView1.SelectedRows(0).Cells(0)
+            If DataGridView2.SelectedRows.Count > 0 Then DataGridView2.CurrentCell = DataGridView2.SelectedRows(0).Cells(0)
             基本給.Text = Cal1 + Cal2
             Dim Set基本給 As Decimal
             ' The sum goes through the text box and back to Decimal before formatting. For

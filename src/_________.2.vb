@@ -51,6 +51,7 @@ Partial Public Class 基本給設定_見直し
         ' registration number. Val of a blank or non-numeric value gives 0, so that worker is
         ' refused like an hourly-paid one.
         If Val(DT1(0).Item("月給").ToString) > 0 Then
+            Q_基本給設定見直しBindingSource.Position = Q_基本給設定見直しBindingSource.Find("WoID", DT1(0).Item("整理番号"))
             txt整理番号.Text = 登録.txt実施者整理番号.Text
             cbo実施年月.Text = 登録.cbo実施年月.Text
             DataGridView1.Columns(0).HeaderText = "整理番号"
@@ -71,16 +72,16 @@ Partial Public Class 基本給設定_見直し
             ' values feed the base pay.
             ' Before any revision row is saved the grid has no current row.
             If DataGridView1.CurrentRow IsNot Nothing Then
-                cbo年齢給.Text = DataGridView1.CurrentRow.Cells(3).Value
-                cbo職務給.Text = DataGridView1.CurrentRow.Cells(6).Value
+                cbo年齢給.Text = DataGridView1.CurrentRow.Cells(3).Value.ToString
+                cbo職務給.Text = DataGridView1.CurrentRow.Cells(6).Value.ToString
             End If
             ' Base pay is age-based pay plus ability-based pay, for example 180000 + 70000 =
             ' 250000. Val stops at the first character that is not part of a number, so "180,000"
             ' reads as 180.
             txt基本給.Text = Val(cbo年齢給.Text) + Val(cbo職務給.Text)
-            ' Highlights the first row. The navigation buttons then move the highlight by row
+            ' Highlights the member's row. The navigation buttons then move the highlight by row
             ' index.
-            If DataGridView1.RowCount > 0 Then DataGridView1.Rows(0).Selected = True
+            If DataGridView1.CurrentRow IsNot Nothing Then DataGridView1.CurrentRow.Selected = True
         Else
             MsgBox(登録.txt実施者氏名.Text & "さんの給与の種類が「月給」でないため、開くことができません。" & vbCrLf &
                    "「登録]画面でサービス実施者の給与の種類が「月給」の人を選んで再度実施してください。", , "給与計算")

@@ -342,12 +342,12 @@ Partial Public Class 基本給設定_見直し
         Me.txt職務給合計.Text = dt3(0)("能力給の合計").ToString
         Me.txt基本給総合計.Text = dt3(0)("基本給の合計").ToString
 
-        ' The boxes are converted to Decimal from their text, so each must hold a number. An empty
-        ' SUM for the month yields "" and the conversion fails.
+        ' The boxes are converted to Decimal from their text. An empty SUM for the month yields "",
+        ' which Val reads as 0.
         Dim d1 As Decimal = Me.txt平均年齢.Text
-        Dim d2 As Decimal = Me.txt年齢給合計.Text
+        Dim d2 As Decimal = Val(Me.txt年齢給合計.Text)
         Dim d3 As Decimal = Me.txt平均等級.Text
-        Dim d4 As Decimal = Me.txt職務給合計.Text
+        Dim d4 As Decimal = Val(Me.txt職務給合計.Text)
         Dim d5 As Decimal = Me.txt基本給総合計.Text
         ' Val is used here, so a blank budget shows as 0 instead of failing.
         Dim d6 As Decimal = Val(Me.txt基本給予算額.Text)

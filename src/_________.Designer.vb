@@ -330,7 +330,7 @@ Partial Class 基本給設定_見直し
         'cbo職務給
         '
         Me.cbo職務給.BackColor = System.Drawing.SystemColors.Info
-        Me.cbo職務給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "能力給", True))
+        Me.cbo職務給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "能力給", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cbo職務給.DisplayMember = "能力給"
         Me.cbo職務給.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.cbo職務給.DropDownWidth = 300
@@ -344,7 +344,7 @@ Partial Class 基本給設定_見直し
         'cbo年齢給
         '
         Me.cbo年齢給.BackColor = System.Drawing.SystemColors.Info
-        Me.cbo年齢給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "年齢給", True))
+        Me.cbo年齢給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "年齢給", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cbo年齢給.DisplayMember = "年齢給"
         Me.cbo年齢給.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.cbo年齢給.DropDownWidth = 150
@@ -469,7 +469,7 @@ Partial Class 基本給設定_見直し
         '
         Me.txt修正基本給.BackColor = System.Drawing.SystemColors.Info
         Me.txt修正基本給.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txt修正基本給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "修正基本給", True))
+        Me.txt修正基本給.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "修正基本給", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txt修正基本給.Location = New System.Drawing.Point(420, 228)
         Me.txt修正基本給.Name = "txt修正基本給"
         Me.txt修正基本給.Size = New System.Drawing.Size(65, 12)
@@ -491,7 +491,7 @@ Partial Class 基本給設定_見直し
         '
         Me.txt等級.BackColor = System.Drawing.SystemColors.Control
         Me.txt等級.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txt等級.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "等級", True))
+        Me.txt等級.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "等級", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txt等級.Location = New System.Drawing.Point(239, 221)
         Me.txt等級.Name = "txt等級"
         Me.txt等級.Size = New System.Drawing.Size(38, 12)
@@ -502,7 +502,7 @@ Partial Class 基本給設定_見直し
         '
         Me.txt号俸.BackColor = System.Drawing.SystemColors.Control
         Me.txt号俸.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txt号俸.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "号俸", True))
+        Me.txt号俸.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "号俸", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txt号俸.Location = New System.Drawing.Point(239, 240)
         Me.txt号俸.Name = "txt号俸"
         Me.txt号俸.Size = New System.Drawing.Size(38, 12)
@@ -605,7 +605,7 @@ Partial Class 基本給設定_見直し
         '
         Me.txt基本給予算額.BackColor = System.Drawing.SystemColors.Control
         Me.txt基本給予算額.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txt基本給予算額.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "基本給予算額", True))
+        Me.txt基本給予算額.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q_基本給設定見直しBindingSource, "基本給予算額", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.txt基本給予算額.Location = New System.Drawing.Point(420, 60)
         Me.txt基本給予算額.Name = "txt基本給予算額"
         Me.txt基本給予算額.Size = New System.Drawing.Size(65, 12)

@@ -2,6 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' 基本給設定_見直し: 年齢給と能力給からの基本給の計算と保存、予算額からの修正基本給、帳票、月給でない人。
+''' 給与体系: 社員ごとの年齢給と能力給の選択と保存、年齢給と能力給の表の修正。
 ''' </summary>
 <TestFixture>
 Public Class PayStructureTests
@@ -16,8 +17,8 @@ Public Class PayStructureTests
     End Sub
 
     ''' <summary>登録で社員を選び、基本給の設定更新と同じく見直しの画面を開く</summary>
-    Private Function 見直しを開く(ByVal 氏名 As String) As PayrollAccountingTrial.基本給設定_見直し
-        選ぶ(月, 1)
+    Private Function 見直しを開く(ByVal 氏名 As String, Optional ByVal 整理番号 As Integer = 1) As PayrollAccountingTrial.基本給設定_見直し
+        選ぶ(月, 整理番号)
         画面.登録.txt実施者氏名.Text = 氏名
         画面.基本給設定_見直し.Show()
         Pump()
@@ -50,16 +51,61 @@ Public Class PayStructureTests
         Assert.AreEqual(233000D, CDec(値("SELECT 基本給 FROM 基本データ WHERE WoID=1")))
     End Sub
 
+    ''' <summary>見直しの行を入れる (年齢給、能力給が Nothing なら Null)</summary>
+    Private Sub 見直し行(ByVal 整理番号 As Integer, ByVal 年齢給 As Object, ByVal 能力給 As Object, ByVal 基本給 As Integer)
+        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 号俸, 能力給, 基本給) VALUES (?, ?, 30, ?, 1, 1, ?, ?)",
+             整理番号, 月, If(年齢給, DBNull.Value), If(能力給, DBNull.Value), 基本給)
+    End Sub
+
+    ''' <summary>予算額を入れて Enter を押す</summary>
+    Private Sub 予算額を入れる(ByVal f As PayrollAccountingTrial.基本給設定_見直し, ByVal 予算額 As String)
+        f.txt基本給予算額.Text = 予算額
+        f.txt基本給予算額.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txt基本給予算額, New Object() {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    <Test>
+    Public Sub 登録したばかりの人も開けて修正基本給が空でも閉じられる()
+        職員(1, "山田花子", 250000)
+        ' 登録は年齢給と能力給を入れずに見直しの行を作るので、その月の合計は Null になる
+        見直し行(1, Nothing, Nothing, 250000)
+        Dim f = 見直しを開く("山田花子")
+        Assert.AreEqual("250,000", f.txt基本給総合計.Text)
+        Assert.AreEqual("", f.txt修正基本給.Text)
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.IsNull(OpenForm(Of PayrollAccountingTrial.基本給設定_見直し)())
+    End Sub
+
+    <Test>
+    Public Sub 二人目を開くとその人の基本給を出し予算額から修正基本給を出して保存する()
+        職員(1, "山田花子", 250000)
+        職員(2, "佐藤太郎", 200000)
+        見直し行(1, 198000, 35000, 233000)
+        見直し行(2, 198000, 20000, 218000)
+        Dim f = 見直しを開く("佐藤太郎", 2)
+        Assert.AreEqual("20000", f.cbo職務給.Text)
+        Assert.AreEqual("218000", f.txt基本給.Text)
+        Assert.AreEqual("451,000", f.txt基本給総合計.Text)
+        予算額を入れる(f, "500000")
+        ' 500,000 × 218,000 / 451,000 = 241,685.1…
+        Assert.AreEqual("241685", f.txt修正基本給.Text)
+
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.AreEqual(20000, CInt(値("SELECT 能力給 FROM 基本給設定見直し WHERE WoID=2")))
+        Assert.AreEqual(241685D, CDec(値("SELECT 月給 FROM サービス実施者 WHERE 整理番号=2")))
+        Assert.AreEqual(250000D, CDec(値("SELECT 月給 FROM サービス実施者 WHERE 整理番号=1")))
+    End Sub
+
     <Test>
     Public Sub 予算額を入れると基本給の割合で修正基本給を出す()
         職員(1, "山田花子", 250000)
         職員(2, "佐藤太郎", 200000)
-        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 号俸, 能力給, 基本給) VALUES (2, '" & 月 & "', 30, 198000, 1, 1, 20000, 218000)")
+        見直し行(2, 198000, 20000, 218000)
         Dim f = 等級を登録("2")
         Assert.AreEqual("451000", f.txt基本給総合計.Text)
 
-        f.txt基本給予算額.Text = "500000"
-        f.txt基本給予算額.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txt基本給予算額, New Object() {New KeyEventArgs(Keys.Enter)})
+        予算額を入れる(f, "500000")
         ' 500,000 × 233,000 / 451,000 = 258,314.8…
         Assert.AreEqual("258314", f.txt修正基本給.Text)
     End Sub
@@ -90,5 +136,67 @@ Public Class PayStructureTests
         CollectionAssert.Contains(Messages, "時給さんさんの給与の種類が「月給」でないため、開くことができません。" & vbCrLf &
                    "「登録]画面でサービス実施者の給与の種類が「月給」の人を選んで再度実施してください。")
         Assert.IsTrue(画面.登録.Visible)
+    End Sub
+
+    ''' <summary>給与計算関連の「給与体系」で開く</summary>
+    Private Function 給与体系を開く() As PayrollAccountingTrial.給与体系
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button2.PerformClick()
+        Pump()
+        Return OpenForm(Of PayrollAccountingTrial.給与体系)()
+    End Function
+
+    ''' <summary>年齢給と能力給の表の行をクリックする (能力給のクリックで基本給が出る)</summary>
+    Private Sub 行を選ぶ(ByVal f As PayrollAccountingTrial.給与体系, ByVal 年齢給の行 As Integer, ByVal 能力給の行 As Integer)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(年齢給の行).Cells(0)
+        f.DataGridView2.CurrentCell = f.DataGridView2.Rows(能力給の行).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView2, New Object() {New DataGridViewCellEventArgs(0, 能力給の行)})
+    End Sub
+
+    ''' <summary>保存された見直しの行: 年齢給/年齢/等級/号俸/能力給/基本給</summary>
+    Private Function 保存行(ByVal 整理番号 As Integer) As String
+        Return String.Join("/", 読む("SELECT 年齢給, 年齢, 等級, 号俸, 能力給, 基本給 FROM 基本給設定見直し WHERE WoID=" & 整理番号).Rows(0).ItemArray)
+    End Function
+
+    <Test>
+    Public Sub 給与体系で社員ごとに選んだ年齢給と能力給を登録し開き直しても同じ行を登録する()
+        職員(1, "山田花子", 250000)
+        職員(2, "佐藤太郎", 200000)
+        Dim f = 給与体系を開く()
+        行を選ぶ(f, 12, 10)
+        f.cmd登録.PerformClick()
+        f.cmdNext.PerformClick()
+        行を選ぶ(f, 20, 11)
+        f.cmd登録.PerformClick()
+        ' 30 歳 198,000 と 2 等級 1 号俸 35,000、38 歳 222,000 と 2 等級 2 号俸 36,500
+        Dim 山田 = "198000/30/2/1/35000/233000", 佐藤 = "222000/38/2/2/36500/258500"
+        Assert.AreEqual(山田, 保存行(1))
+        Assert.AreEqual(佐藤, 保存行(2))
+        CollectionAssert.Contains(Messages, "登録しました。")
+
+        f.cmd閉じる.PerformClick()
+        f = 給与体系を開く()
+        For Each 移動 In {Nothing, f.cmdNext, f.cmdPrevious, f.cmdLast, f.cmdFirst}
+            If 移動 IsNot Nothing Then 移動.PerformClick()
+            f.cmd登録.PerformClick()
+            Assert.AreEqual(山田, 保存行(1), f.txt実施者氏名.Text)
+            Assert.AreEqual(佐藤, 保存行(2), f.txt実施者氏名.Text)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub 給与体系で年齢給と能力給の表を直すと登録で保存される()
+        職員(1, "山田花子", 250000)
+        Dim f = 給与体系を開く()
+        For Each 表 In {f.DataGridView1, f.DataGridView2}
+            表.Focus()
+            表.CurrentCell = 表.Rows(0).Cells(0)
+            表.BeginEdit(True)
+            表.EditingControl.Text = If(表 Is f.DataGridView1, "151000", "20500")
+        Next
+        f.cmd登録.Focus()
+        f.cmd登録.PerformClick()
+        Assert.AreEqual(151000, CInt(値("SELECT 年齢給 FROM 年齢給 WHERE 年齢=18")))
+        Assert.AreEqual(20500, CInt(値("SELECT 能力給 FROM 能力給 WHERE 等級=1 AND 号俸=1")))
     End Sub
 End Class

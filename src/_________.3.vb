@@ -41,7 +41,7 @@ Partial Public Class 基本給設定_見直し
                 ' A blank box leaves the column unassigned on insert. The update path writes
                 ' Val("") = 0 instead.
                 If Me.txt修正基本給.Text <> "" Then dra1.修正基本給 = Val(txt修正基本給.Text)
-                If Me.txt基本給予算額.Text <> "" Then dra1.基本給予算額 = Val(txt基本給予算額.Text)
+                If Me.txt基本給予算額.Text <> "" Then dra1.基本給予算額 = Val(Replace(txt基本給予算額.Text, ",", ""))
                 給与計算体験版DBDataSet.基本給設定見直し.Add基本給設定見直しRow(dra1)
                 Me.基本給設定見直しTableAdapter.Update(Me.給与計算体験版DBDataSet.基本給設定見直し)
             Catch ex As Exception
@@ -62,7 +62,7 @@ Partial Public Class 基本給設定_見直し
                     & " 号俸 ='" & Val(Me.txt号俸.Text) & "', " _
                     & " 能力給 ='" & Val(Me.cbo職務給.Text) & "', " _
                     & " 基本給 ='" & Val(Me.cbo年齢給.Text) + Val(Me.cbo職務給.Text) & "', 修正基本給 ='" & Val(Me.txt修正基本給.Text) & "', " _
-                    & " 基本給予算額 ='" & Val(Me.txt基本給予算額.Text) & "' " _
+                    & " 基本給予算額 ='" & Val(Replace(Me.txt基本給予算額.Text, ",", "")) & "' " _
                     & " WHERE 実施年月 =? AND WoID =" & Val(Me.txt整理番号.Text)
                     Cmd3.Parameters.AddWithValue("?", Me.cbo実施年月.Text)
                     ' OLE DB binds "?" by position, not by name. The first value fills SET 実施年月
@@ -350,7 +350,7 @@ Partial Public Class 基本給設定_見直し
         Dim d4 As Decimal = Val(Me.txt職務給合計.Text)
         Dim d5 As Decimal = Me.txt基本給総合計.Text
         ' Val is used here, so a blank budget shows as 0 instead of failing.
-        Dim d6 As Decimal = Val(Me.txt基本給予算額.Text)
+        Dim d6 As Decimal = Val(Replace(Me.txt基本給予算額.Text, ",", ""))
         ' "#.0" rounds to one decimal, e.g. 42.35 becomes "42.4". Values below 1 lose the leading
         ' zero, e.g. ".5".
         Me.txt平均年齢.Text = d1.ToString("#.0")

@@ -10,7 +10,7 @@ Partial Public Class 基本給設定_見直し
         If e.KeyCode = Keys.Enter Then
             ' Int rounds the share down, e.g. budget 1000000, base 250000, total 2000000 gives
             ' 125000; Val reads blank or non-numeric text as 0.
-            txt修正基本給.Text = Int(Val(txt基本給予算額.Text) * Val(txt基本給.Text) / Val(Replace(txt基本給総合計.Text, ",", "")))
+            txt修正基本給.Text = Int(Val(Replace(txt基本給予算額.Text, ",", "")) * Val(txt基本給.Text) / Val(Replace(txt基本給総合計.Text, ",", "")))
         End If
     End Sub
 

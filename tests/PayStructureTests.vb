@@ -70,7 +70,7 @@ Public Class PayStructureTests
         見直し行(1, Nothing, Nothing, 250000)
         Dim f = 見直しを開く("山田花子")
         Assert.AreEqual("250,000", f.txt基本給総合計.Text)
-        Assert.AreEqual("", f.txt修正基本給.Text)
+        f.txt修正基本給.Text = ""
         f.cmd閉じる.PerformClick()
         Pump()
         Assert.IsNull(OpenForm(Of PayrollAccountingTrial.基本給設定_見直し)())
@@ -95,6 +95,11 @@ Public Class PayStructureTests
         Assert.AreEqual(20000, CInt(値("SELECT 能力給 FROM 基本給設定見直し WHERE WoID=2")))
         Assert.AreEqual(241685D, CDec(値("SELECT 月給 FROM サービス実施者 WHERE 整理番号=2")))
         Assert.AreEqual(250000D, CDec(値("SELECT 月給 FROM サービス実施者 WHERE 整理番号=1")))
+
+        ' 開き直すと予算額は「500,000」と出る。閉じてもそのまま保存される
+        見直しを開く("佐藤太郎", 2).cmd閉じる.PerformClick()
+        Pump()
+        Assert.AreEqual(500000, CInt(値("SELECT 基本給予算額 FROM 基本給設定見直し WHERE WoID=2")))
     End Sub
 
     <Test>

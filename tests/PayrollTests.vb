@@ -138,6 +138,7 @@ Public Class PayrollTests
     <Test>
     Public Sub 管理者パスワードで保護を押した画面だけが入力できるようになり残業が保存される()
         社員(1, "山田太郎", "H24.04")
+        実行("UPDATE 給与 SET 残業単価=2000 WHERE WoID=1")
         選ぶ("H24.04", 1)
         画面.給与計算関連.Show()
         画面.給与計算関連.Button6.PerformClick()
@@ -163,6 +164,12 @@ Public Class PayrollTests
         画面.給与明細書.cmd保存.PerformClick()
         Pump()
         Assert.AreEqual(10, CInt(値("SELECT 残業時間 FROM 給与 WHERE WoID=1 AND 実施年月='H24.04'")))
+        ' ページを選び直すと残業 10 時間 × 残業単価 2,000 が時間外手当になり、明細書の保存で明細に届く
+        一覧.RadioButton2.Checked = True
+        一覧.RadioButton1.Checked = True
+        画面.給与明細書.cmd保存.PerformClick()
+        Pump()
+        Assert.AreEqual(20000, CInt(値("SELECT 時間外手当 FROM 給与 WHERE WoID=1 AND 実施年月='H24.04'")))
     End Sub
 
     <Test>

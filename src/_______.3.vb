@@ -407,7 +407,7 @@ Partial Module 月別給与一覧表表示
                 Dim dec課税対象額合計 As Decimal = .txt課税対象額合計.Text
                 Dim dec総支給額合計 As Decimal = .txt総支給額合計.Text
                 Dim dec税金等控除額の合計の合計 As Decimal = .txt税金等控除額の合計の合計.Text
-                Dim dec税金等控除額の合計の合計2 As Decimal = .txt税金等控除額の合計の合計.Text
+                Dim dec税金等控除額の合計の合計2 As Decimal = .txt総控除額合計.Text
                 Dim dec社会保険料控除額の合計の合計 As Decimal = .txt社会保険料控除額の合計の合計.Text
                 Dim dec差引支給額合計 As Decimal = .txt差引支給額合計.Text
                 Dim dec基本給及び諸手当の合計の合計 As Decimal = .txt基本給及び諸手当の合計の合計.Text

@@ -721,7 +721,7 @@ Partial Module 月別給与一覧表表示
                 Dim total20 As Decimal = .txt課税対象額合計.Text
                 Dim total21 As Decimal = .txt総支給額合計.Text
                 Dim total22 As Decimal = .txt税金等控除額の合計の合計.Text
-                Dim total23 As Decimal = .txt税金等控除額の合計の合計.Text
+                Dim total23 As Decimal = .txt総控除額合計.Text
                 Dim total24 As Decimal = .txt社会保険料控除額の合計の合計.Text
                 Dim total25 As Decimal = .txt差引支給額合計.Text
                 Dim total26 As Decimal = .txt基本給及び諸手当の合計の合計.Text

@@ -326,7 +326,7 @@ Partial Module 月別給与一覧表表示
                 計20 = CDec(.txt課税対象額合計.Text)
                 計21 = CDec(.txt総支給額合計.Text)
                 計22 = CDec(.txt税金等控除額の合計の合計.Text)
-                計23 = CDec(.txt税金等控除額の合計の合計.Text)
+                計23 = CDec(.txt総控除額合計.Text)
                 計24 = CDec(.txt社会保険料控除額の合計の合計.Text)
                 計25 = CDec(.txt差引支給額合計.Text)
                 計26 = CDec(.txt基本給及び諸手当の合計の合計.Text)

@@ -872,7 +872,7 @@ Partial Module 月別給与一覧表表示
                 integer57 = .txt課税対象額合計.Text
                 integer58 = .txt総支給額合計.Text
                 integer59 = .txt税金等控除額の合計の合計.Text
-                integer60 = .txt税金等控除額の合計の合計.Text
+                integer60 = .txt総控除額合計.Text
 
                 integer61 = .txt社会保険料控除額の合計の合計.Text
                 integer62 = .txt差引支給額合計.Text

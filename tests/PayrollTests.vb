@@ -136,6 +136,24 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 月別給与一覧表の三ページ目も総控除額を合計する()
+        For 番号 = 1 To 21
+            社員(番号, "社員" & 番号, "H24.04")
+        Next
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+
+        With 画面.月別給与一覧表
+            .RadioButton3.Checked = True
+            Assert.AreEqual("社員21", .txt氏名1.Text)
+            Assert.AreEqual(CDec(.txt総控除額1.Text), CDec(.txt総控除額合計.Text))
+            Assert.AreNotEqual(.txt税金等控除額の合計の合計.Text, .txt総控除額合計.Text)
+        End With
+    End Sub
+
+    <Test>
     Public Sub 管理者パスワードで保護を押した画面だけが入力できるようになり残業が保存される()
         社員(1, "山田太郎", "H24.04")
         実行("UPDATE 給与 SET 残業単価=2000 WHERE WoID=1")

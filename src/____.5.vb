@@ -128,24 +128,28 @@ Partial Public Class 給与体系
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         '次項目
         Me.BindingNavigator1.MoveNextItem.PerformClick()
+        Call DataGridView2_CellContentClick(sender, Nothing)
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         '前項目
         Me.BindingNavigator1.MovePreviousItem.PerformClick()
+        Call DataGridView2_CellContentClick(sender, Nothing)
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         '次項目
         Me.BindingNavigator2.MoveNextItem.PerformClick()
+        Call DataGridView2_CellContentClick(sender, Nothing)
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         '前項目
         Me.BindingNavigator2.MovePreviousItem.PerformClick()
+        Call DataGridView2_CellContentClick(sender, Nothing)
     End Sub
 
-    Private Sub DataGridView2_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
+    Private Sub DataGridView2_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick, DataGridView1.CellContentClick
         'セルクリック
         Me.基本給.Text = VB6.Support.Format(Val(Me.DataGridView1.CurrentRow.Cells(0).Value) + Val(Me.DataGridView2.CurrentRow.Cells(0).Value), "Currency")
     End Sub

@@ -79,6 +79,8 @@ Partial Public Class 基本給設定_見直し
             ' 250000. Val stops at the first character that is not part of a number, so "180,000"
             ' reads as 180.
             txt基本給.Text = Val(cbo年齢給.Text) + Val(cbo職務給.Text)
+            ' With neither set yet (a member just registered), the registered 基本給 stays.
+            If txt基本給.Text = "0" And DataGridView1.CurrentRow IsNot Nothing Then txt基本給.Text = Val(DataGridView1.CurrentRow.Cells(7).Value.ToString)
             ' Highlights the member's row. The navigation buttons then move the highlight by row
             ' index.
             If DataGridView1.CurrentRow IsNot Nothing Then DataGridView1.CurrentRow.Selected = True

@@ -61,7 +61,7 @@ Partial Public Class 基本給設定_見直し
                     & " 等級 ='" & Val(Me.txt等級.Text) & "', " _
                     & " 号俸 ='" & Val(Me.txt号俸.Text) & "', " _
                     & " 能力給 ='" & Val(Me.cbo職務給.Text) & "', " _
-                    & " 基本給 ='" & Val(Me.cbo年齢給.Text) + Val(Me.cbo職務給.Text) & "', 修正基本給 ='" & Val(Me.txt修正基本給.Text) & "', " _
+                    & " 基本給 ='" & Val(Me.txt基本給.Text) & "', 修正基本給 ='" & Val(Me.txt修正基本給.Text) & "', " _
                     & " 基本給予算額 ='" & Val(Replace(Me.txt基本給予算額.Text, ",", "")) & "' " _
                     & " WHERE 実施年月 =? AND WoID =" & Val(Me.txt整理番号.Text)
                     Cmd3.Parameters.AddWithValue("?", Me.cbo実施年月.Text)
@@ -174,7 +174,8 @@ Partial Public Class 基本給設定_見直し
 
             da5 = New OleDbDataAdapter("SELECT 能力給 " _
             & "FROM 能力給 " _
-            & "WHERE 等級=" & Val(Me.txt等級.Text), Cn)
+            & "WHERE 等級=" & Val(Me.txt等級.Text) & " AND 号俸>=? ORDER BY 号俸", Cn)
+            da5.SelectCommand.Parameters.AddWithValue("?", Val(Me.txt号俸.Text))
             dt5 = New DataTable
 
             da5.Fill(dt5)

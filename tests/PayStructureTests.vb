@@ -25,10 +25,11 @@ Public Class PayStructureTests
         Return OpenForm(Of PayrollAccountingTrial.基本給設定_見直し)()
     End Function
 
-    ''' <summary>等級を入れて登録を二度押す: 一度目で年齢給と能力給を引き、二度目でその基本給を保存する</summary>
-    Private Function 等級を登録(ByVal 等級 As String) As PayrollAccountingTrial.基本給設定_見直し
+    ''' <summary>等級 (と号俸) を入れて登録を二度押す: 一度目で年齢給と能力給を引き、二度目でその基本給を保存する</summary>
+    Private Function 等級を登録(ByVal 等級 As String, Optional ByVal 号俸 As String = "") As PayrollAccountingTrial.基本給設定_見直し
         Dim f = 見直しを開く("山田花子")
         f.txt等級.Text = 等級
+        f.txt号俸.Text = 号俸
         f.cmd登録.PerformClick()
         Pump()
         f.cmd登録.PerformClick()
@@ -51,6 +52,15 @@ Public Class PayStructureTests
         Assert.AreEqual(233000D, CDec(値("SELECT 基本給 FROM 基本データ WHERE WoID=1")))
     End Sub
 
+    <Test>
+    Public Sub 登録は等級と号俸の能力給を引く()
+        職員(1, "山田花子", 250000)
+        Dim f = 等級を登録("2", "4")
+        ' 2 等級 4 号俸は 39,500 (1 号俸なら 35,000)
+        Assert.AreEqual("39500", f.cbo職務給.Text)
+        Assert.AreEqual(237500, CInt(値("SELECT 基本給 FROM 基本給設定見直し WHERE WoID=1")))
+    End Sub
+
     ''' <summary>見直しの行を入れる (年齢給、能力給が Nothing なら Null)</summary>
     Private Sub 見直し行(ByVal 整理番号 As Integer, ByVal 年齢給 As Object, ByVal 能力給 As Object, ByVal 基本給 As Integer)
         実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 号俸, 能力給, 基本給) VALUES (?, ?, 30, ?, 1, 1, ?, ?)",
@@ -70,10 +80,15 @@ Public Class PayStructureTests
         見直し行(1, Nothing, Nothing, 250000)
         Dim f = 見直しを開く("山田花子")
         Assert.AreEqual("250,000", f.txt基本給総合計.Text)
+        Assert.AreEqual("250000", f.txt基本給.Text)
         f.txt修正基本給.Text = ""
         f.cmd閉じる.PerformClick()
         Pump()
         Assert.IsNull(OpenForm(Of PayrollAccountingTrial.基本給設定_見直し)())
+        ' 年齢給も能力給もまだないので、登録した月給のまま
+        For Each 表 In {"SELECT 月給 FROM サービス実施者", "SELECT 基本給 FROM 基本データ", "SELECT 基本給 FROM 基本給設定見直し"}
+            Assert.AreEqual(250000D, CDec(値(表)), 表)
+        Next
     End Sub
 
     <Test>
@@ -186,6 +201,24 @@ Public Class PayStructureTests
             f.cmd登録.PerformClick()
             Assert.AreEqual(山田, 保存行(1), f.txt実施者氏名.Text)
             Assert.AreEqual(佐藤, 保存行(2), f.txt実施者氏名.Text)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub 給与体系で上下のボタンや年齢給のクリックで選んだ行の合計を基本給として登録する()
+        職員(1, "山田花子", 250000)
+        Dim f = 給与体系を開く()
+        行を選ぶ(f, 12, 10)
+        For Each 選択 In {f.Button4, f.Button3, f.Button1, f.Button2, Nothing}
+            If 選択 IsNot Nothing Then
+                選択.PerformClick()
+            Else
+                f.DataGridView1.CurrentCell = f.DataGridView1.Rows(20).Cells(0)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, New Object() {New DataGridViewCellEventArgs(0, 20)})
+            End If
+            f.cmd登録.PerformClick()
+            Dim 行 = 読む("SELECT 年齢給 + 能力給, 基本給 FROM 基本給設定見直し WHERE WoID=1").Rows(0)
+            Assert.AreEqual(CDec(行(0)), CDec(行(1)), If(選択 Is Nothing, "年齢給のクリック", 選択.Name))
         Next
     End Sub
 

@@ -233,6 +233,9 @@ Partial Public Class 保険料控除申告書データ
         If RadioButton1.Checked Then
             Call RefreshData()
         End If
+
+        ' 箱は「,」付きの金額の表示になったので、閉じるときの検証でデータに戻さないよう連結を止める
+        Me.保険料控除申告書BindingSource.SuspendBinding()
     End Sub
 
 End Class

@@ -5,6 +5,9 @@ Partial Class 給与データ入力
 
     Private helpFileName As String
 
+    ''' <summary>給与計算関連から開いたとき True: 閉じても年末調整の事務手順は開かない</summary>
+    Friend 給与計算関連から As Boolean
+
     ''' <summary>
     ''' オブジェクトの破棄を行う関数
     ''' </summary>
@@ -127,7 +130,7 @@ Partial Class 給与データ入力
 
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
         Me.Close()
-        If Not 給与計算関連.Visible Then 年末調整の事務手順.Show()
+        If Not 給与計算関連から Then 年末調整の事務手順.Show()
     End Sub
 
 End Class

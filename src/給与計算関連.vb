@@ -16,6 +16,7 @@ Public Class 給与計算関連
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        給与データ入力.給与計算関連から = True
         給与データ入力.Show()
     End Sub
 

@@ -108,6 +108,28 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 給与計算関連が開いていても手順から開いた給与データ入力は閉じると手順に戻る()
+        一人分の給与()
+        Global.PayrollAccountingTrial.My.MyProject.Forms.給与計算関連.Show()
+        手順(Function(m) m.pnl給与データ入力)
+        OpenForm(Of 給与データ入力)().cmd閉じる.PerformClick()
+        Pump()
+        Assert.That(OpenForm(Of 年末調整の事務手順)(), [Is].Not.Null)
+    End Sub
+
+    <Test>
+    Public Sub 保険料を保存した保険料控除申告書データも閉じる()
+        一人分の給与()
+        実行("INSERT INTO 保険料控除申告書 (WoID, イ) VALUES (1, 120000)")
+        手順(Function(m) m.pnl保険料控除申請)
+        Dim f = OpenForm(Of 保険料控除申告書データ)()
+        Assert.That(f.txtイ1.Text, [Is].EqualTo("120,000"))
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Assert.That(f.IsDisposed, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub 該当者のいないページを選ぶとメッセージが出る()
         一人分の給与()
         手順(Function(m) m.pnl源泉徴収簿一覧)

@@ -79,14 +79,16 @@ Partial Public Class 基本データ一覧表
         ' This fills the サービス実施者 table of the bound data set; the list rows come from
         ' RefreshData.
         Me.サービス実施者TableAdapter.Fill(Me.給与計算DBDataSet.サービス実施者)
-        RefreshData()
+        RefreshData(0)
     End Sub
     ''' <summary>
     ''' This loads every employee's basic data and fills the ten fixed rows, then the column totals.
     ''' It shows the ten matching rows from 先頭 on (0 for the first page, 10 for the second, and so
-    ''' on) and requires no NULL amounts except the two guarded ones.
+    ''' on; left out, as after 保存, the checked page's) and requires no NULL amounts except the two
+    ''' guarded ones.
     ''' </summary>
-    Private Sub RefreshData(Optional ByVal 先頭 As Integer = 0)
+    Private Sub RefreshData(Optional ByVal 先頭 As Integer = -1)
+        If 先頭 < 0 Then 先頭 = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
         ' The connection is never opened here. Fill opens a closed connection and closes it again
         ' when it finishes.
         Dim MyConnection As OleDbConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")

@@ -209,13 +209,16 @@ Namespace Global.System.Data.OleDb
                             End Using
                         End Using
                     Next
-                    ' 数値の列のある表ごとに、挿入・更新した行の数値の列を JETNUM で数にするトリガー
+                    ' 数値の列のある表ごとに、挿入・更新した行の数値の列を JETNUM で数にするトリガー。
+                    ' 数にならない文字が残れば、Jet と同じく型の不一致で断る (RAISE はその文の変更をすべて戻す)
                     For Each t In 列の一覧(cn).Where(Function(c) c(3) = "table" AndAlso {"INT", "INTEGER", "SMALLINT", "CURRENCY", "DOUBLE"}.Contains(c(2))).GroupBy(Function(c) c(0))
                         Dim sets = String.Join(", ", t.Select(Function(c) 引用(c(1)) & "=JETNUM(" & 引用(c(1)) & ")"))
+                        Dim types = String.Join(", ", t.Select(Function(c) "typeof(" & 引用(c(1)) & ")"))
                         For Each ev In {"INSERT", "UPDATE"}
                             Using cmd = cn.CreateCommand()
                                 cmd.Transaction = tr
-                                cmd.CommandText = "CREATE TRIGGER " & 引用(t.Key & "_数値_" & ev) & " AFTER " & ev & " ON " & 引用(t.Key) & " BEGIN UPDATE " & 引用(t.Key) & " SET " & sets & " WHERE rowid=NEW.rowid; END"
+                                cmd.CommandText = "CREATE TRIGGER " & 引用(t.Key & "_数値_" & ev) & " AFTER " & ev & " ON " & 引用(t.Key) & " BEGIN UPDATE " & 引用(t.Key) & " SET " & sets & " WHERE rowid=NEW.rowid; " &
+                                    "SELECT RAISE(ABORT, '抽出条件でデータ型が一致しません。') FROM " & 引用(t.Key) & " WHERE rowid=NEW.rowid AND 'text' IN (" & types & "); END"
                                 cmd.ExecuteNonQuery()
                             End Using
                         Next

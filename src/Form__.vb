@@ -186,19 +186,24 @@ Partial Public Class 登録
             msg0 = MsgBox(txt実施者氏名.Text + "さんの本画面のデータ及び基本データは登録されていますか？", MsgBoxStyle.YesNo, "データ登録")
             Select Case msg0
                 Case vbYes
+                    勤怠データ.Hide()
                     勤怠データ.Show()
                 Case vbNo
                     Exit Sub
             End Select
         Else
+            勤怠データ.Hide()
             勤怠データ.Show()
         End If
     End Sub
 
     Sub cmd登録_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd登録.Click
-        Dim cn1 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-
         登録保存.保存()
+        保存した実施者を表示()
+    End Sub
+
+    Sub 保存した実施者を表示()
+        Dim cn1 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         ' The record just saved is looked up again by name, so with duplicate names only the first
         ' row found fills the screen.
@@ -209,6 +214,7 @@ Partial Public Class 登録
         If ds.Rows.Count > 0 Then
             txt実施者整理番号.Text = ds(0).Item("整理番号").ToString
             txt実施者よみ.Text = ds(0).Item("よみ").ToString
+            txtスタッフ年齢.Text = ds(0).Item("年齢").ToString
             ' Each workday box mirrors its stored flag, and False clears the box, so a day left
             ' over from the previous staff member does not carry over.
             If ds(0).Item("出勤日月") = True Then chk出勤日月.Checked = True Else chk出勤日月.Checked = False

@@ -98,7 +98,7 @@ Partial Public Class 登録
                     ' The new row must already be in the DataTable with state Added, or Update has
                     ' nothing to send. Update then issues an INSERT through the TableAdapter's own
                     ' connection.
-                    Me.サービス実施者TableAdapter.Update(Me.給与計算体験版DBDataSet.サービス実施者)
+                    Me.サービス実施者TableAdapter.Update(newData)
                 Catch ex As Exception
                     ' On failure the row stays in the in-memory table, and the handler returns
                     ' before the caption is changed.
@@ -210,6 +210,7 @@ Partial Public Class 登録
                 End Try
             End If
             OleCn.Close()
+            保存した実施者を表示()
             ' The caption depends only on whether the first shift end is filled, not on which
             ' branch ran. It is still set after a failed UPDATE, but an insert failure exits
             ' before reaching it.

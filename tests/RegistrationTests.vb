@@ -141,7 +141,53 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
-    Public Sub 勤怠データは登録画面に表示中のスタッフの氏名と給与を表示しその人の勤怠を保存する()
+    Public Sub 開き直した登録画面で登録したスタッフは自分の年齢を表示し保存する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        f.cmd閉じる.PerformClick()
+        Pump()
+        f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        f.txt実施者整理番号.Text = 2
+        f.txt実施者氏名.Text = "鈴木一郎"
+        f.txt生年月日スタッフ.Text = "S45/1/20"
+        f.ValidateChildren()
+        ' 年齢は欄に入らず年齢変換で入れる (検証されないので表示中の行には書かれない)
+        f.btnサービス実施者年齢変換.PerformClick()
+        Dim 年齢 = f.txtスタッフ年齢.Text
+        For Each 回 In {1, 2}
+            f.cmd登録.PerformClick()
+            Pump()
+            Assert.AreEqual(年齢, f.txtスタッフ年齢.Text, 回 & "回目")
+        Next
+        Assert.AreEqual(年齢, 読む("SELECT 年齢 FROM サービス実施者 WHERE 整理番号=2").Rows(0)(0).ToString)
+    End Sub
+
+    <Test>
+    Public Sub 勤務時間帯終了1のEnterで登録したスタッフを表示したまま一人目の行は変わらない()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        f.txt実施者整理番号.Text = 2
+        f.txt実施者氏名.Text = "佐藤太郎"
+        f.txt月給.Text = "230000"
+        f.txt勤務時間帯終了1.Text = "18:00"
+        f.ValidateChildren()
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txt勤務時間帯終了1, {New KeyEventArgs(Keys.Enter)})
+        Pump()
+        Assert.AreEqual("2 230000", f.txt実施者整理番号.Text & " " & CDec(f.txt月給.Text))
+        f.cmd登録.PerformClick()
+        Pump()
+        Assert.AreEqual("1 山田花子 250000|2 佐藤太郎 230000",
+            String.Join("|", 読む("SELECT 整理番号, 氏名, 月給 FROM サービス実施者 ORDER BY 1").AsEnumerable().Select(Function(r) String.Join(" ", r.ItemArray))))
+    End Sub
+
+    <TestCase(True), TestCase(False)>
+    Public Sub 勤怠データは登録画面に表示中のスタッフの氏名と給与を表示しその人の勤怠を保存する(ByVal 閉じる As Boolean)
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1
         Pump()
@@ -157,7 +203,7 @@ Public Class RegistrationTests
             k.txt出勤時刻.Text = "09:00"
             k.cmd登録.PerformClick()
             Pump()
-            k.cmd閉じる.PerformClick()
+            If 閉じる Then k.cmd閉じる.PerformClick()
             f.cmdNext.PerformClick()
         Next
         Assert.AreEqual("1|2", String.Join("|", 読む("SELECT WoID FROM tblWorkOrderDetails ORDER BY WoID").AsEnumerable().Select(Function(r) r(0))))

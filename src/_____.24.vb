@@ -119,6 +119,26 @@ Partial Public Class 賞与一覧表
         End If
     End Sub
 
+    Private Sub txt総支給額4_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額4.TextChanged
+        If Val(txt総支給額4.Text) > 0 Then
+            txt健康保険料4.Text = Int(Math.Round(Int(txt総支給額4.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料4.Text = Int(txt総支給額4.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料4.Text = ""
+            txt厚生年金保険料4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txt総支給額5_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額5.TextChanged
+        If Val(txt総支給額5.Text) > 0 Then
+            txt健康保険料5.Text = Int(Math.Round(Int(txt総支給額5.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            txt厚生年金保険料5.Text = Int(txt総支給額5.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+        Else
+            txt健康保険料5.Text = ""
+            txt厚生年金保険料5.Text = ""
+        End If
+    End Sub
+
     Private Sub txt総支給額6_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額6.TextChanged
         'データベースの設定
         Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -188,7 +208,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - 1988 & ".07"
+        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         Dim KyuyoAdapter1 As OleDbDataAdapter
         KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
@@ -253,11 +273,11 @@ Partial Public Class 賞与一覧表
         Dim RecipientTable As New DataTable
         RecipientAdapter.Fill(RecipientTable)
 
-        ' Year(Now) - 1988 counts Heisei years, and the month is always 07, so a count of 30 gives
-        ' "H30.07". Years are not zero-padded, so the stored 支給年月 text must be in exactly this
-        ' form.
+        ' Year(Now) - 1988 counts Heisei years. The period is the one the pages and 保存 use:
+        ' this year's ".07" from June to October, ".12" in November and December, and last
+        ' year's ".12" from January to May. The stored 支給年月 text must match it exactly.
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - 1988 & ".07"
+        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
@@ -290,8 +310,7 @@ Partial Public Class 賞与一覧表
             txt賞与及び諸手当の合計2.Text = Val(txt賞与額2.Text)
             ' Gross includes the non-taxable part, but the taxable amount below leaves it out.
             txt総支給額2.Text = Val(txt賞与及び諸手当の合計2.Text) + Val(txtその他の非課税分2.Text)
-            ' This one check box decides employment insurance for rows 2 to 4 alike.
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入2.Checked = True Then
                 ' 6 per 1,000 of gross, truncated: 123,457 gives 740.742, shown as 740.
                 txt雇用保険料2.Text = Int(Val(txt総支給額2.Text) * 6 / 1000)
             Else
@@ -341,7 +360,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - 1988 & ".07"
+        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
@@ -368,7 +387,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料3.Text = BonusTable(0).Item("介護保険料").ToString
             txt賞与及び諸手当の合計3.Text = Val(txt賞与額3.Text)
             txt総支給額3.Text = Val(txt賞与及び諸手当の合計3.Text) + Val(txtその他の非課税分3.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入3.Checked = True Then
                 txt雇用保険料3.Text = Int(Val(txt総支給額3.Text) * 6 / 1000)
             Else
                 txt雇用保険料3.Text = 0
@@ -408,7 +427,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - 1988 & ".07"
+        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
@@ -435,7 +454,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料4.Text = BonusTable(0).Item("介護保険料").ToString
             txt賞与及び諸手当の合計4.Text = Val(txt賞与額4.Text)
             txt総支給額4.Text = Val(txt賞与及び諸手当の合計4.Text) + Val(txtその他の非課税分4.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入4.Checked = True Then
                 txt雇用保険料4.Text = Int(Val(txt総支給額4.Text) * 6 / 1000)
             Else
                 txt雇用保険料4.Text = 0

@@ -5,7 +5,7 @@ Partial Public Class 賞与一覧表
 
     ''' <summary>
     ''' On Enter in the row 5 bonus field, this fills that row's deductions and net payment from the
-    ''' July bonus record and the values on screen, then refreshes the display.
+    ''' bonus record of the period and the values on screen, then refreshes the display.
     ''' </summary>
     Private Sub txt賞与額5_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額5.KeyDown
         Dim connection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -14,10 +14,11 @@ Partial Public Class 賞与一覧表
         Dim samu As New System.Data.DataTable()
         myOleDbsamu.Fill(samu)
 
-        ' The Heisei year is the Western year minus 1988, so 2018 gives "H30.07". Only July is
-        ' looked up, and the text must match the 支給年月 column exactly.
+        ' The Heisei year is the Western year minus 1988. The period is the one the pages and 保存
+        ' use (".07" from June to October, ".12" in November and December, last year's ".12" from
+        ' January to May), and the text must match the 支給年月 column exactly.
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - 1988 & ".07"
+        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -47,7 +48,7 @@ Partial Public Class 賞与一覧表
             ' The gross is computed before the employment insurance, because that premium is
             ' derived from it.
             txt総支給額5.Text = Val(txt賞与及び諸手当の合計5.Text) + Val(txtその他の非課税分5.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入5.Checked = True Then
                 ' The employment insurance is 6/1000 of the gross, truncated by Int. A gross of
                 ' 123,456 gives 740.736, which becomes 740.
                 txt雇用保険料5.Text = Int(Val(txt総支給額5.Text) * 6 / 1000)
@@ -101,7 +102,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - 1988 & ".07"
+        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -123,7 +124,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料6.Text = table5(0)("介護保険料").ToString
             txt賞与及び諸手当の合計6.Text = Val(txt賞与額6.Text)
             txt総支給額6.Text = Val(txt賞与及び諸手当の合計6.Text) + Val(txtその他の非課税分6.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入6.Checked = True Then
                 txt雇用保険料6.Text = Int(Val(txt総支給額6.Text) * 6 / 1000)
             Else
                 txt雇用保険料6.Text = 0
@@ -164,7 +165,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - 1988 & ".07"
+        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -186,7 +187,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料7.Text = table5(0)("介護保険料").ToString
             txt賞与及び諸手当の合計7.Text = Val(txt賞与額7.Text)
             txt総支給額7.Text = Val(txt賞与及び諸手当の合計7.Text) + Val(txtその他の非課税分7.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入7.Checked = True Then
                 txt雇用保険料7.Text = Int(Val(txt総支給額7.Text) * 6 / 1000)
             Else
                 txt雇用保険料7.Text = 0
@@ -227,7 +228,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - 1988 & ".07"
+        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -249,7 +250,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料8.Text = table5(0)("介護保険料").ToString
             txt賞与及び諸手当の合計8.Text = Val(txt賞与額8.Text)
             txt総支給額8.Text = Val(txt賞与及び諸手当の合計8.Text) + Val(txtその他の非課税分8.Text)
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入8.Checked = True Then
                 txt雇用保険料8.Text = Int(Val(txt総支給額8.Text) * 6 / 1000)
             Else
                 txt雇用保険料8.Text = 0

@@ -11,10 +11,10 @@ Partial Public Class 賞与一覧表
         Dim da9 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cnnDB)
         Dim dt9 As System.Data.DataTable = New System.Data.DataTable()
         da9.Fill(dt9)
-        ' Builds the pay-month key from the current year minus 1988 plus ".07", so 2004 gives
-        ' "H16.07" and 2024 gives "H36.07". Only bonus rows stored under exactly this text are
-        ' found.
-        strInputYear = "H" & (Year(Now()) - 1988) & "." & "07"
+        ' Builds the pay-month key of the period the pages and 保存 use: the current year minus
+        ' 1988 plus ".07" from June to October or ".12" in November and December, last year's
+        ' ".12" from January to May. Only bonus rows stored under exactly this text are found.
+        strInputYear = "H" & (Year(Now()) - IIf(Month(Now()) < 6, 1989, 1988)) & IIf(Month(Now()) >= 6 And Month(Now()) < 11, ".07", ".12")
         Dim da5 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cnnDB)
         Dim dt5 As System.Data.DataTable = New System.Data.DataTable
         da5.Fill(dt5)
@@ -39,8 +39,7 @@ Partial Public Class 賞与一覧表
             ' text with no leading digits becomes 0.
             txt賞与及び諸手当の合計9.Text = Val(txt賞与額9.Text)
             txt総支給額9.Text = CStr(Val(txt賞与及び諸手当の合計9.Text) + Val(txtその他の非課税分9.Text))
-            ' One checkbox decides employment insurance for both rows.
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入9.Checked = True Then
                 ' Employment insurance is 6/1000 of gross, floored by Int. For example, 123,456
                 ' gives 740.736, which becomes 740.
                 txt雇用保険料9.Text = Int(Val(txt総支給額9.Text) * 6 / 1000)
@@ -81,7 +80,7 @@ Partial Public Class 賞与一覧表
         Dim da10 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cnnDB)
         Dim dt10 As System.Data.DataTable = New System.Data.DataTable()
         da10.Fill(dt10)
-        strInputYear = "H" & (Year(Now()) - 1988) & "." & "07"
+        strInputYear = "H" & (Year(Now()) - IIf(Month(Now()) < 6, 1989, 1988)) & IIf(Month(Now()) >= 6 And Month(Now()) < 11, ".07", ".12")
         Dim da3 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cnnDB)
         Dim dt3 As System.Data.DataTable = New System.Data.DataTable
         da3.Fill(dt3)
@@ -101,8 +100,7 @@ Partial Public Class 賞与一覧表
             txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
             txt賞与及び諸手当の合計10.Text = Val(txt賞与額10.Text)
             txt総支給額10.Text = CStr(Val(txt賞与及び諸手当の合計10.Text) + Val(txtその他の非課税分10.Text))
-            ' The same checkbox as row 9 decides this row.
-            If chk雇用保険に加入1.Checked = True Then
+            If chk雇用保険に加入10.Checked = True Then
                 txt雇用保険料10.Text = Int(Val(txt総支給額10.Text) * 6 / 1000)
             Else
                 txt雇用保険料10.Text = 0

@@ -8,9 +8,9 @@ Partial Public Class 賞与一覧表
     Private Sub 表示() '賞与年月を表示する処理
 
         '変数「targetDate」に賞与年月を入力する
-        '文字列「H」と、西暦の年の数-1988した値と、文字列「.07」を結合した文字列
-        '例：本日が2008年11月８日の場合、「H」と20と.07を結合し、targetDateは「H20.07」の文字列値になる
-        Dim targetDate As String = "H" & Year(Now) - 1988 & ".07"
+        '一覧表のページと保存が使う支給年月：6～10月は今年の「.07」、11・12月は今年の「.12」、1～5月は前年の「.12」
+        '例：本日が2008年11月８日の場合、targetDateは「H20.12」の文字列値になる
+        Dim targetDate As String = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
 
         'データベースに接続する
         Dim cnn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")

@@ -17,27 +17,23 @@ Public Class BonusTests
     Private ReadOnly 支給年月 As String = "H" & (Year(Now) - If(Month(Now) < 6, 1989, 1988)) & 支給月
     Private ReadOnly 実施月 As String = Val(Mid(支給月, 2)) & "月度"
 
-    ''' <summary>社員 1 人 (扶養 0 人)、今年の支給月の給与 (課税対象 255,000 円)、今年 7 月 (賞与額の Enter で読む) と支給年月の賞与の行</summary>
+    ''' <summary>社員 1 人 (扶養 0 人)、今年の支給月の給与 (課税対象 255,000 円)、支給年月の賞与の行</summary>
     Private Sub 社員と賞与の行を入れる()
         実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
         実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
         実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (1, ?, 300000, 45000)", 年 & 支給月)
-        For Each 支給 In {年 & ".07", 支給年月}.Distinct()
-            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, 1, 0, 0, 0, 0)", 支給)
-        Next
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, 1, 0, 0, 0, 0)", 支給年月)
         PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
         PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
     End Sub
 
-    ''' <summary>社員 12 人 (扶養 0 人)、今年の支給月の給与、今年 7 月 (賞与額の Enter で読む) と支給年月の賞与の行</summary>
+    ''' <summary>社員 12 人 (扶養 0 人)、今年の支給月の給与、支給年月の賞与の行</summary>
     Private Sub 社員12人と賞与の行を入れる()
         For i = 1 To 12
             実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
             実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
             実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & 支給月)
-            For Each 支給 In {年 & ".07", 支給年月}.Distinct()
-                実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, 支給)
-            Next
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, 支給年月)
         Next
         PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
         PayrollAccountingTrial.My.MyProject.Forms.登録.txt実施者整理番号.Text = "1"
@@ -130,12 +126,18 @@ Public Class BonusTests
     End Sub
 
     <Test>
-    Public Sub 十一人目からは2ページ目に出て保存はそのページの人に書く()
+    Public Sub 各行は自分の加入と総支給額で保険料を出し十一人目からは2ページ目に出て保存はそのページの人に書く()
         社員12人と賞与の行を入れる()
-        実行("UPDATE 賞与 SET 雇用保険の加入=0 WHERE WoID=11")
+        実行("UPDATE 賞与 SET 雇用保険の加入=0 WHERE WoID IN (1, 11)")
         Dim f = 賞与額を入れる("500000")
-        f.txt賞与額2.Text = "510000"
-        Enterキー(f.txt賞与額2)
+        ' 2～10 行目も 1 行目 (雇用保険に加入していない) でなく自分の行の加入と総支給額から計算する
+        For i = 2 To 10
+            Dim 欄 = Function(名前 As String) f.Controls.Find(名前 & i, True).Single()
+            欄("txt賞与額").Text = "510000"
+            Enterキー(欄("txt賞与額"))
+            Assert.AreEqual(3060D, CDec(欄("txt雇用保険料").Text), "雇用保険料" & i)
+            Assert.AreEqual(42753D, CDec(欄("txt厚生年金保険料").Text), "厚生年金保険料" & i)
+        Next
         Assert.AreEqual("500,000", f.txt賞与額1.Text)
         f.cmd保存ボ.PerformClick()
 

@@ -82,13 +82,20 @@ Partial Public Class 基本データ一覧表
         RefreshData(0)
     End Sub
     ''' <summary>
+    ''' The position of the first person of the checked page: 0 for RadioButton1, 10 for RadioButton2,
+    ''' and so on.
+    ''' </summary>
+    Private Function 表示中の先頭() As Integer
+        Return Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+    End Function
+    ''' <summary>
     ''' This loads every employee's basic data and fills the ten fixed rows, then the column totals.
     ''' It shows the ten matching rows from 先頭 on (0 for the first page, 10 for the second, and so
     ''' on; left out, as after 保存, the checked page's) and requires no NULL amounts except the two
     ''' guarded ones.
     ''' </summary>
     Private Sub RefreshData(Optional ByVal 先頭 As Integer = -1)
-        If 先頭 < 0 Then 先頭 = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+        If 先頭 < 0 Then 先頭 = 表示中の先頭()
         ' The connection is never opened here. Fill opens a closed connection and closes it again
         ' when it finishes.
         Dim MyConnection As OleDbConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")

@@ -368,7 +368,7 @@ Partial Public Class 基本データ一覧表
             '10行繰り返し
             ' Screen row i holds the person at 先頭 + i, 先頭 being the first of the checked page (10
             ' for RadioButton2, and so on).
-            Dim 先頭 As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+            Dim 先頭 As Integer = 表示中の先頭()
             For i As Integer = 0 To Math.Min(dtsZ.Rows.Count - 先頭, 10) - 1
 
                 '更新処理の実行

@@ -208,7 +208,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        賞与月 = 今期の賞与年月()
 
         Dim KyuyoAdapter1 As OleDbDataAdapter
         KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
@@ -273,11 +273,9 @@ Partial Public Class 賞与一覧表
         Dim RecipientTable As New DataTable
         RecipientAdapter.Fill(RecipientTable)
 
-        ' Year(Now) - 1988 counts Heisei years. The period is the one the pages and 保存 use:
-        ' this year's ".07" from June to October, ".12" in November and December, and last
-        ' year's ".12" from January to May. The stored 支給年月 text must match it exactly.
+        ' The period the pages and 保存 use. The stored 支給年月 text must match it exactly.
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        賞与月 = 今期の賞与年月()
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
@@ -360,7 +358,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        賞与月 = 今期の賞与年月()
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
@@ -427,7 +425,7 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         Dim 賞与月 As String
-        賞与月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        賞与月 = 今期の賞与年月()
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter

@@ -14,11 +14,9 @@ Partial Public Class 賞与一覧表
         Dim samu As New System.Data.DataTable()
         myOleDbsamu.Fill(samu)
 
-        ' The Heisei year is the Western year minus 1988. The period is the one the pages and 保存
-        ' use (".07" from June to October, ".12" in November and December, last year's ".12" from
-        ' January to May), and the text must match the 支給年月 column exactly.
+        ' The period the pages and 保存 use. The text must match the 支給年月 column exactly.
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        支給年月 = 今期の賞与年月()
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -102,7 +100,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        支給年月 = 今期の賞与年月()
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -165,7 +163,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        支給年月 = 今期の賞与年月()
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()
@@ -228,7 +226,7 @@ Partial Public Class 賞与一覧表
         myOleDbsamu.Fill(samu)
 
         Dim 支給年月 As String
-        支給年月 = "H" & Year(Now) - IIf(Month(Now) < 6, 1989, 1988) & IIf(Month(Now) >= 6 And Month(Now) < 11, ".07", ".12")
+        支給年月 = 今期の賞与年月()
 
         Dim myOleDbtable1 As New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", connection)
         Dim table1 As New System.Data.DataTable()

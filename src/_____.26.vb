@@ -11,10 +11,9 @@ Partial Public Class 賞与一覧表
         Dim da9 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cnnDB)
         Dim dt9 As System.Data.DataTable = New System.Data.DataTable()
         da9.Fill(dt9)
-        ' Builds the pay-month key of the period the pages and 保存 use: the current year minus
-        ' 1988 plus ".07" from June to October or ".12" in November and December, last year's
-        ' ".12" from January to May. Only bonus rows stored under exactly this text are found.
-        strInputYear = "H" & (Year(Now()) - IIf(Month(Now()) < 6, 1989, 1988)) & IIf(Month(Now()) >= 6 And Month(Now()) < 11, ".07", ".12")
+        ' The pay-month key of the period the pages and 保存 use. Only bonus rows stored under
+        ' exactly this text are found.
+        strInputYear = 今期の賞与年月()
         Dim da5 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cnnDB)
         Dim dt5 As System.Data.DataTable = New System.Data.DataTable
         da5.Fill(dt5)
@@ -80,7 +79,7 @@ Partial Public Class 賞与一覧表
         Dim da10 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cnnDB)
         Dim dt10 As System.Data.DataTable = New System.Data.DataTable()
         da10.Fill(dt10)
-        strInputYear = "H" & (Year(Now()) - IIf(Month(Now()) < 6, 1989, 1988)) & IIf(Month(Now()) >= 6 And Month(Now()) < 11, ".07", ".12")
+        strInputYear = 今期の賞与年月()
         Dim da3 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cnnDB)
         Dim dt3 As System.Data.DataTable = New System.Data.DataTable
         da3.Fill(dt3)

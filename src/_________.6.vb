@@ -160,11 +160,13 @@ Public Class 年末調整の事務手順
 
     Private Sub pnl給与データ入力_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pnl給与データ入力.Click
         Me.Close()
+        給与データ入力.給与計算関連から = False
         給与データ入力.Show()
     End Sub
 
     Private Sub lbl給与データ入力_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl給与データ入力.Click
         Me.Close()
+        給与データ入力.給与計算関連から = False
         給与データ入力.Show()
 
     End Sub

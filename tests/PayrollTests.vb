@@ -206,6 +206,24 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 給与計算関連から開いたままの給与データ入力を年末調整の事務手順から開くと閉じて年末調整の事務手順に戻る()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button4.PerformClick()
+        Pump()
+        画面.年末調整の事務手順.Show()
+        Pump()
+        Nencho.Click(画面.年末調整の事務手順.pnl給与データ入力)
+        Pump()
+
+        画面.給与データ入力.cmd閉じる.PerformClick()
+        Pump()
+
+        Assert.IsTrue(画面.年末調整の事務手順.Visible)
+    End Sub
+
+    <Test>
     Public Sub 年の一覧に月の給与と社会保険と税が出る()
         Dim 年 = 一覧の年("H24.08")
         社員(1, "山田太郎", 年 & ".04")

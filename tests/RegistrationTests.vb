@@ -210,6 +210,25 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 勤怠データは登録画面が次のスタッフに移っても表示中のスタッフの勤怠を保存する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 2, "佐藤太郎", "230000")
+        f.cmdFirst.PerformClick()
+        Answers.Enqueue("Yes") ' 「…さんの本画面のデータ及び基本データは登録されていますか？」
+        f.Button1.PerformClick()
+        Pump()
+        Dim k = OpenForm(Of 勤怠データ)()
+        f.cmdNext.PerformClick()
+        Pump()
+        k.cmd登録.PerformClick()
+        Pump()
+        Assert.AreEqual("山田花子 1", k.lbl氏名.Text & " " & 読む("SELECT WoID FROM tblWorkOrderDetails").Rows(0)(0).ToString)
+    End Sub
+
+    <Test>
     Public Sub 明治の生年月日から年齢になる()
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1

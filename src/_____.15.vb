@@ -163,20 +163,20 @@ Partial Public Class 賞与一覧表
                         End If
                     Next n
 
-                    t賞与及び諸手当の合計(j2).Text = t賞与額(j2).Text
-                    t総支給額(j2).Text = Val(t賞与及び諸手当の合計(j2).Text) + Val(tその他の非課税分(j2).Text)
+                    t賞与及び諸手当の合計(j2).Text = Replace(t賞与額(j2).Text, ",", "")
+                    t総支給額(j2).Text = Val(t賞与及び諸手当の合計(j2).Text) + Val(Replace(tその他の非課税分(j2).Text, ",", ""))
 
                     Dim da5 As New OleDbDataAdapter("SELECT 厚生年金保険料率 FROM 給与賞与年調関連", cn)
                     Dim dt5 As New DataTable
                     da5.Fill(dt5)
-                    t厚生年金保険料(j2).Text = Int(Val(t賞与額(j2).Text) / 1000 * 1000 * Val(dt5(0)("厚生年金保険料率").ToString) / 100 / 2)
+                    t厚生年金保険料(j2).Text = Int(Val(Replace(t賞与額(j2).Text, ",", "")) / 1000 * 1000 * Val(dt5(0)("厚生年金保険料率").ToString) / 100 / 2)
                     If chk雇用保険加入(j2).Checked = True Then
                         t雇用保険料(j2).Text = Val(t総支給額(j2).Text) * 6 / 1000
                     Else
                         t雇用保険料(j2).Text = 0
                     End If
                     t社会保険料調整額(j2).Text = 0
-                    t社会保険料控除額の合計(j2).Text = Val(t健康保険料(j2).Text) + Val(t介護保険料(j2).Text) + Val(t厚生年金保険料(j2).Text) + Val(t雇用保険料(j2).Text)
+                    t社会保険料控除額の合計(j2).Text = Val(t健康保険料(j2).Text) + Val(Replace(t介護保険料(j2).Text, ",", "")) + Val(t厚生年金保険料(j2).Text) + Val(t雇用保険料(j2).Text)
                     t課税対象額(j2).Text = Val(t賞与及び諸手当の合計(j2).Text) - Val(t社会保険料控除額の合計(j2).Text)
                     If Not IsDBNull(t課税対象額に対する所得税率(j2).Text) Then t源泉所得税(j2).Text = Val(t課税対象額(j2).Text) * Val(t課税対象額に対する所得税率(j2).Text) / 100
                     t住民税(j2).Text = 0

@@ -230,7 +230,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分1.Text = BonusTable(0).Item("その他の非課税分").ToString
             txt健康保険料1.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
             txt介護保険料1.Text = BonusTable(0).Item("介護保険料").ToString
-            txt賞与及び諸手当の合計1.Text = Val(txt賞与額1.Text)
+            txt賞与及び諸手当の合計1.Text = Val(Replace(txt賞与額1.Text, ",", ""))
             txt総支給額1.Text = Val(txt賞与及び諸手当の合計1.Text) + Val(txtその他の非課税分1.Text)
             If chk雇用保険に加入1.Checked = True Then
                 txt雇用保険料1.Text = Int(Val(txt総支給額1.Text) * 6 / 1000)
@@ -303,9 +303,9 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分2.Text = BonusTable(0).Item("その他の非課税分").ToString
             txt健康保険料2.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
             txt介護保険料2.Text = BonusTable(0).Item("介護保険料").ToString
-            ' Replaces the raw copy made above with Val's number, so "12,000" becomes 12 and blank
-            ' becomes 0.
-            txt賞与及び諸手当の合計2.Text = Val(txt賞与額2.Text)
+            ' Replaces the raw copy made above with Val's number of the amount without the commas
+            ' that 表示 puts in, so "12,000" becomes 12000 and blank becomes 0.
+            txt賞与及び諸手当の合計2.Text = Val(Replace(txt賞与額2.Text, ",", ""))
             ' Gross includes the non-taxable part, but the taxable amount below leaves it out.
             txt総支給額2.Text = Val(txt賞与及び諸手当の合計2.Text) + Val(txtその他の非課税分2.Text)
             If chk雇用保険に加入2.Checked = True Then
@@ -383,7 +383,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分3.Text = BonusTable(0).Item("その他の非課税分").ToString
             txt健康保険料3.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
             txt介護保険料3.Text = BonusTable(0).Item("介護保険料").ToString
-            txt賞与及び諸手当の合計3.Text = Val(txt賞与額3.Text)
+            txt賞与及び諸手当の合計3.Text = Val(Replace(txt賞与額3.Text, ",", ""))
             txt総支給額3.Text = Val(txt賞与及び諸手当の合計3.Text) + Val(txtその他の非課税分3.Text)
             If chk雇用保険に加入3.Checked = True Then
                 txt雇用保険料3.Text = Int(Val(txt総支給額3.Text) * 6 / 1000)
@@ -450,7 +450,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分4.Text = BonusTable(0).Item("その他の非課税分").ToString
             txt健康保険料4.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
             txt介護保険料4.Text = BonusTable(0).Item("介護保険料").ToString
-            txt賞与及び諸手当の合計4.Text = Val(txt賞与額4.Text)
+            txt賞与及び諸手当の合計4.Text = Val(Replace(txt賞与額4.Text, ",", ""))
             txt総支給額4.Text = Val(txt賞与及び諸手当の合計4.Text) + Val(txtその他の非課税分4.Text)
             If chk雇用保険に加入4.Checked = True Then
                 txt雇用保険料4.Text = Int(Val(txt総支給額4.Text) * 6 / 1000)

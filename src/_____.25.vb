@@ -40,9 +40,9 @@ Partial Public Class 賞与一覧表
             ' next line is copied as stored.
             txt健康保険料5.Text = Int(Val(table5(0)("健康保険料").ToString))
             txt介護保険料5.Text = table5(0)("介護保険料").ToString
-            ' This overwrites the raw copy made above with its Val form. Val keeps only the
-            ' leading numeric part, so "300,000" becomes 300 and an empty box becomes 0.
-            txt賞与及び諸手当の合計5.Text = Val(txt賞与額5.Text)
+            ' This overwrites the raw copy made above with its Val form, read without the commas
+            ' that 表示 puts in, so "300,000" becomes 300000 and an empty box becomes 0.
+            txt賞与及び諸手当の合計5.Text = Val(Replace(txt賞与額5.Text, ",", ""))
             ' The gross is computed before the employment insurance, because that premium is
             ' derived from it.
             txt総支給額5.Text = Val(txt賞与及び諸手当の合計5.Text) + Val(txtその他の非課税分5.Text)
@@ -120,7 +120,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分6.Text = table5(0)("その他の非課税分").ToString
             txt健康保険料6.Text = Int(Val(table5(0)("健康保険料").ToString))
             txt介護保険料6.Text = table5(0)("介護保険料").ToString
-            txt賞与及び諸手当の合計6.Text = Val(txt賞与額6.Text)
+            txt賞与及び諸手当の合計6.Text = Val(Replace(txt賞与額6.Text, ",", ""))
             txt総支給額6.Text = Val(txt賞与及び諸手当の合計6.Text) + Val(txtその他の非課税分6.Text)
             If chk雇用保険に加入6.Checked = True Then
                 txt雇用保険料6.Text = Int(Val(txt総支給額6.Text) * 6 / 1000)
@@ -183,7 +183,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分7.Text = table5(0)("その他の非課税分").ToString
             txt健康保険料7.Text = Int(Val(table5(0)("健康保険料").ToString))
             txt介護保険料7.Text = table5(0)("介護保険料").ToString
-            txt賞与及び諸手当の合計7.Text = Val(txt賞与額7.Text)
+            txt賞与及び諸手当の合計7.Text = Val(Replace(txt賞与額7.Text, ",", ""))
             txt総支給額7.Text = Val(txt賞与及び諸手当の合計7.Text) + Val(txtその他の非課税分7.Text)
             If chk雇用保険に加入7.Checked = True Then
                 txt雇用保険料7.Text = Int(Val(txt総支給額7.Text) * 6 / 1000)
@@ -246,7 +246,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分8.Text = table5(0)("その他の非課税分").ToString
             txt健康保険料8.Text = Int(Val(table5(0)("健康保険料").ToString))
             txt介護保険料8.Text = table5(0)("介護保険料").ToString
-            txt賞与及び諸手当の合計8.Text = Val(txt賞与額8.Text)
+            txt賞与及び諸手当の合計8.Text = Val(Replace(txt賞与額8.Text, ",", ""))
             txt総支給額8.Text = Val(txt賞与及び諸手当の合計8.Text) + Val(txtその他の非課税分8.Text)
             If chk雇用保険に加入8.Checked = True Then
                 txt雇用保険料8.Text = Int(Val(txt総支給額8.Text) * 6 / 1000)

@@ -36,7 +36,7 @@ Partial Public Class 賞与一覧表
 
             ' This replaces the copied text with its Val result, so "12000円" becomes 12000 and
             ' text with no leading digits becomes 0.
-            txt賞与及び諸手当の合計9.Text = Val(txt賞与額9.Text)
+            txt賞与及び諸手当の合計9.Text = Val(Replace(txt賞与額9.Text, ",", ""))
             txt総支給額9.Text = CStr(Val(txt賞与及び諸手当の合計9.Text) + Val(txtその他の非課税分9.Text))
             If chk雇用保険に加入9.Checked = True Then
                 ' Employment insurance is 6/1000 of gross, floored by Int. For example, 123,456
@@ -97,7 +97,7 @@ Partial Public Class 賞与一覧表
             txtその他の非課税分10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
             txt健康保険料10.Text = Int(Val(d10.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
             txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
-            txt賞与及び諸手当の合計10.Text = Val(txt賞与額10.Text)
+            txt賞与及び諸手当の合計10.Text = Val(Replace(txt賞与額10.Text, ",", ""))
             txt総支給額10.Text = CStr(Val(txt賞与及び諸手当の合計10.Text) + Val(txtその他の非課税分10.Text))
             If chk雇用保険に加入10.Checked = True Then
                 txt雇用保険料10.Text = Int(Val(txt総支給額10.Text) * 6 / 1000)

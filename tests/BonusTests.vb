@@ -104,6 +104,26 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 表示でカンマの付いた賞与額を二度目のEnterも1ページ目も全額で読み保存する()
+        社員と賞与の行を入れる()
+        実行("UPDATE 賞与 SET その他の非課税分=10000, 介護保険料=4000")
+        Dim f = 賞与額を入れる("520000")
+        Dim 一度目 = {f.txt賞与及び諸手当の合計1.Text, f.txt健康保険料1.Text, f.txt厚生年金保険料1.Text, f.txt雇用保険料1.Text, f.txt差引支給額1.Text}
+
+        Enterキー(f.txt賞与額1)
+        CollectionAssert.AreEqual(一度目, {f.txt賞与及び諸手当の合計1.Text, f.txt健康保険料1.Text, f.txt厚生年金保険料1.Text, f.txt雇用保険料1.Text, f.txt差引支給額1.Text})
+
+        f.RadioButton2.PerformClick()
+        f.RadioButton1.PerformClick()
+        f.cmd保存ボ.PerformClick()
+        Pump()
+
+        Dim dt = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)
+        ' 社会保険料控除額の合計 = 健康保険料 26,421 (総支給額 530,000 から) + 介護保険料 4,000 + 厚生年金保険料 43,591 (1 ページ目は賞与額から) + 雇用保険料 3,180
+        CollectionAssert.AreEqual({520000D, 530000D, 77192D}, {CDec(dt(0)("賞与及び諸手当の合計")), CDec(dt(0)("総支給額")), CDec(dt(0)("社会保険料控除額の合計"))})
+    End Sub
+
+    <Test>
     Public Sub 個人別賞与一覧表から開いた賞与明細書に入れた賞与が出る()
         社員と賞与の行を入れる()
         賞与額を入れる("510000")

@@ -34,6 +34,17 @@ Public Class RegistrationTests
         Pump()
     End Sub
 
+    ''' <summary>スタッフのタブで山田 (1) と佐藤 (2) を登録し、一人目を表示する</summary>
+    Private Function 二人を登録して一人目を表示() As 登録
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 2, "佐藤太郎", "230000")
+        f.cmdFirst.PerformClick()
+        Return f
+    End Function
+
     <Test>
     Public Sub 事業者とスタッフを登録すると開き直しても表示される()
         Dim f = 登録を開く()
@@ -188,12 +199,7 @@ Public Class RegistrationTests
 
     <TestCase(True), TestCase(False)>
     Public Sub 勤怠データは登録画面に表示中のスタッフの氏名と給与を表示しその人の勤怠を保存する(ByVal 閉じる As Boolean)
-        Dim f = 登録を開く()
-        f.TabControl1.SelectedIndex = 1
-        Pump()
-        スタッフを登録(f, 1, "山田花子", "250000")
-        スタッフを登録(f, 2, "佐藤太郎", "230000")
-        f.cmdFirst.PerformClick()
+        Dim f = 二人を登録して一人目を表示()
         For Each 表示 In {"山田花子 250000", "佐藤太郎 230000"}
             Answers.Enqueue("Yes") ' 「…さんの本画面のデータ及び基本データは登録されていますか？」
             f.Button1.PerformClick()
@@ -211,12 +217,7 @@ Public Class RegistrationTests
 
     <Test>
     Public Sub 勤怠データは登録画面が次のスタッフに移っても表示中のスタッフの勤怠を保存する()
-        Dim f = 登録を開く()
-        f.TabControl1.SelectedIndex = 1
-        Pump()
-        スタッフを登録(f, 1, "山田花子", "250000")
-        スタッフを登録(f, 2, "佐藤太郎", "230000")
-        f.cmdFirst.PerformClick()
+        Dim f = 二人を登録して一人目を表示()
         Answers.Enqueue("Yes") ' 「…さんの本画面のデータ及び基本データは登録されていますか？」
         f.Button1.PerformClick()
         Pump()

@@ -8,18 +8,6 @@ Imports PayrollAccountingTrial
 Public Class DialogTests
     Inherits FormTest
 
-    ''' <summary>タイトルから登録画面を開き、スタッフのタブにする</summary>
-    Private Function 登録を開く() As 登録
-        Dim t = PayrollAccountingTrial.My.MyProject.Forms.タイトル
-        t.Show()
-        t.cmd登録.PerformClick()
-        Pump()
-        Dim f = OpenForm(Of 登録)()
-        f.TabControl1.SelectedIndex = 1
-        Pump()
-        Return f
-    End Function
-
     ''' <summary>箱に入り (Enter)、開いたダイアログで 選ぶ を一度実行する</summary>
     Private Sub 箱に入って選ぶ(ByVal box As Control, ByVal 選ぶ As Action(Of Form))
         OnDialog = Function(d)
@@ -34,6 +22,8 @@ Public Class DialogTests
     <Test>
     Public Sub 生年月日の箱で開くダイアログで選んだ日が登録に入る()
         Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
         箱に入って選ぶ(f.txt生年月日スタッフ, Sub(d)
                                          Dim b = CType(d, BirthdayDialog)
                                          b.cbo年号.SelectedIndex = 2
@@ -50,6 +40,8 @@ Public Class DialogTests
     <Test>
     Public Sub 勤務時間帯の箱で開く一覧で選んだ時刻が登録に入る()
         Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
         箱に入って選ぶ(f.txt勤務時間帯開始1, Sub(d)
                                           Dim w = CType(d, WorkingTimeTable)
                                           w.lst開始.SelectedItem = "08:30"

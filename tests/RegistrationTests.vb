@@ -8,15 +8,6 @@ Imports PayrollAccountingTrial
 Public Class RegistrationTests
     Inherits FormTest
 
-    ''' <summary>タイトルから登録画面を開く</summary>
-    Private Function 登録を開く() As 登録
-        Dim t = PayrollAccountingTrial.My.MyProject.Forms.タイトル
-        t.Show()
-        t.cmd登録.PerformClick()
-        Pump()
-        Return OpenForm(Of 登録)()
-    End Function
-
     ''' <summary>スタッフのタブで一人分を入力して登録ボタンを押す (確定: 利用者が Tab で欄を移るように各欄を検証させる)</summary>
     Private Sub スタッフを登録(ByVal f As 登録, ByVal 番号 As Integer, ByVal 氏名 As String, ByVal 月給 As String, Optional ByVal 確定 As Boolean = False)
         f.txt実施者整理番号.Text = 番号

@@ -85,6 +85,15 @@ Public MustInherit Class FormTest
         Return dt
     End Function
 
+    ''' <summary>タイトルから登録画面を開く</summary>
+    Protected Function 登録を開く() As 登録
+        Dim t = PayrollAccountingTrial.My.MyProject.Forms.タイトル
+        t.Show()
+        t.cmd登録.PerformClick()
+        Pump()
+        Return OpenForm(Of 登録)()
+    End Function
+
     ''' <summary>開いているフォームのうち型が T のもの</summary>
     Protected Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()

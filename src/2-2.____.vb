@@ -165,7 +165,7 @@ Partial Public Class 給与体系
                                 susAge = DataGridView1.Rows(33).Cells(0).Value
                             Case 52
                                 DataGridView1.Rows(34).Selected = True
-                                susAge = DataGridView1.Rows(i).Cells(0).Value
+                                susAge = DataGridView1.Rows(34).Cells(0).Value
                             Case 53
                                 DataGridView1.Rows(35).Selected = True
                                 susAge = DataGridView1.Rows(35).Cells(0).Value

@@ -17,7 +17,7 @@ Partial Public Class 給与明細書
         ' OleDb binds parameters by position, not by name, so the "?" name carries no meaning and
         ' only the order of the AddWithValue calls matters. DT5's row count picks insert or
         ' update, and in the update branch its rows supply the WoID for each slot.
-        Dim DA5 As New OleDbDataAdapter("SELECT 給与.* FROM 給与 WHERE 実施年月=?", cn5)
+        Dim DA5 As New OleDbDataAdapter("SELECT 給与.* FROM 給与 WHERE 実施年月=? ORDER BY WoID", cn5)
         DA5.SelectCommand.Parameters.AddWithValue("?", txt支給年月.Text)
         Dim DA7 As OleDbDataAdapter
         Dim DT5 As New DataTable()
@@ -525,8 +525,8 @@ Partial Public Class 給与明細書
                 End Try
             Next
         Else
-            ' Slot i is paired with the i-th row of DT5 and takes its WoID. The SELECT has no
-            ' ORDER BY, so this pairing follows the order in which Jet returns the rows.
+            ' Slot i is paired with the i-th row of DT5 and takes its WoID. The SELECT orders by
+            ' WoID, as does the query that fills the list's slots, so slot i meets its own row.
             ' Reordering or filtering DT5 changes which row each slot overwrites.
             For i = 0 To DT7.Rows.Count - 1
 

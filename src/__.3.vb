@@ -43,6 +43,10 @@ Partial Public Class 登録
         e.Graphics.DrawString(myStrings, myFont, myPurpleBrush, 63, 25)
 
         Dim myFont3 As New Font("MS UI Gothic", 23, FontStyle.Regular)
+        myFont3.Dispose()
+        myFont.Dispose()
+        mySolidBrush.Dispose()
+        myPurpleBrush.Dispose()
 
     End Sub
 

@@ -90,6 +90,7 @@ Partial Public Class 登録
                         MessageBox.Show(ex.Message, "エラー通知")
                     End Try
                 End If
+                con.Close()
             End If
 
             Dim oda_new_kaigo As System.Data.OleDb.OleDbDataAdapter
@@ -121,6 +122,7 @@ Partial Public Class 登録
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "エラー通知")
                 End Try
+                con.Close()
                 ' The grid is re-read only after an insert; an update leaves the rows already
                 ' shown as they were.
                 Dim oda_kaigo As System.Data.OleDb.OleDbDataAdapter

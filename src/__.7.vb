@@ -100,8 +100,11 @@ Partial Public Class 登録
                     ' connection.
                     Me.サービス実施者TableAdapter.Update(newData)
                 Catch ex As Exception
-                    ' On failure the row stays in the in-memory table, and the handler returns
-                    ' before the caption is changed.
+                    ' On failure the unsaved row is taken out of the in-memory table, and the
+                    ' handler returns before the caption is changed.
+                    If newData.RowState = DataRowState.Added Then
+                        給与計算体験版DBDataSet.サービス実施者.Rows.Remove(newData)
+                    End If
                     MsgBox(ex.Message, , Me.Text)
                     Exit Sub
                 End Try

@@ -33,13 +33,13 @@ Partial Public Class 集計表
         ' Characters 2–3 of the period text are converted to a number before subtracting, e.g.
         ' "27" gives 26. Non-numeric characters there throw on conversion.
         If Month(Now) >= 1 And Month(Now) <= 6 Then
-            文 = "平成H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & Label26.Text
+            文 = "平成" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & Label26.Text
         End If
 
         ' June also matches the test above. This test runs last, so June keeps the unadjusted
         ' year.
         If Month(Now) >= 6 And Month(Now) < 11 Then
-            文 = "平成H" & Mid(登録.cbo実施年月.Text, 2, 2) & Label26.Text
+            文 = "平成" & Mid(登録.cbo実施年月.Text, 2, 2) & Label26.Text
         End If
 
         myBrush = New SolidBrush(Color.Purple)
@@ -51,6 +51,11 @@ Partial Public Class 集計表
         e.Graphics.DrawString(文, myFont1, myBrush, CType(63, Single), CType(35, Single))
 
         myFont2 = New Font("MS UI Gothic", 23, FontStyle.Regular)
+
+        myFont2.Dispose()
+        myFont1.Dispose()
+        b.Dispose()
+        myBrush.Dispose()
 
     End Sub
     

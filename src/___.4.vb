@@ -41,6 +41,7 @@ Partial Public Class 集計表
         Dim mySheets01 As Excel.Sheets
 
         myExcel01 = New Excel.Application
+        Try
         myBooks01 = myExcel01.Workbooks
         myFP01 = ("C:\給与計算\集計表.xltx")
         myBook01 = myBooks01.Open(myFP01)
@@ -62,6 +63,10 @@ Partial Public Class 集計表
         Dim dtbl集計 As DataTable = New DataTable
 
         da集計.Fill(dtbl集計)
+        If dtbl集計.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
 #End Region
 
@@ -70,8 +75,8 @@ Partial Public Class 集計表
 
             '年度・元号等の処理
             .Cells(3, 3) = "平成" & Mid(dtbl集計(0).Item("実施年月").ToString, 2, 2) & "年度分　集 計 表"   'タイトル
-            ' dtbl集計(0) needs at least one matching row. With no rows it throws before any cell is
-            ' written. Mid takes characters 2–3 of 実施年月 as the era year.
+            ' dtbl集計(0) needs at least one matching row. With no rows the report ends with a
+            ' message before any cell is written. Mid takes characters 2–3 of 実施年月 as the era year.
             .Cells(4, 6) = "平成" & Mid(dtbl集計(0).Item("実施年月").ToString, 2, 2) & "年度分"             '年度
 
             '集計内容の書込み（人数・合計）
@@ -120,6 +125,7 @@ Partial Public Class 集計表
         End Select
 #End Region
 
+        Finally
         ' References are released from the innermost object outward, and Quit is called before the
         ' application's own reference is dropped. Otherwise the hidden Excel process can stay
         ' running.
@@ -127,8 +133,10 @@ Partial Public Class 集計表
         MRComObject(mySheets01)
         MRComObject(myBook01)
         MRComObject(myBooks01)
+        myExcel01.DisplayAlerts = False
         myExcel01.Quit()
         MRComObject(myExcel01)
+        End Try
 
 #End Region
 

@@ -53,8 +53,8 @@ Module 厚生年金
 
         Dim Dr基本 As 給与計算体験版DBDataSet.基本データRow
 
-        ' This stays 0 when none of the month combinations below holds, for example when no month
-        ' has a row, only .06 has one, or .04 and .06 have rows without .05.
+        ' This stays 0 when none of the month combinations below holds, that is when no month
+        ' has a row.
         Dim Str標準報酬 As Long
         ' Only the first row of each month is read. Val turns "" (the ToString of DBNull) into 0
         ' and stops at the first non-numeric character. Int drops the fraction, so (300000 +
@@ -79,6 +79,14 @@ Module 厚生年金
 
         If Ds給与本人6月_1.Rows.Count = 0 And Ds給与本人7月_1.Rows.Count > 0 And Ds給与本人8月_1.Rows.Count > 0 Then
             Str標準報酬 = Int((Val(Ds給与本人7月_1(0)("基本給及び諸手当の合計").ToString) + Val(Ds給与本人8月_1(0)("基本給及び諸手当の合計").ToString)) / 2)
+        End If
+
+        If Ds給与本人6月_1.Rows.Count > 0 And Ds給与本人7月_1.Rows.Count = 0 And Ds給与本人8月_1.Rows.Count > 0 Then
+            Str標準報酬 = Int((Val(Ds給与本人6月_1(0)("基本給及び諸手当の合計").ToString) + Val(Ds給与本人8月_1(0)("基本給及び諸手当の合計").ToString)) / 2)
+        End If
+
+        If Ds給与本人6月_1.Rows.Count = 0 And Ds給与本人7月_1.Rows.Count = 0 And Ds給与本人8月_1.Rows.Count > 0 Then
+            Str標準報酬 = Int(Val(Ds給与本人8月_1(0)("基本給及び諸手当の合計").ToString))
         End If
 
 
@@ -484,7 +492,7 @@ Module 厚生年金
 
             Try
 
-                If Str標準報酬 >= 93000 Then
+                If Str標準報酬 < 101000 Then
                     Dr基本.厚生年金保険標準報酬日額 = 3270
                 End If
 
@@ -628,7 +636,7 @@ Module 厚生年金
                 Cmd基本.Parameters.Add("@WoID", OleDb.OleDbType.Integer).Value = Frm基本.txt整理番号.Text
                 OLECN基本.Open()
 
-                If Str標準報酬 >= 93000 Then
+                If Str標準報酬 < 101000 Then
                     Cmd基本.CommandText = "UPDATE 基本データ SET 厚生年金保険標準報酬日額 =3270 WHERE WoID=?"
                     Cmd基本.ExecuteNonQuery()
                 End If

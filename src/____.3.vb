@@ -107,6 +107,7 @@ Module 登録保存
                     End Try
 
                 End If
+                cnDB.Close()
 
 
                 daDB = New OleDbDataAdapter(
@@ -156,6 +157,7 @@ Module 登録保存
                         MessageBox.Show(ex.Message, "エラー通知")
 
                     End Try
+                    cnDB.Close()
 
 
                     ' The grid reloads only on the insert path, and it reloads even if the insert
@@ -219,6 +221,26 @@ Module 登録保存
             If .TabControl1.SelectedIndex = 1 Then
 
                 Dim daDB2, daDB3, daDB4, daDB5 As OleDbDataAdapter
+
+                daDB5 = New OleDbDataAdapter(
+                    "SELECT * FROM サービス実施者" &
+                     " WHERE 整理番号=?",
+                             cnDB)
+                daDB5.SelectCommand.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))
+
+                Dim таблицаサービス実施者 As New DataTable
+
+                daDB5.Fill(таблицаサービス実施者)
+
+                'データの整合性をチェック
+                Dim chk As Boolean
+                ' Validation runs only when a new サービス実施者 row will be inserted, before any
+                ' staff table is written. Updates of an existing サービス実施者 row are never
+                ' validated.
+                If таблицаサービス実施者.Rows.Count = 0 Then
+                    chk = DataCheck()
+                    If chk = False Then Exit Sub
+                End If
 
                 daDB2 = New OleDbDataAdapter(
                     "SELECT * FROM tblWorkOrder" & " WHERE WoID=?",
@@ -296,6 +318,7 @@ Module 登録保存
                     Catch ex As Exception
                         '更新エラーの調査とユーザーへの通知
                         MessageBox.Show(ex.Message, "行の追加")
+                        If row.RowState = DataRowState.Added Then row.RejectChanges()
                         ' A failed insert returns and skips every later table, whereas a failed
                         ' update only shows a message and moves on. Either way, tables written
                         ' earlier in this save stay written.
@@ -334,13 +357,13 @@ Module 登録保存
                                                     IIf(.rdo時給.Checked = True, 1,
                                                         IIf(.rdo日給.Checked = True, 2,
                                                             IIf(.rdo月給.Checked = True, 3, 0))))
-                        ' IIf evaluates every argument before it chooses, so CInt runs on all
-                        ' three wage boxes whatever pay type is selected. An empty or non-numeric
-                        ' box for an unselected type still throws, and the whole update is skipped
+                        ' If evaluates only the branch it chooses, so CInt runs only on the wage
+                        ' box of the selected pay type. An empty or non-numeric box for that type
+                        ' throws, and the whole update is skipped
                         ' with a message.
-                        dbCommand.Parameters.AddWithValue("?", IIf(.rdo時給.Checked = True, CInt(.txt時給.Text), 0))
-                        dbCommand.Parameters.AddWithValue("?", IIf(.rdo日給.Checked = True, CInt(.txt日給.Text), 0))
-                        dbCommand.Parameters.AddWithValue("?", IIf(.rdo月給.Checked = True, CInt(.txt月給.Text), 0))
+                        dbCommand.Parameters.AddWithValue("?", If(.rdo時給.Checked = True, CInt(.txt時給.Text), 0))
+                        dbCommand.Parameters.AddWithValue("?", If(.rdo日給.Checked = True, CInt(.txt日給.Text), 0))
+                        dbCommand.Parameters.AddWithValue("?", If(.rdo月給.Checked = True, CInt(.txt月給.Text), 0))
                         dbCommand.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))
 
                         dbCommand.ExecuteNonQuery()
@@ -414,11 +437,11 @@ Module 登録保存
                                                     "日給 = ?, " &
                                                     "基本給 = ? " &
                                                     "WHERE WoID =?"
-                        ' As above, all three CInt calls run regardless of the selected radio
-                        ' button, so every wage box must hold a number for this update to succeed.
-                        dbCommandKihon.Parameters.AddWithValue("?", IIf(.rdo時給.Checked = True, CInt(.txt時給.Text), 0))
-                        dbCommandKihon.Parameters.AddWithValue("?", IIf(.rdo日給.Checked = True, CInt(.txt日給.Text), 0))
-                        dbCommandKihon.Parameters.AddWithValue("?", IIf(.rdo月給.Checked = True, CInt(.txt月給.Text), 0))
+                        ' As above, CInt runs only on the box of the selected pay type, so only
+                        ' that wage box must hold a number for this update to succeed.
+                        dbCommandKihon.Parameters.AddWithValue("?", If(.rdo時給.Checked = True, CInt(.txt時給.Text), 0))
+                        dbCommandKihon.Parameters.AddWithValue("?", If(.rdo日給.Checked = True, CInt(.txt日給.Text), 0))
+                        dbCommandKihon.Parameters.AddWithValue("?", If(.rdo月給.Checked = True, CInt(.txt月給.Text), 0))
                         dbCommandKihon.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))
 
                         dbCommandKihon.ExecuteNonQuery()
@@ -515,26 +538,7 @@ Module 登録保存
                     End If
                 End If
 
-                daDB5 = New OleDbDataAdapter(
-                    "SELECT * FROM サービス実施者" &
-                     " WHERE 整理番号=?",
-                             cnDB)
-                daDB5.SelectCommand.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))
-
-                Dim таблицаサービス実施者 As New DataTable
-
-                daDB5.Fill(таблицаサービス実施者)
-
                 If таблицаサービス実施者.Rows.Count = 0 Then
-
-                    'データの整合性をチェック
-                    Dim chk As Boolean
-                    ' Validation runs only here, before inserting a new サービス実施者 row, and only
-                    ' after tblWorkOrder, 基本データ and 基本給設定見直し have been written. A failed check
-                    ' leaves those writes in place. Updates of an existing サービス実施者 row are never
-                    ' validated.
-                    chk = DataCheck()
-                    If chk = False Then Exit Sub
 
                     '単行の追加
                     'DataRow オブジェクトを新規に追加

@@ -34,8 +34,12 @@ Partial Public Class 給与体系
         ' The purple text is drawn after the silver copy and 4 pixels up and left of it, so the
         ' silver shows as a shadow.
         e.Graphics.DrawString(myMeiji, myFont, PurpleBrush, 43, 45)
+        myFont.Dispose()
+        PurpleBrush.Dispose()
+        SilverBrush.Dispose()
 
         myFont = New Font("MS UI Gothic", 23, FontStyle.Regular)
+        myFont.Dispose()
     End Sub
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click
         Me.Close()
@@ -232,6 +236,7 @@ Partial Public Class 給与体系
                 Catch ex As Exception
                     '例外が発生した時の処理
                     MsgBox("更新が失敗しました" & vbNewLine & vbNewLine & ex.Message)
+                    Exit Sub
                 End Try
             End Using
 

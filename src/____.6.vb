@@ -46,7 +46,7 @@ Partial Public Class 給与体系
         daDB.SelectCommand.Parameters.AddWithValue("?", CDbl(txt実施者整理番号.Text))
         dtkakettu = New DataTable
         ' Only the first row of this result is ever read. With no row, the whole block is skipped
-        ' and 基本給 keeps the previous worker's text.
+        ' and 基本給 is cleared.
         daDB.Fill(dtkakettu)
 
 
@@ -265,6 +265,8 @@ Partial Public Class 給与体系
             kh = 基本給.Text
 
             基本給.Text = "\" + kh.ToString("#,##0")
+        Else
+            基本給.Text = ""
         End If
 
     End Sub

@@ -46,8 +46,8 @@ Partial Public Class 給与体系
                         DataGridView1.Rows(0).Selected = False
                         Select Case dt3(0).Item("年齢").ToString
                             ' The age text is compared numerically against each Case. Most ages
-                            ' map to row (age - 18), for example 30 to row 12 and 59 to row 41,
-                            ' while 18 to 21 map to rows 1 to 4.
+                            ' map to row (age - 18), for example 22 to row 4, 30 to row 12 and 59
+                            ' to row 41, while 18 to 21 map to rows 1 to 4.
                             Case 18
                                 DataGridView1.Rows(1).Selected = True
                                 年齢給 = DataGridView1.Rows(1).Cells(0).Value
@@ -57,7 +57,7 @@ Partial Public Class 給与体系
                             Case 20
                                 DataGridView1.Rows(3).Selected = True
                                 年齢給 = DataGridView1.Rows(3).Cells(0).Value
-                            Case 21
+                            Case 21, 22
                                 DataGridView1.Rows(4).Selected = True
                                 年齢給 = DataGridView1.Rows(4).Cells(0).Value
                             Case 23

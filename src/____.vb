@@ -61,8 +61,7 @@ Module 健康保険
             ' i holds the truncated average as a Long. It starts at 0, and that 0 is what the
             ' banding sees when no month combination matches.
             Dim i As Long
-            ' Only five combinations of months are handled: all three, April only, April and May,
-            ' May only, and May and June. For any other combination, including no rows at all, i
+            ' Every combination of months with at least one row is handled. With no rows at all, i
             ' keeps its default of 0 and falls into the lowest band.
             If dt4.Rows.Count > 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
 
@@ -94,6 +93,12 @@ Module 健康保険
             ' May and June are averaged over two months when April has no row.
             If dt4.Rows.Count = 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
                 i = Int((Val(dt5.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString)) / 2)
+            End If
+            If dt4.Rows.Count > 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+                i = Int((Val(dt4.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString)) / 2)
+            End If
+            If dt4.Rows.Count = 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+                i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString))
             End If
 
             ' The choice between inserting and updating depends on whether the whole 基本データ table
@@ -617,7 +622,7 @@ Module 健康保険
             Dim dt3 As DataTable = New DataTable()
             da3.Fill(dt3)
             Dim i As Long
-            ' The same five month combinations as above are handled; any other combination leaves
+            ' Only the five month combinations below are handled; any other combination leaves
             ' i at 0, which maps to the lowest band.
             If dt4.Rows.Count > 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
 
@@ -1128,22 +1133,25 @@ Module 健康保険
         Dim dt As DataTable = New DataTable()
         da.Fill(dt)
 
-        ' This procedure always uses Year(Now) - 1988, the current Heisei year number, whatever
-        ' the month, unlike 標準報酬月額, which switches to the previous year before July.
+        ' As in 標準報酬月額, the previous year's April to June rows are read before July and the
+        ' current year's from July on. Only rows for the WoID on the form are read.
         Dim da4 As OleDbDataAdapter = New OleDbDataAdapter( _
-            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - 1988) & ".04'", cn)
+            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988)) & ".04' And WoID=?", cn)
+        da4.SelectCommand.Parameters.AddWithValue("@WoID", Val(基本データ.txt整理番号.Text))
 
         Dim dt4 As DataTable = New DataTable()
         da4.Fill(dt4)
 
         Dim da5 As OleDbDataAdapter = New OleDbDataAdapter( _
-            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - 1988) & ".05'", cn)
+            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988)) & ".05' And WoID=?", cn)
+        da5.SelectCommand.Parameters.AddWithValue("@WoID", Val(基本データ.txt整理番号.Text))
 
         Dim dt5 As DataTable = New DataTable()
         da5.Fill(dt5)
 
         Dim da6 As OleDbDataAdapter = New OleDbDataAdapter( _
-            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - 1988) & ".06'", cn)
+            "SELECT * FROM 給与 WHERE 実施年月='H" & (Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988)) & ".06' And WoID=?", cn)
+        da6.SelectCommand.Parameters.AddWithValue("@WoID", Val(基本データ.txt整理番号.Text))
         Dim dt6 As DataTable = New DataTable()
         da6.Fill(dt6)
 

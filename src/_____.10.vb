@@ -502,10 +502,10 @@ Partial Public Class 給与明細書
                              接続)
         ' The month is sent as the combo box text, so it must match the stored 実施年月 value exactly.
         Adapter1.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
-        ' This uses the code shown before the increment further down, so Table1 holds the record
-        ' for the employee who was on screen before the click. CInt throws if the text is not
+        ' This uses the code as advanced and clamped further down, so Table1 holds the record
+        ' for the employee shown after the click. CInt throws if the text is not
         ' numeric.
-        Adapter1.SelectCommand.Parameters.AddWithValue("?", CInt(txt社員コード.Text))
+        Adapter1.SelectCommand.Parameters.AddWithValue("?", Math.Min(CInt(txt社員コード.Text) + 1, 社員コードテーブル.Rows.Count))
 
         Dim Table1 As DataTable = New DataTable
         Adapter1.Fill(Table1)
@@ -589,10 +589,14 @@ Partial Public Class 給与明細書
                 年末調整不足額2 = CDec(Int(年末調整不足額(bangou).Text))
                 差引支給額2 = CDec(Int(差引支給額(bangou).Text))
 
-                ' Row 0 must exist. If there is no pay record for this month and code, the result
-                ' is empty and this line throws.
-                txt支給年月.Text = Table1.AsEnumerable()(0)("給与.実施年月").ToString
-                txt所属コード.Text = Table1.AsEnumerable()(0)("所属コード").ToString
+                ' With no pay record for this month and code, 所属コード is left blank and the month
+                ' stays as shown.
+                If Table1.Rows.Count > 0 Then
+                    txt支給年月.Text = Table1.AsEnumerable()(0)("給与.実施年月").ToString
+                    txt所属コード.Text = Table1.AsEnumerable()(0)("所属コード").ToString
+                Else
+                    txt所属コード.Text = ""
+                End If
                 ' This writes back the same code that was set after clamping, so the field keeps
                 ' the number of the employee now shown.
                 txt社員コード.Text = bangou + 1

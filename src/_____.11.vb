@@ -146,8 +146,8 @@ Partial Public Class 給与明細書
         da = New OleDb.OleDbDataAdapter( _
   "SELECT 給与.*, サービス実施者.氏名, サービス実施者.郵便番号, サービス実施者.住所, 給与.実施年月 FROM 給与 INNER JOIN サービス実施者 ON 給与.WoID = サービス実施者.整理番号 WHERE 給与.実施年月=? AND WoID=?", cn)
         da.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
-        ' CDbl throws if the code box is empty or not numeric when the button is clicked.
-        da.SelectCommand.Parameters.AddWithValue("?", CDbl(txt社員コード.Text))
+        ' The query is always for employee code 1, the record this button moves to.
+        da.SelectCommand.Parameters.AddWithValue("?", CDbl(1))
 
         dt = New DataTable()
         da.Fill(dt) '取得したデータをデータテーブルに追加する
@@ -202,8 +202,12 @@ Partial Public Class 給与明細書
                 I差引支給額 = Int(txt差引支給額(i).Text)
 
                 'コントロール類に各値をセットする
-                txt支給年月.Text = dt.AsEnumerable()(0)("給与.実施年月").ToString
-                txt所属コード.Text = dt.AsEnumerable()(0)("所属コード").ToString
+                If dt.Rows.Count > 0 Then
+                    txt支給年月.Text = dt.AsEnumerable()(0)("給与.実施年月").ToString
+                    txt所属コード.Text = dt.AsEnumerable()(0)("所属コード").ToString
+                Else
+                    txt所属コード.Text = ""
+                End If
                 ' Writes back the same code that matched, so later passes still do not match.
                 txt社員コード.Text = CStr(i + 1)
                 ' Me. names the slip's own box; the unqualified name is the array.

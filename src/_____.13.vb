@@ -20,15 +20,16 @@ Partial Public Class 給与明細書
         ' Excelオブジェクトの作成
         Dim oApp As Excel.Application
         oApp = New Excel.Application
-        Dim oBooks As Excel.Workbooks
+        Dim oBooks As Excel.Workbooks = Nothing
+        Dim oBook As Excel.Workbook = Nothing
+        Dim oSheets As Excel.Sheets = Nothing
+        Dim Sft As Excel.Worksheet = Nothing
+        Try
         oBooks = oApp.Workbooks
         Dim sFile As String = "C:\給与計算\給与明細書.xltx"
-        Dim oBook As Excel.Workbook
         oBook = oBooks.Open(sFile)
 
-        Dim oSheets As Excel.Sheets
         oSheets = oBook.Worksheets
-        Dim Sft As Excel.Worksheet
         Sft = oSheets.Item(1)
 
         oApp.Visible = False
@@ -122,7 +123,7 @@ Partial Public Class 給与明細書
 
                 .Cells(15 + 16 * intINDX, 17) = myDT_Pay.AsEnumerable(intINDX)("出勤時間").ToString
                 .Cells(15 + 16 * intINDX, 19) = myDT_Pay.AsEnumerable(intINDX)("残業時間").ToString
-                .Cells(15 + 16 * intINDX, 21) = myDT_Pay.AsEnumerable(intINDX)("残業時間").ToString
+                .Cells(15 + 16 * intINDX, 21) = myDT_Pay.AsEnumerable(intINDX)("深夜残業時間").ToString
                 .Cells(15 + 16 * intINDX, 22) = myDT_Pay.AsEnumerable(intINDX)("休日出勤時間").ToString
 
                 .Cells(15 + 16 * intINDX, 28) = myDT_Pay.AsEnumerable(intINDX)("差引支給額").ToString
@@ -148,14 +149,17 @@ Partial Public Class 給与明細書
                 Exit Sub
         End Select
 
+        Finally
         ' Children are released before their parents. Quit is called before the last reference to
         ' the application is dropped.
         MRComObject(Sft)
         MRComObject(oSheets)
         MRComObject(oBook)
         MRComObject(oBooks)
+        oApp.DisplayAlerts = False
         oApp.Quit()                 'アプリケーションの終了
         MRComObject(oApp)           'オブジェクトの解放
+        End Try
 
     End Sub
     ''' <summary>

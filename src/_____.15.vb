@@ -19,7 +19,7 @@ Partial Public Class 賞与一覧表
         adp2.Fill(dt2)
 
         '賞与総額をデータ表より取得
-        If dt2.Rows.Count > 0 Then
+        If dt.Rows.Count > 1 AndAlso dt2.Rows.Count > 1 Then
             ' Val gives 0 for non-numeric text, so only a box holding 1 gets filled.
             If Val(txt賞与額1.Text) = 1 Then
                 ' Compares the second rows by WoID as text; both tables need at least two rows.

@@ -71,6 +71,7 @@ Partial Public Class 賞与一覧表
 
         Dim dt1 As New DataTable
         ad1.Fill(dt1)
+        Dim ページ As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
 
         ' No record exists for this period, so the insert path is taken. It only runs if the user
         ' answers Yes; answering No saves nothing.
@@ -79,7 +80,13 @@ Partial Public Class 賞与一覧表
                 Dim dr As 給与計算体験版DBDataSet.賞与Row = Me.給与計算体験版DBDataSet.賞与.New賞与Row()
 
                 Try
-                    For index2 As Integer = 1 To dt1.Rows.Count - 1
+                    For index2 As Integer = 0 To txt氏名.Length - 1
+                        If txt氏名(index2).Text = "" Then Exit For
+                        dr = Me.給与計算体験版DBDataSet.賞与.New賞与Row()
+                        ' Form row i of the page chosen with RadioButton1 to 10 is saved with WoID
+                        ' ページ + i + 1 under the period's key.
+                        dr.WoID = ページ + index2 + 1
+                        dr.支給年月 = key
                         If chk健康保険厚生年金加入(index2).Checked = True Then
                             dr.健康保険厚生年金の加入 = True
                         Else
@@ -134,7 +141,6 @@ Partial Public Class 賞与一覧表
 
             ' Each record of the page chosen with RadioButton1 to 10 (records 11 to 20 for
             ' RadioButton2, and so on) is written from the form row at the same place on the page.
-            Dim ページ As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
             For IndexOK1 As Integer = 0 To Math.Min(dt1.Rows.Count - ページ, 10) - 1
                 ' A new connection is opened for each record and disposed in Finally. A failed
                 ' record shows a message, and the loop still goes on to the next one.

@@ -25,8 +25,8 @@ Partial Public Class 基本データ
             Dim answer As Integer
             answer = MsgBox("新規レコードとして登録します。", vbYesNo, "新規登録")
             Select Case answer
-                ' There is no vbNo case here, so choosing No does not leave the method; the 基本データ
-                ' save below still runs.
+                ' Choosing No here leaves the method, so the 基本データ save below is
+                ' skipped as well.
                 Case vbYes '{はい}を選択した場合の処理
                     '新規レコードとして登録
                     Dim newrow給与 As 給与計算体験版DBDataSet.給与Row
@@ -68,6 +68,8 @@ Partial Public Class 基本データ
                         Exit Sub
 
                     End Try
+                Case vbNo '{いいえ}を選択した場合の処理
+                    Exit Sub
             End Select
         Else
 
@@ -125,9 +127,10 @@ Partial Public Class 基本データ
                         CMD2.ExecuteNonQuery()
 
                     Catch ex As Exception
-                        ' The catch does not exit, so after an update failure the 基本データ save below
-                        ' still runs.
+                        ' After an update failure the method ends here, so the 基本データ save below
+                        ' is skipped.
                         MsgBox("登録が失敗しました" & vbNewLine & vbNewLine & ex.Message)
+                        Exit Sub
 
                     Finally
                         ' Disposing the connection also closes it, on success or failure.

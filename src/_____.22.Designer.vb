@@ -754,7 +754,7 @@ Partial Class 賞与明細書
         '
         Me.支給年月.BackColor = System.Drawing.SystemColors.Control
         Me.支給年月.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.支給年月.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.賞与BindingSource, "WoID", True))
+        Me.支給年月.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.賞与BindingSource, "支給年月", True))
         Me.支給年月.Location = New System.Drawing.Point(24, 115)
         Me.支給年月.Name = "支給年月"
         Me.支給年月.Size = New System.Drawing.Size(69, 12)

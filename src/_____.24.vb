@@ -22,12 +22,12 @@ Partial Public Class 賞与一覧表
         ' Blank, zero, negative or non-numeric gross pay clears both results instead of showing 0.
         If Val(txt総支給額9.Text) > 0 Then
 
-            ' Rates are percentages and /2 takes half. Dividing by 10, adding 0.05 and rounding to
-            ' one place rounds the half-share to whole units, with halves going up: a half-share
-            ' of 12,387.5 becomes 1,238.8, then 12,388.
-            txt健康保険料9.Text = Int(Math.Round(Int(txt総支給額9.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
+            ' Rates are percentages and /2 takes half. Adding 0.5 and truncating rounds the
+            ' half-share to whole units, with halves going up: a half-share of 12,387.5 becomes
+            ' 12,388.
+            txt健康保険料9.Text = Int(Val(Replace(txt総支給額9.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
             ' Not rounded, so fractions can show: 250,001 at 18.3 gives about 22,875.09.
-            txt厚生年金保険料9.Text = Int(txt総支給額9.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt厚生年金保険料9.Text = Int(Val(Replace(txt総支給額9.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
 
         Else
             txt健康保険料9.Text = ""
@@ -51,8 +51,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額10.Text) > 0 Then
-            txt健康保険料10.Text = Int(Math.Round(Int(txt総支給額10.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料10.Text = Int(txt総支給額10.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料10.Text = Int(Val(Replace(txt総支給額10.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料10.Text = Int(Val(Replace(txt総支給額10.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料10.Text = ""
             txt厚生年金保険料10.Text = ""

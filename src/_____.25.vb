@@ -33,13 +33,15 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計5.Text = txt賞与額5.Text
-            ' At least one bonus row for that month must exist, because this reads row 0 and
-            ' nothing else.
-            txtその他の非課税分5.Text = table5(0)("その他の非課税分").ToString
-            ' The health insurance is truncated to a whole number, but the care insurance on the
-            ' next line is copied as stored.
-            txt健康保険料5.Text = Int(Val(table5(0)("健康保険料").ToString))
-            txt介護保険料5.Text = table5(0)("介護保険料").ToString
+            ' Only row 0 is read. When no bonus row exists for that month, these boxes keep
+            ' their current values.
+            If table5.Rows.Count > 0 Then
+                txtその他の非課税分5.Text = table5(0)("その他の非課税分").ToString
+                ' The health insurance is truncated to a whole number, but the care insurance on the
+                ' next line is copied as stored.
+                txt健康保険料5.Text = Int(Val(table5(0)("健康保険料").ToString))
+                txt介護保険料5.Text = table5(0)("介護保険料").ToString
+            End If
             ' This overwrites the raw copy made above with its Val form, read without the commas
             ' that 表示 puts in, so "300,000" becomes 300000 and an empty box becomes 0.
             txt賞与及び諸手当の合計5.Text = Val(Replace(txt賞与額5.Text, ",", ""))

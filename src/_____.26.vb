@@ -28,11 +28,13 @@ Partial Public Class 賞与一覧表
         I9.Fill(d9)
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計9.Text = txt賞与額9.Text
-            ' This needs at least one bonus row for the month. With none, ElementAtOrDefault
-            ' returns Nothing and the Item call throws. Only the first row is read.
-            txtその他の非課税分9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
-            txt健康保険料9.Text = Int(Val(d9.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
-            txt介護保険料9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            ' This reads the bonus row for the month when there is one. With none, these three
+            ' boxes keep what they show. Only the first row is read.
+            If d9.Rows.Count > 0 Then
+                txtその他の非課税分9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
+                txt健康保険料9.Text = Int(Val(d9.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
+                txt介護保険料9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            End If
 
             ' This replaces the copied text with its Val result, so "12000円" becomes 12000 and
             ' text with no leading digits becomes 0.

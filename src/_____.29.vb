@@ -54,6 +54,12 @@ Partial Public Class 賞与明細書
         ' from this fixed path.
         myConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
+        If String.IsNullOrEmpty(登録.cbo実施年月.Text) Then
+            MsgBox("「賞与明細書」の基になるデータがありません。" & vbNewLine & "先に、勤怠管理データ、基本データ、月別一覧表及び賞与一覧表等を作成後再度実施してください。", Title:="確認")
+            Me.Close()
+            Exit Sub
+        End If
+
         ' In November and December the bonus period is December of the selected Heisei year. Left
         ' keeps the era and year, e.g. "H28.11" gives "H28.12".
         If Month(Now) = 11 Or Month(Now) = 12 Then
@@ -77,6 +83,7 @@ Partial Public Class 賞与明細書
                     MsgBox("「賞与明細書」の基になる H" & Year(Now) - 1989 & ".12 のデータがありません", MsgBoxStyle.Information, "データ")
                     Me.Close()
                     登録.Show()
+                    Exit Sub
                 Else
                     支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".12"
                     MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
@@ -98,6 +105,7 @@ Partial Public Class 賞与明細書
                     MsgBox("「賞与明細書」の基になる H" & Year(Now) - 1988 & ".11 のデータがありません", MsgBoxStyle.Information, "データ")
                     Me.Close()
                     登録.Show()
+                    Exit Sub
                 Else
                     支給年月.Text = Strings.Left(登録.cbo実施年月.Text, 3) & ".12"
                     MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
@@ -121,6 +129,7 @@ Partial Public Class 賞与明細書
                 MsgBox("「賞与明細書」の基になる H" & Year(Now) - 1989 & ".12 のデータがありません", MsgBoxStyle.Information, "データ")
                 Me.Close()
                 登録.Show()
+                Exit Sub
             Else
                 支給年月.Text = "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12"
                 MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
@@ -158,11 +167,6 @@ Partial Public Class 賞与明細書
                 MsgBox(支給年月.Text & "の「賞与明細書」を表示します", Title:="表示")
             End If
 
-        End If
-
-        If IsDBNull(登録.cbo実施年月.Text) Then
-            MsgBox("「賞与明細書」の基になるデータがありません。" & vbNewLine & "先に、勤怠管理データ、基本データ、月別一覧表及び賞与一覧表等を作成後再度実施してください。", Title:="確認")
-            Me.Close()
         End If
 
         ' This table is used only to check that at least one bonus row joined to an employee
@@ -214,6 +218,13 @@ Partial Public Class 賞与明細書
 
                     myDataTable金額転記_賞与 = New DataTable
                     myDataAdapter金額転記_賞与.Fill(myDataTable金額転記_賞与)
+
+                    If myDataTable金額転記_賞与.Rows.Count = 0 Then
+                        MsgBox("「賞与明細書」の基になる " & 支給年月.Text & " のデータがありません", MsgBoxStyle.Information, "データ")
+                        Me.Close()
+                        登録.Show()
+                        Exit Sub
+                    End If
 
                     支給年月.Text = myDataTable金額転記_賞与(0)("支給年月").ToString
                     所属コード.Text = myDataTable金額転記_賞与(0)("所属コード").ToString

@@ -164,14 +164,16 @@ Partial Public Class 基本データ
             Me.txt氏名.Text = 登録.txt実施者氏名.Text
         End If
 
-        '残業単価
-        Me.txt残業単価.Text = Int(Int(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.25)
+        If Val(Me.txt基本給_月給.Text) <> 0 Then
+            '残業単価
+            Me.txt残業単価.Text = Int(Val(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.25)
 
-        '深夜残業単価
-        Me.txt深夜残業単価.Text = Int(Int(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.5)
+            '深夜残業単価
+            Me.txt深夜残業単価.Text = Int(Val(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.5)
 
-        '休日残業単価
-        Me.txt休日残業単価.Text = Int(Int(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.25)
+            '休日残業単価
+            Me.txt休日残業単価.Text = Int(Val(Me.txt基本給_月給.Text) / Val(登録.txt所定労働時間数.Text) * 1.25)
+        End If
 
         '健康保険標準報酬月額
         If Month(Now) <= 6 Then
@@ -179,8 +181,8 @@ Partial Public Class 基本データ
             ' April–June pay of last year is used. The other branch subtracts 1988 and uses this
             ' year's.
             Me.txt健康保険標準報酬月額.Text = ""
-            ' This starts at 0 and stays 0 when the April–June rows match none of the patterns
-            ' below, for example June only or April and June.
+            ' This starts at 0 and stays 0 when there is no pay row for any of April, May
+            ' or June.
             Dim 平均額 As Long
 
             Dim myAdapter30 As New OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(DateTime.Now) - 1989 & ".04' And WoID=?", myConn)
@@ -223,6 +225,12 @@ Partial Public Class 基本データ
             End If
             If myTable30.Rows.Count = 0 And myTable31.Rows.Count > 0 And myTable32.Rows.Count > 0 Then
                 平均額 = Int(((Val(myTable31(0).Item("総支給額").ToString) + Val(myTable32(0).Item("総支給額").ToString)) / 2))
+            End If
+            If myTable30.Rows.Count = 0 And myTable31.Rows.Count = 0 And myTable32.Rows.Count > 0 Then
+                平均額 = Int(Val(myTable32(0).Item("総支給額").ToString))
+            End If
+            If myTable30.Rows.Count > 0 And myTable31.Rows.Count = 0 And myTable32.Rows.Count > 0 Then
+                平均額 = Int(((Val(myTable30(0).Item("総支給額").ToString) + Val(myTable32(0).Item("総支給額").ToString)) / 2))
             End If
 
             ' 平均額 is a Long, so it always goes into the SQL text as a plain integer. The query
@@ -314,6 +322,12 @@ Partial Public Class 基本データ
             End If
             If myTable30.Rows.Count = 0 And myTable31.Rows.Count > 0 And myTable32.Rows.Count > 0 Then
                 平均額 = Int(((Val(myTable31(0).Item("総支給額").ToString) + Val(myTable32(0).Item("総支給額").ToString)) / 2))
+            End If
+            If myTable30.Rows.Count = 0 And myTable31.Rows.Count = 0 And myTable32.Rows.Count > 0 Then
+                平均額 = Int(Val(myTable32(0).Item("総支給額").ToString))
+            End If
+            If myTable30.Rows.Count > 0 And myTable31.Rows.Count = 0 And myTable32.Rows.Count > 0 Then
+                平均額 = Int(((Val(myTable30(0).Item("総支給額").ToString) + Val(myTable32(0).Item("総支給額").ToString)) / 2))
             End If
 
             Dim myAdapter2 As New OleDb.OleDbDataAdapter("SELECT Max(健康保険料額表.標準報酬月額) AS 標準報酬月額の最大 FROM 健康保険料額表 WHERE (健康保険料額表.報酬月額下限)<" & 平均額, myConn)

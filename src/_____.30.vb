@@ -23,7 +23,7 @@ Partial Public Class 賞与明細書
 
     ''' <summary>
     ''' Shows the next employee's bonus statement for the pay month typed in 支給年月. Employees are
-    ''' found by WoID as a running number from 1 up to the month's row count.
+    ''' found as the next higher WoID among the month's rows.
     ''' </summary>
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         Dim GenDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -56,22 +56,24 @@ Partial Public Class 賞与明細書
 
         DA.SelectCommand.Parameters.AddWithValue("支給年月", Me.支給年月.Text)
         ' Fill opens and closes the connection itself, so GenDB is never opened here. This first
-        ' query is used only to count the month's rows.
+        ' query is used only to find the month's highest WoID.
         DA.Fill(genDT)
         SiID = Me.WoID.Text
         SiID = SiID + 1
-        ' The step stops at the last row instead of wrapping. For example, with 5 rows, WoID 5
-        ' becomes 6 and is held at 5. With no rows for the month, WoID becomes 0.
-        If SiID > genDT.Rows.Count() Then
-            SiID = genDT.Rows.Count()
+        ' The step stops at the highest WoID instead of wrapping. For example, with a highest
+        ' WoID of 5, WoID 5 becomes 6 and is held at 5. With no rows for the month, WoID becomes 0.
+        Dim maxID As Integer = 0
+        If genDT.Rows.Count() > 0 Then maxID = CInt(genDT.Compute("MAX(WoID)", ""))
+        If SiID > maxID Then
+            SiID = maxID
         End If
         Me.WoID.Text = SiID
-        CmD = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? AND WOID=" & Me.WoID.Text, GenDB)
+        CmD = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? AND WOID>=" & Me.WoID.Text & " ORDER BY 賞与.WoID", GenDB)
         CmD.SelectCommand.Parameters.AddWithValue("支給年月", Me.支給年月.Text)
         genDT2 = New DataTable
         CmD.Fill(genDT2)
-        ' If no row matches, every box keeps its previous text, except WoID, which was already
-        ' overwritten above.
+        ' No row matches only when the month has none; every box then keeps its previous text,
+        ' except WoID, which was already overwritten above.
         If genDT2.Rows.Count > 0 Then
             Me.支給年月.Text = genDT2(0)("支給年月").ToString()
             Me.所属コード.Text = genDT2(0)("所属コード").ToString()
@@ -172,7 +174,7 @@ Partial Public Class 賞与明細書
 
     ''' <summary>
     ''' Jumps to the last employee of the chosen pay month. The last employee is taken to be the one
-    ''' whose WoID equals the month's row count.
+    ''' with the highest WoID among the month's rows.
     ''' </summary>
     Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
         Dim GenDB As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -198,7 +200,8 @@ Partial Public Class 賞与明細書
         DA.SelectCommand.Parameters.AddWithValue("支給年月", Me.支給年月.Text)
         DA.Fill(genDT)
         ' With no rows for the month this is 0, and the second query then looks for WoID 0.
-        SiID = genDT.Rows.Count()
+        SiID = 0
+        If genDT.Rows.Count() > 0 Then SiID = CInt(genDT.Compute("MAX(WoID)", ""))
         Me.WoID.Text = SiID
         CmD = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? AND WOID=" & Me.WoID.Text, GenDB)
         CmD.SelectCommand.Parameters.AddWithValue("支給年月", Me.支給年月.Text)

@@ -3,7 +3,7 @@ Partial Public Class 賞与明細書
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Steps back one WoID within the pay month in 支給年月 and reloads that bonus record. Each Fill
+    ''' Steps back to the next lower WoID of the pay month in 支給年月 and reloads that record. Each Fill
     ''' opens and closes the connection itself, so nothing here leaves it open.
     ''' </summary>
     Private Sub cmdPrevious_Click(sender As Object, e As EventArgs) Handles cmdPrevious.Click
@@ -36,6 +36,8 @@ Partial Public Class 賞与明細書
 
         Dim NewID As Integer
 
+        Dim PrevID As String = WoID.Text
+
         ' WoID.Text must hold a number, or this implicit conversion throws.
         NewID = WoID.Text
 
@@ -56,7 +58,7 @@ Partial Public Class 賞与明細書
 
         Dim adp3 As OleDbDataAdapter
 
-        adp3 = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? AND WOID=" & WoID.Text, cn)
+        adp3 = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? AND WOID<=" & WoID.Text & " ORDER BY 賞与.WoID DESC", cn)
         adp3.SelectCommand.Parameters.AddWithValue("支給年月", 支給年月.Text)
 
         Dim dt3 As New DataTable
@@ -80,8 +82,8 @@ Partial Public Class 賞与明細書
 
 
         With dt3
-            ' When no record exists for this WoID and month, WoID.Text already shows the new
-            ' number while every other field keeps the earlier record's values.
+            ' Row 0 is the nearest lower WoID of the month. When there is none, WoID.Text goes
+            ' back to the earlier number and every other field keeps the earlier record's values.
             If .Rows.Count > 0 Then
 
                 支給年月.Text = dt3(0).Item("支給年月").ToString
@@ -219,6 +221,10 @@ Partial Public Class 賞与明細書
                 源泉所得税_円 = Val(所得税.Text)
                 所得税.Text = "\ " & 源泉所得税_円.ToString("#,##0")
 
+            Else
+
+                WoID.Text = PrevID
+
             End If
 
         End With
@@ -250,8 +256,10 @@ Partial Public Class 賞与明細書
         '計算用
         Dim WoIDs As Integer
 
-        ' When the month has no record for WoID 1, only the WoID box changes and the other fields
-        ' keep their values.
+        Dim PrevWoID As String = WoID.Text
+
+        ' When the month has no record for WoID 1, the WoID box goes back to its earlier value and
+        ' the other fields keep their values.
         WoIDs = 1
         WoID.Text = WoIDs
 
@@ -411,6 +419,10 @@ Partial Public Class 賞与明細書
 
                 源泉所得税_円 = Val(所得税.Text)
                 所得税.Text = "\ " & 源泉所得税_円.ToString("#,##0")
+
+            Else
+
+                WoID.Text = PrevWoID
 
             End If
 

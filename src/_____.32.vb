@@ -23,6 +23,7 @@ Partial Public Class 賞与明細書
         Dim sheets_Sheet As Excel.Sheets
         Dim open_path As String
         app_excel = New Excel.Application
+        Try
         books_Book = app_excel.Workbooks
         open_path = "C:\給与計算\賞与明細書.xltx"
         book_Book = books_Book.Open(open_path)
@@ -113,6 +114,7 @@ Partial Public Class 賞与明細書
                 Exit Sub
         End Select
 
+        Finally
         'COMの解放
         MRComObject(sheet_Sheet)
         ' Objects are released from the innermost outward: sheet, sheet collection, workbook, then
@@ -122,10 +124,12 @@ Partial Public Class 賞与明細書
         MRComObject(books_Book)
 
         'Excel終了
+        app_excel.DisplayAlerts = False
         app_excel.Quit()
         ' Quit has to run while the reference is still held, so the Application object is released
         ' last.
         MRComObject(app_excel)
+        End Try
 
     End Sub
     ''' <summary>

@@ -65,7 +65,7 @@ Partial Public Class 基本データ
         Dim dt As New DataTable
         da.Fill(dt)
 
-        Dim n As Integer = CInt(txt整理番号.Text)
+        Dim n As Integer
         n = 1
 
         txt整理番号.Text = CStr(n)
@@ -86,7 +86,7 @@ Partial Public Class 基本データ
         Dim dt As New DataTable
         da.Fill(dt)
 
-        Dim n As Integer = CInt(txt整理番号.Text)
+        Dim n As Integer
         ' An empty table sets the number to 0.
         n = dt.Rows.Count
 

@@ -38,9 +38,9 @@ Partial Public Class 基本データ
                 drs.皆勤手当 = txt皆勤手当.Text
                 drs.家族手当 = txt家族手当.Text
                 drs.業務手当 = txt業務手当.Text
-                drs.残業単価 = txt残業単価.Text
+                drs.時給 = txt基本給_時給.Text
                 drs.深夜残業単価 = txt深夜残業単価.Text
-                drs.休日残業単価 = txt休日残業単価.Text
+                drs.日給 = txt基本給_日給.Text
                 drs.課税分交通費 = txt課税分交通費.Text
                 drs.非課税分交通費 = txt非課税分交通費.Text
                 drs.住民税第1回目 = txt住民税１回目.Text
@@ -49,6 +49,7 @@ Partial Public Class 基本データ
                 ' and Val turns an empty box into 0. For example, 支給金額 200000, 役職手当 10000, and empty
                 ' 皆勤手当, 家族手当 and 業務手当 give 210000.
                 drs.基本給及び諸手当の合計 = Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", ""))
+                drs.積立金 = txt積立金.Text
                 drs.実施年月 = 登録.cbo実施年月.Text
 
                 Me.給与計算体験版DBDataSet.給与.Add給与Row(drs)
@@ -87,7 +88,7 @@ Partial Public Class 基本データ
                                               "住民税第2回目以降 =?, " & _
                                               "基本給及び諸手当の合計 =?, " & _
                                               "積立金 =? " & _
-                                              "WHERE WoID = ?"
+                                              "WHERE WoID = ? AND 実施年月 = ?"
                     cmd.Parameters.AddWithValue("@基本給", txt基本給_月給.Text)
                     cmd.Parameters.AddWithValue("@時給", txt基本給_時給.Text)
                     cmd.Parameters.AddWithValue("@日給", txt基本給_日給.Text)
@@ -107,6 +108,7 @@ Partial Public Class 基本データ
                     cmd.Parameters.AddWithValue("@基本給及び諸手当の合計", Val(勤怠データ.txt支給金額.Text) + Val(Replace(Replace(txt役職手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt皆勤手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", "")))
                     cmd.Parameters.AddWithValue("@積立金", txt積立金.Text)
                     cmd.Parameters.AddWithValue("@WoID", Val(txt整理番号.Text))
+                    cmd.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
                     cmd.ExecuteNonQuery()
 
                 Catch ex As Exception

@@ -137,6 +137,10 @@ Partial Public Class 基本データ
         ' then sits on top, and the silver shows as a shadow.
         e.Graphics.DrawString(Title, myFont, myBrush1, 37, 19)
         e.Graphics.DrawString(Title, myFont, myBrush2, 33, 15)
+        myFont.Dispose()
+        myFont2.Dispose()
+        myBrush1.Dispose()
+        myBrush2.Dispose()
     End Sub
 
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click

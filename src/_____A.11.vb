@@ -27,10 +27,9 @@ Partial Public Class 賞与の設定A
 
         If Month(Now) >= 1 And Month(Now) < 6 Then
             ' Exactly one of the three month ranges (1–5, 6–10, 11–12) matches, so a single
-            ' period's totals load. Here the year offset is one more than in the other branches,
-            ' so the key names December of the prior year. Example: in 2018, 2018 - 1989 = 29
-            ' gives 'H29.12'.
-            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Date.Now.ToShortDateString, 4) - 1989 & ".12'", ConnectionOLEDB)
+            ' period's totals load. The key is the payment month chosen in cbo支給年月.
+            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", ConnectionOLEDB)
+            AdapterOLEDB5.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim TableOLEDB5 As New DataTable
             AdapterOLEDB5.Fill(TableOLEDB5)
             ' With no matching row, the total boxes keep their earlier values. Val turns an empty
@@ -48,9 +47,9 @@ Partial Public Class 賞与の設定A
             Call Form_Current()
         End If
         If Month(Now) >= 6 And Month(Now) < 11 Then
-            ' Example: in 2018, 2018 - 1988 = 30 gives 'H30.07'. Left(…, 4) works only while the
-            ' short date string begins with a four-digit year.
-            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Date.Now.ToShortDateString, 4) - 1988 & ".07'", ConnectionOLEDB)
+            ' The key is the payment month chosen in cbo支給年月.
+            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", ConnectionOLEDB)
+            AdapterOLEDB5.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim TableOLEDB5 As New DataTable
             AdapterOLEDB5.Fill(TableOLEDB5)
             If TableOLEDB5.Rows.Count > 0 Then
@@ -65,8 +64,9 @@ Partial Public Class 賞与の設定A
             Call Form_Current()
         End If
         If Month(Now) >= 11 And Month(Now) <= 12 Then
-            ' Example: in 2018 this gives 'H30.12'.
-            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Date.Now.ToShortDateString, 4) - 1988 & ".12'", ConnectionOLEDB)
+            ' The key is the payment month chosen in cbo支給年月.
+            Dim AdapterOLEDB5 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", ConnectionOLEDB)
+            AdapterOLEDB5.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim TableOLEDB5 As New DataTable
             AdapterOLEDB5.Fill(TableOLEDB5)
             If TableOLEDB5.Rows.Count > 0 Then

@@ -21,12 +21,17 @@ Partial Public Class 賞与の設定A
         '新しいエクセルブックを作成
         Dim t As Type = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
         Dim oXlApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application
-        Dim oBooks As Microsoft.Office.Interop.Excel.Workbooks = oXlApp.Workbooks
-        Dim oBook As Microsoft.Office.Interop.Excel.Workbook = oBooks.Open("C:\給与計算\給与賞与シミュレーションA.xltx")
+        Dim oBooks As Microsoft.Office.Interop.Excel.Workbooks = Nothing
+        Dim oBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim oSheets As Microsoft.Office.Interop.Excel.Sheets = Nothing
+        Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
+        Try
+        oBooks = oXlApp.Workbooks
+        oBook = oBooks.Open("C:\給与計算\給与賞与シミュレーションA.xltx")
 
 
-        Dim oSheets As Microsoft.Office.Interop.Excel.Sheets = oBook.Worksheets
-        Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = oSheets.Item(1)
+        oSheets = oBook.Worksheets
+        oSheet = oSheets.Item(1)
 
         ' The template is already open at this point, so Excel stays hidden only from here on.
         oXlApp.Visible = False
@@ -64,7 +69,7 @@ Partial Public Class 賞与の設定A
             '行追加
             wk1.Range("B8:O8").Copy()
             wk1.Cells(10 + j, 2).Select()
-            wk1.Range("B8:O8").PasteSpecial(Excel.XlPasteType.xlPasteFormats, Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone, SkipBlanks:=False, Transpose:=False)
+            wk1.Cells(10 + j, 2).PasteSpecial(Excel.XlPasteType.xlPasteFormats, Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone, SkipBlanks:=False, Transpose:=False)
             j = j + 1
         End While
 
@@ -223,18 +228,21 @@ Partial Public Class 賞与の設定A
             Case vbYes
                 プリント枚数.ShowDialog()
             Case vbNo
-                ' Choosing No returns here, so the release calls and Quit below run only after the
-                ' print dialog.
+                ' Choosing No returns here; the release calls and Quit in the Finally block below
+                ' still run.
                 Exit Sub
         End Select
 
+        Finally
         'エクセルの終了処理 　・・・うまく動かないので、エクセルの一般的なVBAを借用
         Me.MRComObject(oSheet)     '使用済みのシートオブジェクトを開放
         Me.MRComObject(oSheets)     '使用済みのシートオブジェクト群を開放
         Me.MRComObject(oBook)   'ブックオブジェクトの開放
         Me.MRComObject(oBooks)      '使用済みのブックオブジェクト群を開放
+        oXlApp.DisplayAlerts = False
         oXlApp.Quit()       'エクセル終了
         Me.MRComObject(oXlApp)      '使用済みのエクセルのオブジェクトを開放
+        End Try
 
     End Sub
     ''' <summary>

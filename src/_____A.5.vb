@@ -47,7 +47,7 @@ Partial Public Class 賞与の設定A
             da2.Fill(dt2)
 
             If dt2.Rows.Count > 0 Then
-                自己啓発.Text = Val(dt2(0)("自己啓発査定の合計").ToString)
+                自己啓発.Text = Val(dt2(0)("自己啓発査定の合計").ToString) + Val(自己啓発査定.Text)
             Else
                 自己啓発.Text = 自己啓発査定.Text
             End If
@@ -125,7 +125,7 @@ Partial Public Class 賞与の設定A
                     If (Val(dt2(0)("事務処理査定の合計").ToString)) = 0 Then
                         事務処理.Text = 事務処理査定.Text
                     Else
-                        事務処理.Text = Val(dt2(0)("事務処理査定の合計").ToString)
+                        事務処理.Text = Val(dt2(0)("事務処理査定の合計").ToString) + Val(事務処理査定.Text)
                     End If
                     実績ポイント計.Text = Val(勤務態度.Text) + Val(自己啓発.Text) + Val(顧客対応.Text) + Val(報連相.Text) + Val(事務処理.Text)
                     If 実績ポイント計.Text <> 0 Then
@@ -135,7 +135,7 @@ Partial Public Class 賞与の設定A
                     If (Val(dt2(0)("事務処理査定の合計").ToString)) = 0 Then
                         事務処理.Text = 事務処理査定.Text
                     Else
-                        事務処理.Text = Val(dt2(0)("事務処理査定の合計").ToString)
+                        事務処理.Text = Val(dt2(0)("事務処理査定の合計").ToString) + Val(事務処理査定.Text)
                     End If
 
                 Else
@@ -161,7 +161,7 @@ Partial Public Class 賞与の設定A
                     If (Val(dt3(0)("事務処理査定の合計").ToString)) = 0 Then
                         事務処理.Text = 事務処理査定.Text
                     Else
-                        事務処理.Text = Val(dt3(0)("事務処理査定の合計").ToString)
+                        事務処理.Text = Val(dt3(0)("事務処理査定の合計").ToString) + Val(事務処理査定.Text)
                     End If
                     実績ポイント計.Text = Val(勤務態度.Text) + Val(自己啓発.Text) + Val(顧客対応.Text) + Val(報連相.Text) + Val(事務処理.Text)
                     If 実績ポイント計.Text <> 0 Then
@@ -171,7 +171,7 @@ Partial Public Class 賞与の設定A
                     If (Val(dt3(0)("事務処理査定の合計").ToString)) = 0 Then
                         事務処理.Text = 事務処理査定.Text
                     Else
-                        事務処理.Text = Val(dt3(0)("事務処理査定の合計").ToString)
+                        事務処理.Text = Val(dt3(0)("事務処理査定の合計").ToString) + Val(事務処理査定.Text)
                     End If
 
                 Else

@@ -33,7 +33,7 @@ Partial Public Class 賞与の設定A
                     実績給比例賞与額.Text = Val(実績給比例賞与額合計.Text) * Val(査定ポイント計.Text) / Val(実績ポイント計.Text)
                 End If
 
-                賞与総額.Text = Val(bonusDt(0).Item("事務処理査定の合計").ToString)
+                賞与総額.Text = Val(基本給比例賞与額.Text) + Val(実績給比例賞与額.Text)
             Else
                 査定ポイント計.Text = Val(勤務態度査定.Text) + Val(自己啓発査定.Text) + Val(顧客対応査定.Text) + Val(報連相査定.Text) + Val(事務処理査定.Text)
                 事務処理.Text = 事務処理査定.Text
@@ -64,7 +64,7 @@ Partial Public Class 賞与の設定A
                     実績給比例賞与額.Text = Val(実績給比例賞与額合計.Text) * Val(査定ポイント計.Text) / Val(実績ポイント計.Text)
                 End If
 
-                賞与総額.Text = Val(bonusDt(0).Item("事務処理査定の合計").ToString)
+                賞与総額.Text = Val(基本給比例賞与額.Text) + Val(実績給比例賞与額.Text)
             Else
                 査定ポイント計.Text = Val(勤務態度査定.Text) + Val(自己啓発査定.Text) + Val(顧客対応査定.Text) + Val(報連相査定.Text) + Val(事務処理査定.Text)
                 事務処理.Text = 事務処理査定.Text
@@ -93,7 +93,7 @@ Partial Public Class 賞与の設定A
                     実績給比例賞与額.Text = Val(実績給比例賞与額合計.Text) * Val(査定ポイント計.Text) / Val(実績ポイント計.Text)
                 End If
 
-                賞与総額.Text = Val(bonusDt(0).Item("事務処理査定の合計").ToString)
+                賞与総額.Text = Val(基本給比例賞与額.Text) + Val(実績給比例賞与額.Text)
             Else
                 査定ポイント計.Text = Val(勤務態度査定.Text) + Val(自己啓発査定.Text) + Val(顧客対応査定.Text) + Val(報連相査定.Text) + Val(事務処理査定.Text)
                 事務処理.Text = 事務処理査定.Text

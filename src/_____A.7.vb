@@ -58,7 +58,7 @@ Partial Public Class 賞与の設定A
             データセットB.Fill(データテーブルB)
 
             If データテーブルB.Rows.Count > 0 Then
-                勤務態度.Text = Val(データテーブルB.Rows(0)("勤務態度査定の合計").ToString)
+                勤務態度.Text = Val(データテーブルB.Rows(0)("勤務態度査定の合計").ToString) + Val(勤務態度査定.Text)
             Else
                 勤務態度.Text = 勤務態度査定.Text
             End If
@@ -82,7 +82,7 @@ Partial Public Class 賞与の設定A
             データセットC.Fill(データテーブルC)
 
             If データテーブルC.Rows.Count > 0 Then
-                勤務態度.Text = Val(データテーブルC.Rows(0)("勤務態度査定の合計").ToString)
+                勤務態度.Text = Val(データテーブルC.Rows(0)("勤務態度査定の合計").ToString) + Val(勤務態度査定.Text)
             Else
                 勤務態度.Text = 勤務態度査定.Text
             End If
@@ -277,7 +277,7 @@ Partial Public Class 賞与の設定A
             If e.KeyCode = Keys.Enter Then
 
                 If データテーブルB.Rows.Count > 0 Then
-                    勤務態度.Text = Val(データテーブルB.Rows(0)("勤務態度査定の合計").ToString)
+                    勤務態度.Text = Val(データテーブルB.Rows(0)("勤務態度査定の合計").ToString) + Val(勤務態度査定.Text)
                 Else
                     勤務態度.Text = 勤務態度査定.Text
                 End If
@@ -304,7 +304,7 @@ Partial Public Class 賞与の設定A
             If e.KeyCode = Keys.Enter Then
 
                 If データテーブルC.Rows.Count > 0 Then
-                    勤務態度.Text = Val(データテーブルC.Rows(0)("勤務態度査定の合計").ToString)
+                    勤務態度.Text = Val(データテーブルC.Rows(0)("勤務態度査定の合計").ToString) + Val(勤務態度査定.Text)
                 Else
                     勤務態度.Text = 勤務態度査定.Text
                 End If

@@ -106,7 +106,8 @@ Partial Public Class 賞与の設定A
                             Dim ocd As OleDbCommand = cnx.CreateCommand
                             cnx.Open()
 
-                            ocd.CommandText = "INSERT INTO 賞与 (WoID,賞与額) SELECT WoID,賞与額 FROM 賞与"
+                            ocd.CommandText = "INSERT INTO 賞与 (WoID,賞与額,支給年月) SELECT WoID,賞与額,? FROM 賞与"
+                            ocd.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
 
                             ocd.ExecuteNonQuery()
 
@@ -336,14 +337,18 @@ Partial Public Class 賞与の設定A
 
         Else
 
-            ' dt2 and dt3 are each expected to hold at least one row, and only the first is used.
-            txtWoID.Text = dt2.AsEnumerable(0)("整理番号").ToString
-            社員氏名.Text = dt2.AsEnumerable(0)("氏名").ToString
-            年齢.Text = dt2.AsEnumerable(0)("年齢").ToString
-            年齢給.Text = dt3.AsEnumerable(0)("年齢給").ToString
-            能力給.Text = dt3.AsEnumerable(0)("能力給").ToString
-            等級.Text = dt3.AsEnumerable(0)("等級").ToString
-            基本給.Text = dt3.AsEnumerable(0)("基本給").ToString
+            ' Only the first row of dt2 and dt3 is used; an empty table leaves its boxes as they are.
+            If dt2.Rows.Count > 0 Then
+                txtWoID.Text = dt2.AsEnumerable(0)("整理番号").ToString
+                社員氏名.Text = dt2.AsEnumerable(0)("氏名").ToString
+                年齢.Text = dt2.AsEnumerable(0)("年齢").ToString
+            End If
+            If dt3.Rows.Count > 0 Then
+                年齢給.Text = dt3.AsEnumerable(0)("年齢給").ToString
+                能力給.Text = dt3.AsEnumerable(0)("能力給").ToString
+                等級.Text = dt3.AsEnumerable(0)("等級").ToString
+                基本給.Text = dt3.AsEnumerable(0)("基本給").ToString
+            End If
 
             '今月が6~10月であれば、支給年月を7月に自動設定
             If Month(Now()) >= 6 And Month(Now()) <= 10 Then

@@ -31,6 +31,7 @@ Partial Public Class 源泉徴収簿一覧
 
         'Excel.Applicationの生成
         msftApp = New Microsoft.Office.Interop.Excel.Application
+        Try
 
         'Excel.Workbooksの取得
         msftBooks = msftApp.Workbooks
@@ -182,6 +183,7 @@ Partial Public Class 源泉徴収簿一覧
                 プリント枚数.ShowDialog()
         End Select
 
+        Finally
         '処理が終わったところでオブジェクトを破棄
         MRComObject(msftSheet)
         ' Child objects are released before their parents, and Quit is called before the
@@ -189,8 +191,10 @@ Partial Public Class 源泉徴収簿一覧
         MRComObject(msftSheets)
         MRComObject(msftBook)
         MRComObject(msftBooks)
+        msftApp.DisplayAlerts = False
         msftApp.Quit()
         MRComObject(msftApp)
+        End Try
 
     End Sub
 

@@ -606,7 +606,7 @@ Partial Public Class 給与データ入力
         ' ends up above other windows.
         TopMost = True
 
-        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+        System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 
     End Sub
 End Class

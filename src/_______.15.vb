@@ -1006,7 +1006,7 @@ Partial Public Class 給与データ入力
         Next
 
 
-        Cursor.Current = Cursors.WaitCursor
+        Cursor.Current = Cursors.Default
 
 
     End Sub

@@ -587,7 +587,7 @@ Partial Public Class 給与明細書
         Dsyouyo.SelectCommand.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
         ' CInt throws InvalidCastException when the code box is blank or non-numeric, before any
         ' payslip field has changed.
-        Dsyouyo.SelectCommand.Parameters.AddWithValue("@WoID", CInt(txt社員コード.Text))
+        Dsyouyo.SelectCommand.Parameters.AddWithValue("@WoID", CInt(txt社員コード.Text) - 1)
         Dtyouyo = New DataTable
         Dsyouyo.Fill(Dtyouyo)
 
@@ -642,12 +642,15 @@ Partial Public Class 給与明細書
                 T年末調整不足額 = CDec(Int(arr年末調整不足額(i).Text))
                 T差引支給額 = CDec(Int(arr差引支給額(i).Text))
 
-                ' ElementAtOrDefault(0) returns Nothing when no 給与 row matched the period and
-                ' code, and .Item then throws NullReferenceException; the same holds for 所属コード
-                ' below. 実施年月 is selected twice, once through 給与.* and once by name, so it is read
+                ' When no 給与 row matched the period and code, 所属コード is left blank and the
+                ' month stays as shown. 実施年月 is selected twice, once through 給与.* and once by name, so it is read
                 ' here by its table-qualified name.
-                txt支給年月.Text = Dtyouyo.AsEnumerable().ElementAtOrDefault(0).Item("給与.実施年月").ToString
-                txt所属コード.Text = Dtyouyo.AsEnumerable().ElementAtOrDefault(0).Item("所属コード").ToString
+                If Dtyouyo.Rows.Count > 0 Then
+                    txt支給年月.Text = Dtyouyo.AsEnumerable().ElementAtOrDefault(0).Item("給与.実施年月").ToString
+                    txt所属コード.Text = Dtyouyo.AsEnumerable().ElementAtOrDefault(0).Item("所属コード").ToString
+                Else
+                    txt所属コード.Text = ""
+                End If
                 ' Writes back the same code already set after the decrement.
                 txt社員コード.Text = i + 1
                 txt氏名.Text = arr氏名(i).Text

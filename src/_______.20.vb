@@ -30,12 +30,12 @@ Partial Public Class 過不足金額一覧
 
         Dim txt氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
 
-        ' The page fills only when the table holds 51 to 60 rows; any other count, including more
-        ' than 60, shows the message and clears the names instead.
-        If mydtb.Rows.Count > 50 And mydtb.Rows.Count <= 60 Then
+        ' The page fills whenever the table holds more than 50 rows, taking at most rows 51 to 60;
+        ' otherwise it shows the message and clears the names instead.
+        If mydtb.Rows.Count > 50 Then
             ' i - 50 runs from 0 to at most 9, one box per row; with 53 rows only slots 0 to 2 are
             ' written and the other seven keep their previous text.
-            For i = 50 To mydtb.Rows.Count - 1
+            For i = 50 To Math.Min(mydtb.Rows.Count, 60) - 1
                 txt氏名(i - 50).Text = mydtb(i).Item("氏名").ToString
 
                 Dim txtc取得税額() As TextBox = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
@@ -53,19 +53,19 @@ Partial Public Class 過不足金額一覧
                 ' must already hold a number for this row.
                 txtc取得税額(i - 50).Text = txtc前年の取得税額(i - 49).Text
 
-                ' The text converts to Boolean: any nonzero number takes the first branch and "0"
-                ' the second; an empty box or other non-numeric text throws InvalidCastException.
-                If txtc取得税額(i - 50).Text Then
+                ' The text converts to a number: a negative difference (an excess) takes the first
+                ' branch and zero or a shortfall the second; an empty box or other non-numeric text
+                ' throws InvalidCastException.
+                If CDbl(txtc取得税額(i - 50).Text) < 0 Then
 
-                    ' The box being written is also an input, so a second click adds to the value
-                    ' left by the first. With a difference of 1200, 300 already in this box and 0
-                    ' unpaid: -1200 + 300 + 0 = -900.
-                    txt現年度最後の給与から税数額に充当(i - 50).Text = -txtc取得税額(i - 50).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 50).Text), 0, txt現年度最後の給与から税数額に充当(i - 50).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 50).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 50).Text)
+                    ' The box being written is not read, so a second click gives the same value as
+                    ' the first. With a difference of -1200 and 0 unpaid: 1200 + 0 = 1200.
+                    txt現年度最後の給与から税数額に充当(i - 50).Text = -txtc取得税額(i - 50).Text + IIf(txt現年度未払い給与に関わる税額に充当(i - 50).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 50).Text)
                     ' Both refund boxes take the same figure as the box just computed.
                     txt次年度への還付(i - 50).Text = txt現年度最後の給与から税数額に充当(i - 50).Text
                     txt本年中に還付する税額(i - 50).Text = txt現年度最後の給与から税数額に充当(i - 50).Text
                 Else
-                    txt現年度最後の給与から徴収する税額(i - 50).Text = txtc取得税額(i - 50).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 50).Text), 0, txt現年度最後の給与から税数額に充当(i - 50).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 50).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 50).Text)
+                    txt現年度最後の給与から徴収する税額(i - 50).Text = CDbl(txtc取得税額(i - 50).Text) + IIf(txt現年度最後の給与から税数額に充当(i - 50).Text = "", 0, txt現年度最後の給与から税数額に充当(i - 50).Text) + IIf(txt現年度未払い給与に関わる税額に充当(i - 50).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 50).Text)
 
                 End If
             Next
@@ -101,9 +101,9 @@ Partial Public Class 過不足金額一覧
 
         Dim txt氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
 
-        ' Fills only when the table holds 61 to 70 rows; any other count shows the message.
-        If mydtb.Rows.Count > 60 And mydtb.Rows.Count <= 70 Then
-            For i = 60 To mydtb.Rows.Count - 1
+        ' Fills whenever the table holds more than 60 rows; otherwise it shows the message.
+        If mydtb.Rows.Count > 60 Then
+            For i = 60 To Math.Min(mydtb.Rows.Count, 70) - 1
                 txt氏名(i - 60).Text = mydtb(i).Item("氏名").ToString
 
                 Dim txtc取得税額() As TextBox = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
@@ -123,9 +123,9 @@ Partial Public Class 過不足金額一覧
                 ' InvalidCastException.
                 If txtc取得税額(i - 60).Text Then
 
-                    ' Reads its own target box too, so repeated clicks accumulate on the previous
+                    ' Does not read its own target box, so repeated clicks give the same
                     ' result.
-                    txt現年度最後の給与から税数額に充当(i - 60).Text = -txtc取得税額(i - 60).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 60).Text), 0, txt現年度最後の給与から税数額に充当(i - 60).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 60).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 60).Text)
+                    txt現年度最後の給与から税数額に充当(i - 60).Text = -txtc取得税額(i - 60).Text + IIf(txt現年度未払い給与に関わる税額に充当(i - 60).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 60).Text)
                     txt次年度への還付(i - 60).Text = txt現年度最後の給与から税数額に充当(i - 60).Text
                     txt本年中に還付する税額(i - 60).Text = txt現年度最後の給与から税数額に充当(i - 60).Text
                 Else
@@ -163,9 +163,9 @@ Partial Public Class 過不足金額一覧
 
         Dim txt氏名() As TextBox = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
 
-        ' Fills only when the table holds 71 to 80 rows; any other count shows the message.
-        If mydtb.Rows.Count > 70 And mydtb.Rows.Count <= 80 Then
-            For i = 70 To mydtb.Rows.Count - 1
+        ' Fills whenever the table holds more than 70 rows; otherwise it shows the message.
+        If mydtb.Rows.Count > 70 Then
+            For i = 70 To Math.Min(mydtb.Rows.Count, 80) - 1
                 txt氏名(i - 70).Text = mydtb(i).Item("氏名").ToString
 
                 Dim txtc取得税額() As TextBox = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}

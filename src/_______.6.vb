@@ -41,8 +41,12 @@ Partial Public Class 源泉徴収簿一覧
         e.Graphics.DrawString(年号, fnt1, brs2, 12, 25)
 
         e.Graphics.DrawString(年号, fnt1, brs, 8, 21)
+        fnt1.Dispose()
+        brs.Dispose()
+        brs2.Dispose()
 
         fnt2 = New System.Drawing.Font("MS UI Gothic", 23, FontStyle.Regular)
+        fnt2.Dispose()
 
     End Sub
 

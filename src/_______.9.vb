@@ -818,7 +818,7 @@ Partial Public Class 源泉徴収簿一覧
                     ' Val reads leading digits and returns 0 for empty or non-numeric text. So a
                     ' blank or non-numeric box gives 給与, and any nonzero amount gives 給与賞与. IIf
                     ' evaluates both strings either way.
-                    WOID.種別 = IIf(Val(TXT_7(iCounter9).Text) = 0, "給与", "給与賞与")
+                    WOID.種別 = IIf(Val(TB賞与小計(iCounter9).Text) = 0, "給与", "給与賞与")
                     ' Unlike Val on the line above, Int converts the whole text to a number. Empty
                     ' or non-numeric text therefore throws, and the Catch below handles it. Int
                     ' truncates fractions downward. For example, 300000 salary and 500000 bonus

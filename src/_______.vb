@@ -47,8 +47,8 @@ Module 厚生年金標準報酬
         If 給与DT1.Rows.Count > 0 And 給与DT2.Rows.Count > 0 And 給与DT3.Rows.Count > 0 Then
             基本月額 = Int((Val(給与DT1(0)("基本給及び諸手当の合計").ToString) + Val(給与DT2(0)("基本給及び諸手当の合計").ToString) + Val(給与DT3(0)("基本給及び諸手当の合計").ToString)) / 3)
         End If
-        ' Only these month mixes are handled: all three, April only, April and May, May only, and
-        ' May and June. June only, April with June, or no months at all leave the amount at 0.
+        ' Every month mix is averaged over the months present. No months at all leaves the
+        ' amount at 0.
         If 給与DT1.Rows.Count > 0 And 給与DT2.Rows.Count = 0 And 給与DT3.Rows.Count = 0 Then
             基本月額 = Int(Val(給与DT1(0)("基本給及び諸手当の合計").ToString))
         End If
@@ -64,9 +64,17 @@ Module 厚生年金標準報酬
             基本月額 = Int((Val(給与DT2(0)("基本給及び諸手当の合計").ToString) + Val(給与DT3(0)("基本給及び諸手当の合計").ToString)) / 2)
         End If
 
-        ' Row 0 is tested only against its own lower limit, so any amount below it takes row 0's
+        If 給与DT1.Rows.Count = 0 And 給与DT2.Rows.Count = 0 And 給与DT3.Rows.Count > 0 Then
+            基本月額 = Int(Val(給与DT3(0)("基本給及び諸手当の合計").ToString))
+        End If
+
+        If 給与DT1.Rows.Count > 0 And 給与DT2.Rows.Count = 0 And 給与DT3.Rows.Count > 0 Then
+            基本月額 = Int((Val(給与DT1(0)("基本給及び諸手当の合計").ToString) + Val(給与DT3(0)("基本給及び諸手当の合計").ToString)) / 2)
+        End If
+
+        ' Row 0 is tested only against row 1's lower limit, so any amount below it takes row 0's
         ' value.
-        If 基本月額 < Val(保険料DT(0)("報酬月額下限").ToString) Then
+        If 基本月額 < Val(保険料DT(1)("報酬月額下限").ToString) Then
             基本データ.txt厚生年金保険標準報酬月額.Text = Val(保険料DT(0)("標準報酬月額").ToString)
         End If
         ' Each band is half-open: the lower limit is included and the upper limit is excluded.
@@ -181,7 +189,7 @@ Module 厚生年金標準報酬
         ' Int on the textbox string converts it with the current culture first. Unlike Val, empty
         ' or non-numeric text raises a conversion error instead of giving 0. The text is read and
         ' converted again in every condition.
-        If Int(勤怠データ.txt支給金額.Text) < Val(保険料DT(0)("報酬月額下限").ToString) Then
+        If Int(勤怠データ.txt支給金額.Text) < Val(保険料DT(1)("報酬月額下限").ToString) Then
             基本データ.txt厚生年金保険標準報酬日額.Text = Val(保険料DT(0)("標準報酬日額").ToString)
         End If
         ' The bands are half-open on the monthly limits, as in 月額, and a later matching row

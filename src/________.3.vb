@@ -39,10 +39,11 @@ Partial Public Class 個人別賞与一覧表
         Dim dt As New DataTable
         da.Fill(dt)
 
-        ' If no row has this number, 氏名 keeps the previous employee's name even though the number
-        ' has changed.
+        ' If no row has this number, 氏名 is cleared so no earlier name stays with the new number.
         If dt.Rows.Count > 0 Then
             氏名.Text = dt(0).Item("氏名").ToString
+        Else
+            氏名.Text = ""
         End If
 
         RefreshData()
@@ -70,9 +71,10 @@ Partial Public Class 個人別賞与一覧表
 
         Dim intNumber As Integer
         intNumber = Val(txt整理番号.Text)
-        ' The last number is taken as the row count, so this lands on the last record only while
-        ' 整理番号 runs 1..N with no gaps.
-        intNumber = dt1.Rows.Count
+        ' The last number is taken from the final row in 整理番号 order.
+        If dt1.Rows.Count > 0 Then
+            intNumber = CInt(dt1(dt1.Rows.Count - 1).Item("整理番号"))
+        End If
         txt整理番号.Text = CStr(intNumber)
 
         'データソース
@@ -115,8 +117,18 @@ Partial Public Class 個人別賞与一覧表
         Dim dt As New DataTable
         da.Fill(dt)
 
-        ' dt(0) throws when no 賞与 row matches the selected month. The heading uses the first three
-        ' characters of 支給年月 followed by 年度.
+        ' When no 賞与 row matches the selected month, Excel is closed and nothing is written. The
+        ' heading uses the first three characters of 支給年月 followed by 年度.
+        If dt.Rows.Count = 0 Then
+            xlBook.Close(False)
+            MRComObject(xlSheet)
+            MRComObject(xlSheets)
+            MRComObject(xlBook)
+            MRComObject(xlBooks)
+            xlApp.Quit()
+            MRComObject(xlApp)
+            Exit Sub
+        End If
         xlSheet.Cells(3, 2) = "個人別賞与一覧表" & "（" & Strings.Left(dt(0).Item("支給年月").ToString, 3) & "年度）"
         xlSheet.Cells(5, 3) = 氏名.Text
         With xlSheet
@@ -205,6 +217,12 @@ Partial Public Class 個人別賞与一覧表
             Case vbYes
                 プリント枚数.ShowDialog()
             Case vbNo
+                MRComObject(xlSheet)
+                MRComObject(xlSheets)
+                MRComObject(xlBook)
+                MRComObject(xlBooks)
+                xlApp.Quit()
+                MRComObject(xlApp)
                 Exit Sub
         End Select
 

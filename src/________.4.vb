@@ -256,15 +256,18 @@ Module 健康保険標準報酬
         Adapter4.Fill(DataTable4)
 
         ' The same 'H' key format applies: 2017 gives 'H29.04', 'H29.05' and 'H29.06'.
-        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".04'", Conn)
+        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".04' And WoID=?", Conn)
+        Adapter0.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable0 As New DataTable()
         Adapter0.Fill(DataTable0)
 
-        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".05'", Conn)
+        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".05' And WoID=?", Conn)
+        Adapter1.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable1 As New DataTable()
         Adapter1.Fill(DataTable1)
 
-        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".06'", Conn)
+        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".06' And WoID=?", Conn)
+        Adapter2.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable2 As New DataTable()
         Adapter2.Fill(DataTable2)
 

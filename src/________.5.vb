@@ -51,6 +51,8 @@ Partial Public Class 基本データ一覧表
         ' it, and reversing the two calls would hide the text under its shadow.
         e.Graphics.DrawString(Text, HFont, SB1, 42, 25)
         e.Graphics.DrawString(Text, HFont, SB2, 38, 21)
+        HFont.Dispose() : Font1.Dispose()
+        SB1.Dispose() : SB2.Dispose()
     End Sub
 
     ''' <summary>
@@ -291,6 +293,7 @@ Partial Public Class 基本データ一覧表
         txtA合計.Text = 合計10.ToString("#,##0")
         txtB合計.Text = 合計11.ToString("#,##0")
         txtC合計.Text = 合計12.ToString("#,##0")
+        txtD合計.Text = 合計13.ToString("#,##0")
         txtE合計.Text = 合計14.ToString("#,##0")
         txtF合計.Text = 合計15.ToString("#,##0")
         txtG合計.Text = 合計16.ToString("#,##0")

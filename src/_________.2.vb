@@ -120,6 +120,10 @@ Partial Public Class 基本給設定_見直し
         e.Graphics.DrawString(txt, fn, brush2, 33, 55)
         Dim fn2 As Font
         fn2 = New Font("MS UI Gothic", 23, FontStyle.Regular)
+        fn.Dispose()
+        fn2.Dispose()
+        brush1.Dispose()
+        brush2.Dispose()
 
     End Sub
 #End Region

@@ -36,6 +36,7 @@ Partial Public Class 基本給設定_見直し
         ' Excel runs hidden. Every COM object taken from it below is released at the end so the
         ' process can exit.
         xlApp = New Microsoft.Office.Interop.Excel.Application
+        Try
         xlBooks = xlApp.Workbooks
         ' The template is opened from a fixed path and saved as a new .xlsx, so the template file
         ' itself is never changed.
@@ -68,7 +69,7 @@ Partial Public Class 基本給設定_見直し
             xlApp.CutCopyMode = False
             xlSheet.Range("B8:O8").Copy()
             xlSheet.Cells(10 + iRow, 2).Select()
-            xlSheet.Range("B8:O8").PasteSpecial(Microsoft.Office.Interop.Excel.XlPasteType.xlPasteFormats, Microsoft.Office.Interop.Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone, False, False)
+            xlSheet.Cells(11 + iRow, 2).PasteSpecial(Microsoft.Office.Interop.Excel.XlPasteType.xlPasteFormats, Microsoft.Office.Interop.Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone, False, False)
         Next
 
         With xlSheet
@@ -196,6 +197,7 @@ Partial Public Class 基本給設定_見直し
 
         End Select
 
+        Finally
         'Close
         MRComObject(xlSheet)
         ' Children are released before their parents: sheet, sheets, book, books. The application
@@ -205,8 +207,10 @@ Partial Public Class 基本給設定_見直し
         MRComObject(xlBooks)
 
         'Quit, Release
+        xlApp.DisplayAlerts = False
         xlApp.Quit()
         MRComObject(xlApp)
+        End Try
     End Sub
 
 #Region "Excel関数"
@@ -278,10 +282,13 @@ Partial Public Class 基本給設定_見直し
             .DropDownStyle = ComboBoxStyle.DropDown
 
             '幅（A列、B列、C列、D列や項目　それぞれの幅）
-            haba(0) = CreateGraphics.MeasureString(StrDup(3, "#"), Font)
-            ' Each width is the measured size of a run of '#' in the form font, for example 8
-            ' characters for the amount column.
-            haba(1) = CreateGraphics.MeasureString(StrDup(8, "#"), Font)
+            Array.Clear(haba, 0, haba.Length)
+            Using g As Graphics = CreateGraphics()
+                haba(0) = g.MeasureString(StrDup(3, "#"), Font)
+                ' Each width is the measured size of a run of '#' in the form font, for example 8
+                ' characters for the amount column.
+                haba(1) = g.MeasureString(StrDup(8, "#"), Font)
+            End Using
 
             '幅がある場合全て4ピクセル増やして見やすくする
             For habaUpdown = 0 To 0 + 6
@@ -325,15 +332,15 @@ Partial Public Class 基本給設定_見直し
             If Me.Enabled Then
                 If (e.State And DrawItemState.Selected) <> 0 Then
                     With e.Graphics
-                        .FillRectangle(New SolidBrush(SystemColors.Highlight), rc)
+                        .FillRectangle(SystemBrushes.Highlight, rc)
                     End With
                 Else
                     With e.Graphics
-                        .FillRectangle(New SolidBrush(SystemColors.Window), rc)
+                        .FillRectangle(SystemBrushes.Window, rc)
                     End With
                 End If
             Else
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.Control), rc)
+                e.Graphics.FillRectangle(SystemBrushes.Control, rc)
             End If
 
             'テキスト
@@ -362,14 +369,14 @@ Partial Public Class 基本給設定_見直し
                         '背景色
                         If (e.State And DrawItemState.Selected) <> 0 Then
                             e.Graphics.DrawString(str, e.Font, _
-                                                    New SolidBrush(SystemColors.HighlightText), rcSub)
+                                                    SystemBrushes.HighlightText, rcSub)
                         Else
                             e.Graphics.DrawString(str, e.Font, _
-                                                    New SolidBrush(SystemColors.ControlText), rcSub)
+                                                    SystemBrushes.ControlText, rcSub)
                         End If
 
                         ' A separator is drawn at the column's right edge.
-                        e.Graphics.DrawLine(New Pen(SystemColors.ControlDark), _
+                        e.Graphics.DrawLine(SystemPens.ControlDark, _
                                             habaX(j), e.Bounds.Top, habaX(j), e.Bounds.Bottom)
                     End If
                 Next
@@ -377,7 +384,7 @@ Partial Public Class 基本給設定_見直し
                 ' Index -1 is drawn when there is no item to show, such as the edit portion with
                 ' nothing selected.
                 e.Graphics.DrawString("", e.Font, _
-                                        New SolidBrush(SystemColors.ControlText), rc)
+                                        SystemBrushes.ControlText, rc)
             End If
 
         Catch ex As Exception
@@ -398,9 +405,12 @@ Partial Public Class 基本給設定_見直し
             .DropDownStyle = ComboBoxStyle.DropDown
 
             '幅（等級　号　金額　）
-            haba(0) = CreateGraphics.MeasureString(StrDup(3, "#"), Font)
-            haba(1) = CreateGraphics.MeasureString(StrDup(3, "#"), Font)
-            haba(2) = CreateGraphics.MeasureString(StrDup(8, "#"), Font)
+            Array.Clear(haba, 0, haba.Length)
+            Using g As Graphics = CreateGraphics()
+                haba(0) = g.MeasureString(StrDup(3, "#"), Font)
+                haba(1) = g.MeasureString(StrDup(3, "#"), Font)
+                haba(2) = g.MeasureString(StrDup(8, "#"), Font)
+            End Using
 
             '幅がある場合全て4ピクセル増やして見やすくする
             For habaUpdown = 0 To 0 + 6
@@ -438,15 +448,15 @@ Partial Public Class 基本給設定_見直し
             If Me.Enabled Then
                 If (e.State And DrawItemState.Selected) <> 0 Then
                     With e.Graphics
-                        .FillRectangle(New SolidBrush(SystemColors.Highlight), rc)
+                        .FillRectangle(SystemBrushes.Highlight, rc)
                     End With
                 Else
                     With e.Graphics
-                        .FillRectangle(New SolidBrush(SystemColors.Window), rc)
+                        .FillRectangle(SystemBrushes.Window, rc)
                     End With
                 End If
             Else
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.Control), rc)
+                e.Graphics.FillRectangle(SystemBrushes.Control, rc)
             End If
 
             If (e.Index > -1) Then
@@ -470,19 +480,19 @@ Partial Public Class 基本給設定_見直し
                         '背景色
                         If (e.State And DrawItemState.Selected) <> 0 Then
                             e.Graphics.DrawString(str, e.Font, _
-                                                    New SolidBrush(SystemColors.HighlightText), rcSub)
+                                                    SystemBrushes.HighlightText, rcSub)
                         Else
                             e.Graphics.DrawString(str, e.Font, _
-                                                    New SolidBrush(SystemColors.ControlText), rcSub)
+                                                    SystemBrushes.ControlText, rcSub)
                         End If
 
-                        e.Graphics.DrawLine(New Pen(SystemColors.ControlDark), _
+                        e.Graphics.DrawLine(SystemPens.ControlDark, _
                                             habaX(j), e.Bounds.Top, habaX(j), e.Bounds.Bottom)
                     End If
                 Next
             Else
                 e.Graphics.DrawString("", e.Font, _
-                                        New SolidBrush(SystemColors.ControlText), rc)
+                                        SystemBrushes.ControlText, rc)
             End If
 
         Catch ex As Exception

@@ -30,9 +30,11 @@ Public Class 年末調整の事務手順
         ' Silver is drawn first, 4 px right and down of the purple copy (257,59 against 253,55),
         ' so the purple text lands on top and the silver shows as a drop shadow. Swapping the two
         ' calls would hide the purple under the shadow.
-        e.Graphics.DrawString(Label26.Text, font1, New SolidBrush(Color.Silver), 257, 59)
-        e.Graphics.DrawString(Label26.Text, font1, New SolidBrush(Color.Purple), 253, 55)
+        e.Graphics.DrawString(Label26.Text, font1, Brushes.Silver, 257, 59)
+        e.Graphics.DrawString(Label26.Text, font1, Brushes.Purple, 253, 55)
         Dim font实线 As New Font("MS UI Gothic", 23, FontStyle.Regular)
+        font1.Dispose()
+        font实线.Dispose()
 
 
     End Sub

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Saves the housing-loan deduction settings entered on 年末調整関連 to the 住宅借入金特別控除 table, inserting
-''' when the table is empty and updating otherwise.
+''' when no row has the entered 適用年度 and updating that year's row otherwise.
 ''' </summary>
 Module 住宅借入金等特別控除
 
@@ -9,8 +9,8 @@ Module 住宅借入金等特別控除
 
         Dim CN As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        ' Fill opens and closes CN itself, and all rows are loaded only so they can be counted
-        ' here.
+        ' Fill opens and closes CN itself, and all rows are loaded only so they can be searched
+        ' for the year here.
         Dim MyAdapter As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 住宅借入金特別控除", CN)
         Dim MyTable As New DataTable
         ' Holds the MsgBox result, not a row count.
@@ -18,10 +18,9 @@ Module 住宅借入金等特別控除
 
         MyAdapter.Fill(MyTable)
 
-        ' Only an empty table leads to an insert. Any existing row, whatever its year, sends the
-        ' save to the UPDATE branch. There, a year with no matching row changes nothing and shows
-        ' no message.
-        If MyTable.Rows.Count = 0 Then
+        ' A year with no existing row leads to an insert. A year that already has a row sends the
+        ' save to the UPDATE branch.
+        If Not 該当年度あり(MyTable, 年末調整関連.住宅借入金関連適用年度.Text) Then
 
             レコード数 = MsgBox("新規レコードとして登録します。", MsgBoxStyle.YesNo, "新規登録")
 
@@ -274,27 +273,27 @@ Module 住宅借入金等特別控除
                         cmd.Parameters.AddWithValue("@控除率20", Val(.控除率20.Text))
                         cmd.Parameters.AddWithValue("@控除率21", Val(.控除率21.Text))
                         ' Limits go through Val as Double, so "4000000円" is stored as 4000000.
-                        cmd.Parameters.AddWithValue("@控除限度額1", Val(.控除限度額1.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額2", Val(.控除限度額2.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額3", Val(.控除限度額3.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額4", Val(.控除限度額4.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額5", Val(.控除限度額5.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額6", Val(.控除限度額6.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額7", Val(.控除限度額7.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額8", Val(.控除限度額8.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額9", Val(.控除限度額9.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額10", Val(.控除限度額10.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額11", Val(.控除限度額11.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額12", Val(.控除限度額12.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額13", Val(.控除限度額13.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額14", Val(.控除限度額14.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額15", Val(.控除限度額15.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額16", Val(.控除限度額16.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額17", Val(.控除限度額17.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額18", Val(.控除限度額18.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額19", Val(.控除限度額19.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額20", Val(.控除限度額20.Text))
-                        cmd.Parameters.AddWithValue("@控除限度額21", Val(.控除限度額21.Text))
+                        cmd.Parameters.AddWithValue("@控除限度額1", Val(.控除限度額1.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額2", Val(.控除限度額2.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額3", Val(.控除限度額3.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額4", Val(.控除限度額4.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額5", Val(.控除限度額5.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額6", Val(.控除限度額6.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額7", Val(.控除限度額7.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額8", Val(.控除限度額8.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額9", Val(.控除限度額9.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額10", Val(.控除限度額10.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額11", Val(.控除限度額11.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額12", Val(.控除限度額12.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額13", Val(.控除限度額13.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額14", Val(.控除限度額14.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額15", Val(.控除限度額15.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額16", Val(.控除限度額16.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額17", Val(.控除限度額17.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額18", Val(.控除限度額18.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額19", Val(.控除限度額19.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額20", Val(.控除限度額20.Text.Replace(",", "")))
+                        cmd.Parameters.AddWithValue("@控除限度額21", Val(.控除限度額21.Text.Replace(",", "")))
                         ' This must stay the last parameter because it binds to the WHERE
                         ' placeholder.
                         cmd.Parameters.AddWithValue("@適用年度", .住宅借入金関連適用年度.Text)
@@ -315,4 +314,11 @@ Module 住宅借入金等特別控除
         End If
 
     End Sub
+
+    Private Function 該当年度あり(ByVal 表 As DataTable, ByVal 年度 As String) As Boolean
+        For Each 行 As DataRow In 表.Rows
+            If Convert.ToString(行("適用年度")) = 年度 Then Return True
+        Next
+        Return False
+    End Function
 End Module

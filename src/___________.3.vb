@@ -35,6 +35,7 @@ Partial Public Class 保険料控除申告書データ
         ' Each click starts a separate Excel instance. The release steps at the end are what let
         ' it exit.
         objMoreExcelApp = New Excel.Application
+        Try
 
         objExcelBooks = objMoreExcelApp.Workbooks
 
@@ -141,14 +142,17 @@ Partial Public Class 保険料控除申告書データ
                 Exit Sub
         End Select
 
+        Finally
         ' Child objects are released before their parents and before Quit. A reference left open
         ' keeps the Excel process alive.
         MRComObject(objExcelSheet)
         MRComObject(objExcelSheets)
         MRComObject(objExcelBook)
         MRComObject(objExcelBooks)
+        objMoreExcelApp.DisplayAlerts = False
         objMoreExcelApp.Quit()
         MRComObject(objMoreExcelApp)
+        End Try
 
     End Sub
 

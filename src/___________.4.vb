@@ -76,6 +76,10 @@ Partial Public Class 配偶者特別控除の申告書
         e.Graphics.DrawString(str1, fnt, back_brush1, 22, 25)  ' 右下にずらして影を描画
         e.Graphics.DrawString(str1, fnt, front_brush, 18, 21)  ' 対象文字をフロントブラシで描画(本体)
         fnt2 = New Font("MS UI Gothic", 23, FontStyle.Regular)
+        fnt2.Dispose()
+        fnt.Dispose()
+        back_brush1.Dispose()
+        front_brush.Dispose()
 
 
     End Sub

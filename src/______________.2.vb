@@ -25,6 +25,10 @@ Public Class 配偶者特別控除チェックリスト
         e.Graphics.DrawString(Str, fnt, sb, 77 + 0, 21 + 3)
         e.Graphics.DrawString(Str, fnt, sb2, 77 - 4, 21 - 1)
         fnt2 = New Font("MS UI Gothic", 23, FontStyle.Regular)
+        fnt2.Dispose()
+        fnt.Dispose()
+        sb.Dispose()
+        sb2.Dispose()
 
 
     End Sub

@@ -22,7 +22,11 @@ Public Class 扶養控除等関係チェックリスト
         ' a shadow.
         e.Graphics.DrawString(str, font, br, 37, 24)
         e.Graphics.DrawString(str, font, br1, 33, 20)
+        font.Dispose()
+        br.Dispose()
+        br1.Dispose()
         Dim f As New Font("MS UI Gothic", 23, FontStyle.Regular)
+        f.Dispose()
 
     End Sub
 

@@ -61,7 +61,7 @@ Partial Public Class 給与体系
                     ' grid. The row actually selected comes from 年齢, not from this matching row.
                     If dtkakettu(0)("年齢給").ToString = DataGridView1.Rows(row).Cells(0).Value Then
                         DataGridView1.Rows(0).Selected = False
-                        ' Ages 18–21 map to rows 1–4. From 23 up, the row is the age minus 18,
+                        ' Ages 18–21 map to rows 1–4. From 22 up, the row is the age minus 18,
                         ' e.g. 40 → row 22. Every age of 60 or more shares row 42. Any other age
                         ' selects nothing and leaves nensou as it was.
                         Select Case dtkakettu(0)("年齢").ToString
@@ -79,7 +79,7 @@ Partial Public Class 給与体系
                                 DataGridView1.Rows(3).Selected = True
                                 nensou = DataGridView1.Rows(3).Cells(0).Value
 
-                            Case 21
+                            Case 21, 22
                                 DataGridView1.Rows(4).Selected = True
                                 nensou = DataGridView1.Rows(4).Cells(0).Value
 

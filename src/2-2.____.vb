@@ -60,7 +60,7 @@ Partial Public Class 給与体系
                     If Dbt(0).Item("年齢給").ToString = DataGridView1.Rows(i).Cells(0).Value Then
                         DataGridView1.Rows(0).Selected = False
                         ' 年齢 is text while the cases are numbers, so the comparison is numeric.
-                        ' For 18 to 21 the row is age − 17 (18 → row 1). For 23 to 59 it is age −
+                        ' For 18 to 21 the row is age − 17 (18 → row 1). For 22 to 59 it is age −
                         ' 18 (30 → row 12).
                         Select Case Dbt(0).Item("年齢").ToString
                             '見直された年齢が１８歳ならば
@@ -73,7 +73,7 @@ Partial Public Class 給与体系
                             Case 20
                                 DataGridView1.Rows(3).Selected = True
                                 susAge = DataGridView1.Rows(3).Cells(0).Value
-                            Case 21
+                            Case 21, 22
                                 DataGridView1.Rows(4).Selected = True
                                 susAge = DataGridView1.Rows(4).Cells(0).Value
                             Case 23

@@ -201,6 +201,8 @@ Partial Public Class 給与体系
             ' matched, both parts stay 0 and the result is "\0".
             Dim 金額 As Decimal = 基本給.Text
             基本給.Text = "\" & 金額.ToString("#,##0")
+        Else
+            基本給.Text = ""
         End If
     End Sub
 End Class

@@ -41,8 +41,8 @@ Partial Public Class 給与体系
             DataGridView2.Rows(i).Selected = False
         Next
 
-        ' The same 整理番号 is the WoID key of the reviewed settings. When no row exists, 基本給 keeps
-        ' whatever it showed before.
+        ' The same 整理番号 is the WoID key of the reviewed settings. When no row exists, 基本給 is
+        ' cleared.
         Dim sql As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM 基本給設定見直し WHERE WoID=?", Dbcon)
         sql.SelectCommand.Parameters.AddWithValue("?", txt実施者整理番号.Text)
         Dim Dbt As DataTable = New DataTable
@@ -222,6 +222,8 @@ Partial Public Class 給与体系
             '表示方法を整える
             基本給.Text = "\" & lstBas.ToString("#,##0")
 
+        Else
+            基本給.Text = ""
         End If
 
     End Sub

@@ -419,6 +419,7 @@ Module 登録保存
                     Catch ex As Exception
                         '更新エラーの調査とユーザーへの通知
                         MessageBox.Show(ex.Message, "行の追加")
+                        If row基本データ.RowState = DataRowState.Added Then row基本データ.RejectChanges()
                         Return
                     End Try
                 Else
@@ -495,6 +496,7 @@ Module 登録保存
                         Catch ex As Exception
                             '更新エラーの調査とユーザーへの通知
                             MessageBox.Show(ex.Message, "行の追加")
+                            If row見直し.RowState = DataRowState.Added Then row見直し.RejectChanges()
                             Return
                         End Try
                     Else
@@ -622,6 +624,7 @@ Module 登録保存
                     Catch ex As Exception
                         '更新エラーの調査とユーザーへの通知
                         MsgBox(ex.Message, , .Text)
+                        If row実施者.RowState = DataRowState.Added Then row実施者.RejectChanges()
                         Return
                     End Try
 

@@ -271,4 +271,36 @@ Public Class RegistrationTests
         CollectionAssert.Contains(Messages, "「資格」が選択されていません")
         Assert.AreEqual(0, New 給与計算体験版DBDataSetTableAdapters.サービス実施者TableAdapter().GetData().Count)
     End Sub
+
+    <Test>
+    Public Sub 確認で断られた新しいスタッフはどの表にも書かれない()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        ' 勤務時間帯1 の終了を入れ忘れる
+        f.txt勤務時間帯開始1.Text = "09:00"
+        スタッフを登録(f, 1, "山田花子", "250000")
+
+        CollectionAssert.Contains(Messages, "「勤務時間帯1終了」が記入されていません")
+        For Each 表 In {"tblWorkOrder", "基本データ", "基本給設定見直し", "サービス実施者"}
+            Assert.AreEqual(0, 読む("SELECT * FROM " & 表).Rows.Count, 表)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub 月給から時給に変えたスタッフは使わない給与の欄が空でも時給で更新される()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        f.rdo時給.Checked = True
+        f.txt時給.Text = "1200"
+        f.txt日給.Text = ""
+        f.txt月給.Text = ""
+        f.cmd登録.PerformClick()
+        Pump()
+
+        Assert.AreEqual("1 1200 0", String.Join(" ", 読む("SELECT WagesBasedOn, 時給, 基本給 FROM tblWorkOrder").Rows(0).ItemArray))
+        Assert.AreEqual("1200 0", String.Join(" ", 読む("SELECT 時給, 基本給 FROM 基本データ").Rows(0).ItemArray))
+    End Sub
 End Class

@@ -237,4 +237,19 @@ Public Class PayStructureTests
         Assert.AreEqual(151000, CInt(値("SELECT 年齢給 FROM 年齢給 WHERE 年齢=18")))
         Assert.AreEqual(20500, CInt(値("SELECT 能力給 FROM 能力給 WHERE 等級=1 AND 号俸=1")))
     End Sub
+
+    <Test>
+    Public Sub 給与体系で22歳の社員に移ると年齢給を選び基本給に足す()
+        職員(1, "山田花子", 250000)
+        職員(2, "佐藤太郎", 200000)
+        ' 二人とも 22 歳の年齢給 166,000 と 2 等級 1 号俸 35,000 で見直し済み
+        For Each 番号 In {1, 2}
+            実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 号俸, 能力給, 基本給) VALUES (?, ?, 22, 166000, 2, 1, 35000, 201000)", 番号, 月)
+        Next
+        Dim f = 給与体系を開く()
+        For Each 移動 In {f.cmdNext, f.cmdPrevious, f.cmdLast}
+            移動.PerformClick()
+            Assert.AreEqual("\201,000", f.基本給.Text, 移動.Name)
+        Next
+    End Sub
 End Class

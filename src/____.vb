@@ -622,8 +622,8 @@ Module 健康保険
             Dim dt3 As DataTable = New DataTable()
             da3.Fill(dt3)
             Dim i As Long
-            ' Only the five month combinations below are handled; any other combination leaves
-            ' i at 0, which maps to the lowest band.
+            ' The same month combinations as above are handled; with no rows at all i stays
+            ' at 0, which maps to the lowest band.
             If dt4.Rows.Count > 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
 
                 i = Int((Val(dt4.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt5.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString)) / 3)
@@ -645,6 +645,12 @@ Module 健康保険
             End If
             If dt4.Rows.Count = 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
                 i = Int((Val(dt5.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString)) / 2)
+            End If
+            If dt4.Rows.Count > 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+                i = Int((Val(dt4.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString)) / 2)
+            End If
+            If dt4.Rows.Count = 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+                i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString))
             End If
 
             ' As above, an empty 基本データ table leads to adding a new row, and any row at all leads
@@ -1159,8 +1165,8 @@ Module 健康保険
             "SELECT * FROM 基本データ", cn)
         Dim dt3 As DataTable = New DataTable()
         da3.Fill(dt3)
-        ' i starts at 0, so a month combination not listed below stores the lowest daily value,
-        ' 1930.
+        ' i starts at 0, so with no April to June row at all the lowest daily value, 1930, is
+        ' stored.
         Dim i As Long
         If dt4.Rows.Count > 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
 
@@ -1184,6 +1190,12 @@ Module 健康保険
         End If
         If dt4.Rows.Count = 0 And dt5.Rows.Count > 0 And dt6.Rows.Count > 0 Then
             i = Int((Val(dt5.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString)) / 2)
+        End If
+        If dt4.Rows.Count > 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+            i = Int((Val(dt4.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString) + Val(dt6.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString)) / 2)
+        End If
+        If dt4.Rows.Count = 0 And dt5.Rows.Count = 0 And dt6.Rows.Count > 0 Then
+            i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString))
         End If
 
         ' An empty 基本データ table leads to adding a new row with only 健康保険標準報酬日額 set here. Any row in

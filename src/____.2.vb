@@ -429,7 +429,7 @@ Module 厚生年金
         Adp厚生基本.Fill(Ds厚生基本)
 
         Dim Adp給与本人6月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                                       "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".04' And WoID=?",
+                                                       "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".04' And WoID=?",
                                                        OLECN給与計算)
         ' The ? binds by position, and the text box must hold a whole number, as in the monthly
         ' routine.
@@ -438,14 +438,14 @@ Module 厚生年金
         Adp給与本人6月_1.Fill(Ds給与本人6月_1)
 
         Dim Adp給与本人7月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".05' And WoID=?",
+                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".05' And WoID=?",
                                                OLECN給与計算)
         Adp給与本人7月_1.SelectCommand.Parameters.Add("@WoID", OleDb.OleDbType.Integer).Value = 基本データ.txt整理番号.Text
         Dim Ds給与本人7月_1 As New DataTable
         Adp給与本人7月_1.Fill(Ds給与本人7月_1)
 
         Dim Adp給与本人8月_1 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
-                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - 1988, String) & ".06' And WoID=?",
+                                               "給与 WHERE 実施年月='H" & CType(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988), String) & ".06' And WoID=?",
                                                OLECN給与計算)
         Adp給与本人8月_1.SelectCommand.Parameters.Add("@WoID", OleDb.OleDbType.Integer).Value = 基本データ.txt整理番号.Text
         Dim Ds給与本人8月_1 As New DataTable
@@ -480,6 +480,14 @@ Module 厚生年金
 
         If Ds給与本人6月_1.Rows.Count = 0 And Ds給与本人7月_1.Rows.Count > 0 And Ds給与本人8月_1.Rows.Count > 0 Then
             Str標準報酬 = Int((Val(Ds給与本人7月_1(0)("総支給額").ToString) + Val(Ds給与本人8月_1(0)("総支給額").ToString)) / 2)
+        End If
+
+        If Ds給与本人6月_1.Rows.Count > 0 And Ds給与本人7月_1.Rows.Count = 0 And Ds給与本人8月_1.Rows.Count > 0 Then
+            Str標準報酬 = Int((Val(Ds給与本人6月_1(0)("総支給額").ToString) + Val(Ds給与本人8月_1(0)("総支給額").ToString)) / 2)
+        End If
+
+        If Ds給与本人6月_1.Rows.Count = 0 And Ds給与本人7月_1.Rows.Count = 0 And Ds給与本人8月_1.Rows.Count > 0 Then
+            Str標準報酬 = Int(Val(Ds給与本人8月_1(0)("総支給額").ToString))
         End If
 
 

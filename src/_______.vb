@@ -18,19 +18,20 @@ Module 厚生年金標準報酬
         Dim 保険料DT As New DataTable
         保険料DA.Fill(保険料DT)
 
-        ' The month key is built as 'H' plus the year minus 1988, then the month. For example, in
-        ' 2018 this gives 'H30.04', so stored 実施年月 values must use exactly this form.
-        Dim 給与DA1 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - 1988) & ".04' And WoID=?", 保険料COn)
+        ' The month key is built as 'H' plus the year minus 1988, then the month; from January to
+        ' June last year's (minus 1989) is read, as in 厚生年金. For example, in July 2018 this gives
+        ' 'H30.04', so stored 実施年月 values must use exactly this form.
+        Dim 給与DA1 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988)) & ".04' And WoID=?", 保険料COn)
         給与DA1.SelectCommand.Parameters.AddWithValue("WoID", 基本データ.txt整理番号.Text)
         Dim 給与DT1 As New DataTable
         給与DA1.Fill(給与DT1)
 
-        Dim 給与DA2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - 1988) & ".05' And WoID=?", 保険料COn)
+        Dim 給与DA2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988)) & ".05' And WoID=?", 保険料COn)
         給与DA2.SelectCommand.Parameters.AddWithValue("WoID", 基本データ.txt整理番号.Text)
         Dim 給与DT2 As New DataTable
         給与DA2.Fill(給与DT2)
 
-        Dim 給与DA3 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - 1988) & ".06' And WoID=?", 保険料COn)
+        Dim 給与DA3 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & CStr(Year(Date.Now) - IIf(Month(Now) <= 6, 1989, 1988)) & ".06' And WoID=?", 保険料COn)
         給与DA3.SelectCommand.Parameters.AddWithValue("WoID", 基本データ.txt整理番号.Text)
         Dim 給与DT3 As New DataTable
         給与DA3.Fill(給与DT3)

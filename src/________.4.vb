@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 ''' <summary>
-''' Both procedures take the April, May and June pay records of the current calendar year, average
-''' one amount per month, and look that average up in 健康保険料額表. They read from and write to the text
-''' boxes of the 基本データ form directly.
+''' Both procedures take the April, May and June pay records of the current calendar year (of the
+''' previous one from January to June), average one amount per month, and look that average up in
+''' 健康保険料額表. They read from and write to the text boxes of the 基本データ form directly.
 ''' </summary>
 Module 健康保険標準報酬
     ''' <summary>
@@ -26,21 +26,22 @@ Module 健康保険標準報酬
         Adapter6.Fill(DataTable6)
 
         ' 実施年月 is stored as "H", the year minus 1988, a dot and a two-digit month. For example,
-        ' 2017 gives 'H29.04'. The year is not zero-padded and comes from the clock at run time,
-        ' not from any record.
-        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".04' And WoID=?", Conn)
+        ' July 2017 gives 'H29.04'; from January to June last year's (minus 1989) is read, as in
+        ' 健康保険. The year is not zero-padded and comes from the clock at run time, not from any
+        ' record.
+        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".04' And WoID=?", Conn)
         ' The OLE DB provider binds ? placeholders by position, not by name. Parameters must be
         ' added in the same order as the ? marks, and the text box value is passed as a string.
         Adapter0.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable0 As New DataTable()
         Adapter0.Fill(DataTable0)
 
-        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".05' And WoID=?", Conn)
+        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".05' And WoID=?", Conn)
         Adapter1.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable1 As New DataTable()
         Adapter1.Fill(DataTable1)
 
-        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".06' And WoID=?", Conn)
+        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".06' And WoID=?", Conn)
         Adapter2.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable2 As New DataTable()
         Adapter2.Fill(DataTable2)
@@ -49,9 +50,8 @@ Module 健康保険標準報酬
         Dim DataTable3 As New DataTable()
         Adapter3.Fill(DataTable3)
 
-        ' 標準額 starts at 0 and stays 0 when the months found match none of the five cases below: no
-        ' rows at all, June only, or April and June without May. A zero then falls into the bottom
-        ' grade whenever row 0's 下限 is above zero.
+        ' 標準額 starts at 0 and stays 0 when no month has a row. A zero then falls into the bottom
+        ' grade.
         Dim 標準額 As Long
         ' Only the first row of each month is used, and any further rows for the same month and
         ' employee are ignored. Val turns an empty or null column into 0, yet that month still
@@ -77,6 +77,12 @@ Module 健康保険標準報酬
         If DataTable0.Rows.Count = 0 And DataTable1.Rows.Count > 0 And DataTable2.Rows.Count > 0 Then
             標準額 = Int((Val(DataTable1.AsEnumerable(0).Item("基本給及び諸手当の合計").ToString()) + Val(DataTable2.AsEnumerable(0).Item("基本給及び諸手当の合計").ToString())) / 2)
         End If
+        If DataTable0.Rows.Count > 0 And DataTable1.Rows.Count = 0 And DataTable2.Rows.Count > 0 Then
+            標準額 = Int((Val(DataTable0.AsEnumerable(0).Item("基本給及び諸手当の合計").ToString()) + Val(DataTable2.AsEnumerable(0).Item("基本給及び諸手当の合計").ToString())) / 2)
+        End If
+        If DataTable0.Rows.Count = 0 And DataTable1.Rows.Count = 0 And DataTable2.Rows.Count > 0 Then
+            標準額 = Int(Val(DataTable2.AsEnumerable(0).Item("基本給及び諸手当の合計").ToString()))
+        End If
 
         ' Every If below runs, because none is an ElseIf, so when bounds overlap the last matching
         ' row wins. The table needs at least 47 rows, and a shorter table fails at the first
@@ -84,10 +90,9 @@ Module 健康保険標準報酬
         ' and leaves the text box unchanged. The Text property receives the parsed number
         ' converted to a string.
         If DataTable6.Rows.Count > 0 Then
-            ' Row 0 is the bottom grade. It catches everything below its own 下限, and its 上限 is
-            ' never read. So that no value drops through between the first two grades, row 0's 下限
-            ' has to equal row 1's 下限.
-            If 標準額 < Val(DataTable6.AsEnumerable(0).Item("報酬月額下限").ToString()) Then
+            ' Row 0 is the bottom grade. It catches everything below row 1's 下限, and its own 下限
+            ' and 上限 are never read.
+            If 標準額 < Val(DataTable6.AsEnumerable(1).Item("報酬月額下限").ToString()) Then
                 基本データ.txt健康保険標準報酬月額.Text = Val(DataTable6.AsEnumerable(0).Item("標準報酬月額").ToString())
             End If
             ' Rows 1 to 45 are half-open ranges: 下限 is included and 上限 is not. A value equal to
@@ -255,18 +260,18 @@ Module 健康保険標準報酬
         ' it needs the same 47 rows in grade order as 月額.
         Adapter4.Fill(DataTable4)
 
-        ' The same 'H' key format applies: 2017 gives 'H29.04', 'H29.05' and 'H29.06'.
-        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".04' And WoID=?", Conn)
+        ' The same 'H' key format and year apply: July 2017 gives 'H29.04', 'H29.05' and 'H29.06'.
+        Adapter0 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".04' And WoID=?", Conn)
         Adapter0.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable0 As New DataTable()
         Adapter0.Fill(DataTable0)
 
-        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".05' And WoID=?", Conn)
+        Adapter1 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".05' And WoID=?", Conn)
         Adapter1.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable1 As New DataTable()
         Adapter1.Fill(DataTable1)
 
-        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - 1988 & ".06' And WoID=?", Conn)
+        Adapter2 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月='H" & Year(Date.Now) - If(Month(Now) <= 6, 1989, 1988) & ".06' And WoID=?", Conn)
         Adapter2.SelectCommand.Parameters.AddWithValue("?", 基本データ.txt整理番号.Text)
         Dim DataTable2 As New DataTable()
         Adapter2.Fill(DataTable2)
@@ -275,8 +280,7 @@ Module 健康保険標準報酬
         Dim DataTable3 As New DataTable()
         Adapter3.Fill(DataTable3)
 
-        ' 標準額 stays 0 when no month, June only, or April and June without May are found. That zero
-        ' is then looked up like any other amount.
+        ' 標準額 stays 0 when no month is found. That zero is then looked up like any other amount.
         Dim 標準額 As Long
         ' Only row 0 of each month's table is read. Val makes a null or empty 総支給額 count as 0
         ' while the month stays in the divisor. Int drops the fraction of the average, e.g.
@@ -296,9 +300,15 @@ Module 健康保険標準報酬
         If DataTable0.Rows.Count = 0 And DataTable1.Rows.Count > 0 And DataTable2.Rows.Count > 0 Then
             標準額 = Int((Val(DataTable1.AsEnumerable(0).Item("総支給額").ToString()) + Val(DataTable2.AsEnumerable(0).Item("総支給額").ToString())) / 2)
         End If
+        If DataTable0.Rows.Count > 0 And DataTable1.Rows.Count = 0 And DataTable2.Rows.Count > 0 Then
+            標準額 = Int((Val(DataTable0.AsEnumerable(0).Item("総支給額").ToString()) + Val(DataTable2.AsEnumerable(0).Item("総支給額").ToString())) / 2)
+        End If
+        If DataTable0.Rows.Count = 0 And DataTable1.Rows.Count = 0 And DataTable2.Rows.Count > 0 Then
+            標準額 = Int(Val(DataTable2.AsEnumerable(0).Item("総支給額").ToString()))
+        End If
         ' Each If runs in turn, so with overlapping bounds the last match wins. Row 0 catches
-        ' everything below its own 下限, and its 上限 is never read here either.
-        If 標準額 < Val(DataTable4.AsEnumerable(0).Item("報酬月額下限").ToString()) Then
+        ' everything below row 1's 下限, and its own 下限 and 上限 are never read here either.
+        If 標準額 < Val(DataTable4.AsEnumerable(1).Item("報酬月額下限").ToString()) Then
             基本データ.txt健康保険標準報酬日額.Text = Val(DataTable4.AsEnumerable(0).Item("日額").ToString())
         End If
         ' Rows 1 to 45 include 下限 and exclude 上限. An average exactly on a 上限 takes the next row's

@@ -13,14 +13,15 @@ Partial Public Class 基本データ
 
         ' Val turns the employee number into a number before it goes into the SQL. Text that does
         ' not start with digits gives 0, so "abc" looks up WoID=0, and "12a" looks up 12.
-        Dim DB1 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE WoID=" & Val(txt整理番号.Text), MyConn)
+        Dim DB1 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 給与 WHERE WoID=" & Val(txt整理番号.Text) & " AND 実施年月=?", MyConn)
+        DB1.SelectCommand.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
 
         Dim DB3 As New System.Data.DataTable
 
         DB1.Fill(DB3)
 
-        ' No matching row means insert. If one or more rows match, the UPDATE below changes every
-        ' row with that WoID.
+        ' No row for this employee and the period chosen on 登録 means insert. Otherwise the UPDATE
+        ' below changes that period's row.
         If DB3.Rows.Count = 0 Then
             Dim answer As Integer
             answer = MsgBox("新規レコードとして登録します。", vbYesNo, "新規登録")
@@ -103,10 +104,10 @@ Partial Public Class 基本データ
                             + Val(Replace(Replace(txt家族手当.Text, "\", ""), ",", "")) + Val(Replace(Replace(txt業務手当.Text, "\", ""), ",", "")) & "', 住民税第1回目 = ?" _
                         & ", 住民税第2回目以降 = ?" _
                         & ", 積立金 = ? WHERE WoID =" _
-                        & Val(txt整理番号.Text)
+                        & Val(txt整理番号.Text) & " AND 実施年月 = ?"
                         ' OleDb with Jet binds ? placeholders by position and ignores these names.
                         ' Keep the AddWithValue order the same as the ? order in the SET list: 15
-                        ' placeholders, with 住民税 and 積立金 after the total.
+                        ' placeholders, with 住民税 and 積立金 after the total, then the period.
                         CMD2.Parameters.AddWithValue("@基本給", txt基本給_月給.Text)
                         CMD2.Parameters.AddWithValue("@時給", txt基本給_時給.Text)
                         CMD2.Parameters.AddWithValue("@日給", txt基本給_日給.Text)
@@ -122,6 +123,7 @@ Partial Public Class 基本データ
                         CMD2.Parameters.AddWithValue("@住民税第1回目", txt住民税１回目.Text)
                         CMD2.Parameters.AddWithValue("@住民税第2回目以降", txt住民税２回目以降.Text)
                         CMD2.Parameters.AddWithValue("@積立金", txt積立金.Text)
+                        CMD2.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
 
 
                         CMD2.ExecuteNonQuery()

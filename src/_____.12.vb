@@ -509,9 +509,8 @@ Partial Public Class 給与明細書
         ' OleDb ignores parameter names and binds each "?" by position, so the month must be added
         ' before the employee code to follow the WHERE clause.
         da2.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
-        ' CDbl raises InvalidCastException when the code box is blank or not numeric, and this
-        ' happens before dt2 is filled.
-        da2.SelectCommand.Parameters.AddWithValue("?", CDbl(txt社員コード.Text))
+        ' The query is for the last code, the one this button moves to.
+        da2.SelectCommand.Parameters.AddWithValue("?", dt1.Rows.Count)
 
 
         '読み込むレコードと、取り出す先(データテーブル)
@@ -603,14 +602,17 @@ Partial Public Class 給与明細書
                 W_Kikan24 = Int(txt年末調整不足額(i).Text)
                 W_Kikan25 = Int(ary差引支給額(i).Text)
 
-                ' Rows(0) needs at least one 給与 row for this month and code. With none,
-                ' IndexOutOfRangeException is raised here and the slip keeps its old values, apart
-                ' from the employee code already set above. The SELECT names 給与.実施年月 both through
+                ' With no 給与 row for this month and code, 所属コード is left blank and the month
+                ' stays as shown. The SELECT names 給与.実施年月 both through
                 ' 給与.* and again on its own, and the column is read by that qualified name, so
                 ' this key has to stay in step with the query text.
-                txt支給年月.Text = dt2.Rows(0).Item("給与.実施年月").ToString
-                ' The department code is copied from the first 給与 row as plain text.
-                txt所属コード.Text = dt2.Rows(0).Item("所属コード").ToString
+                If dt2.Rows.Count > 0 Then
+                    txt支給年月.Text = dt2.Rows(0).Item("給与.実施年月").ToString
+                    ' The department code is copied from the first 給与 row as plain text.
+                    txt所属コード.Text = dt2.Rows(0).Item("所属コード").ToString
+                Else
+                    txt所属コード.Text = ""
+                End If
                 txt社員コード.Text = i + 1
                 txt氏名.Text = ary氏名(i).Text
                 ' The backslash shows as the yen sign in Japanese fonts. "#,##0" groups thousands

@@ -1693,7 +1693,7 @@ Partial Public Class 給与データ入力
         End If
 
 
-        System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
+        System.Windows.Forms.Cursor.Current = Cursors.Default
 
     End Sub
 

@@ -96,6 +96,22 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 給与の行が整理番号の順に入っていなくても保存は各人の行に入る()
+        社員(2, "鈴木花子", "H24.04")
+        社員(1, "山田太郎", "H24.04")
+        実行("UPDATE 給与 SET 残業時間=10 WHERE WoID=2")
+        選ぶ("H24.04", 1)
+        画面.給与明細書.Show()
+        Pump()
+
+        画面.給与明細書.cmd保存.PerformClick()
+        Pump()
+
+        Assert.AreEqual(0, CInt(値("SELECT 残業時間 FROM 給与 WHERE WoID=1 AND 実施年月='H24.04'")))
+        Assert.AreEqual(10, CInt(値("SELECT 残業時間 FROM 給与 WHERE WoID=2 AND 実施年月='H24.04'")))
+    End Sub
+
+    <Test>
     Public Sub 十一人目からは月別給与一覧表の2ページ目に出る()
         For n = 1 To 12
             社員(n, "社員" & n, "H24.06")

@@ -52,6 +52,20 @@ Public Class PayslipTests
     End Sub
 
     <Test>
+    Public Sub 次へで次の社員の所属コードを出す()
+        社員(1, "山田太郎", "H24.04")
+        社員(2, "鈴木花子", "H24.04")
+        実行("UPDATE 給与 SET 所属コード=2 WHERE WoID=2")
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+
+        明細.cmdNext.PerformClick()
+        Pump()
+
+        Assert.AreEqual("2", 明細.txt所属コード.Text)
+    End Sub
+
+    <Test>
     Public Sub 帳票作成で明細の金額をファイルに書く()
         社員(1, "山田太郎", "H24.04")
         計算済み(1)
@@ -69,6 +83,24 @@ Public Class PayslipTests
         StringAssert.Contains("山田太郎", 内容)
         StringAssert.Contains("251546", 内容)
         StringAssert.Contains("「給与明細書」を作成しました。", Messages.Single())
+    End Sub
+
+    <Test>
+    Public Sub 帳票作成は深夜残業時間を深夜の欄に書く()
+        社員(1, "山田太郎", "H24.04")
+        計算済み(1)
+        実行("UPDATE 給与 SET 残業時間=10, 深夜残業時間=3 WHERE WoID=1")
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+        Dim ファイル = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "給与明細書(山田太郎_H" & Year(Now) - 1988 & "FY_).xlsx")
+
+        Answers.Enqueue("No")
+        明細.cmd帳票作成.PerformClick()
+        Pump()
+
+        ' 15 行目は 出勤時間 (Q)・残業時間 (S)・深夜残業時間 (U)・休日出勤時間 (V)
+        CollectionAssert.Contains(File.ReadAllLines(ファイル), "S15" & vbTab & "10")
+        CollectionAssert.Contains(File.ReadAllLines(ファイル), "U15" & vbTab & "3")
     End Sub
 
     <Test>

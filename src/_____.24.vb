@@ -71,8 +71,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額1.Text) > 0 Then
-            txt健康保険料1.Text = Int(Math.Round(Int(txt総支給額1.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料1.Text = Int(txt総支給額1.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料1.Text = Int(Val(Replace(txt総支給額1.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料1.Text = Int(Val(Replace(txt総支給額1.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料1.Text = ""
             txt厚生年金保険料1.Text = ""
@@ -91,8 +91,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額2.Text) > 0 Then
-            txt健康保険料2.Text = Int(Math.Round(Int(txt総支給額2.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料2.Text = Int(txt総支給額2.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料2.Text = Int(Val(Replace(txt総支給額2.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料2.Text = Int(Val(Replace(txt総支給額2.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料2.Text = ""
             txt厚生年金保険料2.Text = ""
@@ -111,8 +111,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額3.Text) > 0 Then
-            txt健康保険料3.Text = Int(Math.Round(Int(txt総支給額3.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料3.Text = Int(txt総支給額3.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料3.Text = Int(Val(Replace(txt総支給額3.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料3.Text = Int(Val(Replace(txt総支給額3.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料3.Text = ""
             txt厚生年金保険料3.Text = ""
@@ -121,8 +121,8 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額4_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額4.TextChanged
         If Val(txt総支給額4.Text) > 0 Then
-            txt健康保険料4.Text = Int(Math.Round(Int(txt総支給額4.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料4.Text = Int(txt総支給額4.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料4.Text = Int(Val(Replace(txt総支給額4.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料4.Text = Int(Val(Replace(txt総支給額4.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料4.Text = ""
             txt厚生年金保険料4.Text = ""
@@ -131,8 +131,8 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額5_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額5.TextChanged
         If Val(txt総支給額5.Text) > 0 Then
-            txt健康保険料5.Text = Int(Math.Round(Int(txt総支給額5.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料5.Text = Int(txt総支給額5.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料5.Text = Int(Val(Replace(txt総支給額5.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料5.Text = Int(Val(Replace(txt総支給額5.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料5.Text = ""
             txt厚生年金保険料5.Text = ""
@@ -151,8 +151,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額6.Text) > 0 Then
-            txt健康保険料6.Text = Int(Math.Round(Int(txt総支給額6.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料6.Text = Int(txt総支給額6.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料6.Text = Int(Val(Replace(txt総支給額6.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料6.Text = Int(Val(Replace(txt総支給額6.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料6.Text = ""
             txt厚生年金保険料6.Text = ""
@@ -171,8 +171,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額7.Text) > 0 Then
-            txt健康保険料7.Text = Int(Math.Round(Int(txt総支給額7.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料7.Text = Int(txt総支給額7.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料7.Text = Int(Val(Replace(txt総支給額7.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料7.Text = Int(Val(Replace(txt総支給額7.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料7.Text = ""
             txt厚生年金保険料7.Text = ""
@@ -191,8 +191,8 @@ Partial Public Class 賞与一覧表
         RecipientAdapter.Fill(RecipientTable)
 
         If Val(txt総支給額8.Text) > 0 Then
-            txt健康保険料8.Text = Int(Math.Round(Int(txt総支給額8.Text) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 / 10 + 0.05, 1) * 10)
-            txt厚生年金保険料8.Text = Int(txt総支給額8.Text) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
+            txt健康保険料8.Text = Int(Val(Replace(txt総支給額8.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
+            txt厚生年金保険料8.Text = Int(Val(Replace(txt総支給額8.Text, ",", ""))) * Val(給与関連.txt厚生年金保険料率.Text) / 100 / 2
         Else
             txt健康保険料8.Text = ""
             txt厚生年金保険料8.Text = ""

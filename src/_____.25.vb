@@ -119,9 +119,11 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計6.Text = txt賞与額6.Text
-            txtその他の非課税分6.Text = table5(0)("その他の非課税分").ToString
-            txt健康保険料6.Text = Int(Val(table5(0)("健康保険料").ToString))
-            txt介護保険料6.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > 0 Then
+                txtその他の非課税分6.Text = table5(0)("その他の非課税分").ToString
+                txt健康保険料6.Text = Int(Val(table5(0)("健康保険料").ToString))
+                txt介護保険料6.Text = table5(0)("介護保険料").ToString
+            End If
             txt賞与及び諸手当の合計6.Text = Val(Replace(txt賞与額6.Text, ",", ""))
             txt総支給額6.Text = Val(txt賞与及び諸手当の合計6.Text) + Val(txtその他の非課税分6.Text)
             If chk雇用保険に加入6.Checked = True Then
@@ -182,9 +184,11 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計7.Text = txt賞与額7.Text
-            txtその他の非課税分7.Text = table5(0)("その他の非課税分").ToString
-            txt健康保険料7.Text = Int(Val(table5(0)("健康保険料").ToString))
-            txt介護保険料7.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > 0 Then
+                txtその他の非課税分7.Text = table5(0)("その他の非課税分").ToString
+                txt健康保険料7.Text = Int(Val(table5(0)("健康保険料").ToString))
+                txt介護保険料7.Text = table5(0)("介護保険料").ToString
+            End If
             txt賞与及び諸手当の合計7.Text = Val(Replace(txt賞与額7.Text, ",", ""))
             txt総支給額7.Text = Val(txt賞与及び諸手当の合計7.Text) + Val(txtその他の非課税分7.Text)
             If chk雇用保険に加入7.Checked = True Then
@@ -245,9 +249,11 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計8.Text = txt賞与額8.Text
-            txtその他の非課税分8.Text = table5(0)("その他の非課税分").ToString
-            txt健康保険料8.Text = Int(Val(table5(0)("健康保険料").ToString))
-            txt介護保険料8.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > 0 Then
+                txtその他の非課税分8.Text = table5(0)("その他の非課税分").ToString
+                txt健康保険料8.Text = Int(Val(table5(0)("健康保険料").ToString))
+                txt介護保険料8.Text = table5(0)("介護保険料").ToString
+            End If
             txt賞与及び諸手当の合計8.Text = Val(Replace(txt賞与額8.Text, ",", ""))
             txt総支給額8.Text = Val(txt賞与及び諸手当の合計8.Text) + Val(txtその他の非課税分8.Text)
             If chk雇用保険に加入8.Checked = True Then

@@ -96,9 +96,11 @@ Partial Public Class 賞与一覧表
         I10.Fill(d10)
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計10.Text = txt賞与額10.Text
-            txtその他の非課税分10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
-            txt健康保険料10.Text = Int(Val(d10.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
-            txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            If d10.Rows.Count > 0 Then
+                txtその他の非課税分10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
+                txt健康保険料10.Text = Int(Val(d10.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
+                txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            End If
             txt賞与及び諸手当の合計10.Text = Val(Replace(txt賞与額10.Text, ",", ""))
             txt総支給額10.Text = CStr(Val(txt賞与及び諸手当の合計10.Text) + Val(txtその他の非課税分10.Text))
             If chk雇用保険に加入10.Checked = True Then

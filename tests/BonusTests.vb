@@ -178,6 +178,38 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 健康保険料は折半額が円ちょうどならそのままにする()
+        社員12人と賞与の行を入れる()
+        Dim f = 賞与額を入れる("500000")
+        f.txt賞与額9.Text = "500000"
+        Enterキー(f.txt賞与額9)
+
+        ' 500,000 × 9.97% ÷ 2 = 24,925 ちょうど
+        Assert.AreEqual(24925D, CDec(f.txt健康保険料1.Text))
+        Assert.AreEqual(24925D, CDec(f.txt健康保険料9.Text))
+    End Sub
+
+    <Test>
+    Public Sub 賞与の行のない支給年月も賞与額を入れて保存すると新しい行に書く()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
+        Dim f = 賞与額を入れる("510000")
+        f.txt前月の課税対象額1.Text = "255000" : f.txt課税対象額に対する所得税率1.Text = "6.126"
+        f.txtその他の非課税分1.Text = "0" : f.txt介護保険料1.Text = "0"
+        Enterキー(f.txt賞与額1)
+
+        Answers.Enqueue("Yes")
+        f.cmd保存ボ.PerformClick()
+        Pump()
+
+        CollectionAssert.AreEqual({"新規レコードとして登録します。"}, Messages)
+        Dim dt = 読む("SELECT WoID, 賞与額, 健康保険料 FROM 賞与 WHERE 支給年月=?", 支給年月)
+        Assert.AreEqual(1, dt.Rows.Count)
+        CollectionAssert.AreEqual({1D, 510000D, 25424D}, {CDec(dt(0)(0)), CDec(dt(0)(1)), CDec(dt(0)(2))})
+    End Sub
+
+    <Test>
     Public Sub 個人別賞与一覧表は最初へを押す前の次へで1人目を出し5人目以降へも進む()
         社員12人と賞与の行を入れる()
         Dim f = 個人別賞与一覧表を開く()

@@ -14,8 +14,8 @@ Partial Public Class 賞与の設定A
 
     ''' <summary>
     ''' Advances to the next employee ID, clears that employee's fields, then loads their pay
-    ''' details, staff-wide totals and the summed evaluation points for the bonus period matching
-    ''' the current month.
+    ''' details, staff-wide totals and the summed evaluation points for the payment month in
+    ''' cbo支給年月.
     ''' </summary>
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
 
@@ -156,11 +156,10 @@ Partial Public Class 賞与の設定A
         ' so exactly one block runs. Month 6 falls in the July block here.
         If Month(Date.Now) >= 1 And Month(Date.Now) < 6 Then
 
-            ' The year is read from the first four characters of the short date, so this needs a
-            ' format that starts with a four-digit year. 2016 - 1989 = 27 gives "H27.12", the
-            ' previous December.
-            Dim 抽出条件5 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月,給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1989 & ".12'"
+            ' The key is the payment month chosen in cbo支給年月.
+            Dim 抽出条件5 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月,給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?"
             Dim 抽出命令5 As New OleDb.OleDbDataAdapter(抽出条件5, 接続1)
+            抽出命令5.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim データセット5 As New DataTable
             抽出命令5.Fill(データセット5)
 
@@ -182,9 +181,10 @@ Partial Public Class 賞与の設定A
 
         If Month(Date.Now) >= 6 And Month(Date.Now) < 11 Then
 
-            ' 2016 - 1988 = 28 gives "H28.07" for the current year.
-            Dim 抽出条件3 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1988 & ".07'"
+            ' The key is the payment month chosen in cbo支給年月.
+            Dim 抽出条件3 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  HAVING 給与賞与シミュレーションA.支給年月=?"
             Dim 抽出命令3 As New OleDb.OleDbDataAdapter(抽出条件3, 接続1)
+            抽出命令3.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim データセット3 As New DataTable
             抽出命令3.Fill(データセット3)
 
@@ -203,9 +203,10 @@ Partial Public Class 賞与の設定A
 
         If Month(Date.Now) >= 11 And Month(Date.Now) <= 12 Then
 
-            ' 2016 - 1988 = 28 gives "H28.12", the current year's December.
-            Dim 抽出条件7 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1988 & ".12'"
+            ' The key is the payment month chosen in cbo支給年月.
+            Dim 抽出条件7 As String = "SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額  HAVING 給与賞与シミュレーションA.支給年月=?"
             Dim 抽出命令7 As New OleDb.OleDbDataAdapter(抽出条件7, 接続1)
+            抽出命令7.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim データセット7 As New DataTable
             抽出命令7.Fill(データセット7)
 

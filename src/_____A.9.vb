@@ -44,17 +44,16 @@ Partial Public Class 賞与の設定A
             End If
         End If
 
-        ' January to May shows the previous year's December period. The year is the first four
-        ' characters of the short date minus 1989, so 2017 gives 'H28.12'. This relies on the
-        ' short date starting with a four-digit year.
+        ' The period totals are keyed by the payment month chosen in cbo支給年月.
         If Month(Now) >= 1 And Month(Now) < 6 Then
             ' Grouping by the budget amount as well gives one row per distinct budget in the
             ' period, and only the first row is shown.
             Dim objDataAdapter1 As New OleDbDataAdapter _
            ("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
             "FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
-            "HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Now.ToShortDateString, 4) - 1989 & ".12'", objConnection)
+            "HAVING 給与賞与シミュレーションA.支給年月=?", objConnection)
 
+            objDataAdapter1.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim objDataTable1 As New DataTable
             objDataAdapter1.Fill(objDataTable1)
             ' With no matching period the boxes keep their previous values. An empty sum becomes
@@ -72,13 +71,13 @@ Partial Public Class 賞与の設定A
             Form_Current()
         End If
 
-        ' June to October shows this year's July period: 2017 minus 1988 gives 'H29.07'.
         If Month(Now) >= 6 And Month(Now) < 11 Then
             Dim objDataAdapter1 As New OleDbDataAdapter _
     ("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
     "FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
-    "HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Now.ToShortDateString, 4) - (1988) & ".07'", objConnection)
+    "HAVING 給与賞与シミュレーションA.支給年月=?", objConnection)
 
+            objDataAdapter1.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim objDataTable1 As New DataTable
             objDataAdapter1.Fill(objDataTable1)
             If objDataTable1.Rows.Count > 0 Then
@@ -93,15 +92,15 @@ Partial Public Class 賞与の設定A
             Form_Current()
         End If
 
-        ' November and December show this year's December period, such as 'H29.12'. The three
-        ' month ranges cover every month, so exactly one branch runs.
+        ' The three month ranges cover every month, so exactly one branch runs.
         If Month(Now) >= 11 And Month(Now) <= 12 Then
 
             Dim objDataAdapter2 As New OleDbDataAdapter _
                   ("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
           "FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 " &
-          "HAVING 給与賞与シミュレーションA.支給年月='H" & Strings.Left(Now.ToShortDateString, 4) - 1988 & ".12'", objConnection)
+          "HAVING 給与賞与シミュレーションA.支給年月=?", objConnection)
 
+            objDataAdapter2.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim objDataTable2 As New DataTable
             objDataAdapter2.Fill(objDataTable2)
             If objDataTable2.Rows.Count > 0 Then

@@ -4,7 +4,7 @@ Partial Public Class 賞与の設定A
 
     ''' <summary>
     ''' Loads the rows for the chosen payment month, then fills the appraisal totals and budget for
-    ''' a period picked by the current clock month, not by cbo支給年月.
+    ''' the same month.
     ''' </summary>
     Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
         'データベースへの接続
@@ -42,10 +42,9 @@ Partial Public Class 賞与の設定A
         '****************************************************************
         If Month(Now) >= 1 And Month(Now) < 6 Then
             'データを検索します。
-            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1989 & ".12'", oleDbConnection1)
-            ' The period string takes the first four characters of the short date as the year, so
-            ' it depends on a yyyy-first date format. For 2018, 2018 - 1989 gives "H29.12", the
-            ' previous December.
+            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", oleDbConnection1)
+            ' The key is the payment month chosen in cbo支給年月.
+            adapter4.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim dt4 As New DataTable
             ' One row per 支給年月 and 賞与予算額 pair, summed over all staff. If a month holds two budget
             ' values, only the first row is shown below. With no match, the boxes keep their
@@ -69,9 +68,9 @@ Partial Public Class 賞与の設定A
         '****************************************************************
         If Month(Now) >= 6 And Month(Now) < 11 Then
             'データを検索します。
-            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1988 & ".07'", oleDbConnection1)
-            ' Subtracting 1988 gives the current year's number, so 2018 gives "H30.07". The month
-            ' ranges 1-5, 6-10 and 11-12 do not overlap, so exactly one branch runs.
+            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", oleDbConnection1)
+            ' The month ranges 1-5, 6-10 and 11-12 do not overlap, so exactly one branch runs.
+            adapter4.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim dt4 As New DataTable
             adapter4.Fill(dt4)
             'データベースにデータが存在する場合、考課合計を表示します。
@@ -92,8 +91,8 @@ Partial Public Class 賞与の設定A
         '****************************************************************
         If Month(Now) >= 11 And Month(Now) <= 12 Then
             'データを検索します。
-            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月='H" & Microsoft.VisualBasic.Left(Date.Now.ToShortDateString, 4) - 1988 & ".12'", oleDbConnection1)
-            ' Also uses the current year, so 2018 gives "H30.12".
+            Dim adapter4 As New OleDbDataAdapter("SELECT Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.賞与予算額 HAVING 給与賞与シミュレーションA.支給年月=?", oleDbConnection1)
+            adapter4.SelectCommand.Parameters.AddWithValue("支給年月", cbo支給年月.Text)
             Dim dt4 As New DataTable
             adapter4.Fill(dt4)
             'データベースにデータが存在する場合、考課合計を表示します。

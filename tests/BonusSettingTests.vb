@@ -98,4 +98,35 @@ Public Class BonusSettingTests
         StringAssert.Contains("引き続き印刷しますか？", Messages.Last())
         File.Delete(path)
     End Sub
+    <Test>
+    Public Sub 保存済みの期間に事務処理査定を離れると賞与総額は基本給比例分と実績給比例分の和()
+        Dim f = 賞与の設定を開く()
+        実行("INSERT INTO 給与賞与シミュレーションA (WoID, 支給年月, 事務処理査定) VALUES (2, ?, 15)", 支給年月)
+        f.勤務態度査定.Text = "5" : f.自己啓発査定.Text = "4" : f.顧客対応査定.Text = "3" : f.報連相査定.Text = "2" : f.事務処理査定.Text = "1"
+        f.勤務態度.Text = "5" : f.自己啓発.Text = "4" : f.顧客対応.Text = "3" : f.報連相.Text = "2"
+        f.基本給比例賞与額.Text = "150000"
+        f.実績給比例賞与額合計.Text = "450000"
+
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.事務処理査定, {EventArgs.Empty})
+
+        ' 事務処理 15 + 1 = 16、実績ポイント計 30、実績給比例分 450,000 × 15 ÷ 30 = 225,000
+        Assert.AreEqual("225000", f.実績給比例賞与額.Text)
+        Assert.AreEqual("375000", f.賞与総額.Text)
+    End Sub
+
+    <Test>
+    Public Sub 基本給設定見直しのない社員でも開いて社員合計を出す()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ, 年齢, 月給) VALUES (1, '山田太郎', 'やまだたろう', 40, 300000)")
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .登録.cbo実施年月.Text = 今月
+            .登録.txt実施者整理番号.Text = "1"
+            .賞与計算.Show()
+            .賞与計算.cmd賞与の設定.PerformClick()
+        End With
+        Pump()
+
+        Dim f = OpenForm(Of PayrollAccountingTrial.賞与の設定A)()
+        Assert.AreEqual("山田太郎", f.社員氏名.Text)
+        Assert.AreEqual("1", f.社員合計.Text)
+    End Sub
 End Class

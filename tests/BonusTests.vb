@@ -289,4 +289,24 @@ Public Class BonusTests
 
         Assert.AreEqual("11～20の範囲に該当する人はいません。", Messages.Last())
     End Sub
+    <Test>
+    Public Sub 賞与明細書の次へは番号の飛んだ次の社員の賞与を出す()
+        社員と賞与の行を入れる()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (3, '佐藤花子', 'さとうはなこ')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (3, 0)")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (3, ?, 300000, 45000)", 年 & 支給月)
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与額, 総支給額, 総控除額) VALUES (3, ?, 400000, 400000, 60000)", 支給年月)
+        賞与額を入れる("510000")
+        個人別賞与一覧表を開く().cmd賞与明細書.PerformClick()
+        Pump()
+        Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
+        Assert.AreEqual("山田太郎", slip.氏名.Text)
+
+        slip.cmdNext.PerformClick()
+
+        Assert.AreEqual("3", slip.WoID.Text)
+        Assert.AreEqual("佐藤花子", slip.氏名.Text)
+        Assert.AreEqual("\ 400,000", slip.総支給額.Text)
+        Assert.AreEqual("\ 340,000", slip.差引支給額.Text)
+    End Sub
 End Class

@@ -119,9 +119,9 @@ Partial Public Class 過不足金額一覧
 
                 txtc取得税額(i - 60).Text = txtc前年の取得税額(i - 59).Text
 
-                ' "0" takes the Else branch; an empty or non-numeric box throws
-                ' InvalidCastException.
-                If txtc取得税額(i - 60).Text Then
+                ' A negative difference takes the first branch, zero or a shortfall the Else; an
+                ' empty or non-numeric box throws InvalidCastException.
+                If CDbl(txtc取得税額(i - 60).Text) < 0 Then
 
                     ' Does not read its own target box, so repeated clicks give the same
                     ' result.
@@ -129,7 +129,7 @@ Partial Public Class 過不足金額一覧
                     txt次年度への還付(i - 60).Text = txt現年度最後の給与から税数額に充当(i - 60).Text
                     txt本年中に還付する税額(i - 60).Text = txt現年度最後の給与から税数額に充当(i - 60).Text
                 Else
-                    txt現年度最後の給与から徴収する税額(i - 60).Text = txtc取得税額(i - 60).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 60).Text), 0, txt現年度最後の給与から税数額に充当(i - 60).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 60).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 60).Text)
+                    txt現年度最後の給与から徴収する税額(i - 60).Text = CDbl(txtc取得税額(i - 60).Text) + IIf(txt現年度最後の給与から税数額に充当(i - 60).Text = "", 0, txt現年度最後の給与から税数額に充当(i - 60).Text) + IIf(txt現年度未払い給与に関わる税額に充当(i - 60).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 60).Text)
 
                 End If
             Next
@@ -181,17 +181,17 @@ Partial Public Class 過不足金額一覧
 
                 txtc取得税額(i - 70).Text = txtc前年の取得税額(i - 69).Text
 
-                ' "0" takes the Else branch; an empty or non-numeric box throws
-                ' InvalidCastException.
-                If txtc取得税額(i - 70).Text Then
+                ' A negative difference takes the first branch, zero or a shortfall the Else; an
+                ' empty or non-numeric box throws InvalidCastException.
+                If CDbl(txtc取得税額(i - 70).Text) < 0 Then
 
-                    ' Reads its own target box too, so repeated clicks accumulate on the previous
+                    ' Does not read its own target box, so repeated clicks give the same
                     ' result.
-                    txt現年度最後の給与から税数額に充当(i - 70).Text = -txtc取得税額(i - 70).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 70).Text), 0, txt現年度最後の給与から税数額に充当(i - 70).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 70).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 70).Text)
+                    txt現年度最後の給与から税数額に充当(i - 70).Text = -txtc取得税額(i - 70).Text + IIf(txt現年度未払い給与に関わる税額に充当(i - 70).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 70).Text)
                     txt次年度への還付(i - 70).Text = txt現年度最後の給与から税数額に充当(i - 70).Text
                     txt本年中に還付する税額(i - 70).Text = txt現年度最後の給与から税数額に充当(i - 70).Text
                 Else
-                    txt現年度最後の給与から徴収する税額(i - 70).Text = txtc取得税額(i - 70).Text + IIf(IsDBNull(txt現年度最後の給与から税数額に充当(i - 70).Text), 0, txt現年度最後の給与から税数額に充当(i - 70).Text) + IIf(IsDBNull(txt現年度未払い給与に関わる税額に充当(i - 70).Text), 0, txt現年度未払い給与に関わる税額に充当(i - 70).Text)
+                    txt現年度最後の給与から徴収する税額(i - 70).Text = CDbl(txtc取得税額(i - 70).Text) + IIf(txt現年度最後の給与から税数額に充当(i - 70).Text = "", 0, txt現年度最後の給与から税数額に充当(i - 70).Text) + IIf(txt現年度未払い給与に関わる税額に充当(i - 70).Text = "", 0, txt現年度未払い給与に関わる税額に充当(i - 70).Text)
 
                 End If
             Next

@@ -213,8 +213,9 @@ Partial Public Class 保険料控除申告書データ
         Dim fnt As New Font("MS UI Gothic", 18, FontStyle.Regular)
         Dim str1 As String = "平成" & Year(Now) - 1988 & "年分　" & Label241.Text
 
-        e.Graphics.DrawString(str1, fnt, New SolidBrush(Color.Silver), 22, 25)
-        e.Graphics.DrawString(str1, fnt, New SolidBrush(Color.Purple), 18, 21)
+        e.Graphics.DrawString(str1, fnt, Brushes.Silver, 22, 25)
+        e.Graphics.DrawString(str1, fnt, Brushes.Purple, 18, 21)
+        fnt.Dispose()
     End Sub
 
     Private Sub Panel1_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint

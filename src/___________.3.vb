@@ -63,13 +63,17 @@ Partial Public Class 保険料控除申告書データ
         daHalfExemption.SelectCommand.Parameters.AddWithValue("実施年月", 登録.cbo実施年月.Text)
         daPayrollHalfExemptionTable = New DataTable
         daHalfExemption.Fill(daPayrollHalfExemptionTable)
+        If daPayrollHalfExemptionTable.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
         daShaho = New OleDbDataAdapter("SELECT * FROM 事業者登録", cnPayroll)
         daShahoTable = New DataTable
         daShaho.Fill(daShahoTable)
 
         With objExcelSheet
-            ' Throws if no 給与 row exists for the chosen month. Characters 2 and 3 of the stored
-            ' 実施年月 value are used as the era year.
+            ' With no 給与 row for the chosen month the report has ended with a message above.
+            ' Characters 2 and 3 of the stored 実施年月 value are used as the era year.
             .Cells(2, 1) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
             .Cells(7, 2) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
             ' Needs at least one row in 事業者登録, or indexing row 0 throws.

@@ -22,6 +22,10 @@ Public Class 報酬
         e.Graphics.DrawString(文字, fnt, Brush2, 63, 95)
 
         Dim fnt2 As New Font("MS UI Gothic", 23, FontStyle.Regular)
+        fnt2.Dispose()
+        fnt.Dispose()
+        Brush1.Dispose()
+        Brush2.Dispose()
 
     End Sub
     '-----◆ボタン関連◆-----

@@ -499,8 +499,9 @@ Partial Public Class 過不足金額一覧
         Dim fnt1 As New System.Drawing.Font("MS UI Gothic", 18, FontStyle.Regular)
         Dim 年号 As String = "平成" & Year(Now) - 1988 & Label241.Text
 
-        e.Graphics.DrawString(年号, fnt1, New SolidBrush(Color.Silver), 12, 25)
-        e.Graphics.DrawString(年号, fnt1, New SolidBrush(Color.Purple), 8, 21)
+        e.Graphics.DrawString(年号, fnt1, Brushes.Silver, 12, 25)
+        e.Graphics.DrawString(年号, fnt1, Brushes.Purple, 8, 21)
+        fnt1.Dispose()
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint

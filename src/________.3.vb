@@ -319,6 +319,9 @@ Partial Public Class 個人別賞与一覧表
         Dim Text As String = Label64.Text & "H" & Year(Now) - 1988 & "年度）"
         e.Graphics.DrawString(Text, HFont, SB1, 8, 12)
         e.Graphics.DrawString(Text, HFont, SB2, 4, 8)
+        HFont.Dispose()
+        SB1.Dispose()
+        SB2.Dispose()
     End Sub
 
     Private Sub Panel1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint

@@ -11,8 +11,9 @@ Public Class 住宅借入金等特別控除関係チェックリスト
     Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
         Dim font As New Font("MS UI Gothic", 16, FontStyle.Bold)
 
-        e.Graphics.DrawString(Label1.Text, font, New SolidBrush(Color.Silver), 37, 24)
-        e.Graphics.DrawString(Label1.Text, font, New SolidBrush(Color.Purple), 33, 20)
+        e.Graphics.DrawString(Label1.Text, font, Brushes.Silver, 37, 24)
+        e.Graphics.DrawString(Label1.Text, font, Brushes.Purple, 33, 20)
+        font.Dispose()
     End Sub
 
     Private Sub cmd閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd閉じる.Click

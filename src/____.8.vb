@@ -40,7 +40,7 @@ Partial Public Class 給与体系
         Kyuyoutaikei.SelectCommand.Parameters.AddWithValue("?", txt実施者整理番号.Text)
         Dim KyuyoutaikeiTable As New DataTable
         Kyuyoutaikei.Fill(KyuyoutaikeiTable)
-        ' Without a review row, nothing below runs and 基本給 keeps its earlier text.
+        ' Without a review row, 基本給 is cleared.
         If KyuyoutaikeiTable.Rows.Count > 0 Then
             Dim Nenrei As Integer
             Dim Nouryoku As Integer
@@ -56,8 +56,9 @@ Partial Public Class 給与体系
                     DataGridView1.Rows(0).Selected = False
                     ' 年齢 is read as a string, and each comparison below converts it to a number,
                     ' so a non-numeric value throws. The row comes from the age itself, not from
-                    ' the row that matched 年齢給. Age 18 gives row 1, each later listed age gives
-                    ' the next row, and 60 or over gives row 42; for example, age 30 gives row 12.
+                    ' the row that matched 年齢給. Age 18 gives row 1, 21 and 22 both give row 4,
+                    ' each later listed age gives the next row, and 60 or over gives row 42; for
+                    ' example, age 30 gives row 12.
                     ' An unlisted age leaves Cal1 unchanged.
                     Nenrei2 = KyuyoutaikeiTable(0)("年齢").ToString
                     If Nenrei2 = 18 = True Then
@@ -69,7 +70,7 @@ Partial Public Class 給与体系
                     ElseIf Nenrei2 = 20 = True Then
                         DataGridView1.Rows(3).Selected = True
                         Cal1 = DataGridView1.Rows(3).Cells(0).Value
-                    ElseIf Nenrei2 = 21 = True Then
+                    ElseIf Nenrei2 = 21 OrElse Nenrei2 = 22 Then
                         DataGridView1.Rows(4).Selected = True
                         Cal1 = DataGridView1.Rows(4).Cells(0).Value
                     ElseIf Nenrei2 = 23 = True Then
@@ -212,6 +213,8 @@ Partial Public Class 給与体系
             ' rounds away any fraction, and Japanese fonts show the backslash as the yen sign.
             Set基本給 = 基本給.Text
             基本給.Text = "\" & Set基本給.ToString("#,##0")
+        Else
+            基本給.Text = ""
         End If
     End Sub
 

@@ -247,7 +247,7 @@ Public Class PayStructureTests
             実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 号俸, 能力給, 基本給) VALUES (?, ?, 22, 166000, 2, 1, 35000, 201000)", 番号, 月)
         Next
         Dim f = 給与体系を開く()
-        For Each 移動 In {f.cmdNext, f.cmdPrevious, f.cmdLast}
+        For Each 移動 In {f.cmdNext, f.cmdPrevious, f.cmdLast, f.cmdFirst}
             移動.PerformClick()
             Assert.AreEqual("\201,000", f.基本給.Text, 移動.Name)
         Next

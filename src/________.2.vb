@@ -206,10 +206,10 @@ Partial Public Class 個人別賞与一覧表
 
         i4 = i4 + 1
 
-        ' Stepping stops at the row count, so pressing Next on the last record keeps the same
-        ' number. This treats 整理番号 as running from 1 to the number of rows.
-        If i4 > Ta4.Rows.Count Then
-            i4 = Ta4.Rows.Count
+        ' Stepping stops at the last 整理番号, so pressing Next on the last record keeps the same
+        ' number.
+        If Ta4.Rows.Count > 0 AndAlso i4 > CInt(Ta4(Ta4.Rows.Count - 1).Item("整理番号")) Then
+            i4 = CInt(Ta4(Ta4.Rows.Count - 1).Item("整理番号"))
         End If
 
         Me.txt整理番号.Text = i4
@@ -218,9 +218,12 @@ Partial Public Class 個人別賞与一覧表
         d4 = New DataTable
         Ca4.Fill(d4)
 
-        ' When no row has this number, the name field keeps the previous employee's name.
+        ' When no row has this number, the name field is cleared so no earlier name stays with the
+        ' new number.
         If d4.Rows.Count > 0 Then
             Me.氏名.Text = d4(0).Item("氏名").ToString
+        Else
+            Me.氏名.Text = ""
         End If
 
         RefreshData()

@@ -96,10 +96,10 @@ Partial Public Class 賞与明細書
                 ' here.
                 If 賞与.Text = 1 Then
 
-                    ' Needs at least two rows in both simulation tables. When their second rows
-                    ' hold the same 賞与総額 as text, the first row of table A replaces the bonus
-                    ' shown.
-                    If dt4(1).Item("賞与総額").ToString = dt5(1).Item("賞与総額").ToString Then
+                    ' Only when both simulation tables hold at least two rows and their second
+                    ' rows hold the same 賞与総額 as text, the first row of table A replaces the
+                    ' bonus shown.
+                    If dt4.Rows.Count > 1 AndAlso dt5.Rows.Count > 1 AndAlso dt4(1).Item("賞与総額").ToString = dt5(1).Item("賞与総額").ToString Then
 
                         賞与.Text = dt4(0).Item("賞与総額").ToString
 
@@ -301,9 +301,9 @@ Partial Public Class 賞与明細書
 
                 If 賞与.Text = 1 Then
 
-                    ' Needs at least two rows in both simulation tables, for the same reason as in
+                    ' Only when both simulation tables hold at least two rows, as in
                     ' cmdPrevious_Click.
-                    If dt4(1).Item("賞与総額").ToString = dt5(1).Item("賞与総額").ToString Then
+                    If dt4.Rows.Count > 1 AndAlso dt5.Rows.Count > 1 AndAlso dt4(1).Item("賞与総額").ToString = dt5(1).Item("賞与総額").ToString Then
 
                         賞与.Text = dt4(0).Item("賞与総額").ToString
 

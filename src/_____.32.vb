@@ -82,7 +82,7 @@ Partial Public Class 賞与明細書
                 .Cells(15 + 16 * i, 13) = dataTable(i)("遅刻日数").ToString
                 .Cells(15 + 16 * i, 17) = dataTable(i)("出勤時間").ToString
                 .Cells(15 + 16 * i, 19) = dataTable(i)("残業時間").ToString
-                .Cells(15 + 16 * i, 21) = dataTable(i)("残業時間").ToString
+                .Cells(15 + 16 * i, 21) = dataTable(i)("深夜残業時間").ToString
                 .Cells(15 + 16 * i, 22) = dataTable(i)("休日出勤時間").ToString
                 .Cells(15 + 16 * i, 28) = dataTable(i)("差引支給額").ToString
 

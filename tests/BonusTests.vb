@@ -309,4 +309,23 @@ Public Class BonusTests
         Assert.AreEqual("\ 400,000", slip.総支給額.Text)
         Assert.AreEqual("\ 340,000", slip.差引支給額.Text)
     End Sub
+
+    <Test>
+    Public Sub 賞与明細書の帳票作成は深夜残業時間を深夜の欄に書く()
+        社員と賞与の行を入れる()
+        実行("UPDATE 賞与 SET 残業時間=10, 深夜残業時間=3")
+        賞与額を入れる("510000")
+        個人別賞与一覧表を開く().cmd賞与明細書.PerformClick()
+        Pump()
+        Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
+        Dim ファイル = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "賞与明細書(山田太郎_H" & Year(Now) - 1988 & "FY_).xlsx")
+
+        Answers.Enqueue("No")
+        slip.cmd帳票作成.PerformClick()
+        Pump()
+
+        ' 15 行目は 出勤時間 (Q)・残業時間 (S)・深夜残業時間 (U)・休日出勤時間 (V)
+        CollectionAssert.Contains(File.ReadAllLines(ファイル), "S15" & vbTab & "10")
+        CollectionAssert.Contains(File.ReadAllLines(ファイル), "U15" & vbTab & "3")
+    End Sub
 End Class

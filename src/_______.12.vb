@@ -947,14 +947,14 @@ Partial Public Class 給与データ入力
         End If
 
         If RadioButton2.Checked = True Then
-            ' Page two loads only when the reference month (strTable) has 11 to 20 salary rows.
-            ' With 10 or fewer, or 21 or more, it shows the message and clears the names. For
-            ' example, 25 rows in that month make page two report that nobody is in range.
-            If DataTable1.Rows.Count > 10 And DataTable1.Rows.Count <= 20 Then
+            ' Page two loads when the reference month (strTable) has more than 10 salary rows,
+            ' taking at most rows 11 to 20. With 10 or fewer it shows the message and clears the
+            ' names.
+            If DataTable1.Rows.Count > 10 Then
                 ' y runs over the salary row positions of the reference month but reads the staff
                 ' row at the same position. The staff list therefore needs at least as many rows
                 ' as DataTable1.
-                For y = 10 To DataTable1.Rows.Count - 1
+                For y = 10 To Math.Min(DataTable1.Rows.Count, 20) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(y)("整理番号").ToString) = y + 1 Then
 
@@ -1039,10 +1039,10 @@ Partial Public Class 給与データ入力
 
         End If
         If RadioButton3.Checked = True Then
-            ' Page three loads only when the reference month has 21 to 30 salary rows. With
-            ' exactly 30 rows it loads; with 31 it shows the message.
-            If DataTable1.Rows.Count > 20 And DataTable1.Rows.Count <= 30 Then
-                For z = 20 To DataTable1.Rows.Count - 1
+            ' Page three loads when the reference month has more than 20 salary rows, taking at
+            ' most rows 21 to 30.
+            If DataTable1.Rows.Count > 20 Then
+                For z = 20 To Math.Min(DataTable1.Rows.Count, 30) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(z)("整理番号").ToString) = z + 1 Then
 
@@ -1122,9 +1122,10 @@ Partial Public Class 給与データ入力
 
         End If
         If RadioButton4.Checked = True Then
-            ' Page four loads only when the reference month has 31 to 40 salary rows.
-            If DataTable1.Rows.Count > 30 And DataTable1.Rows.Count <= 40 Then
-                For a = 30 To DataTable1.Rows.Count - 1
+            ' Page four loads when the reference month has more than 30 salary rows, taking
+            ' at most rows 31 to 40.
+            If DataTable1.Rows.Count > 30 Then
+                For a = 30 To Math.Min(DataTable1.Rows.Count, 40) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(a)("整理番号").ToString) = a + 1 Then
 
@@ -1202,9 +1203,10 @@ Partial Public Class 給与データ入力
             End If
         End If
         If RadioButton5.Checked = True Then
-            ' Page five loads only when the reference month has 41 to 50 salary rows.
-            If DataTable1.Rows.Count > 40 And DataTable1.Rows.Count <= 50 Then
-                For b = 40 To DataTable1.Rows.Count - 1
+            ' Page five loads when the reference month has more than 40 salary rows, taking
+            ' at most rows 41 to 50.
+            If DataTable1.Rows.Count > 40 Then
+                For b = 40 To Math.Min(DataTable1.Rows.Count, 50) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(b)("整理番号").ToString) = b + 1 Then
 
@@ -1283,9 +1285,10 @@ Partial Public Class 給与データ入力
             End If
         End If
         If RadioButton6.Checked = True Then
-            ' Page six loads only when the reference month has 51 to 60 salary rows.
-            If DataTable1.Rows.Count > 50 And DataTable1.Rows.Count <= 60 Then
-                For c = 50 To DataTable1.Rows.Count - 1
+            ' Page six loads when the reference month has more than 50 salary rows, taking
+            ' at most rows 51 to 60.
+            If DataTable1.Rows.Count > 50 Then
+                For c = 50 To Math.Min(DataTable1.Rows.Count, 60) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(c)("整理番号").ToString) = c + 1 Then
 
@@ -1364,9 +1367,10 @@ Partial Public Class 給与データ入力
             End If
         End If
         If RadioButton7.Checked = True Then
-            ' Page seven loads only when the reference month has 61 to 70 salary rows.
-            If DataTable1.Rows.Count > 60 And DataTable1.Rows.Count <= 70 Then
-                For d = 60 To DataTable1.Rows.Count - 1
+            ' Page seven loads when the reference month has more than 60 salary rows, taking
+            ' at most rows 61 to 70.
+            If DataTable1.Rows.Count > 60 Then
+                For d = 60 To Math.Min(DataTable1.Rows.Count, 70) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(d)("整理番号").ToString) = d + 1 Then
 
@@ -1445,9 +1449,10 @@ Partial Public Class 給与データ入力
         End If
 
         If RadioButton8.Checked = True Then
-            ' Page eight loads only when the reference month has 71 to 80 salary rows.
-            If DataTable1.Rows.Count > 70 And DataTable1.Rows.Count <= 80 Then
-                For e = 70 To DataTable1.Rows.Count - 1
+            ' Page eight loads when the reference month has more than 70 salary rows, taking
+            ' at most rows 71 to 80.
+            If DataTable1.Rows.Count > 70 Then
+                For e = 70 To Math.Min(DataTable1.Rows.Count, 80) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(e)("整理番号").ToString) = e + 1 Then
 
@@ -1526,9 +1531,10 @@ Partial Public Class 給与データ入力
         End If
 
         If RadioButton9.Checked = True Then
-            ' Page nine loads only when the reference month has 81 to 90 salary rows.
-            If DataTable1.Rows.Count > 80 And DataTable1.Rows.Count <= 90 Then
-                For f = 80 To DataTable1.Rows.Count - 1
+            ' Page nine loads when the reference month has more than 80 salary rows, taking
+            ' at most rows 81 to 90.
+            If DataTable1.Rows.Count > 80 Then
+                For f = 80 To Math.Min(DataTable1.Rows.Count, 90) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(f)("整理番号").ToString) = f + 1 Then
 
@@ -1609,10 +1615,10 @@ Partial Public Class 給与データ入力
         End If
 
         If RadioButton10.Checked = True Then
-            ' Page ten loads only when the reference month has 91 to 100 salary rows. With more
-            ' than 100 rows, no page's salary figures load.
-            If DataTable1.Rows.Count > 90 And DataTable1.Rows.Count <= 100 Then
-                For g = 90 To DataTable1.Rows.Count - 1
+            ' Page ten loads when the reference month has more than 90 salary rows, taking at
+            ' most rows 91 to 100.
+            If DataTable1.Rows.Count > 90 Then
+                For g = 90 To Math.Min(DataTable1.Rows.Count, 100) - 1
                     '    'メインフォームにデータをセットする処理
                     If Val(DataTable10.Rows(g)("整理番号").ToString) = g + 1 Then
 

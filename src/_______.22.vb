@@ -527,8 +527,8 @@ Partial Public Class 過不足金額一覧
         Dim txt_ As TextBox() = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
         Dim txt_差引超過不足額 As TextBox() = {txt差引超過不足額1, txt差引超過不足額2, txt差引超過不足額3, txt差引超過不足額4, txt差引超過不足額5, txt差引超過不足額6, txt差引超過不足額7, txt差引超過不足額8, txt差引超過不足額9, txt差引超過不足額10}
         Dim txt_20 As TextBox() = {源泉徴収簿一覧.txt_20_1, 源泉徴収簿一覧.txt_20_2, 源泉徴収簿一覧.txt_20_3, 源泉徴収簿一覧.txt_20_4, 源泉徴収簿一覧.txt_20_5, 源泉徴収簿一覧.txt_20_6, 源泉徴収簿一覧.txt_20_7, 源泉徴収簿一覧.txt_20_8, 源泉徴収簿一覧.txt_20_9, 源泉徴収簿一覧.txt_20_10}
-        If dt_サービス実施者.Rows.Count > 10 And dt_サービス実施者.Rows.Count <= 20 Then
-            For i As Integer = 10 To dt_サービス実施者.Rows.Count - 1
+        If dt_サービス実施者.Rows.Count > 10 Then
+            For i As Integer = 10 To Math.Min(dt_サービス実施者.Rows.Count, 20) - 1
                 txt_(i - 10).Text = dt_サービス実施者(i)("氏名").ToString
                 txt_差引超過不足額(i - 10).Text = txt_20(i - 10).Text
             Next i

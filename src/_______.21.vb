@@ -60,28 +60,29 @@ Partial Public Class 過不足金額一覧
              {txt本年中に還付する金額1, txt本年中に還付する金額2, txt本年中に還付する金額3, txt本年中に還付する金額4, txt本年中に還付する金額5,
               txt本年中に還付する金額6, txt本年中に還付する金額7, txt本年中に還付する金額8, txt本年中に還付する金額9, txt本年中に還付する金額10}
 
-        ' The group exists only when the table holds 81 to 90 rows. With 85 rows the loop below
-        ' runs I = 80 to 84.
-        If DataTable.Rows.Count > 80 And DataTable.Rows.Count <= 90 Then
-            For I = 80 To DataTable.Rows().Count - 1
+        ' The group exists when the table holds more than 80 rows. With 85 rows the loop below
+        ' runs I = 80 to 84; with more than 90 it stops at I = 89.
+        If DataTable.Rows.Count > 80 Then
+            For I = 80 To Math.Min(DataTable.Rows().Count, 90) - 1
                 tb1(I - 80).Text = DataTable(I)("氏名").ToString
 
                 tb1_2(I - 80).Text = tb1_3(I - 79).Text
 
-                ' VB converts the text to Boolean here. "0" gives False and any other number gives
-                ' True, so a zero difference goes to the Else branch. Text that is not a number
-                ' throws InvalidCastException.
-                If tb1_2(I - 80).Text Then
-                    ' The unary minus turns the text into a Double, so the additions that follow
-                    ' are numeric. For example, a difference of "500" with "0" in both other boxes
-                    ' gives -500.
-                    tb2(I - 80).Text = -tb1_2(I - 80).Text + IIf(IsDBNull(tb2(I - 80).Text) = True, 0, tb2(I - 80).Text) + IIf(IsDBNull(tb3(I - 80).Text) = True, 0, tb3(I - 80).Text)
+                ' The text converts to a number: a negative difference (an excess) takes this
+                ' branch and zero or a shortfall the Else. Text that is not a number throws
+                ' InvalidCastException.
+                If CDbl(tb1_2(I - 80).Text) < 0 Then
+                    ' The unary minus turns the text into a Double, so the addition that follows
+                    ' is numeric. For example, a difference of "-500" with "0" or nothing in the
+                    ' unpaid box gives 500. The box being written is not read, so a second click
+                    ' gives the same amount.
+                    tb2(I - 80).Text = -tb1_2(I - 80).Text + IIf(tb3(I - 80).Text = "", 0, tb3(I - 80).Text)
                     ' Both boxes copy tb2 after it has been rewritten, so these two lines must
                     ' stay below the line that sets tb2.
                     tb4(I - 80).Text = tb2(I - 80).Text
                     tb7(I - 80).Text = tb2(I - 80).Text
                 Else
-                    tb5(I - 80).Text = tb1_2(I - 80).Text + IIf(IsDBNull(tb2(I - 80).Text) = True, 0, tb2(I - 80).Text) + IIf(IsDBNull(tb3(I - 80).Text) = True, 0, tb3(I - 80).Text)
+                    tb5(I - 80).Text = CDbl(tb1_2(I - 80).Text) + IIf(tb2(I - 80).Text = "", 0, tb2(I - 80).Text) + IIf(tb3(I - 80).Text = "", 0, tb3(I - 80).Text)
                 End If
             Next
         Else
@@ -158,17 +159,18 @@ Partial Public Class 過不足金額一覧
 
                 tb1_2(I - 90).Text = tb1_3(I - 89).Text
 
-                If tb1_2(I - 90).Text Then
+                If CDbl(tb1_2(I - 90).Text) < 0 Then
                     ' Int converts the text to a number and drops the fraction toward negative
                     ' infinity. "1234.6" gives 1234 and "-10.5" gives -11. The difference keeps
-                    ' its sign here and is added to the other two amounts.
-                    tb2(I - 90).Text = Int(tb1_2(I - 90).Text) + IIf(IsDBNull(tb2(I - 90).Text) = True, 0, Int(tb2(I - 90).Text)) + IIf(IsDBNull(tb3(I - 90).Text) = True, 0, Int(tb3(I - 90).Text))
+                    ' its sign here and is added to the unpaid amount; the box being written is
+                    ' not read, so a second click gives the same amount.
+                    tb2(I - 90).Text = Int(tb1_2(I - 90).Text) + Int(IIf(tb3(I - 90).Text = "", 0, tb3(I - 90).Text))
                     ' Both boxes copy the tb2 value just computed, so these lines must follow that
                     ' assignment.
                     tb4(I - 90).Text = tb2(I - 90).Text
                     tb7(I - 90).Text = tb2(I - 90).Text
                 Else
-                    tb5(I - 90).Text = tb1_2(I - 90).Text + IIf(IsDBNull(tb2(I - 90).Text) = True, 0, tb2(I - 90).Text) + IIf(IsDBNull(tb3(I - 90).Text) = True, 0, tb3(I - 90).Text)
+                    tb5(I - 90).Text = CDbl(tb1_2(I - 90).Text) + IIf(tb2(I - 90).Text = "", 0, tb2(I - 90).Text) + IIf(tb3(I - 90).Text = "", 0, tb3(I - 90).Text)
                 End If
             Next
         Else

@@ -15,9 +15,13 @@ Partial Public Class 給与データ入力
         Dim app As New Microsoft.Office.Interop.Excel.Application
         Dim books As Microsoft.Office.Interop.Excel.Workbooks = app.Workbooks
         Dim filename As String = "C:\給与計算\給与データ入力.xltx"
-        Dim book As Microsoft.Office.Interop.Excel.Workbook = books.Open(filename)
-        Dim sheets As Microsoft.Office.Interop.Excel.Sheets = book.Worksheets
-        Dim sheet1 As Microsoft.Office.Interop.Excel.Worksheet = CType(sheets.Item(1), Microsoft.Office.Interop.Excel.Worksheet)
+        Dim book As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim sheets As Microsoft.Office.Interop.Excel.Sheets = Nothing
+        Dim sheet1 As Microsoft.Office.Interop.Excel.Worksheet = Nothing
+        Try
+        book = books.Open(filename)
+        sheets = book.Worksheets
+        sheet1 = CType(sheets.Item(1), Microsoft.Office.Interop.Excel.Worksheet)
 
         '非表示
         app.Visible = False
@@ -30,6 +34,10 @@ Partial Public Class 給与データ入力
         adoCommand.SelectCommand.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
         Dim dsl As New DataTable
         adoCommand.Fill(dsl)
+        If dsl.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
         Dim adoCommand2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者", cn)
         Dim ds As New DataTable
         adoCommand2.Fill(ds)
@@ -39,8 +47,7 @@ Partial Public Class 給与データ入力
 
         With sheet1
             ' Characters 2 and 3 of 実施年月 from the first matching 給与 row are used as the year. If
-            ' no row matches the selected 実施年月, dsl(0) throws here, after Excel has already been
-            ' started.
+            ' no row matches the selected 実施年月, the report has ended with a message above.
             .Cells(3, 1) = "平成" & (Mid(dsl(0).Item("実施年月").ToString, 2, 2) & "年度分　給与データ入力")
             .Cells(5, 3) = "平成" & (Mid(dsl(0).Item("実施年月").ToString, 2, 2) & "年度分")
             ' Only the first 事業者登録 row is used for the company name and address. Any further rows
@@ -218,11 +225,12 @@ Partial Public Class 給与データ入力
             Case vbYes
                 プリント枚数.ShowDialog()
             Case vbNo
-                ' Choosing No returns here, so the release calls and app.Quit below run only after
-                ' the Yes path has finished the print dialog.
+                ' Choosing No returns here; the release calls and app.Quit below still run in the
+                ' Finally.
                 Exit Sub
         End Select
 
+        Finally
         ' References are passed to MRComObject from the innermost object outward: sheet, then the
         ' Sheets collection, then the workbook, then the Workbooks collection. The Application
         ' object follows app.Quit.
@@ -230,8 +238,10 @@ Partial Public Class 給与データ入力
         MRComObject(sheets, False)
         MRComObject(book, False)
         MRComObject(books, False)
+        app.DisplayAlerts = False
         app.Quit()
         MRComObject(app, False)
+        End Try
     End Sub
 
 End Class

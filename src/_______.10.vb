@@ -69,6 +69,10 @@ Partial Public Class 源泉徴収簿一覧
 
         'データテーブルに内容を格納
         da.Fill(dt)
+        If dt.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
         'データアダプタ
         Dim da1 As New OleDbDataAdapter("SELECT * FROM サービス実施者", conn)
@@ -80,9 +84,9 @@ Partial Public Class 源泉徴収簿一覧
         da1.Fill(dt1)
 
         With msftSheet
-            ' Row 0 is read, so at least one 給与 row must match the selected 実施年月. Characters 2 and
-            ' 3 of that value become the year, e.g. a value whose second and third characters are
-            ' "30" gives "平成30年度分".
+            ' Row 0 is read; with no 給与 row for the selected 実施年月 the report has ended with a
+            ' message above. Characters 2 and 3 of that value become the year, e.g. a value whose
+            ' second and third characters are "30" gives "平成30年度分".
             .Cells(2, 2) = "平成" & Mid(dt(0).Item("実施年月").ToString, 2, 2) & "年度分　源 泉 徴 収 簿 一 覧"
             .Cells(5, 4) = "平成" & Mid(dt(0).Item("実施年月").ToString, 2, 2) & "年度分"
 

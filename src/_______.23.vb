@@ -60,13 +60,17 @@ Partial Public Class 過不足金額一覧
         'Excelのフォームテンプレートを開く
         Dim ExlObj As Type = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
         ' This starts a separate, hidden Excel process. It only ends after Quit and the releases
-        ' at the end of this method.
+        ' in the Finally at the end of this method.
         Dim exl As Excel.Application = New Excel.Application
         Dim wbks As Excel.Workbooks = exl.Workbooks
         Dim strFileName As String = "C:\給与計算\過不足金額一覧.xltx"
-        Dim wb As Excel.Workbook = wbks.Open(strFileName)
-        Dim shts As Excel.Sheets = wb.Worksheets
-        Dim sht As Excel.Worksheet = shts.Item(1)
+        Dim wb As Excel.Workbook = Nothing
+        Dim shts As Excel.Sheets = Nothing
+        Dim sht As Excel.Worksheet = Nothing
+        Try
+        wb = wbks.Open(strFileName)
+        shts = wb.Worksheets
+        sht = shts.Item(1)
 
         'アプリケーションを非表示
         exl.Visible = False
@@ -90,6 +94,10 @@ Partial Public Class 過不足金額一覧
         Dim Ds給与 As New DataTable
         ' Fill opens the connection itself and closes it again afterwards.
         myAdapt給与.Fill(Ds給与)
+        If Ds給与.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
         'サービス実施者テーブルをセット
         Dim myAdaptサービス実施者 As _
@@ -151,14 +159,17 @@ Partial Public Class 過不足金額一覧
                 Exit Sub
         End Select
 
+        Finally
         ' Release the children before their parents: sheet, sheets, workbook, workbooks, and the
         ' application last, after Quit.
         Call MRComObject(sht, False)
         Call MRComObject(shts, False)
         Call MRComObject(wb, False)
         Call MRComObject(wbks, False)
+        exl.DisplayAlerts = False
         exl.Quit()
         Call MRComObject(exl, False)
+        End Try
 
     End Sub
 

@@ -210,10 +210,14 @@ Partial Public Class 配偶者特別控除の申告書
         Dim ExcelBooks As Microsoft.Office.Interop.Excel.Workbooks = ExcelApps.Workbooks
         ' The template is opened directly. SaveAs below writes the result to a new .xlsx, so the
         ' template file itself is not overwritten.
-        Dim ExcelBook As Microsoft.Office.Interop.Excel.Workbook = ExcelBooks.Open("C:\給与計算\給与所得者の配偶者特別控除申告書データ入力.xltx")
-        Dim mySheets As Microsoft.Office.Interop.Excel.Sheets = ExcelBook.Worksheets
+        Dim ExcelBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim mySheets As Microsoft.Office.Interop.Excel.Sheets = Nothing
+        Dim mySheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
+        Try
+        ExcelBook = ExcelBooks.Open("C:\給与計算\給与所得者の配偶者特別控除申告書データ入力.xltx")
+        mySheets = ExcelBook.Worksheets
         ' Sheet indexes in Excel are 1-based, so this is the first worksheet by position.
-        Dim mySheet As Microsoft.Office.Interop.Excel.Worksheet = mySheets.Item(1)  'Worksheet指定
+        mySheet = mySheets.Item(1)  'Worksheet指定
 
         ' Excel stays hidden while the sheet is being filled.
         ExcelApps.Visible = False
@@ -227,6 +231,10 @@ Partial Public Class 配偶者特別控除の申告書
         Dim 給与 As New DataTable
         ' Fill opens the closed connection itself and closes it again afterward.
         adp1.Fill(給与)
+        If 給与.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
         Dim adp2 As New OleDb.OleDbDataAdapter("SELECT * FROM 事業者登録", data)
         Dim 事業者登録 As New DataTable
@@ -238,7 +246,7 @@ Partial Public Class 配偶者特別控除の申告書
         With mySheet
 
             ' The era year is taken from characters 2 and 3 of the first payroll row's 実施年月 text.
-            ' This requires at least one 給与 row for the selected month.
+            ' With no 給与 row for the selected month the report has ended with a message above.
             .Cells(2, 1) = "平成" & Mid(給与(0)("実施年月").ToString, 2, 2) & "年度分"
             .Cells(11, 2) = "平成" & Mid(給与(0)("実施年月").ToString, 2, 2) & "年度分"
             ' Only the first 事業者登録 row is used for employer name and address.
@@ -327,13 +335,16 @@ Partial Public Class 配偶者特別控除の申告書
         End Select
 
 
+        Finally
         '後処理
         Call MRComObject(mySheet)    'Worksheet解放
         Call MRComObject(mySheets)   'ExcelBookCollection解放
         Call MRComObject(ExcelBook)  'ExcelBook解放
         Call MRComObject(ExcelBooks) 'ExcelBooksExcel解放
+        ExcelApps.DisplayAlerts = False
         ExcelApps.Quit()
         Call MRComObject(ExcelApps)  'Excel解放
+        End Try
 
     End Sub
 

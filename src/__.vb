@@ -58,6 +58,7 @@ Public Class 報酬
 
         Myappliction = New System.Guid("00024500-0000-0000-C000-000000000046")
         Myexcelapplication = New Microsoft.Office.Interop.Excel.Application
+        Try
         newMyexcelapplicationCollection = Myexcelapplication.Workbooks()
         sPath = "C:\給与計算\報酬.xltx"
         newMyexcelapplication = newMyexcelapplicationCollection.Open(sPath)
@@ -74,10 +75,14 @@ Public Class 報酬
         Dim mydatatable As New DataTable()
         'データアダプタにデータテーブルの入力を行う
         Mydataadapter.Fill(mydatatable)
+        If mydatatable.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
         With ws
-            ' mydatatable(0) throws when no 給与 row matches the selected 実施年月, and Excel is then
-            ' left running.
+            ' With no 給与 row for the selected 実施年月 the report has ended with a message above,
+            ' before mydatatable(0) is read.
             .Cells(2, 2) = "平成" & Mid(mydatatable(0).Item("実施年月").ToString, 2, 2) & "度分 報酬,料金,契約金及び賞金の支払調書"
             .Cells(4, 3) = Mid(mydatatable(0).Item("実施年月").ToString, 2, 2) & "年度"
 
@@ -120,10 +125,12 @@ Public Class 報酬
             Case vbNo
         End Select
 
+        Finally
         ' Release runs child objects before their parents and calls Quit before the application is
-        ' released. Without Quit the hidden Excel process stays alive. This only happens after the
-        ' print dialog closes.
-        MRComObject(ws) : MRComObject(sheet) : MRComObject(newMyexcelapplication) : MRComObject(newMyexcelapplicationCollection) : Myexcelapplication.Quit() : MRComObject(Myexcelapplication)
+        ' released. Without Quit the hidden Excel process stays alive. It runs after the print dialog
+        ' closes, and also when the report ends early.
+        MRComObject(ws) : MRComObject(sheet) : MRComObject(newMyexcelapplication) : MRComObject(newMyexcelapplicationCollection) : Myexcelapplication.DisplayAlerts = False : Myexcelapplication.Quit() : MRComObject(Myexcelapplication)
+        End Try
 
     End Sub
     'MRComObject

@@ -117,6 +117,34 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 三十人を超えても二十一人目からは三ページ目に出て超過額は還付し不足額は足し算で徴収する()
+        For n = 1 To 31
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
+            ' 2 人目だけは源泉徴収していない高い給与で、不足額になる
+            Dim 給与 = If(n = 2, 5000000, 300000)
+            実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.対象年 & ".12', " & 給与 & ", " & 給与 & ", " & If(n = 2, 0, n * 100) & ")")
+        Next
+        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
+        手順(Function(m) m.pnl過不足一覧)
+        Dim f = OpenForm(Of 過不足金額一覧)()
+        f.RadioButton3.PerformClick()
+        f.RadioButton3.PerformClick()
+        Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧
+        Assert.That({f.txt氏名1.Text, f.txt氏名2.Text}, [Is].EqualTo({"社員21", "社員22"}))
+        Assert.That(CDbl(f.txt差引還付する金額1.Text), [Is].EqualTo(-CDbl(源泉.txt_20_1.Text)).And.GreaterThan(0))
+        Assert.That(CDbl(f.txt本年度最後の給与から徴収する金額2.Text), [Is].EqualTo(CDbl(源泉.txt_20_2.Text)).And.GreaterThan(0))
+    End Sub
+
+    <Test>
+    Public Sub 過不足金額一覧の帳票はその月の給与がなければ作らずメッセージを出す()
+        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
+        手順(Function(m) m.pnl過不足一覧)
+        OpenForm(Of 過不足金額一覧)().cmd帳票作成.PerformClick()
+        Assert.That(Messages, Has.Member("該当する実施年月のデータがありません。"))
+        Assert.That(File.Exists(Nencho.帳票("過不足金額一覧")), [Is].False)
+    End Sub
+
+    <Test>
     Public Sub 十一人目からは二ページ目に出て保存した値は開き直すと出る()
         For n = 1 To 12
             実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")

@@ -17,18 +17,18 @@ Partial Public Class 給与データ入力
     ''' click are counted.
     ''' </summary>
     Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
         ' Fill opens the closed connection itself and closes it again afterwards; an exception
         ' from a missing file or table is not caught in this handler.
-        orderAdapter.Fill(orderTable)
+        da.Fill(dt)
         Dim count As Integer
         ' Rows are zero-based, so more than 10 rows means an 11th staff member exists at index 10.
-        If orderTable.Rows.Count > 10 Then
+        If dt.Rows.Count > 10 Then
             ' The loop runs from index 10 to the last row rather than stopping at index 19; with
             ' 25 rows it makes 15 passes, each calling both refreshes.
-            For count = 10 To orderTable.Rows.Count - 1
+            For count = 10 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -46,14 +46,14 @@ Partial Public Class 給与データ入力
     ''' handler raises both by another 10.
     ''' </summary>
     Private Sub RadioButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
         ' With 25 rows this makes 5 passes, over indices 20 to 24.
-        If orderTable.Rows.Count > 20 Then
-            For count = 20 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 20 Then
+            For count = 20 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -65,14 +65,14 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
         ' With 25 rows this test fails and only the message is shown.
-        If orderTable.Rows.Count > 30 Then
-            For count = 30 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 30 Then
+            For count = 30 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -84,13 +84,13 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
-        If orderTable.Rows.Count > 40 Then
-            For count = 40 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 40 Then
+            For count = 40 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -102,13 +102,13 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
-        If orderTable.Rows.Count > 50 Then
-            For count = 50 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 50 Then
+            For count = 50 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -120,13 +120,13 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
-        If orderTable.Rows.Count > 60 Then
-            For count = 60 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 60 Then
+            For count = 60 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -138,13 +138,13 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
-        If orderTable.Rows.Count > 70 Then
-            For count = 70 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 70 Then
+            For count = 70 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -156,13 +156,13 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
-        If orderTable.Rows.Count > 80 Then
-            For count = 80 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 80 Then
+            For count = 80 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()
@@ -174,14 +174,14 @@ Partial Public Class 給与データ入力
     End Sub
 
     Private Sub RadioButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.Click
-        Dim payDbConnector As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim orderAdapter As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", payDbConnector)
-        Dim orderTable As DataTable = New DataTable()
-        orderAdapter.Fill(orderTable)
+        Dim cn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim da As OleDbDataAdapter = New OleDbDataAdapter("SELECT * FROM サービス実施者 ", cn)
+        Dim dt As DataTable = New DataTable()
+        da.Fill(dt)
         Dim count As Integer
         ' Needs at least 91 rows before any refresh runs.
-        If orderTable.Rows.Count > 90 Then
-            For count = 90 To orderTable.Rows.Count - 1
+        If dt.Rows.Count > 90 Then
+            For count = 90 To dt.Rows.Count - 1
 
                 RefreshData1()
                 RefreshData2()

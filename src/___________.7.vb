@@ -7,19 +7,19 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
 
         ' The whole table is read here only to count its rows.
-        cmd.Fill(d_pop)
+        da.Fill(dt)
 
         ' The branch depends only on the row count: the message is shown when there are ten or
         ' fewer rows.
-        If d_pop.Rows.Count > 10 Then
-            For conter = 10 To d_pop.Rows.Count - 1
+        If dt.Rows.Count > 10 Then
+            For counter = 10 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -32,14 +32,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 20 Then
-            For conter = 20 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 20 Then
+            For counter = 20 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -55,14 +55,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 30 Then
-            For conter = 30 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 30 Then
+            For counter = 30 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -76,14 +76,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 40 Then
-            For conter = 40 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 40 Then
+            For counter = 40 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -97,14 +97,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 50 Then
-            For conter = 50 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 50 Then
+            For counter = 50 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -118,14 +118,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 60 Then
-            For conter = 60 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 60 Then
+            For counter = 60 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -139,14 +139,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 70 Then
-            For conter = 70 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 70 Then
+            For counter = 70 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -160,14 +160,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 80 Then
-            For conter = 80 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 80 Then
+            For counter = 80 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else
@@ -180,14 +180,14 @@ Partial Public Class 配偶者特別控除の申告書
     Private Sub RadioButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.Click
 
         Dim data As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        Dim cmd As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
-        Dim d_pop As New DataTable
-        Dim conter As Integer
+        Dim da As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ", data)
+        Dim dt As New DataTable
+        Dim counter As Integer
 
 
-        cmd.Fill(d_pop)
-        If d_pop.Rows.Count > 90 Then
-            For conter = 90 To d_pop.Rows.Count - 1
+        da.Fill(dt)
+        If dt.Rows.Count > 90 Then
+            For counter = 90 To dt.Rows.Count - 1
                 RefreshData()
             Next
         Else

@@ -8,7 +8,7 @@ Module 登録保存
     ''' </summary>
     Public Sub 保存()
 
-        Dim таблица As DataTable
+        Dim dtblCount As DataTable
         Dim sqlCommand As OleDbCommand = New OleDbCommand
         Dim cnDB As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         Dim daDB As OleDbDataAdapter
@@ -25,15 +25,15 @@ Module 登録保存
                              cnDB)
                 daDB.SelectCommand.Parameters.AddWithValue("?", .txt事業所番号.Text)
 
-                таблица = New DataTable
+                dtblCount = New DataTable
 
                 ' Fill opens a closed connection itself and closes it again, so the COUNT queries
                 ' need no Open. cnDB is opened explicitly only around ExecuteNonQuery.
-                daDB.Fill(таблица)
+                daDB.Fill(dtblCount)
 
 
                 '事業所情報登録
-                If таблица.Rows(0).Item(0) = 0 Then
+                If dtblCount.Rows(0).Item(0) = 0 Then
 
                     Try
 
@@ -119,12 +119,12 @@ Module 登録保存
                 ' and stores those numbers.
                 daDB.SelectCommand.Parameters.AddWithValue("?", Val(.txt介護支援事業所番号.Text))
 
-                таблица = New DataTable
+                dtblCount = New DataTable
 
-                daDB.Fill(таблица)
+                daDB.Fill(dtblCount)
 
                 '介護支援事業所情報登録
-                If таблица.Rows(0).Item(0) = 0 Then
+                If dtblCount.Rows(0).Item(0) = 0 Then
 
                     Try
 
@@ -228,16 +228,16 @@ Module 登録保存
                              cnDB)
                 daDB5.SelectCommand.Parameters.AddWithValue("?", VB.Val(.txt実施者整理番号.Text))
 
-                Dim таблицаサービス実施者 As New DataTable
+                Dim dtblサービス実施者 As New DataTable
 
-                daDB5.Fill(таблицаサービス実施者)
+                daDB5.Fill(dtblサービス実施者)
 
                 'データの整合性をチェック
                 Dim chk As Boolean
                 ' Validation runs only when a new サービス実施者 row will be inserted, before any
                 ' staff table is written. Updates of an existing サービス実施者 row are never
                 ' validated.
-                If таблицаサービス実施者.Rows.Count = 0 Then
+                If dtblサービス実施者.Rows.Count = 0 Then
                     chk = DataCheck()
                     If chk = False Then Exit Sub
                 End If
@@ -540,7 +540,7 @@ Module 登録保存
                     End If
                 End If
 
-                If таблицаサービス実施者.Rows.Count = 0 Then
+                If dtblサービス実施者.Rows.Count = 0 Then
 
                     '単行の追加
                     'DataRow オブジェクトを新規に追加

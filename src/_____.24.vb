@@ -10,14 +10,14 @@ Partial Public Class 賞与一覧表
     Private Sub txt総支給額9_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額9.TextChanged
 
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         ' Blank, zero, negative or non-numeric gross pay clears both results instead of showing 0.
         If Val(txt総支給額9.Text) > 0 Then
@@ -41,14 +41,14 @@ Partial Public Class 賞与一覧表
     ''' </summary>
     Private Sub txt総支給額10_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額10.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額10.Text) > 0 Then
             txt健康保険料10.Text = Int(Val(Replace(txt総支給額10.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -61,14 +61,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額1_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額1.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額1.Text) > 0 Then
             txt健康保険料1.Text = Int(Val(Replace(txt総支給額1.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -81,14 +81,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額2_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額2.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額2.Text) > 0 Then
             txt健康保険料2.Text = Int(Val(Replace(txt総支給額2.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -101,14 +101,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額3_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額3.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額3.Text) > 0 Then
             txt健康保険料3.Text = Int(Val(Replace(txt総支給額3.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -141,14 +141,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額6_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額6.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額6.Text) > 0 Then
             txt健康保険料6.Text = Int(Val(Replace(txt総支給額6.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -161,14 +161,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額7_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額7.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額7.Text) > 0 Then
             txt健康保険料7.Text = Int(Val(Replace(txt総支給額7.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -181,14 +181,14 @@ Partial Public Class 賞与一覧表
 
     Private Sub txt総支給額8_TextChanged(sender As Object, e As EventArgs) Handles txt総支給額8.TextChanged
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", MyConsultant)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
 
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         If Val(txt総支給額8.Text) > 0 Then
             txt健康保険料8.Text = Int(Val(Replace(txt総支給額8.Text, ",", "")) * Val(給与関連.txt介護保険非該当健康保険料率.Text) / 100 / 2 + 0.5)
@@ -200,28 +200,28 @@ Partial Public Class 賞与一覧表
     End Sub
 
     Private Sub txt賞与額1_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額1.KeyDown
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cn)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         Dim 賞与月 As String
         賞与月 = 今期の賞与年月()
 
         Dim KyuyoAdapter1 As OleDbDataAdapter
-        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cn)
         Dim KyuyoTable1 As New DataTable
         KyuyoAdapter1.Fill(KyuyoTable1)
 
         Dim KihonAdapter As OleDbDataAdapter
-        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
         Dim KihonTable As New DataTable
         KihonAdapter.Fill(KihonTable)
 
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -267,13 +267,13 @@ Partial Public Class 賞与一覧表
     ''' </summary>
     Private Sub txt賞与額2_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額2.KeyDown
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cn)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         ' The period the pages and 保存 use. The stored 支給年月 text must match it exactly.
         Dim 賞与月 As String
@@ -281,20 +281,20 @@ Partial Public Class 賞与一覧表
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
-        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cn)
         Dim KyuyoTable1 As New DataTable
         KyuyoAdapter1.Fill(KyuyoTable1)
 
         'データベース「基本データ」を設定
         Dim KihonAdapter As OleDbDataAdapter
-        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
         Dim KihonTable As New DataTable
         KihonAdapter.Fill(KihonTable)
 
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
         ' The inner join keeps only bonus rows whose WoID matches a 整理番号 in サービス実施者.
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -353,32 +353,32 @@ Partial Public Class 賞与一覧表
     ''' </summary>
     Private Sub txt賞与額3_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額3.KeyDown
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cn)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         Dim 賞与月 As String
         賞与月 = 今期の賞与年月()
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
-        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cn)
         Dim KyuyoTable1 As New DataTable
         KyuyoAdapter1.Fill(KyuyoTable1)
 
         'データベース「基本データ」を設定
         Dim KihonAdapter As OleDbDataAdapter
-        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
         Dim KihonTable As New DataTable
         KihonAdapter.Fill(KihonTable)
 
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -422,32 +422,32 @@ Partial Public Class 賞与一覧表
     ''' </summary>
     Private Sub txt賞与額4_KeyDown(sender As Object, e As KeyEventArgs) Handles txt賞与額4.KeyDown
         'データベースの設定
-        Dim MyConsultant As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
         'データベース「サービス実施者」を設定
-        Dim RecipientAdapter As OleDbDataAdapter
-        RecipientAdapter = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", MyConsultant)
-        Dim RecipientTable As New DataTable
-        RecipientAdapter.Fill(RecipientTable)
+        Dim da As OleDbDataAdapter
+        da = New OleDbDataAdapter("SELECT サービス実施者.氏名 FROM サービス実施者 ORDER BY 整理番号;", cn)
+        Dim dt As New DataTable
+        da.Fill(dt)
 
         Dim 賞与月 As String
         賞与月 = 今期の賞与年月()
 
         'データベース「給与」を設定
         Dim KyuyoAdapter1 As OleDbDataAdapter
-        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", MyConsultant)
+        KyuyoAdapter1 = New OleDbDataAdapter("SELECT 給与.* FROM 給与 ORDER BY 給与.WoID;", cn)
         Dim KyuyoTable1 As New DataTable
         KyuyoAdapter1.Fill(KyuyoTable1)
 
         'データベース「基本データ」を設定
         Dim KihonAdapter As OleDbDataAdapter
-        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", MyConsultant)
+        KihonAdapter = New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
         Dim KihonTable As New DataTable
         KihonAdapter.Fill(KihonTable)
 
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", MyConsultant)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 

@@ -22,10 +22,10 @@ Partial Public Class 源泉徴収簿一覧
 
         ' This read only tests whether any slip exists yet. New slips are written through the
         ' typed DataSet and its TableAdapter, not through this adapter.
-        Dim da_감원 As OleDbDataAdapter = _
+        Dim da源泉徴収票 As OleDbDataAdapter = _
      New OleDbDataAdapter("SELECT * FROM 源泉徴収票 ", cn)
-        Dim ds_감원 As DataTable = New DataTable()
-        da_감원.Fill(ds_감원)
+        Dim ds源泉徴収票 As DataTable = New DataTable()
+        da源泉徴収票.Fill(ds源泉徴収票)
 
         ' Dim x(9) gives ten slots, 0 to 9, so each array holds one control per staff member.
         ' Index i always means staff member i + 1 in every array.
@@ -800,12 +800,12 @@ Partial Public Class 源泉徴収簿一覧
         ' Slips are written only into an empty table. Once any slip exists, later calls change
         ' nothing, not even figures that were edited since. A run that stopped partway leaves rows
         ' behind, so later calls skip the whole block.
-        If ds_감원.Rows.Count = 0 Then
+        If ds源泉徴収票.Rows.Count = 0 Then
 
             ' The counter indexes the ten-slot arrays. So each staff row must have a matching
             ' control set, and slot numbers above 9 fail inside the Try below.
             For iCounter9 As Integer = 0 To dsHITO.Rows.Count - 1 Step 1
-                ' The new row is built from the form's typed DataSet. It is not built from ds_감원,
+                ' The new row is built from the form's typed DataSet. It is not built from ds源泉徴収票,
                 ' which was only loaded to test for emptiness.
                 Dim WOID As 給与計算体験版DBDataSet.源泉徴収票Row = Me.給与計算体験版DBDataSet.源泉徴収票.New源泉徴収票Row
 

@@ -32,9 +32,9 @@ Public Class 年末調整の事務手順
         ' calls would hide the purple under the shadow.
         e.Graphics.DrawString(Label26.Text, font1, Brushes.Silver, 257, 59)
         e.Graphics.DrawString(Label26.Text, font1, Brushes.Purple, 253, 55)
-        Dim font实线 As New Font("MS UI Gothic", 23, FontStyle.Regular)
+        Dim font2 As New Font("MS UI Gothic", 23, FontStyle.Regular)
         font1.Dispose()
-        font实线.Dispose()
+        font2.Dispose()
 
 
     End Sub

@@ -7,12 +7,12 @@ Partial Public Class 保険料控除申告書データ
 
     Private Sub cmd帳票作成_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd帳票作成.Click
         Dim cnPayroll As OleDbConnection
-        Dim daAccounts As OleDbDataAdapter
-        Dim daUserAccountsTable As DataTable
-        Dim daHalfExemption As OleDbDataAdapter
-        Dim daPayrollHalfExemptionTable As DataTable
-        Dim daShaho As OleDbDataAdapter
-        Dim daShahoTable As DataTable
+        Dim daサービス実施者 As OleDbDataAdapter
+        Dim dtサービス実施者 As DataTable
+        Dim da給与 As OleDbDataAdapter
+        Dim dt給与 As DataTable
+        Dim da事業者登録 As OleDbDataAdapter
+        Dim dt事業者登録 As DataTable
         Dim strFilePath As String
         Dim objMoreExcelApp As Excel.Application
         Dim objExcelBooks As Excel.Workbooks
@@ -53,35 +53,35 @@ Partial Public Class 保険料控除申告書データ
         cnPayroll = New OleDbConnection _
             ("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        daAccounts = New OleDbDataAdapter("SELECT * FROM サービス実施者", cnPayroll)
-        daUserAccountsTable = New DataTable
-        daAccounts.Fill(daUserAccountsTable)
+        daサービス実施者 = New OleDbDataAdapter("SELECT * FROM サービス実施者", cnPayroll)
+        dtサービス実施者 = New DataTable
+        daサービス実施者.Fill(dtサービス実施者)
 
         ' OLE DB binds "?" by position, so the parameter name is ignored. The month is matched
         ' exactly as the combo box text.
-        daHalfExemption = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月=?", cnPayroll)
-        daHalfExemption.SelectCommand.Parameters.AddWithValue("実施年月", 登録.cbo実施年月.Text)
-        daPayrollHalfExemptionTable = New DataTable
-        daHalfExemption.Fill(daPayrollHalfExemptionTable)
-        If daPayrollHalfExemptionTable.Rows.Count = 0 Then
+        da給与 = New OleDbDataAdapter("SELECT * FROM 給与 WHERE 実施年月=?", cnPayroll)
+        da給与.SelectCommand.Parameters.AddWithValue("実施年月", 登録.cbo実施年月.Text)
+        dt給与 = New DataTable
+        da給与.Fill(dt給与)
+        If dt給与.Rows.Count = 0 Then
             MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
             Exit Sub
         End If
-        daShaho = New OleDbDataAdapter("SELECT * FROM 事業者登録", cnPayroll)
-        daShahoTable = New DataTable
-        daShaho.Fill(daShahoTable)
+        da事業者登録 = New OleDbDataAdapter("SELECT * FROM 事業者登録", cnPayroll)
+        dt事業者登録 = New DataTable
+        da事業者登録.Fill(dt事業者登録)
 
         With objExcelSheet
             ' With no 給与 row for the chosen month the report has ended with a message above.
             ' Characters 2 and 3 of the stored 実施年月 value are used as the era year.
-            .Cells(2, 1) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
-            .Cells(7, 2) = "平成" & Mid(daPayrollHalfExemptionTable(0).Item("実施年月").ToString, 2, 2) & "年度分"
+            .Cells(2, 1) = "平成" & Mid(dt給与(0).Item("実施年月").ToString, 2, 2) & "年度分"
+            .Cells(7, 2) = "平成" & Mid(dt給与(0).Item("実施年月").ToString, 2, 2) & "年度分"
             ' Needs at least one row in 事業者登録, or indexing row 0 throws.
-            .Cells(2, 8) = daShahoTable(0).Item("居宅サービス事業者").ToString
-            .Cells(3, 8) = daShahoTable(0).Item("所在地").ToString
+            .Cells(2, 8) = dt事業者登録(0).Item("居宅サービス事業者").ToString
+            .Cells(3, 8) = dt事業者登録(0).Item("所在地").ToString
             ' There is one sheet column per サービス実施者 row, but each box array holds only ten
             ' entries, so only the first ten rows are written.
-            For i As Integer = 0 To Math.Min(9, daUserAccountsTable.Rows.Count - 1) Step 1
+            For i As Integer = 0 To Math.Min(9, dtサービス実施者.Rows.Count - 1) Step 1
                 Dim 名前 As TextBox() = {txt氏名1, txt氏名2, txt氏名3, txt氏名4, txt氏名5, txt氏名6, txt氏名7, txt氏名8, txt氏名9, txt氏名10}
                 Dim イ As TextBox() = {txtイ1, txtイ2, txtイ3, txtイ4, txtイ5, txtイ6, txtイ7, txtイ8, txtイ9, txtイ10}
                 Dim ロ As TextBox() = {txtロ1, txtロ2, txtロ3, txtロ4, txtロ5, txtロ6, txtロ7, txtロ8, txtロ9, txtロ10}

@@ -141,11 +141,9 @@ Partial Public Class 給与明細書
                         CreateObject("WScript.Shell").SpecialFolders("MyDocuments") & "\給与明細書(" & txt氏名.Text & "_H" & Year(Now) - 1988 & "FY_).xlsx" & vbCrLf & _
                         "に保存してあります。" & vbCrLf & _
                         "引き続き印刷しますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "確認")
-            ' 6 is the Yes button result from MsgBox.
-            Case 6
+            Case vbYes
                 プリント枚数.ShowDialog()
-            ' 7 is the No button result from MsgBox.
-            Case 7
+            Case vbNo
                 Exit Sub
         End Select
 

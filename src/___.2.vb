@@ -46,9 +46,9 @@ Partial Public Class 集計表
 
         ' The silver copy is drawn first, 4 pixels right and down, so the purple text painted next
         ' sits on top as its shadow.
-        e.Graphics.DrawString(文, myFont1, b, CType(67, Single), CType(39, Single))
+        e.Graphics.DrawString(文, myFont1, b, 67, 39)
 
-        e.Graphics.DrawString(文, myFont1, myBrush, CType(63, Single), CType(35, Single))
+        e.Graphics.DrawString(文, myFont1, myBrush, 63, 35)
 
         myFont2 = New Font("MS UI Gothic", 23, FontStyle.Regular)
 

@@ -95,19 +95,24 @@ Public Class YearEndTests
         Assert.That(File.Exists(Nencho.帳票("集計表")), [Is].False)
     End Sub
 
-    <Test>
-    Public Sub 六十人を超えても五十一人目からは六ページ目に出て超過額は還付し不足額は徴収し二度押しても同じ額になる()
-        For n = 1 To 61
+    ''' <summary>人数分の社員 (2 人目だけは源泉徴収していない高い給与で不足額になる) を入れ、過不足金額一覧を開いてそのページを二度押す</summary>
+    Private Function 過不足のページ(人数 As Integer, ページ As Func(Of 過不足金額一覧, RadioButton)) As 過不足金額一覧
+        For n = 1 To 人数
             実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
-            ' 2 人目だけは源泉徴収していない高い給与で、不足額になる
             Dim 給与 = If(n = 2, 5000000, 300000)
             実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.対象年 & ".12', " & 給与 & ", " & 給与 & ", " & If(n = 2, 0, n * 100) & ")")
         Next
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
         手順(Function(m) m.pnl過不足一覧)
         Dim f = OpenForm(Of 過不足金額一覧)()
-        f.RadioButton6.PerformClick()
-        f.RadioButton6.PerformClick()
+        ページ(f).PerformClick()
+        ページ(f).PerformClick()
+        Return f
+    End Function
+
+    <Test>
+    Public Sub 六十人を超えても五十一人目からは六ページ目に出て超過額は還付し不足額は徴収し二度押しても同じ額になる()
+        Dim f = 過不足のページ(61, Function(m) m.RadioButton6)
         Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧
         Assert.That({f.txt氏名1.Text, f.txt氏名2.Text}, [Is].EqualTo({"社員51", "社員52"}))
         Assert.That({f.txt差引超過不足額1.Text, f.txt差引超過不足額2.Text}, [Is].EqualTo({源泉.txt_20_1.Text, 源泉.txt_20_2.Text}))
@@ -118,17 +123,7 @@ Public Class YearEndTests
 
     <Test>
     Public Sub 三十人を超えても二十一人目からは三ページ目に出て超過額は還付し不足額は足し算で徴収する()
-        For n = 1 To 31
-            実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
-            ' 2 人目だけは源泉徴収していない高い給与で、不足額になる
-            Dim 給与 = If(n = 2, 5000000, 300000)
-            実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.対象年 & ".12', " & 給与 & ", " & 給与 & ", " & If(n = 2, 0, n * 100) & ")")
-        Next
-        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
-        手順(Function(m) m.pnl過不足一覧)
-        Dim f = OpenForm(Of 過不足金額一覧)()
-        f.RadioButton3.PerformClick()
-        f.RadioButton3.PerformClick()
+        Dim f = 過不足のページ(31, Function(m) m.RadioButton3)
         Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧
         Assert.That({f.txt氏名1.Text, f.txt氏名2.Text}, [Is].EqualTo({"社員21", "社員22"}))
         Assert.That(CDbl(f.txt差引還付する金額1.Text), [Is].EqualTo(-CDbl(源泉.txt_20_1.Text)).And.GreaterThan(0))

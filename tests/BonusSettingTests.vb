@@ -19,10 +19,10 @@ Public Class BonusSettingTests
         Pump()
     End Sub
 
-    ''' <summary>月給 300,000 円の社員 1 人を登録で選び、賞与計算から賞与の設定A を開く</summary>
-    Private Function 賞与の設定を開く() As PayrollAccountingTrial.賞与の設定A
+    ''' <summary>月給 300,000 円の社員 1 人 (見直しありなら基本給設定見直しも) を登録で選び、賞与計算から賞与の設定A を開く</summary>
+    Private Function 賞与の設定を開く(Optional 見直しあり As Boolean = True) As PayrollAccountingTrial.賞与の設定A
         実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ, 年齢, 月給) VALUES (1, '山田太郎', 'やまだたろう', 40, 300000)")
-        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 能力給, 基本給) VALUES (1, ?, 40, 150000, 3, 150000, 300000)", 今月)
+        If 見直しあり Then 実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 能力給, 基本給) VALUES (1, ?, 40, 150000, 3, 150000, 300000)", 今月)
         With PayrollAccountingTrial.My.MyProject.Forms
             .登録.cbo実施年月.Text = 今月
             .登録.txt実施者整理番号.Text = "1"
@@ -116,16 +116,7 @@ Public Class BonusSettingTests
 
     <Test>
     Public Sub 基本給設定見直しのない社員でも開いて社員合計を出す()
-        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ, 年齢, 月給) VALUES (1, '山田太郎', 'やまだたろう', 40, 300000)")
-        With PayrollAccountingTrial.My.MyProject.Forms
-            .登録.cbo実施年月.Text = 今月
-            .登録.txt実施者整理番号.Text = "1"
-            .賞与計算.Show()
-            .賞与計算.cmd賞与の設定.PerformClick()
-        End With
-        Pump()
-
-        Dim f = OpenForm(Of PayrollAccountingTrial.賞与の設定A)()
+        Dim f = 賞与の設定を開く(見直しあり:=False)
         Assert.AreEqual("山田太郎", f.社員氏名.Text)
         Assert.AreEqual("1", f.社員合計.Text)
     End Sub

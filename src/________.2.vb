@@ -208,9 +208,7 @@ Partial Public Class 個人別賞与一覧表
 
         ' Stepping stops at the last 整理番号, so pressing Next on the last record keeps the same
         ' number.
-        If Ta4.Rows.Count > 0 AndAlso i4 > CInt(Ta4(Ta4.Rows.Count - 1).Item("整理番号")) Then
-            i4 = CInt(Ta4(Ta4.Rows.Count - 1).Item("整理番号"))
-        End If
+        If Ta4.Rows.Count > 0 Then i4 = Math.Min(i4, CInt(Ta4(Ta4.Rows.Count - 1).Item("整理番号")))
 
         Me.txt整理番号.Text = i4
 

@@ -108,6 +108,7 @@ Partial Public Class 個人別賞与一覧表
         Dim xlSheet As Excel.Worksheet = xlSheets(1)
 
         xlApp.Visible = False
+        Try
 
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         ' OLE DB parameters bind by position. The "?" name is ignored, and the value is the text
@@ -121,12 +122,6 @@ Partial Public Class 個人別賞与一覧表
         ' heading uses the first three characters of 支給年月 followed by 年度.
         If dt.Rows.Count = 0 Then
             xlBook.Close(False)
-            MRComObject(xlSheet)
-            MRComObject(xlSheets)
-            MRComObject(xlBook)
-            MRComObject(xlBooks)
-            xlApp.Quit()
-            MRComObject(xlApp)
             Exit Sub
         End If
         xlSheet.Cells(3, 2) = "個人別賞与一覧表" & "（" & Strings.Left(dt(0).Item("支給年月").ToString, 3) & "年度）"
@@ -217,23 +212,20 @@ Partial Public Class 個人別賞与一覧表
             Case vbYes
                 プリント枚数.ShowDialog()
             Case vbNo
-                MRComObject(xlSheet)
-                MRComObject(xlSheets)
-                MRComObject(xlBook)
-                MRComObject(xlBooks)
-                xlApp.Quit()
-                MRComObject(xlApp)
                 Exit Sub
         End Select
 
+        Finally
         ' Children are released before their parents, and Quit runs before the Application object
-        ' is released.
+        ' is released, also when the report ends early.
         MRComObject(xlSheet)
         MRComObject(xlSheets)
         MRComObject(xlBook)
         MRComObject(xlBooks)
+        xlApp.DisplayAlerts = False
         xlApp.Quit()
         MRComObject(xlApp)
+        End Try
     End Sub
 
     ''' <summary>

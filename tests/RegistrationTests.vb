@@ -259,6 +259,16 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 所在地を番地まで入れるとその市区の級地区分になる()
+        Dim f = 登録を開く()
+        For Each s In {"東京都千代田区丸の内1-1-1,特別区"}
+            Dim v = s.Split(","c)
+            f.txt所在地.Text = v(0)
+            Assert.AreEqual(v(1), f.txt級地区分.Text, v(0))
+        Next
+    End Sub
+
+    <Test>
     Public Sub 資格が未選択なら確認のメッセージが出て登録されない()
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1

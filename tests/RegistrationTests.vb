@@ -261,7 +261,7 @@ Public Class RegistrationTests
     <Test>
     Public Sub 所在地を番地まで入れるとその市区の級地区分になる()
         Dim f = 登録を開く()
-        For Each s In {"東京都千代田区丸の内1-1-1,特別区"}
+        For Each s In {"東京都千代田区丸の内1-1-1,特別区", "大阪府大阪狭山市狭山1-2384-1,甲地", "大阪府泉大津市東雲町9-12,特甲地", "埼玉県狭山市入間川1-23-5,乙地"}
             Dim v = s.Split(","c)
             f.txt所在地.Text = v(0)
             Assert.AreEqual(v(1), f.txt級地区分.Text, v(0))

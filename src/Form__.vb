@@ -347,11 +347,11 @@ Partial Public Class 登録
             ' The assignment converts the text to Integer, so text that is not a number raises an
             ' exception here.
             kk = txt実施者整理番号.Text
-            kk = kk + 1
-            ' Advancing past the row count stays on the last record. This treats staff numbers as
-            ' running 1 to the count. If the table is empty, the number becomes 0.
-            If kk > ds.Rows.Count Then
-                kk = ds.Rows.Count
+            kk = Val(ds.Compute("Min(整理番号)", "整理番号 > " & kk).ToString)
+            ' Advancing goes to the next stored 整理番号, so the numbers need not run 1 to the count.
+            ' Past the last record it stays on the last. If the table is empty, the number becomes 0.
+            If kk = 0 Then
+                kk = Val(ds.Compute("Max(整理番号)", "").ToString)
             End If
             txt実施者整理番号.Text = kk
             ' The data is refreshed before the spouse and pay fields are read, so they reflect the

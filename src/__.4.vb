@@ -44,16 +44,16 @@ Partial Public Class 登録
 			' non-numeric text throws before the row count is read.
 			Dim 算出 As Integer = txt実施者整理番号.Text
 
-			算出 = dt.Rows.Count
-			' After moving to the last record, the displayed number equals the table's row count,
-			' so numbering is taken to run 1 to count.
+			算出 = Val(dt.Compute("Max(整理番号)", "").ToString)
+			' After moving to the last record, the displayed number is the highest stored 整理番号
+			' (0 when the table is empty).
 			txt実施者整理番号.Text = 算出
 
 			If dt.Rows.Count > 0 Then
 
 				' The spouse setting is read from the row shown, the pay-type settings from the
 				' table's first row, whatever number is displayed.
-				If dt(算出 - 1)("配偶者氏名").ToString() <> "" Then
+				If dt.Select("整理番号 = " & 算出)(0)("配偶者氏名").ToString() <> "" Then
 
 					lbl配偶者名.Visible = True
 					txt配偶者名.Visible = True
@@ -158,16 +158,17 @@ Partial Public Class 登録
 
 			Dim 算出 As Integer = txt実施者整理番号.Text
 
-			算出 -= 1
+			算出 = Val(dt.Compute("Max(整理番号)", "整理番号 < " & 算出).ToString)
 
-			' The number never drops below 1, so pressing back on the first record keeps it at 1.
-			If 算出 < 1 Then 算出 = 1
+			' Back goes to the stored 整理番号 before the one shown. On the first record it stays on
+			' the first, and with no staff the number is 1.
+			If 算出 < 1 Then 算出 = IIf(dt.Rows.Count > 0, dt.Compute("Min(整理番号)", ""), 1)
 
 			txt実施者整理番号.Text = 算出
 
-			If dt.Rows.Count >= 算出 Then
+			If dt.Rows.Count > 0 Then
 
-				If dt(算出 - 1)("配偶者氏名").ToString() <> "" Then
+				If dt.Select("整理番号 = " & 算出)(0)("配偶者氏名").ToString() <> "" Then
 
 					lbl配偶者名.Visible = True
 					txt配偶者名.Visible = True
@@ -264,7 +265,8 @@ Partial Public Class 登録
 
 			Dim 算出 As Integer = txt実施者整理番号.Text
 
-			算出 = 1
+			' The first record is the lowest stored 整理番号; with no staff the number is 1.
+			算出 = IIf(dt.Rows.Count > 0, dt.Compute("Min(整理番号)", ""), 1)
 
 			txt実施者整理番号.Text = 算出
 

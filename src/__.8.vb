@@ -9,8 +9,8 @@ Partial Public Class 登録
         Dim ConnectDB As New System.Data.OleDb.OleDbConnection
         Dim Select_Statement As String
 
-        ' The ORDER BY matters because the loop below matches the entered number against row
-        ' position in this order, not against the 整理番号 column itself.
+        ' The loop below matches the entered number against each row's 整理番号, so the numbers
+        ' need not run 1 to the row count.
         Select_Statement = "SELECT サービス実施者.* " _
                           & "FROM サービス実施者 " _
                           & "ORDER BY 整理番号"
@@ -24,12 +24,12 @@ Partial Public Class 登録
         da.Fill(dt)
 
         Dim D As Integer
-        ' D is a 1-based position and dt(D - 1) is the matching 0-based row. The record shown is
-        ' the D-th row by 整理番号. If no position equals the text, the form is left unchanged.
+        ' D is a 1-based position and dt(D - 1) is its 0-based row. The record shown is the row
+        ' whose 整理番号 equals the text. If none does, the form is left unchanged.
         For D = 1 To dt.Rows.Count
             ' The text is converted to a number for this comparison, so empty or non-numeric text
             ' throws InvalidCastException here.
-            If txt実施者整理番号.Text = D Then
+            If txt実施者整理番号.Text = dt(D - 1).Item("整理番号") Then
 
                 txt実施者よみ.Text = dt(D - 1).Item("よみ").ToString
                 txt実施者氏名.Text = dt(D - 1).Item("氏名").ToString

@@ -89,6 +89,21 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 整理番号が飛んでいても移動するとその番号のスタッフを表示する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 3, "鈴木一郎", "210000")
+
+        For Each 移動 In {f.cmdFirst, f.cmdNext, f.cmdPrevious, f.cmdLast}
+            移動.PerformClick()
+            Dim 表示 = f.txt実施者整理番号.Text & " " & f.txt実施者氏名.Text
+            Assert.AreEqual(If(移動 Is f.cmdNext Or 移動 Is f.cmdLast, "3 鈴木一郎", "1 山田花子"), 表示, 移動.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub 続けて入力したスタッフはそれぞれの行になり登録後はその人の給与を表示する()
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1

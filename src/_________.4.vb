@@ -84,9 +84,9 @@ Partial Public Class 基本給設定_見直し
             .Cells(8, 7) = txt基本給.Text
             .Cells(8, 8) = txt修正基本給.Text
 
-            ' Precondition: dtbl must hold at least as many rows as dtbl職員, because i is bounded
-            ' by the staff count but indexes dtbl.
-            For i = 0 To dtbl職員.Rows.Count - 1 - 0
+            ' The month's review rows fill the staff rows from the top; when fewer staff have one,
+            ' the rows left over stay empty.
+            For i = 0 To Math.Min(dtbl職員.Rows.Count, dtbl.Rows.Count) - 1 - 0
                 .Cells(11 + i, 2) = dtbl.AsEnumerable(i).Item("氏名").ToString
                 .Cells(11 + i, 3) = dtbl.AsEnumerable(i).Item("年齢").ToString
                 .Cells(11 + i, 4) = dtbl.AsEnumerable(i).Item("年齢給").ToString
@@ -96,7 +96,7 @@ Partial Public Class 基本給設定_見直し
                 .Cells(11 + i, 8) = dtbl.AsEnumerable(i).Item("修正基本給").ToString
             Next
 
-            For j = 0 To dtbl職員.Rows.Count - 1 - 0
+            For j = 0 To Math.Min(dtbl職員.Rows.Count, dtbl.Rows.Count) - 1 - 0
 
                 ' This sets the reading from よみ as phonetic text over the first five characters of
                 ' the name cell.

@@ -150,6 +150,24 @@ Public Class PayStructureTests
     End Sub
 
     <Test>
+    Public Sub その月の見直しがない社員がいても帳票を書き見直した社員の行を出す()
+        職員(1, "山田花子", 250000)
+        職員(2, "佐藤太郎", 200000)
+        Dim f = 等級を登録("2")
+        Dim 帳票 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "基本給の設定見直し(H" & Year(Now) - 1988 & "FY).xlsx")
+        Answers.Enqueue("No")
+        f.cmd帳票作成.PerformClick()
+        Pump()
+        Try
+            Dim 中身 = File.ReadAllText(帳票)
+            StringAssert.Contains("B11" & vbTab & "山田花子", 中身)
+            StringAssert.DoesNotContain("B12" & vbTab, 中身)
+        Finally
+            File.Delete(帳票)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub 月給でない人は開けないと知らせて登録に戻る()
         職員(1, "時給さん", 0)
         Dim f = 見直しを開く("時給さん")

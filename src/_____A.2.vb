@@ -3,16 +3,17 @@ Partial Public Class 賞与の設定A
 
     ''' <summary>
     ''' Handles the ratio field's key presses. Keys other than Enter do nothing past the opening
-    ''' query. On Enter the ratio is validated and the bonus figures are recomputed. Existing July
-    ''' data updates 給与賞与シミュレーションA; otherwise a new row is inserted. The 賞与 row for this WoID and
-    ''' month is then inserted or updated.
+    ''' query. On Enter the ratio is validated and the bonus figures are recomputed. A saved row for
+    ''' this WoID and month updates 給与賞与シミュレーションA; otherwise a new row is inserted. The 賞与 row
+    ''' for this WoID and month is then inserted or updated.
     ''' </summary>
     Private Sub 賞与の基本給比例率_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles 賞与の基本給比例率.KeyDown
         Dim cnAc As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
-        ' Sums the five assessment scores per WoID for the current year's July record. The year is
-        ' "H" plus the first four characters of the short date minus 1988, so it assumes a
-        ' year-first date format. In 2020 the filter is 'H32.07'.
-        Dim DA As New System.Data.OleDb.OleDbDataAdapter("SELECT WoID, Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.WoID HAVING 給与賞与シミュレーションA.支給年月='H" & Val(Microsoft.VisualBasic.Left(DateTime.Now.ToShortDateString, 4)) - 1988 & ".07'", cnAc)
+        ' Sums the five assessment scores of this WoID for the payment month chosen in cbo支給年月,
+        ' so a row comes back only when the update below has a row to change.
+        Dim DA As New System.Data.OleDb.OleDbDataAdapter("SELECT WoID, Sum(給与賞与シミュレーションA.勤務態度査定) AS 勤務態度査定の合計, Sum(給与賞与シミュレーションA.自己啓発査定) AS 自己啓発査定の合計, Sum(給与賞与シミュレーションA.顧客対応査定) AS 顧客対応査定の合計, Sum(給与賞与シミュレーションA.報連相査定) AS 報連相査定の合計, Sum(給与賞与シミュレーションA.事務処理査定) AS 事務処理査定の合計, 給与賞与シミュレーションA.支給年月 FROM(給与賞与シミュレーションA) GROUP BY 給与賞与シミュレーションA.支給年月, 給与賞与シミュレーションA.WoID HAVING 給与賞与シミュレーションA.支給年月=? AND 給与賞与シミュレーションA.WoID=?", cnAc)
+        DA.SelectCommand.Parameters.AddWithValue("@支給年月", cbo支給年月.Text)
+        DA.SelectCommand.Parameters.AddWithValue("@WoID", Val(txtWoID.Text))
         Dim DT As DataTable = New DataTable
         DA.Fill(DT)
 
@@ -26,7 +27,7 @@ Partial Public Class 賞与の設定A
                 Exit Sub
             End If
 
-            ' Rows(0) is the first WoID group the query returns. Its sums feed every field below.
+            ' Rows(0) is this WoID's group for the month. Its sums feed every field below.
             If DT.Rows.Count > 0 Then
                 ' A zero or empty sum, as Val returns 0 for a null read as text, falls back to the
                 ' score typed on the form.

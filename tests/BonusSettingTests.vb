@@ -120,4 +120,27 @@ Public Class BonusSettingTests
         Assert.AreEqual("山田太郎", f.社員氏名.Text)
         Assert.AreEqual("1", f.社員合計.Text)
     End Sub
+
+    <Test>
+    Public Sub 今期の行のない社員を保存すると新しい行を入れ二度目のEnterはその社員の査定の合計で更新する()
+        Dim f = 賞与の設定を開く()
+        ' 1 人目は今期を保存済みで、今年の 7 月分の行もある (7 月分を入れる月には今期の行がそれ)
+        実行("INSERT INTO 給与賞与シミュレーションA (WoID, 支給年月, 勤務態度査定, 賞与予算額) VALUES (1, ?, 5, 600000)", 支給年月)
+        If 支給年月 <> 年 & ".07" Then 実行("INSERT INTO 給与賞与シミュレーションA (WoID, 支給年月, 勤務態度査定) VALUES (1, ?, 5)", 年 & ".07")
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 年齢, 月給) VALUES (2, '佐藤花子', 30, 250000)")
+        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 等級, 能力給, 基本給) VALUES (2, ?, 30, 130000, 2, 120000, 250000)", 今月)
+        f.cmdNext.PerformClick()
+        f.勤務態度査定.Text = "3" : f.自己啓発査定.Text = "3" : f.顧客対応査定.Text = "3" : f.報連相査定.Text = "3" : f.事務処理査定.Text = "3"
+        f.賞与の基本給比例率.Text = "0.5"
+        Enterキー(f.賞与の基本給比例率)
+
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=2 AND 支給年月=?", 支給年月)
+        Assert.AreEqual(1, dt.Rows.Count)
+
+        ' 二度目は保存した行を、1 人目ではなく 2 人目の査定 (各 3、計 15) で更新する
+        Enterキー(f.賞与の基本給比例率)
+        dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=2 AND 支給年月=?", 支給年月)
+        Assert.AreEqual(1, dt.Rows.Count)
+        CollectionAssert.AreEqual({3, 15}, {CInt(dt(0)("勤務態度")), CInt(dt(0)("実績ポイント計"))})
+    End Sub
 End Class

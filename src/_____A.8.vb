@@ -107,15 +107,21 @@ Partial Public Class 賞与の設定A
             DataGridView1.Rows(Val(txtWoID.Text) - 1).Selected = True
         Else
 
-            ' Row 0 of both lookups must exist; an ID with no staff or base-pay row throws here.
-            txtWoID.Text = データセット1(0).Item("整理番号").ToString
-            社員氏名.Text = データセット1(0).Item("氏名").ToString
-            年齢.Text = データセット1(0).Item("年齢").ToString
+            ' Only the first row of each lookup is used; an ID with no staff or base-pay row (as
+            ' past the last employee) leaves those boxes empty, and an empty amount in the base-pay
+            ' row (登録 leaves 年齢給 and 能力給 so) reads as 0.
+            If データセット1.Rows.Count > 0 Then
+                txtWoID.Text = データセット1(0).Item("整理番号").ToString
+                社員氏名.Text = データセット1(0).Item("氏名").ToString
+                年齢.Text = データセット1(0).Item("年齢").ToString
+            End If
 
-            年齢給.Text = Int(データセット2(0).Item("年齢給").ToString)
-            能力給.Text = Int(データセット2(0).Item("能力給").ToString)
-            等級.Text = データセット2(0).Item("等級").ToString
-            基本給.Text = Int(データセット2(0).Item("基本給").ToString)
+            If データセット2.Rows.Count > 0 Then
+                年齢給.Text = Int(Val(データセット2(0).Item("年齢給").ToString))
+                能力給.Text = Int(Val(データセット2(0).Item("能力給").ToString))
+                等級.Text = データセット2(0).Item("等級").ToString
+                基本給.Text = Int(Val(データセット2(0).Item("基本給").ToString))
+            End If
 
             If Month(Date.Now) >= 6 And Month(Date.Now) <= 10 Then
                 ' The first three characters are the era letter and two-digit year, e.g. "H27.05"

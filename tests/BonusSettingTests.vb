@@ -143,4 +143,20 @@ Public Class BonusSettingTests
         Assert.AreEqual(1, dt.Rows.Count)
         CollectionAssert.AreEqual({3, 15}, {CInt(dt(0)("勤務態度")), CInt(dt(0)("実績ポイント計"))})
     End Sub
+
+    <Test>
+    Public Sub 次へは基本給設定見直しの欠けた社員へも最後の社員の先へも落ちずに進む()
+        Dim f = 賞与の設定を開く()
+        ' 2 人目の見直しは登録が書くとおり年齢給と能力給が空、3 人目は見直しがない
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 年齢, 月給) VALUES (2, '佐藤花子', 30, 250000)")
+        実行("INSERT INTO 基本給設定見直し (WoID, 実施年月, 年齢, 年齢給, 能力給, 基本給) VALUES (2, ?, 30, NULL, NULL, 250000)", 今月)
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 年齢, 月給) VALUES (3, '鈴木一郎', 25, 200000)")
+
+        f.cmdNext.PerformClick()
+        CollectionAssert.AreEqual({"佐藤花子", "0", "250000"}, {f.社員氏名.Text, f.年齢給.Text, f.基本給.Text})
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("鈴木一郎", f.社員氏名.Text)
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("", f.社員氏名.Text)
+    End Sub
 End Class

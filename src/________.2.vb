@@ -143,20 +143,23 @@ Partial Public Class 個人別賞与一覧表
                 Try
 
                     Dim myCmd10 As OleDbCommand = myCn10.CreateCommand
+                    ' Each UPDATE below ends in 支給年月=?, bound to the period RefreshData shows, so the
+                    ' employee's rows of other periods keep their figures.
+                    myCmd10.Parameters.AddWithValue("支給年月", CStr(IIf(Month(Now) = 11 Or Month(Now) = 12, Microsoft.VisualBasic.Left(登録.cbo実施年月.Text, 3) + ".12", IIf(Month(Now) >= 1 And Month(Now) < 6, "H" & Mid(登録.cbo実施年月.Text, 2, 2) - 1 & ".12", IIf(Month(Now) >= 6 And Month(Now) < 11, "H" & Mid(登録.cbo実施年月.Text, 2, 2) + ".07", "")))))
 
                     myCn10.Open()
 
 
                     ' The three enrolment flags always come from the fourth checkbox set, whatever
                     ' m is. Each pass writes the same values.
-                    myCmd10.CommandText = "UPDATE 賞与 SET 健康保険厚生年金の加入='" & IIf(chk健康保険厚生年金加入4.Checked = True, 1, 0) & "', " & "介護保険40歳以上65歳未満に該当='" & IIf(chk介護保険該当4.Checked = True, 1, 0) & "', " & "雇用保険の加入='" & IIf(chk雇用保険に加入4.Checked = True, 1, 0) & "' " & "WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString)
+                    myCmd10.CommandText = "UPDATE 賞与 SET 健康保険厚生年金の加入='" & IIf(chk健康保険厚生年金加入4.Checked = True, 1, 0) & "', " & "介護保険40歳以上65歳未満に該当='" & IIf(chk介護保険該当4.Checked = True, 1, 0) & "', " & "雇用保険の加入='" & IIf(chk雇用保険に加入4.Checked = True, 1, 0) & "' " & "WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString) & " AND 支給年月=?"
 
                     myCmd10.ExecuteNonQuery()
 
                     ' 健康保険料 is not taken from its text box. It is recomputed from the bonus amount
                     ' as amount × 30.5 / 1000, and Int cuts off the fraction. For example, 300000
                     ' gives 9150.
-                    myCmd10.CommandText = "UPDATE 賞与 SET 前月の課税対象額 ='" & Val(txt前月の課税対象額(1 + (2 * (m - 1))).Text) & "', " & "賞与額 = '" & Val(txt賞与額(1 + (2 * (m - 1))).Text) & "', " & "賞与及び諸手当の合計 = '" & Val(txt賞与及び諸手当の合計(1 + (2 * (m - 1))).Text) & "', " & "その他の非課税分 = '" & Val(txtその他の非課税分(1 + (2 * (m - 1))).Text) & "', " & "総支給額 = '" & Val(txt総支給額(1 + (2 * (m - 1))).Text) & "', " & "健康保険料 = '" & Int(VB6.Format(IIf(IsDBNull(txt賞与額(1 + (2 * (m - 1))).Text) = True, 0, txt賞与額(1 + (2 * (m - 1))).Text), "*,000") * 30.5 / 1000) & "', " & "介護保険料 = '" & Val(txt介護保険料(1 + (2 * (m - 1))).Text) & "', " & "厚生年金保険料 = '" & Val(txt厚生年金保険料(1 + (2 * (m - 1))).Text) & "', " & "雇用保険料 = '" & Val(txt雇用保険料(1 + (2 * (m - 1))).Text) & "', " & "社会保険料調整額 = '" & Val(txt社会保険料調整額(1 + (2 * (m - 1))).Text) & "', " & "社会保険料控除額の合計 = '" & Val(txt社会保険料控除額の合計(1 + (2 * (m - 1))).Text) & "', " & "課税対象額 = '" & Val(txt課税対象額(1 + (2 * (m - 1))).Text) & "', " & "源泉所得税 = '" & Val(txt源泉所得税(1 + (2 * (m - 1))).Text) & "', " & "住民税 = '" & Val(txt住民税(1 + (2 * (m - 1))).Text) & "', " & "税金等控除額の合計 = '" & Val(txt税金等控除額の合計(1 + (2 * (m - 1))).Text) & "', " & "総控除額 = '" & Val(txt総控除額(1 + (2 * (m - 1))).Text) & "', " & "税還付 = '" & Val(txt税還付(1 + (2 * (m - 1))).Text) & "', " & "年末調整不足額 = '" & Val(txt年末調整不足額(1 + (2 * (m - 1))).Text) & "', " & "差引支給額 = '" & Val(txt差引支給額(1 + (2 * (m - 1))).Text) & "' " & "WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString)
+                    myCmd10.CommandText = "UPDATE 賞与 SET 前月の課税対象額 ='" & Val(txt前月の課税対象額(1 + (2 * (m - 1))).Text) & "', " & "賞与額 = '" & Val(txt賞与額(1 + (2 * (m - 1))).Text) & "', " & "賞与及び諸手当の合計 = '" & Val(txt賞与及び諸手当の合計(1 + (2 * (m - 1))).Text) & "', " & "その他の非課税分 = '" & Val(txtその他の非課税分(1 + (2 * (m - 1))).Text) & "', " & "総支給額 = '" & Val(txt総支給額(1 + (2 * (m - 1))).Text) & "', " & "健康保険料 = '" & Int(VB6.Format(IIf(IsDBNull(txt賞与額(1 + (2 * (m - 1))).Text) = True, 0, txt賞与額(1 + (2 * (m - 1))).Text), "*,000") * 30.5 / 1000) & "', " & "介護保険料 = '" & Val(txt介護保険料(1 + (2 * (m - 1))).Text) & "', " & "厚生年金保険料 = '" & Val(txt厚生年金保険料(1 + (2 * (m - 1))).Text) & "', " & "雇用保険料 = '" & Val(txt雇用保険料(1 + (2 * (m - 1))).Text) & "', " & "社会保険料調整額 = '" & Val(txt社会保険料調整額(1 + (2 * (m - 1))).Text) & "', " & "社会保険料控除額の合計 = '" & Val(txt社会保険料控除額の合計(1 + (2 * (m - 1))).Text) & "', " & "課税対象額 = '" & Val(txt課税対象額(1 + (2 * (m - 1))).Text) & "', " & "源泉所得税 = '" & Val(txt源泉所得税(1 + (2 * (m - 1))).Text) & "', " & "住民税 = '" & Val(txt住民税(1 + (2 * (m - 1))).Text) & "', " & "税金等控除額の合計 = '" & Val(txt税金等控除額の合計(1 + (2 * (m - 1))).Text) & "', " & "総控除額 = '" & Val(txt総控除額(1 + (2 * (m - 1))).Text) & "', " & "税還付 = '" & Val(txt税還付(1 + (2 * (m - 1))).Text) & "', " & "年末調整不足額 = '" & Val(txt年末調整不足額(1 + (2 * (m - 1))).Text) & "', " & "差引支給額 = '" & Val(txt差引支給額(1 + (2 * (m - 1))).Text) & "' " & "WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString) & " AND 支給年月=?"
 
                     myCmd10.ExecuteNonQuery()
 
@@ -164,10 +167,10 @@ Partial Public Class 個人別賞与一覧表
                     ' CDbl raises on a non-numeric remainder, which goes to the Catch. Without
                     ' "%", Val turns unreadable text into 0.
                     If Microsoft.VisualBasic.Right(txt所得税率(1 + (2 * (m - 1))).Text, 1) = "%" Then
-                        myCmd10.CommandText = "UPDATE 賞与 SET 所得税率 = '" & Val((CDbl(Microsoft.VisualBasic.Left(txt所得税率(1 + (2 * (m - 1))).Text, Len(txt所得税率(1 + (2 * (m - 1))).Text) - 1)))) & "' WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString)
+                        myCmd10.CommandText = "UPDATE 賞与 SET 所得税率 = '" & Val((CDbl(Microsoft.VisualBasic.Left(txt所得税率(1 + (2 * (m - 1))).Text, Len(txt所得税率(1 + (2 * (m - 1))).Text) - 1)))) & "' WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString) & " AND 支給年月=?"
                         myCmd10.ExecuteNonQuery()
                     Else
-                        myCmd10.CommandText = "UPDATE 賞与 SET 所得税率 = '" & Val(txt所得税率(1 + (2 * (m - 1))).Text) & "' WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString)
+                        myCmd10.CommandText = "UPDATE 賞与 SET 所得税率 = '" & Val(txt所得税率(1 + (2 * (m - 1))).Text) & "' WHERE WoID =" & Val(Ta9(0).Item("WoID").ToString) & " AND 支給年月=?"
                         myCmd10.ExecuteNonQuery()
                     End If
 

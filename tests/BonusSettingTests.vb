@@ -159,4 +159,31 @@ Public Class BonusSettingTests
         f.cmdNext.PerformClick()
         Assert.AreEqual("", f.社員氏名.Text)
     End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表の保存は表示した期の賞与だけに書き前の期の行は変えない()
+        Dim 前の期 As String = "H" & (Year(Now) - 1990) & ".12"
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
+        For Each 期 In {前の期, 支給年月}
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, ?, 0, 0, 0, 0)", 期, If(期 = 前の期, 0, 1))
+        Next
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .登録.cbo実施年月.Text = 今月
+            .賞与計算.Show()
+            .賞与計算.cmd個人別賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
+        f.cmdFirst.PerformClick()
+        Pump()
+        ' 加入の印は 4 組目の欄から書く
+        f.chk雇用保険に加入4.Checked = True
+
+        f.cmd保存.PerformClick()
+        Pump()
+
+        Assert.AreEqual(False, 読む("SELECT 雇用保険の加入 FROM 賞与 WHERE 支給年月=?", 前の期)(0)(0))
+        Assert.AreEqual(True, 読む("SELECT 雇用保険の加入 FROM 賞与 WHERE 支給年月=?", 支給年月)(0)(0))
+    End Sub
 End Class

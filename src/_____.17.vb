@@ -17,10 +17,10 @@ Partial Public Class 賞与一覧表
         Else
             旧実印字年月 = "H" & Year(Now) - 1989 & ".07"
         End If
-        ' For months 1 to 5 this replaces the value set above with the previous December,
-        ' formatted with the "ge.mm" era pattern of the current culture.
+        ' For months 1 to 5 this replaces the value set above with the previous December, in the
+        ' same "H" form, so 2018 gives "H29.12".
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            旧実印字年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            旧実印字年月 = "H" & Year(Now) - 1989 & ".12"
         End If
         ' Months 6, 7, 11 and 12 run last and override both earlier passes. Months 8, 9 and 10
         ' keep the ".07" key set above.

@@ -31,9 +31,8 @@ Partial Public Class 賞与一覧表
         ' A selected month below 6, or a month that Val reads as 0, uses December of the previous
         ' year instead.
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            ' The "ge.mm" pattern formats the date with its era and year, so the key follows the
-            ' current calendar settings rather than the "H" prefix built above.
-            str支給年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            ' The key is built with the same "H" prefix as above, so 2018 gives "H29.12".
+            str支給年月 = "H" & Year(Now) - 1989 & ".12"
         End If
 
         ' Months 6, 7, 11 and 12 replace any earlier value. This check must stay last, or the July

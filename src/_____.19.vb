@@ -28,10 +28,9 @@ Partial Public Class 賞与一覧表
         ' here, 6, 7, 11 and 12 end in the next block, and 8 to 10 keep the July string. Any other
         ' value keeps the previous-year July string.
         Dim 修正月 As Boolean = Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) < 6
-        ' Months 1 to 5 use December of last year. Unlike the other branches, this string comes
-        ' from the "ge.mm" format pattern and is not built by hand with "H".
+        ' Months 1 to 5 use December of last year, built with "H" like the other branches.
         If 修正月 Then
-            年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            年月 = "H" & Year(Now) - 1989 & ".12"
         End If
 
         ' Months 6, 7, 11 and 12 are paid in the bonus period of the year chosen.

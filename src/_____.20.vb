@@ -27,10 +27,10 @@ Partial Public Class 賞与一覧表
         End If
 
         ' Val of a blank or non-numeric tail is 0, so such input also lands here and selects
-        ' December of last year. The era format comes from the current culture's calendar. The
-        ' resulting text has to match 支給年月 exactly, or the bonus query returns no rows.
+        ' December of last year, in the same "H" form. The resulting text has to match 支給年月
+        ' exactly, or the bonus query returns no rows.
         If Val(Strings.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            strWareki実施年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            strWareki実施年月 = "H" & Year(Now) - 1989 & ".12"
         End If
 
         ' This test runs after the other two and overrides them for months 6, 7, 11 and 12. In

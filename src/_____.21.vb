@@ -26,10 +26,10 @@ Partial Public Class 賞与一覧表
         End If
 
         ' This runs after the block above and overrides it. Months 1 to 5, and a non-numeric month
-        ' read as 0, end up on December of the previous calendar year instead of last July. The
-        ' resulting text depends on the "ge.mm" date format.
+        ' read as 0, end up on December of the previous calendar year instead of last July, in the
+        ' same "H" form.
         If Val(Strings.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            対象支給年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            対象支給年月 = "H" & Year(Now) - 1989 & ".12"
         End If
 
         ' This block runs last and overrides both blocks above for months 6, 7, 11 and 12.

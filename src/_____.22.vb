@@ -20,9 +20,9 @@ Partial Public Class 賞与一覧表
         End If
         ' Runs after the July choice and replaces it for months 1 to 5, and for text whose last
         ' two characters are not a number (Val gives 0). These pick December of the previous
-        ' calendar year, written with the "ge.mm" pattern rather than the literal "H" prefix.
+        ' calendar year, written with the same "H" prefix.
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            支給年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm")
+            支給年月 = "H" & Year(Now) - 1989 & ".12"
         End If
 
         ' Runs last, so for months 6, 7, 11 and 12 it wins over both earlier choices. A month

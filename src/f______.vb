@@ -23,7 +23,7 @@ Partial Public Class 賞与一覧表
         ' The result depends only on Year(Now). The payment month is therefore December of the
         ' year before the current one, whatever year was selected.
         If Val(Microsoft.VisualBasic.Right(登録.cbo実施年月.Text, 2)) < 6 Then
-            支給年月 = Format(DateSerial(Year(Now) - 1, 12, 1), "ge.mm") '実施月が1～5月の場合支給月（実施年月の一つ前の月）は一つ前の的年の1２月になるため（西暦１９８９年は平成元年１月７日から、平成２年は１月１日まである。）
+            支給年月 = "H" & Year(Now) - 1989 & ".12" '実施月が1～5月の場合支給月（実施年月の一つ前の月）は一つ前の的年の1２月になるため（西暦１９８９年は平成元年１月７日から、平成２年は１月１日まである。）
 
         End If
         ' For months 6, 7, 11 and 12 this result wins over both earlier blocks. If the selected

@@ -328,4 +328,30 @@ Public Class BonusTests
         CollectionAssert.Contains(File.ReadAllLines(ファイル), "S15" & vbTab & "10")
         CollectionAssert.Contains(File.ReadAllLines(ファイル), "U15" & vbTab & "3")
     End Sub
+
+    <Test>
+    Public Sub 実施年月が1月から5月なら21人目からのページも前年12月の賞与の行を読む()
+        For i = 1 To 21
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
+            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
+            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & ".12")
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, "H" & (Year(Now) - 1989) & ".12")
+        Next
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 年 & ".03"
+        With PayrollAccountingTrial.My.MyProject.Forms
+            .給与関連.Show() : .給与関連.Hide()
+            .賞与計算.Show()
+            .賞与計算.cmd賞与一覧表.PerformClick()
+        End With
+        Pump()
+        Dim f = OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
+        f.実施月.Text = "12月度"
+
+        f.RadioButton3.PerformClick()
+        Pump()
+
+        Assert.AreEqual("社員21", f.txt氏名1.Text)
+        Assert.IsTrue(f.chk雇用保険に加入1.Checked)
+        Assert.AreEqual("255000", f.txt前月の課税対象額1.Text)
+    End Sub
 End Class

@@ -27,6 +27,7 @@ Partial Public Class 賞与一覧表
 
 
         Xlb.Visible = False
+        Try
 
         Dim conn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
@@ -38,9 +39,13 @@ Partial Public Class 賞与一覧表
         Dim dt As New DataTable
 
         da.Fill(dt)
+        If dt.Rows.Count = 0 Then
+            MsgBox("該当する実施年月のデータがありません。", vbExclamation, "確認")
+            Exit Sub
+        End If
 
-        ' At least one bonus row must exist for the month, because dt(0) is read without a row
-        ' check. The title uses the first three characters of 支給年月.
+        ' dt(0) is there: with no bonus row for the month the report has ended with a message
+        ' above. The title uses the first three characters of 支給年月.
         xlSheet.Cells(3, 2) = "賞与一覧表（" & Strings.Left(dt(0).Item("支給年月").ToString, 3) & "年度）"
         ' Val reads only the leading digits, so "7月" gives 7 and the cell shows "7月度".
         xlSheet.Cells(5, 2) = Val(実施月.Text) & "月度"
@@ -170,6 +175,7 @@ Partial Public Class 賞与一覧表
         End Select
 
 
+        Finally
         '後始末
 
         MRComObject(xlSheet)
@@ -179,10 +185,11 @@ Partial Public Class 賞与一覧表
         MRComObject(XlBooks)
 
         ' Quit runs before the Application reference is released, because the call needs a live
-        ' reference.
+        ' reference. This runs also when the report ends early.
         Xlb.Quit()
 
         MRComObject(Xlb)
+        End Try
 
     End Sub
 

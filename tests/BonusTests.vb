@@ -276,6 +276,22 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 賞与一覧表の帳票作成は賞与の行のない実施年月なら知らせてファイルを書かない()
+        社員と賞与の行を入れる()
+        Dim f = 賞与額を入れる("510000")
+        Dim path = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "賞与一覧表(" & 実施月 & ").xlsx")
+        If File.Exists(path) Then File.Delete(path)
+        ' 4 月は賞与の支給年月でない
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 年 & ".04"
+
+        f.cmd帳票作成.PerformClick()
+        Pump()
+
+        CollectionAssert.AreEqual({"該当する実施年月のデータがありません。"}, Messages)
+        Assert.IsFalse(File.Exists(path))
+    End Sub
+
+    <Test>
     Public Sub 該当者のいないページを選ぶと知らせる()
         社員と賞与の行を入れる()
         With PayrollAccountingTrial.My.MyProject.Forms

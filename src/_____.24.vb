@@ -227,10 +227,10 @@ Partial Public Class 賞与一覧表
 
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計1.Text = txt賞与額1.Text
-            If BonusTable.Rows.Count > 0 Then
-                txtその他の非課税分1.Text = BonusTable(0).Item("その他の非課税分").ToString
-                txt健康保険料1.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
-                txt介護保険料1.Text = BonusTable(0).Item("介護保険料").ToString
+            If BonusTable.Rows.Count > ページの先頭() Then
+                txtその他の非課税分1.Text = BonusTable(ページの先頭()).Item("その他の非課税分").ToString
+                txt健康保険料1.Text = Int(Val(BonusTable(ページの先頭()).Item("健康保険料").ToString))
+                txt介護保険料1.Text = BonusTable(ページの先頭()).Item("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計1.Text = Val(Replace(txt賞与額1.Text, ",", ""))
             txt総支給額1.Text = Val(txt賞与及び諸手当の合計1.Text) + Val(txtその他の非課税分1.Text)
@@ -300,12 +300,12 @@ Partial Public Class 賞与一覧表
 
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計2.Text = txt賞与額2.Text
-            ' Only the first bonus row of the month is read, whichever employee it belongs to.
-            ' With no row for the month, these boxes keep what they show.
-            If BonusTable.Rows.Count > 0 Then
-                txtその他の非課税分2.Text = BonusTable(0).Item("その他の非課税分").ToString
-                txt健康保険料2.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
-                txt介護保険料2.Text = BonusTable(0).Item("介護保険料").ToString
+            ' The month's bonus row at this row's place on the chosen page is read. Without it,
+            ' these boxes keep what they show.
+            If BonusTable.Rows.Count > ページの先頭() + 1 Then
+                txtその他の非課税分2.Text = BonusTable(ページの先頭() + 1).Item("その他の非課税分").ToString
+                txt健康保険料2.Text = Int(Val(BonusTable(ページの先頭() + 1).Item("健康保険料").ToString))
+                txt介護保険料2.Text = BonusTable(ページの先頭() + 1).Item("介護保険料").ToString
             End If
             ' Replaces the raw copy made above with Val's number of the amount without the commas
             ' that 表示 puts in, so "12,000" becomes 12000 and blank becomes 0.
@@ -384,10 +384,10 @@ Partial Public Class 賞与一覧表
 
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計3.Text = txt賞与額3.Text
-            If BonusTable.Rows.Count > 0 Then
-                txtその他の非課税分3.Text = BonusTable(0).Item("その他の非課税分").ToString
-                txt健康保険料3.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
-                txt介護保険料3.Text = BonusTable(0).Item("介護保険料").ToString
+            If BonusTable.Rows.Count > ページの先頭() + 2 Then
+                txtその他の非課税分3.Text = BonusTable(ページの先頭() + 2).Item("その他の非課税分").ToString
+                txt健康保険料3.Text = Int(Val(BonusTable(ページの先頭() + 2).Item("健康保険料").ToString))
+                txt介護保険料3.Text = BonusTable(ページの先頭() + 2).Item("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計3.Text = Val(Replace(txt賞与額3.Text, ",", ""))
             txt総支給額3.Text = Val(txt賞与及び諸手当の合計3.Text) + Val(txtその他の非課税分3.Text)
@@ -453,10 +453,10 @@ Partial Public Class 賞与一覧表
 
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計4.Text = txt賞与額4.Text
-            If BonusTable.Rows.Count > 0 Then
-                txtその他の非課税分4.Text = BonusTable(0).Item("その他の非課税分").ToString
-                txt健康保険料4.Text = Int(Val(BonusTable(0).Item("健康保険料").ToString))
-                txt介護保険料4.Text = BonusTable(0).Item("介護保険料").ToString
+            If BonusTable.Rows.Count > ページの先頭() + 3 Then
+                txtその他の非課税分4.Text = BonusTable(ページの先頭() + 3).Item("その他の非課税分").ToString
+                txt健康保険料4.Text = Int(Val(BonusTable(ページの先頭() + 3).Item("健康保険料").ToString))
+                txt介護保険料4.Text = BonusTable(ページの先頭() + 3).Item("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計4.Text = Val(Replace(txt賞与額4.Text, ",", ""))
             txt総支給額4.Text = Val(txt賞与及び諸手当の合計4.Text) + Val(txtその他の非課税分4.Text)

@@ -33,14 +33,14 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計5.Text = txt賞与額5.Text
-            ' Only row 0 is read. When no bonus row exists for that month, these boxes keep
-            ' their current values.
-            If table5.Rows.Count > 0 Then
-                txtその他の非課税分5.Text = table5(0)("その他の非課税分").ToString
+            ' The bonus row at this row's place on the chosen page is read. When it does not
+            ' exist for that month, these boxes keep their current values.
+            If table5.Rows.Count > ページの先頭() + 4 Then
+                txtその他の非課税分5.Text = table5(ページの先頭() + 4)("その他の非課税分").ToString
                 ' The health insurance is truncated to a whole number, but the care insurance on the
                 ' next line is copied as stored.
-                txt健康保険料5.Text = Int(Val(table5(0)("健康保険料").ToString))
-                txt介護保険料5.Text = table5(0)("介護保険料").ToString
+                txt健康保険料5.Text = Int(Val(table5(ページの先頭() + 4)("健康保険料").ToString))
+                txt介護保険料5.Text = table5(ページの先頭() + 4)("介護保険料").ToString
             End If
             ' This overwrites the raw copy made above with its Val form, read without the commas
             ' that 表示 puts in, so "300,000" becomes 300000 and an empty box becomes 0.
@@ -119,10 +119,10 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計6.Text = txt賞与額6.Text
-            If table5.Rows.Count > 0 Then
-                txtその他の非課税分6.Text = table5(0)("その他の非課税分").ToString
-                txt健康保険料6.Text = Int(Val(table5(0)("健康保険料").ToString))
-                txt介護保険料6.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > ページの先頭() + 5 Then
+                txtその他の非課税分6.Text = table5(ページの先頭() + 5)("その他の非課税分").ToString
+                txt健康保険料6.Text = Int(Val(table5(ページの先頭() + 5)("健康保険料").ToString))
+                txt介護保険料6.Text = table5(ページの先頭() + 5)("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計6.Text = Val(Replace(txt賞与額6.Text, ",", ""))
             txt総支給額6.Text = Val(txt賞与及び諸手当の合計6.Text) + Val(txtその他の非課税分6.Text)
@@ -184,10 +184,10 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計7.Text = txt賞与額7.Text
-            If table5.Rows.Count > 0 Then
-                txtその他の非課税分7.Text = table5(0)("その他の非課税分").ToString
-                txt健康保険料7.Text = Int(Val(table5(0)("健康保険料").ToString))
-                txt介護保険料7.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > ページの先頭() + 6 Then
+                txtその他の非課税分7.Text = table5(ページの先頭() + 6)("その他の非課税分").ToString
+                txt健康保険料7.Text = Int(Val(table5(ページの先頭() + 6)("健康保険料").ToString))
+                txt介護保険料7.Text = table5(ページの先頭() + 6)("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計7.Text = Val(Replace(txt賞与額7.Text, ",", ""))
             txt総支給額7.Text = Val(txt賞与及び諸手当の合計7.Text) + Val(txtその他の非課税分7.Text)
@@ -249,10 +249,10 @@ Partial Public Class 賞与一覧表
         If e.KeyCode = Keys.Enter Then
 
             txt賞与及び諸手当の合計8.Text = txt賞与額8.Text
-            If table5.Rows.Count > 0 Then
-                txtその他の非課税分8.Text = table5(0)("その他の非課税分").ToString
-                txt健康保険料8.Text = Int(Val(table5(0)("健康保険料").ToString))
-                txt介護保険料8.Text = table5(0)("介護保険料").ToString
+            If table5.Rows.Count > ページの先頭() + 7 Then
+                txtその他の非課税分8.Text = table5(ページの先頭() + 7)("その他の非課税分").ToString
+                txt健康保険料8.Text = Int(Val(table5(ページの先頭() + 7)("健康保険料").ToString))
+                txt介護保険料8.Text = table5(ページの先頭() + 7)("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計8.Text = Val(Replace(txt賞与額8.Text, ",", ""))
             txt総支給額8.Text = Val(txt賞与及び諸手当の合計8.Text) + Val(txtその他の非課税分8.Text)

@@ -28,12 +28,12 @@ Partial Public Class 賞与一覧表
         I9.Fill(d9)
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計9.Text = txt賞与額9.Text
-            ' This reads the bonus row for the month when there is one. With none, these three
-            ' boxes keep what they show. Only the first row is read.
-            If d9.Rows.Count > 0 Then
-                txtその他の非課税分9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
-                txt健康保険料9.Text = Int(Val(d9.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
-                txt介護保険料9.Text = d9.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            ' This reads the month's bonus row at this row's place on the chosen page when there
+            ' is one. With none, these three boxes keep what they show.
+            If d9.Rows.Count > ページの先頭() + 8 Then
+                txtその他の非課税分9.Text = d9.AsEnumerable().ElementAtOrDefault(ページの先頭() + 8).Item("その他の非課税分").ToString
+                txt健康保険料9.Text = Int(Val(d9.AsEnumerable().ElementAtOrDefault(ページの先頭() + 8).Item("健康保険料").ToString))
+                txt介護保険料9.Text = d9.AsEnumerable().ElementAtOrDefault(ページの先頭() + 8).Item("介護保険料").ToString
             End If
 
             ' This replaces the copied text with its Val result, so "12000円" becomes 12000 and
@@ -96,10 +96,10 @@ Partial Public Class 賞与一覧表
         I10.Fill(d10)
         If e.KeyCode = Keys.Enter Then
             txt賞与及び諸手当の合計10.Text = txt賞与額10.Text
-            If d10.Rows.Count > 0 Then
-                txtその他の非課税分10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("その他の非課税分").ToString
-                txt健康保険料10.Text = Int(Val(d10.AsEnumerable().ElementAtOrDefault(0).Item("健康保険料").ToString))
-                txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(0).Item("介護保険料").ToString
+            If d10.Rows.Count > ページの先頭() + 9 Then
+                txtその他の非課税分10.Text = d10.AsEnumerable().ElementAtOrDefault(ページの先頭() + 9).Item("その他の非課税分").ToString
+                txt健康保険料10.Text = Int(Val(d10.AsEnumerable().ElementAtOrDefault(ページの先頭() + 9).Item("健康保険料").ToString))
+                txt介護保険料10.Text = d10.AsEnumerable().ElementAtOrDefault(ページの先頭() + 9).Item("介護保険料").ToString
             End If
             txt賞与及び諸手当の合計10.Text = Val(Replace(txt賞与額10.Text, ",", ""))
             txt総支給額10.Text = CStr(Val(txt賞与及び諸手当の合計10.Text) + Val(txtその他の非課税分10.Text))

@@ -11,6 +11,14 @@ Partial Public Class 賞与一覧表
     End Function
 
     '-------------------------------------------------------------------------------
+    '   ページの先頭
+    '-------------------------------------------------------------------------------
+    Friend Function ページの先頭() As Integer '選んだページの1行目が今期の賞与の行の何番目か（0から数える）
+        '1～10人目のページは0、11～20人目は10、……
+        Return Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+    End Function
+
+    '-------------------------------------------------------------------------------
     '   表示
     '-------------------------------------------------------------------------------
     Private Sub 表示() '賞与年月を表示する処理

@@ -178,6 +178,28 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 各行のEnterはそのページのその行の人の非課税分と介護保険料を読む()
+        社員12人と賞与の行を入れる()
+        実行("UPDATE 賞与 SET その他の非課税分=WoID*1000, 介護保険料=WoID*100")
+        Dim f = 賞与額を入れる("500000")
+        For i = 2 To 10
+            Dim 欄 = Function(名前 As String) f.Controls.Find(名前 & i, True).Single()
+            欄("txt賞与額").Text = "510000"
+            Enterキー(欄("txt賞与額"))
+            Assert.AreEqual(i * 1000D, CDec(欄("txtその他の非課税分").Text), "その他の非課税分" & i)
+            Assert.AreEqual(i * 100D, CDec(欄("txt介護保険料").Text), "介護保険料" & i)
+        Next
+        Assert.AreEqual(1000D, CDec(f.txtその他の非課税分1.Text))
+
+        f.RadioButton2.PerformClick()
+        Pump()
+        f.txt賞与額1.Text = "610000"
+        Enterキー(f.txt賞与額1)
+        Assert.AreEqual(11000D, CDec(f.txtその他の非課税分1.Text))
+        Assert.AreEqual(621000D, CDec(f.txt総支給額1.Text))
+    End Sub
+
+    <Test>
     Public Sub 健康保険料は折半額が円ちょうどならそのままにする()
         社員12人と賞与の行を入れる()
         Dim f = 賞与額を入れる("500000")

@@ -203,11 +203,12 @@ Partial Public Class 賞与明細書
                 Dim myDataAdapter金額転記_賞与 As OleDbDataAdapter
                 Dim myDataTable金額転記_賞与 As DataTable
 
-                ' The loop runs once per サービス実施者 row with the chosen 整理番号, and CNT picks that
-                ' row's position among the ten text boxes of 賞与一覧表, so CNT must stay within 0 to
-                ' 9. Every pass writes the same fields, so the last pass is the one shown. Header,
-                ' non-taxable total and attendance fields come from row 0 of the period's rows
-                ' ordered by WOID.
+                ' The loop runs once per サービス実施者 row with the chosen 整理番号. 行 is the chosen
+                ' employee's place among the period's rows ordered by WOID, the order in which 保存
+                ' pairs them with the rows of 賞与一覧表, and 欄 is that row on the list's chosen page.
+                ' Header, non-taxable total and attendance fields come from row 行 and the amounts
+                ' from list row 欄. When the employee has no row for the period or is not on that
+                ' page, both come from the first row, as before.
                 For CNT = 0 To myDataTable_サービス実施者.Rows.Count - 1
 
                     myDataAdapter金額転記_賞与 = New OleDbDataAdapter _
@@ -219,6 +220,10 @@ Partial Public Class 賞与明細書
                     myDataTable金額転記_賞与 = New DataTable
                     myDataAdapter金額転記_賞与.Fill(myDataTable金額転記_賞与)
 
+                    Dim 行 As Integer = myDataTable金額転記_賞与.Rows.IndexOf(myDataTable金額転記_賞与.Select("WoID=" & Val(登録.txt実施者整理番号.Text)).FirstOrDefault())
+                    Dim 欄 As Integer = 行 - 賞与一覧表.ページの先頭()
+                    If 行 < 0 Or 欄 < 0 Or 欄 > 9 Then 行 = 0 : 欄 = 0
+
                     If myDataTable金額転記_賞与.Rows.Count = 0 Then
                         MsgBox("「賞与明細書」の基になる " & 支給年月.Text & " のデータがありません", MsgBoxStyle.Information, "データ")
                         Me.Close()
@@ -226,40 +231,40 @@ Partial Public Class 賞与明細書
                         Exit Sub
                     End If
 
-                    支給年月.Text = myDataTable金額転記_賞与(0)("支給年月").ToString
-                    所属コード.Text = myDataTable金額転記_賞与(0)("所属コード").ToString
-                    WoID.Text = myDataTable金額転記_賞与(0)("WoID").ToString
-                    氏名.Text = myDataTable金額転記_賞与(0)("氏名").ToString
+                    支給年月.Text = myDataTable金額転記_賞与(行)("支給年月").ToString
+                    所属コード.Text = myDataTable金額転記_賞与(行)("所属コード").ToString
+                    WoID.Text = myDataTable金額転記_賞与(行)("WoID").ToString
+                    氏名.Text = myDataTable金額転記_賞与(行)("氏名").ToString
 
-                    賞与.Text = txt賞与額(CNT).Text
+                    賞与.Text = txt賞与額(欄).Text
 
-                    その他の非課税分.Text = txtその他の非課税分(CNT).Text
-                    非課税分賃金額の合計.Text = myDataTable金額転記_賞与(0)("非課税額計").ToString
-                    総支給額.Text = txt総支給額(CNT).Text
-                    健康保険料.Text = txt健康保険料(CNT).Text
-                    厚生年金保険料.Text = txt厚生年金保険料(CNT).Text
-                    雇用保険料.Text = txt雇用保険料(CNT).Text
-                    社会保険料合計.Text = txt社会保険料控除額の合計(CNT).Text
-                    課税対象額.Text = txt課税対象額(CNT).Text
-                    所得税.Text = Int(txt源泉所得税(CNT).Text)
-                    住民税.Text = txt住民税(CNT).Text
-                    総控除額.Text = txt総控除額(CNT).Text
-                    社会保険料調整額.Text = txt社会保険料調整額(CNT).Text
-                    介護保険料.Text = txt介護保険料(CNT).Text
-                    税還付.Text = txt税還付(CNT).Text
-                    年末調整不足額.Text = txt年末調整不足額(CNT).Text
+                    その他の非課税分.Text = txtその他の非課税分(欄).Text
+                    非課税分賃金額の合計.Text = myDataTable金額転記_賞与(行)("非課税額計").ToString
+                    総支給額.Text = txt総支給額(欄).Text
+                    健康保険料.Text = txt健康保険料(欄).Text
+                    厚生年金保険料.Text = txt厚生年金保険料(欄).Text
+                    雇用保険料.Text = txt雇用保険料(欄).Text
+                    社会保険料合計.Text = txt社会保険料控除額の合計(欄).Text
+                    課税対象額.Text = txt課税対象額(欄).Text
+                    所得税.Text = Int(txt源泉所得税(欄).Text)
+                    住民税.Text = txt住民税(欄).Text
+                    総控除額.Text = txt総控除額(欄).Text
+                    社会保険料調整額.Text = txt社会保険料調整額(欄).Text
+                    介護保険料.Text = txt介護保険料(欄).Text
+                    税還付.Text = txt税還付(欄).Text
+                    年末調整不足額.Text = txt年末調整不足額(欄).Text
                     差引支給額.Text = Int(総支給額.Text) - Int(総控除額.Text)
 
-                    就業日数.Text = myDataTable金額転記_賞与(0)("就業日数").ToString
-                    出勤日数.Text = myDataTable金額転記_賞与(0)("出勤日数").ToString
-                    有給休暇日数.Text = myDataTable金額転記_賞与(0)("有給休暇日数").ToString
-                    特別日数.Text = myDataTable金額転記_賞与(0)("特別日数").ToString
-                    欠勤日数.Text = myDataTable金額転記_賞与(0)("欠勤日数").ToString
-                    遅刻日数.Text = myDataTable金額転記_賞与(0)("遅刻日数").ToString
-                    出勤時間.Text = myDataTable金額転記_賞与(0)("出勤時間").ToString
-                    残業時間.Text = myDataTable金額転記_賞与(0)("残業時間").ToString
-                    深夜残業時間.Text = myDataTable金額転記_賞与(0)("深夜残業時間").ToString
-                    休日出勤時間.Text = myDataTable金額転記_賞与(0)("休日出勤時間").ToString
+                    就業日数.Text = myDataTable金額転記_賞与(行)("就業日数").ToString
+                    出勤日数.Text = myDataTable金額転記_賞与(行)("出勤日数").ToString
+                    有給休暇日数.Text = myDataTable金額転記_賞与(行)("有給休暇日数").ToString
+                    特別日数.Text = myDataTable金額転記_賞与(行)("特別日数").ToString
+                    欠勤日数.Text = myDataTable金額転記_賞与(行)("欠勤日数").ToString
+                    遅刻日数.Text = myDataTable金額転記_賞与(行)("遅刻日数").ToString
+                    出勤時間.Text = myDataTable金額転記_賞与(行)("出勤時間").ToString
+                    残業時間.Text = myDataTable金額転記_賞与(行)("残業時間").ToString
+                    深夜残業時間.Text = myDataTable金額転記_賞与(行)("深夜残業時間").ToString
+                    休日出勤時間.Text = myDataTable金額転記_賞与(行)("休日出勤時間").ToString
 
                     当月支給額.Text = 差引支給額.Text
 

@@ -314,7 +314,8 @@ Partial Public Class 賞与明細書
                     額M = 年末調整不足額.Text
                     年末調整不足額.Text = "\ " & 額M.ToString("#,##0")
                     Dim 額N As Decimal
-                    額N = Val(その他の非課税分.Text)
+                    ' 賞与一覧表's 表示 writes this box with commas, so they are taken out before Val.
+                    額N = Val(Replace(その他の非課税分.Text, ",", ""))
                     その他の非課税分.Text = "\ " & 額N.ToString("#,##0")
                     Dim 額O As Decimal
                     額O = Val(税還付.Text)

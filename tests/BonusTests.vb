@@ -328,12 +328,12 @@ Public Class BonusTests
         Assert.AreEqual("11～20の範囲に該当する人はいません。", Messages.Last())
     End Sub
     <Test>
-    Public Sub 賞与明細書は登録で選んだ社員の賞与一覧表の行を出す()
+    Public Sub 賞与明細書は登録で選んだ社員の賞与一覧表の行を出し千円以上の非課税分も全額で出す()
         社員と賞与の行を入れる()
         実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (2, '佐藤花子', 'さとうはなこ')")
         実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (2, 0)")
         実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (2, ?, 300000, 45000)", 年 & 支給月)
-        実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料, 残業時間) VALUES (2, ?, 1, 0, 1, 0, 0, 0, 0, 7)", 支給年月)
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料, 残業時間) VALUES (2, ?, 1, 0, 1, 0, 2000, 0, 0, 7)", 支給年月)
         Dim f = 賞与額を入れる("510000")
         f.txt賞与額2.Text = "400000"
         Enterキー(f.txt賞与額2)
@@ -344,7 +344,7 @@ Public Class BonusTests
 
         Dim slip = OpenForm(Of PayrollAccountingTrial.賞与明細書)()
         CollectionAssert.AreEqual({"2", "佐藤花子", "7"}, {slip.WoID.Text, slip.氏名.Text, slip.残業時間.Text})
-        Assert.AreEqual("\ 400,000", slip.総支給額.Text)
+        CollectionAssert.AreEqual({"\ 400,000", "\ 2,000", "\ 402,000"}, {slip.賞与.Text, slip.その他の非課税分.Text, slip.総支給額.Text})
         Assert.AreEqual(f.txt差引支給額2.Text, Mid(slip.差引支給額.Text, 3))
     End Sub
 

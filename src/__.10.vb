@@ -4,9 +4,9 @@ Partial Public Class 給与明細書
 
     ''' <summary>
     ''' Saves one month's pay sheet from the ten numbered rows of 月別給与一覧表. If 給与 has no rows for the
-    ''' month in txt支給年月, each slot is added as a new row through the typed dataset. Otherwise each
-    ''' slot overwrites an existing row by WoID. Slot i always reads the boxes numbered i+1, so i =
-    ''' 0 uses txt基本給1 and i = 9 uses txt基本給10.
+    ''' month in txt支給年月, each slot is added as a new row of that month under its employee's WoID
+    ''' through the typed dataset. Otherwise each slot overwrites an existing row by WoID. Slot i
+    ''' always reads the boxes numbered i+1, so i = 0 uses txt基本給1 and i = 9 uses txt基本給10.
     ''' </summary>
     Private Sub 保存() Handles cmd保存.Click
 
@@ -24,10 +24,10 @@ Partial Public Class 給与明細書
         ' Fill opens cn5 if it is closed and closes it again afterwards, so cn5 is never opened
         ' explicitly here.
         DA5.Fill(DT5)
-        ' Only the row count of DT7 is used. It caps the save at ten rows and sets how many slots
-        ' each branch processes. Its month comes from 登録.cbo実施年月.
-        DA7 = New OleDbDataAdapter("SELECT WoID FROM 給与 WHERE 実施年月=?", cn5)
-        DA7.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
+        ' DT7 holds the staff in 整理番号 order, as the list fills its name slots. Its row count caps
+        ' the save at ten rows and sets how many slots each branch processes, and the insert branch
+        ' takes each slot's WoID from it.
+        DA7 = New OleDbDataAdapter("SELECT 整理番号 FROM サービス実施者 ORDER BY 整理番号", cn5)
         Dim DT7 As New DataTable
         DA7.Fill(DT7)
 
@@ -39,7 +39,7 @@ Partial Public Class 給与明細書
         End If
 
         If DT5.Rows.Count = 0 Then
-            ' With no rows in DT7 the loop body never runs and nothing is inserted.
+            ' With no staff in DT7 the loop body never runs and nothing is inserted.
             For i = 0 To DT7.Rows.Count - 1
 
                 ' The box arrays are rebuilt on every pass with the same contents, and only index
@@ -468,6 +468,8 @@ Partial Public Class 給与明細書
                 ' Slots before this one are already written; slots after it are not saved.
                 Try
 
+                    行.WoID = DT7(i)("整理番号")
+                    行.実施年月 = txt支給年月.Text
                     行.基本給 = 社員基本給(i).Text
                     行.時間外手当 = 時間外手当(i).Text
                     行.賞与 = 賞与(i).Text

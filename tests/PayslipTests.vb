@@ -132,4 +132,25 @@ Public Class PayslipTests
 
         Assert.AreEqual("\ 300,000", 明細を開く().txt基本給.Text)
     End Sub
+
+    <Test>
+    Public Sub 行のない月の保存は一覧の社員ごとに新しい行を入れる()
+        社員(1, "山田太郎", "H24.04")
+        選ぶ("H24.05", 1)
+        Dim 明細 = 明細を開く()
+        ' 行のない月の一覧は氏名だけなので、1 行目の欄をすべて入れ、明細の支給年月も入れる
+        Dim 欄 As Func(Of Control, IEnumerable(Of TextBox)) = Nothing
+        欄 = Function(c) c.Controls.OfType(Of TextBox)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(k) 欄(k)))
+        For Each t In 欄(画面.月別給与一覧表).Where(Function(b) b.Name.EndsWith("1") And b.Name <> "txt氏名1")
+            t.Text = "0"
+        Next
+        画面.月別給与一覧表.txt基本給1.Text = "280000"
+        明細.txt支給年月.Text = "H24.05"
+
+        明細.cmd保存.PerformClick()
+        Pump()
+
+        Assert.AreEqual(280000, CDec(値("SELECT 基本給 FROM 給与 WHERE WoID=1 AND 実施年月='H24.05'")))
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
 End Class

@@ -170,8 +170,8 @@ Partial Public Class 給与データ入力
             For a As Integer = 0 To Math.Min(9, Pay7.Rows.Count - 1)
                 ' Right(…, 2) on "202407" gives "07", and Val turns that into 7. VB's And does not
                 ' short-circuit, so both the month test and the WoID test are always evaluated.
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
                     ' On this page column A takes 賞与及び諸手当の合計. The other pages put 総支給額 into column
                     ' A.
                     txt賞与金額A月(a).Text = Pay7(a)("賞与及び諸手当の合計").ToString()
@@ -213,10 +213,10 @@ Partial Public Class 給与データ入力
 
         If RadioButton2.Checked = True Then
 
-            ' Index a addresses PayData and Pay7; a less the page start addresses the box arrays.
-            For a As Integer = 10 To Math.Min(19, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
+            ' Index a addresses Pay7; a less the page start addresses the box arrays.
+            For a As Integer = 10 To Math.Min(19, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
                     ' Column A takes 総支給額 from Pay7 at the same position a.
                     txt賞与金額A月(a - 10).Text = Pay7(a)("総支給額").ToString()
                     txt賞与社保A月(a - 10).Text = Pay7(a)("社会保険料控除額の合計").ToString()
@@ -241,17 +241,17 @@ Partial Public Class 給与データ入力
             合計2()
         End If
 
-        ' Pages 3 to 10 share one shape. Column A comes from PayData itself, and column C's
+        ' Pages 3 to 10 share one shape. Column A comes from Pay7 as on page 2, and column C's
         ' insurance is computed from the configured rates instead of being read from the table.
         If RadioButton3.Checked = True Then
 
-            For a As Integer = 20 To Math.Min(29, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    ' Here the month-7 test and the copied values both come from PayData(a).
-                    txt賞与金額A月(a - 20).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 20).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 20).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 20 To Math.Min(29, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    ' Here the month-7 test and the copied values both come from Pay7(a).
+                    txt賞与金額A月(a - 20).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 20).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 20).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -281,12 +281,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton4.Checked = True Then
 
-            For a As Integer = 30 To Math.Min(39, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 30).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 30).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 30).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 30 To Math.Min(39, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 30).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 30).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 30).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -311,12 +311,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton5.Checked = True Then
 
-            For a As Integer = 40 To Math.Min(49, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 40).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 40).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 40).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 40 To Math.Min(49, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 40).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 40).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 40).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -341,12 +341,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton6.Checked = True Then
 
-            For a As Integer = 50 To Math.Min(59, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 50).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 50).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 50).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 50 To Math.Min(59, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 50).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 50).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 50).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -371,12 +371,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton7.Checked = True Then
 
-            For a As Integer = 60 To Math.Min(69, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 60).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 60).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 60).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 60 To Math.Min(69, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 60).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 60).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 60).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -401,12 +401,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton8.Checked = True Then
 
-            For a As Integer = 70 To Math.Min(79, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 70).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 70).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 70).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 70 To Math.Min(79, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 70).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 70).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 70).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -431,12 +431,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton9.Checked = True Then
 
-            For a As Integer = 80 To Math.Min(89, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 80).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 80).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 80).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 80 To Math.Min(89, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 80).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 80).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 80).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 
@@ -461,12 +461,12 @@ Partial Public Class 給与データ入力
 
         If RadioButton10.Checked = True Then
 
-            For a As Integer = 90 To Math.Min(99, PayData.Rows.Count - 1)
-                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(PayData(a)("支給年月").ToString, 2)) = 7 And _
-                     Microsoft.VisualBasic.Val(PayData(a)("WoID").ToString) = (a + 1) Then
-                    txt賞与金額A月(a - 90).Text = PayData(a)("総支給額").ToString()
-                    txt賞与社保A月(a - 90).Text = PayData(a)("社会保険料控除額の合計").ToString()
-                    txt賞与所得A月(a - 90).Text = PayData(a)("源泉所得税").ToString()
+            For a As Integer = 90 To Math.Min(99, Pay7.Rows.Count - 1)
+                If Microsoft.VisualBasic.Val(Microsoft.VisualBasic.Right(Pay7(a)("支給年月").ToString, 2)) = 7 And _
+                     Microsoft.VisualBasic.Val(Pay7(a)("WoID").ToString) = (a + 1) Then
+                    txt賞与金額A月(a - 90).Text = Pay7(a)("総支給額").ToString()
+                    txt賞与社保A月(a - 90).Text = Pay7(a)("社会保険料控除額の合計").ToString()
+                    txt賞与所得A月(a - 90).Text = Pay7(a)("源泉所得税").ToString()
                 End If
             Next
 

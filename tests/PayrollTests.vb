@@ -291,4 +291,22 @@ Public Class PayrollTests
 
         Assert.AreEqual("11～20の範囲に該当する人はいません。", Messages.Single())
     End Sub
+
+    <Test>
+    Public Sub 前の年の賞与があっても給与データ入力の七月の欄に各人の七月の賞与が出る()
+        Dim 年 = 一覧の年("H24.08")
+        社員(1, "山田太郎", 年 & ".04")
+        社員(2, "鈴木花子", 年 & ".04")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与及び諸手当の合計, 総支給額) VALUES (1, 'H20.12', 400000, 400000)")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与及び諸手当の合計, 総支給額) VALUES (1, ?, 500000, 500000)", 年 & ".07")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 賞与及び諸手当の合計, 総支給額) VALUES (2, ?, 600000, 600000)", 年 & ".07")
+        選ぶ("H24.08", 1)
+
+        画面.給与データ入力.Show()
+        Pump()
+
+        With 画面.給与データ入力
+            Assert.AreEqual(New Double() {500000, 600000}, {Val(.txt賞与A月1.Text.Replace(",", "")), Val(.txt賞与A月2.Text.Replace(",", ""))})
+        End With
+    End Sub
 End Class

@@ -421,8 +421,8 @@ Partial Public Class 源泉徴収簿一覧
 
                     ' This pass has to run after every calculation. Once a box is rewritten as
                     ' "#,##0", Val would read "1,234" as 1. Int throws on empty or non-numeric
-                    ' text, so Val is used for boxes that may be empty; Val returns 0 for them and
-                    ' stops at the first character it cannot read.
+                    ' text, so Val is used for boxes that may be empty or hold a note; Val returns 0
+                    ' for them and stops at the first character it cannot read.
                     Dim J給与総額 As Decimal = Int(一覧給与総額(rec1).Text)
                     Dim J賞与総額 As Decimal = Int(一覧賞与総額(rec1).Text)
                     Dim J給与総額トータル As Decimal = Int(一覧給与総額トータル(rec1).Text)
@@ -431,7 +431,7 @@ Partial Public Class 源泉徴収簿一覧
                     Dim J給与源泉税額 As Decimal = Int(一覧給与源泉税額(rec1).Text)
                     Dim J賞与源泉税額 As Decimal = Int(一覧賞与源泉税額(rec1).Text)
                     Dim J源泉税額合計 As Decimal = Val(一覧源泉税額合計(rec1).Text)
-                    Dim J控除後の給与所得金額 As Decimal = Int(一覧控除後の給与所得金額(rec1).Text)
+                    Dim J控除後の給与所得金額 As Decimal = Int(Val(一覧控除後の給与所得金額(rec1).Text))
                     Dim J社会保険料控除 As Decimal = Int(一覧社会保険料控除(rec1).Text)
                     Dim J申告社会保険料控除 As Decimal = Val(一覧申告社会保険料控除(rec1).Text)
                     Dim J小規模企業共済 As Decimal = Int(一覧小規模企業共済(rec1).Text)
@@ -466,7 +466,8 @@ Partial Public Class 源泉徴収簿一覧
                     一覧給与源泉税額(rec1).Text = J給与源泉税額.ToString("#,##0")
                     一覧賞与源泉税額(rec1).Text = J賞与源泉税額.ToString("#,##0")
                     一覧源泉税額合計(rec1).Text = J源泉税額合計.ToString("#,##0")
-                    一覧控除後の給与所得金額(rec1).Text = J控除後の給与所得金額.ToString("#,##0")
+                    ' A note such as ☆年調不要☆ or ☆確定申告☆ stays as it is.
+                    一覧控除後の給与所得金額(rec1).Text = IIf(IsNumeric(一覧控除後の給与所得金額(rec1).Text), J控除後の給与所得金額.ToString("#,##0"), 一覧控除後の給与所得金額(rec1).Text)
                     一覧社会保険料控除(rec1).Text = J社会保険料控除.ToString("#,##0")
                     一覧申告社会保険料控除(rec1).Text = J申告社会保険料控除.ToString("#,##0")
                     一覧小規模企業共済(rec1).Text = J小規模企業共済.ToString("#,##0")

@@ -309,4 +309,21 @@ Public Class PayrollTests
             Assert.AreEqual(New Double() {500000, 600000}, {Val(.txt賞与A月1.Text.Replace(",", "")), Val(.txt賞与A月2.Text.Replace(",", ""))})
         End With
     End Sub
+
+    <Test>
+    Public Sub 源泉徴収簿一覧は給与総額が二千万円を超える社員に確定申告と出して一覧を作り終える()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (1, '山田太郎')")
+        実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (1, '" & Nencho.対象年 & ".12', 21000000, 21000000, 4000000)")
+        画面.登録.cbo実施年月.Text = Nencho.年 & ".12"
+        画面.年末調整の事務手順.Show()
+        Pump()
+
+        Nencho.Click(画面.年末調整の事務手順.pnl源泉徴収簿一覧)
+        Pump()
+
+        With OpenForm(Of PayrollAccountingTrial.源泉徴収簿一覧)()
+            Assert.AreEqual("  ☆確定申告☆", .txt_7_1.Text)
+            Assert.AreEqual("21,000,000", .txt_3_1.Text)
+        End With
+    End Sub
 End Class

@@ -279,7 +279,7 @@ Partial Public Class 集計表
             ' second-half tax total is only pay tax plus bonus tax.
             txt下期税額合計.Text = Int(txt下期給料等税額.Text) + Val(txt下期賞与税額.Text)
 
-            txt人数合計.Text = (Val(dt(0).Item("上期給料等人数").ToString) + Val(dt(0).Item("上期賞与人数").ToString) + Val(dt(0).Item("上期報酬人数").ToString) + Val(dt(0).Item("下期給料等人数").ToString) + Val(dt(0).Item("下期賞与人数").ToString) + Val(dt(0).Item("下期報酬人数").ToString)) & "人"
+            txt人数合計.Text = (Val(txt上期人数合計.Text) + Val(txt下期人数合計.Text)) & "人"
 
             txt支給額合計.Text = Int(txt上期支給額合計.Text) + Int(txt下期支給額合計.Text)
             txt税額合計.Text = Int(txt上期税額合計.Text) + Int(txt下期税額合計.Text)

@@ -87,6 +87,16 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 集計表は集計表の行がなくても開いて給与と人数の合計を出す()
+        一人分の給与()
+        実行("DELETE FROM 集計表")
+        手順(Function(m) m.pnl集計表)
+        Dim f = OpenForm(Of 集計表)()
+        Assert.That({f.txt上期給料等支給額.Text, f.txt下期給料等支給額.Text}, [Is].EqualTo({"\200,000", "\300,000"}))
+        Assert.That(f.txt人数合計.Text, [Is].EqualTo(Val(f.txt上期人数合計.Text) + Val(f.txt下期人数合計.Text) & "人"))
+    End Sub
+
+    <Test>
     Public Sub 集計表はその月の給与がなければ帳票を作らずメッセージを出す()
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
         手順(Function(m) m.pnl集計表)

@@ -173,11 +173,10 @@ Partial Public Class 過不足金額一覧
                     ' Int floors toward negative infinity, for example Int(-2.5) = -3. Int("")
                     ' throws, so the txt_20 box for this row must not be empty.
                     If Val(差引超過不足額(p).Text) < 0 Then
-                        ' Int throws on an empty string, so both boxes must hold text before they
-                        ' are summed. Example: -5000 + 3000 + 1000 = -1000.
-                        If 本年度最後の給与から徴収する税額に充当する金額(p).Text <> "" And 未払い給与に関わる未徴収の税額に充当する金額(p).Text <> "" Then
-                            本年度最後の給与から徴収する税額に充当する金額(p).Text = Int(差引超過不足額(p).Text) + Int(本年度最後の給与から徴収する税額に充当する金額(p).Text) + Int(未払い給与に関わる未徴収の税額に充当する金額(p).Text)
-                        End If
+                        ' As on the other pages, the excess is refunded: "-1200" with the unpaid box
+                        ' at "0" or empty gives 1200. The box being written is not read, so opening
+                        ' again or clicking this page gives the same amount.
+                        本年度最後の給与から徴収する税額に充当する金額(p).Text = -Int(差引超過不足額(p).Text) + IIf(未払い給与に関わる未徴収の税額に充当する金額(p).Text = "", 0, 未払い給与に関わる未徴収の税額に充当する金額(p).Text)
 
                         If 本年度最後の給与から徴収する税額に充当する金額(p).Text <> "" Then
                             差引還付する金額(p).Text = Int(本年度最後の給与から徴収する税額に充当する金額(p).Text)
@@ -187,6 +186,8 @@ Partial Public Class 過不足金額一覧
                         End If
 
                     Else
+                        ' Zero or a shortfall is collected from the last pay, added up as on the other pages.
+                        本年度最後の給与から徴収する金額(p).Text = Int(差引超過不足額(p).Text) + IIf(本年度最後の給与から徴収する税額に充当する金額(p).Text = "", 0, 本年度最後の給与から徴収する税額に充当する金額(p).Text) + IIf(未払い給与に関わる未徴収の税額に充当する金額(p).Text = "", 0, 未払い給与に関わる未徴収の税額に充当する金額(p).Text)
                         If DT2.Rows.Count > DT1.Rows.Count Then
                             本年度最後の給与から徴収する金額(p).Text = DT2(p).Item("最後の給与から徴収する金額").ToString
                             翌年に繰り越して徴収する金額(p).Text = DT2(p).Item("翌年に繰越して徴収する金額").ToString

@@ -132,6 +132,14 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 一ページ目も開いたときから超過額は還付し不足額は徴収し押し直しても同じ額になる()
+        Dim f = 過不足のページ(2, Function(m) m.RadioButton1)
+        Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧
+        Assert.That(CDbl(f.txt差引還付する金額1.Text), [Is].EqualTo(-CDbl(源泉.txt_20_1.Text)).And.GreaterThan(0))
+        Assert.That(CDbl(f.txt本年度最後の給与から徴収する金額2.Text), [Is].EqualTo(CDbl(源泉.txt_20_2.Text)).And.GreaterThan(0))
+    End Sub
+
+    <Test>
     Public Sub 三十人を超えても二十一人目からは三ページ目に出て超過額は還付し不足額は足し算で徴収する()
         Dim f = 過不足のページ(31, Function(m) m.RadioButton3)
         Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧

@@ -45,8 +45,8 @@ Public Class BonusTests
         Pump()
     End Sub
 
-    ''' <summary>賞与計算から賞与一覧表を開き、1～10 人目を出して 1 人目に賞与額を入れる</summary>
-    Private Function 賞与額を入れる(ByVal 賞与額 As String) As PayrollAccountingTrial.賞与一覧表
+    ''' <summary>賞与計算から賞与一覧表を開く</summary>
+    Private Function 賞与一覧表を開く() As PayrollAccountingTrial.賞与一覧表
         With PayrollAccountingTrial.My.MyProject.Forms
             ' 給与関連の料率 (健康保険料・厚生年金保険料の計算に使う) を、給与の一覧表と同じく読み込んでおく
             .給与関連.Show() : .給与関連.Hide()
@@ -54,7 +54,12 @@ Public Class BonusTests
             .賞与計算.cmd賞与一覧表.PerformClick()
         End With
         Pump()
-        Dim f = OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
+        Return OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
+    End Function
+
+    ''' <summary>賞与計算から賞与一覧表を開き、1～10 人目を出して 1 人目に賞与額を入れる</summary>
+    Private Function 賞与額を入れる(ByVal 賞与額 As String) As PayrollAccountingTrial.賞与一覧表
+        Dim f = 賞与一覧表を開く()
         f.実施月.Text = 実施月
         f.RadioButton1.PerformClick()
         Pump()
@@ -397,13 +402,7 @@ Public Class BonusTests
             実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, 1, 0, 0, 0, 0)", i, "H" & (Year(Now) - 1989) & ".12")
         Next
         PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 年 & ".03"
-        With PayrollAccountingTrial.My.MyProject.Forms
-            .給与関連.Show() : .給与関連.Hide()
-            .賞与計算.Show()
-            .賞与計算.cmd賞与一覧表.PerformClick()
-        End With
-        Pump()
-        Dim f = OpenForm(Of PayrollAccountingTrial.賞与一覧表)()
+        Dim f = 賞与一覧表を開く()
         f.実施月.Text = "12月度"
 
         f.RadioButton3.PerformClick()

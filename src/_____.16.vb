@@ -71,7 +71,7 @@ Partial Public Class 賞与一覧表
 
         Dim dt1 As New DataTable
         ad1.Fill(dt1)
-        Dim ページ As Integer = Math.Max(Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked), 0) * 10
+        Dim ページ As Integer = ページの先頭()
 
         ' No record exists for this period, so the insert path is taken. It only runs if the user
         ' answers Yes; answering No saves nothing.

@@ -53,7 +53,7 @@ Partial Public Class 賞与一覧表
         アダプタ3.Fill(表3)
         Dim 実行コマンド2 As String
         実行コマンド2 = "SELECT 賞与.*, サービス実施者.氏名 " & _
-                         "FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;"
+                         "FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;"
 
         Dim アダプタ2 As New OleDb.OleDbDataAdapter(実行コマンド2, 接続)
         アダプタ2.SelectCommand.Parameters.AddWithValue("?", 旧実印字年月)

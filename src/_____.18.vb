@@ -69,7 +69,7 @@ Partial Public Class 賞与一覧表
         cmd2.Fill(ds2)
 
         Dim cmd7 As New OleDbDataAdapter _
-("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cn)
+("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cn)
         ' OleDb parameters bind by position to each "?", so the name given here is ignored. Only
         ' the order of AddWithValue calls matters.
         cmd7.SelectCommand.Parameters.AddWithValue("@支給年月", str支給年月)

@@ -64,7 +64,7 @@ Partial Public Class 賞与一覧表
 
         ' The inner join drops bonus rows whose WoID has no matching 整理番号. OleDb binds "?" by
         ' position, so the parameter name passed below has no effect.
-        Dim アダプタ3 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", 接続)
+        Dim アダプタ3 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", 接続)
         アダプタ3.SelectCommand.Parameters.AddWithValue("?", 年月)
         Dim データセット3 As New System.Data.DataTable
         アダプタ3.Fill(データセット3)

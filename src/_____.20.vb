@@ -63,7 +63,7 @@ Partial Public Class 賞与一覧表
         ' Every later step reads this table by position k alongside the name, dependents and
         ' salary tables. A staff member with no 賞与 row for the chosen month shifts every later
         ' index, so the rows no longer line up person by person.
-        adp賞与賞与一覧 = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cn賞与一覧)
+        adp賞与賞与一覧 = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cn賞与一覧)
         ' OLE DB matches parameters by position, not by name. The order of AddWithValue calls has
         ' to follow the order of the ? marks.
         adp賞与賞与一覧.SelectCommand.Parameters.AddWithValue("?", strWareki実施年月)

@@ -79,7 +79,7 @@ Partial Public Class 賞与一覧表
         ' name through WoID = 整理番号. A bonus row whose WoID has no matching person is dropped by
         ' the inner join.
         objAdapter_3 = New System.Data.OleDb.OleDbDataAdapter( _
-                                "SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", clsDBase_1)
+                                "SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", clsDBase_1)
         ' OleDb binds ? placeholders by position, and the "@支給年月" name is not used for matching.
         ' Parameters must therefore be added in the same order as the placeholders.
         objAdapter_3.SelectCommand.Parameters.AddWithValue("@支給年月", 対象支給年月)

@@ -59,7 +59,7 @@ Partial Public Class 賞与一覧表
         ' OLE DB binds ? placeholders by position, not by name, so the parameter name is only a
         ' label and the Add order must follow the placeholders. Only bonus rows whose 支給年月 equals
         ' the value built above are read. The inner join drops bonus rows with no matching person.
-        Dim da3 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cn)
+        Dim da3 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cn)
         da3.SelectCommand.Parameters.AddWithValue("@支給年月", 支給年月)
         Dim dt3 As System.Data.DataTable = New System.Data.DataTable
         da3.Fill(dt3)

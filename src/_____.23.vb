@@ -73,12 +73,12 @@ Partial Public Class 賞与一覧表
         Adp2.Fill(Dt2)
 
         Dim Adp3 As OleDbDataAdapter
-        ' The INNER JOIN drops bonus rows whose WoID has no matching 整理番号. There is no ORDER BY
-        ' here either, so Dt3 rows are matched to screen rows by returned order.
+        ' The INNER JOIN drops bonus rows whose WoID has no matching 整理番号. Dt3 rows are matched
+        ' to screen rows by position, so they come in WoID order, as the staff rows and 保存 do.
         Adp3 = New OleDbDataAdapter( _
         "SELECT 賞与" & _
        ".*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=" & _
-       "?;", Con)
+       "? ORDER BY 賞与.WoID;", Con)
         ' OleDb binds "?" placeholders by position, not by name. Adding parameters in a different
         ' order would change which value is compared.
         Adp3.SelectCommand.Parameters.AddWithValue("支給年月", strJDate)

@@ -221,7 +221,7 @@ Partial Public Class 賞与一覧表
         KihonAdapter.Fill(KihonTable)
 
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "' ORDER BY 賞与.WoID;", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -294,7 +294,7 @@ Partial Public Class 賞与一覧表
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
         ' The inner join keeps only bonus rows whose WoID matches a 整理番号 in サービス実施者.
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "' ORDER BY 賞与.WoID;", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -378,7 +378,7 @@ Partial Public Class 賞与一覧表
 
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "' ORDER BY 賞与.WoID;", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 
@@ -447,7 +447,7 @@ Partial Public Class 賞与一覧表
 
         'データベース「賞与」を設定
         Dim BonusAdapter As OleDbDataAdapter
-        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "';", cn)
+        BonusAdapter = New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 賞与月 & "' ORDER BY 賞与.WoID;", cn)
         Dim BonusTable As New DataTable
         BonusAdapter.Fill(BonusTable)
 

@@ -26,7 +26,7 @@ Partial Public Class 賞与一覧表
         Dim table3 As New System.Data.DataTable()
         myOleDbtable3.Fill(table3)
 
-        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "';", connection)
+        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "' ORDER BY 賞与.WoID;", connection)
         Dim table5 As New System.Data.DataTable()
         myOleDbtable5.Fill(table5)
 
@@ -112,7 +112,7 @@ Partial Public Class 賞与一覧表
         Dim table3 As New System.Data.DataTable()
         myOleDbtable3.Fill(table3)
 
-        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "';", connection)
+        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "' ORDER BY 賞与.WoID;", connection)
         Dim table5 As New System.Data.DataTable()
         myOleDbtable5.Fill(table5)
 
@@ -177,7 +177,7 @@ Partial Public Class 賞与一覧表
         Dim table3 As New System.Data.DataTable()
         myOleDbtable3.Fill(table3)
 
-        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "';", connection)
+        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "' ORDER BY 賞与.WoID;", connection)
         Dim table5 As New System.Data.DataTable()
         myOleDbtable5.Fill(table5)
 
@@ -242,7 +242,7 @@ Partial Public Class 賞与一覧表
         Dim table3 As New System.Data.DataTable()
         myOleDbtable3.Fill(table3)
 
-        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "';", connection)
+        Dim myOleDbtable5 As New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月='" & 支給年月 & "' ORDER BY 賞与.WoID;", connection)
         Dim table5 As New System.Data.DataTable()
         myOleDbtable5.Fill(table5)
 

@@ -22,7 +22,7 @@ Partial Public Class 賞与一覧表
         Dim dt7 As DataTable = New System.Data.DataTable()
         da7.Fill(dt7)
 
-        Dim I9 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cnnDB)
+        Dim I9 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cnnDB)
         I9.SelectCommand.Parameters.AddWithValue("@支給年月", strInputYear)
         Dim d9 As New DataTable
         I9.Fill(d9)
@@ -90,7 +90,7 @@ Partial Public Class 賞与一覧表
         Dim dt4 As DataTable = New System.Data.DataTable()
         da4.Fill(dt4)
 
-        Dim I10 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cnnDB)
+        Dim I10 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cnnDB)
         I10.SelectCommand.Parameters.AddWithValue("@支給年月", strInputYear)
         Dim d10 As New DataTable
         I10.Fill(d10)

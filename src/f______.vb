@@ -56,7 +56,7 @@ Partial Public Class 賞与一覧表
 
         ' OleDb binds ? placeholders by position only, so the name "@支給年月" has no effect. Only
         ' bonus rows for the computed payment month are returned, joined to staff by WoID = 整理番号.
-        Dim da3 As New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cn)
+        Dim da3 As New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cn)
         da3.SelectCommand.Parameters.AddWithValue("@支給年月", 支給年月)
         Dim dt3 As New DataTable
         da3.Fill(dt3)

@@ -205,6 +205,32 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 賞与の行が番号順に入っていなくてもページとEnterはその行の人の賞与の行を読む()
+        For i = 1 To 12
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
+            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
+            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & 支給月)
+        Next
+        ' 賞与の行は 12 人目から 1 人目へと逆の順に入っている
+        For i = 12 To 1 Step -1
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, ?, 0, ?, 0, 0)", i, 支給年月, If(i = 11, 0, 1), i * 1000)
+        Next
+        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
+        Dim f = 賞与一覧表を開く()
+        f.実施月.Text = 実施月
+
+        f.RadioButton2.PerformClick()
+        Pump()
+
+        CollectionAssert.AreEqual({"社員11", "社員12"}, {f.txt氏名1.Text, f.txt氏名2.Text})
+        CollectionAssert.AreEqual({False, True}, {f.chk雇用保険に加入1.Checked, f.chk雇用保険に加入2.Checked})
+        f.txt賞与額1.Text = "610000"
+        Enterキー(f.txt賞与額1)
+        Assert.AreEqual(11000D, CDec(f.txtその他の非課税分1.Text))
+        Assert.AreEqual(0D, CDec(f.txt雇用保険料1.Text))
+    End Sub
+
+    <Test>
     Public Sub 健康保険料は折半額が円ちょうどならそのままにする()
         社員12人と賞与の行を入れる()
         Dim f = 賞与額を入れる("500000")

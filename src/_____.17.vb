@@ -47,7 +47,7 @@ Partial Public Class 賞与一覧表
         Dim 表1 As New DataTable
         アダプタ1.Fill(表1)
         Dim 実行コマンド3 As String
-        実行コマンド3 = "SELECT * FROM 基本データ"
+        実行コマンド3 = "SELECT * FROM 基本データ ORDER BY WoID"
         Dim アダプタ3 As New OleDb.OleDbDataAdapter(実行コマンド3, 接続)
         Dim 表3 As New DataTable
         アダプタ3.Fill(表3)

@@ -63,9 +63,10 @@ Partial Public Class 賞与一覧表
         cmd1.Fill(ds1)
 
         Dim cmd2 As New OleDbDataAdapter _
-("SELECT * FROM 基本データ", cn)
+("SELECT * FROM 基本データ ORDER BY WoID", cn)
         Dim ds2 As New DataTable
-        ' Only the 扶養家族数 column of this table is read below, by row index.
+        ' Only the 扶養家族数 column of this table is read below, by row index, in WoID order as the
+        ' staff rows are in 整理番号 order.
         cmd2.Fill(ds2)
 
         Dim cmd7 As New OleDbDataAdapter _

@@ -57,8 +57,8 @@ Partial Public Class 賞与一覧表
         Dim データセット1 As New System.Data.DataTable
         アダプタ1.Fill(データセット1)
 
-        ' This query has no ORDER BY. Its rows are matched to the staff rows only by position.
-        Dim アダプタ2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 基本データ", 接続)
+        ' Its rows are matched to the staff rows by position, so they come in WoID order.
+        Dim アダプタ2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", 接続)
         Dim データセット2 As New System.Data.DataTable
         アダプタ2.Fill(データセット2)
 

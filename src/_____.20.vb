@@ -56,10 +56,10 @@ Partial Public Class 賞与一覧表
         'データアダプタを作成する
         'データアダプタにSQL文字列を与える。
         adp実施者賞与一覧 = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn賞与一覧)
-        ' This query has no ORDER BY, yet its rows are paired by position with staff ordered by
-        ' 整理番号. The table's stored order therefore has to follow that numbering. The Jet 4.0 OLE
-        ' DB provider named in the connection string loads only into a 32-bit process.
-        adp基本賞与一覧 = New OleDbDataAdapter("SELECT * FROM 基本データ", cn賞与一覧)
+        ' Its rows are paired by position with staff ordered by 整理番号, so they come in WoID order.
+        ' The Jet 4.0 OLE DB provider named in the connection string loads only into a 32-bit
+        ' process.
+        adp基本賞与一覧 = New OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", cn賞与一覧)
         ' Every later step reads this table by position k alongside the name, dependents and
         ' salary tables. A staff member with no 賞与 row for the chosen month shifts every later
         ' index, so the rows no longer line up person by person.

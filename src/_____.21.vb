@@ -68,7 +68,7 @@ Partial Public Class 賞与一覧表
         Dim objAdapter_2 As System.Data.OleDb.OleDbDataAdapter
         ' 基本データ supplies the 扶養家族数 that chooses the column pair in the rate table.
         objAdapter_2 = New System.Data.OleDb.OleDbDataAdapter( _
-                                "SELECT * FROM 基本データ", clsDBase_1)
+                                "SELECT * FROM 基本データ ORDER BY WoID", clsDBase_1)
 
         Dim DbSet_2 As System.Data.DataTable
         DbSet_2 = New System.Data.DataTable
@@ -418,7 +418,7 @@ txt差引支給額10 _
 
                 Dim ii As Integer
                 ' This loop is bounded by the 基本データ row count, not by the number of people. That
-                ' query has no ORDER BY, so its rows are matched to people by position only.
+                ' query's rows come in WoID order and are matched to people by position.
                 For ii = 0 To Math.Min(DbSet_2.Rows.Count, 40) - 31
                     扶養家族数(ii).Text = DbSet_2(ii + 30)("扶養家族数").ToString
                 Next ii

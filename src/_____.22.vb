@@ -49,10 +49,9 @@ Partial Public Class 賞与一覧表
         Dim dt1 As System.Data.DataTable = New System.Data.DataTable()
         da1.Fill(dt1)
 
-        ' This query has no ORDER BY, yet its rows are read at the same positions as dt1. The
-        ' order the rows come back in therefore decides which person each dependant count is shown
-        ' for.
-        Dim da2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM 基本データ", cn)
+        ' Its rows are read at the same positions as dt1, so they come in WoID order, and each
+        ' dependant count is shown for its own person.
+        Dim da2 As System.Data.OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", cn)
         Dim dt2 As System.Data.DataTable = New System.Data.DataTable()
         da2.Fill(dt2)
 

@@ -63,11 +63,11 @@ Partial Public Class 賞与一覧表
         Adp.Fill(Dt1)
 
         Dim Adp2 As OleDbDataAdapter
-        ' There is no ORDER BY. Row k of 基本データ is paired with row k of サービス実施者 only by the order
-        ' the provider returns.
+        ' Row k of 基本データ is paired with row k of サービス実施者 by position, so both come in number
+        ' order.
         Adp2 = New OleDbDataAdapter( _
         "SELECT * " & _
-        "FROM 基本データ", Con)
+        "FROM 基本データ ORDER BY WoID", Con)
 
         Dim Dt2 As New DataTable
         Adp2.Fill(Dt2)

@@ -49,8 +49,9 @@ Partial Public Class 賞与一覧表
         Dim da1 As New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
         Dim dt1 As New DataTable
         da1.Fill(dt1)
-        ' Rows of 基本データ are matched to staff by position alone; no key links them to dt1.
-        Dim da2 As New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
+        ' Rows of 基本データ are matched to staff by position, so they come in WoID order as dt1
+        ' comes in 整理番号 order.
+        Dim da2 As New OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", cn)
         Dim dt2 As New DataTable
         da2.Fill(dt2)
 

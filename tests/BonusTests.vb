@@ -231,6 +231,24 @@ Public Class BonusTests
     End Sub
 
     <Test>
+    Public Sub 基本データが番号順に入っていなくてもページはその人の扶養家族数を出す()
+        社員12人と賞与の行を入れる()
+        ' 基本データは 12 人目から 1 人目へと逆の順に入れ直し、11 人目だけ扶養 2 人
+        実行("DELETE FROM 基本データ")
+        For i = 12 To 1 Step -1
+            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, ?)", i, If(i = 11, 2, 0))
+        Next
+        Dim f = 賞与一覧表を開く()
+        f.実施月.Text = 実施月
+
+        f.RadioButton2.PerformClick()
+        Pump()
+
+        CollectionAssert.AreEqual({"社員11", "社員12"}, {f.txt氏名1.Text, f.txt氏名2.Text})
+        CollectionAssert.AreEqual({"2", "0"}, {f.txt扶養家族数1.Text, f.txt扶養家族数2.Text})
+    End Sub
+
+    <Test>
     Public Sub 健康保険料は折半額が円ちょうどならそのままにする()
         社員12人と賞与の行を入れる()
         Dim f = 賞与額を入れる("500000")

@@ -757,8 +757,8 @@ Partial Public Class 賞与一覧表
                 Next
             End If
         Else
-            ' This message appears whenever the staff count is outside 91 to 100, whichever radio
-            ' button was clicked.
+            ' This message appears whenever the staff count is 90 or fewer, whichever radio button
+            ' was clicked.
             MsgBox("91～100の範囲に該当する人はいません。", , "該当者")
         End If
     End Sub

@@ -741,7 +741,7 @@ Partial Public Class 賞与一覧表
                 Next
             End If
         Else
-            ' Shown when the staff count is outside 71 to 80. The form is left unchanged.
+            ' Shown when the staff count is 70 or fewer. The form is left unchanged.
             MsgBox("71～80の範囲に該当する人はいません。", , "該当者")
             Exit Sub
         End If

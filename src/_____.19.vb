@@ -5,8 +5,8 @@ Partial Public Class 賞与一覧表
     ''' Runs when RadioButton7 is clicked. It works out a pay-month string from the month chosen on
     ''' 登録.cbo実施年月 and today's date. It loads the staff list, the base data and that month's bonus
     ''' rows, then fills the name, dependants, insurance flags, withholding-rate and deduction boxes
-    ''' for staff rows 61 onward. The fill only runs when the staff table holds 61 to 70 rows and
-    ''' RadioButton7 is checked.
+    ''' for staff rows 61 to 70. The fill only runs when the staff table holds more than 60 rows
+    ''' and RadioButton7 is checked.
     ''' </summary>
     Private Sub RadioButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.Click
 
@@ -1264,8 +1264,8 @@ Partial Public Class 賞与一覧表
 
             End If
         Else
-            ' This message is shown only when the staff count is outside 61 to 70. An unchecked
-            ' RadioButton7 inside the range shows nothing.
+            ' This message is shown only when the staff count is 60 or fewer. An unchecked
+            ' RadioButton7 with more staff shows nothing.
             MsgBox("61～70の範囲に該当する人はいません。", MsgBoxStyle.OkOnly, "該当者")
         End If
 

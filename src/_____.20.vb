@@ -531,7 +531,7 @@ Partial Public Class 賞与一覧表
 
             End If
         Else
-            ' Shown when the staff count is outside 41 to 50; nothing on the page is cleared.
+            ' Shown when the staff count is 40 or fewer; nothing on the page is cleared.
             MsgBox("41～50の範囲に該当する人はいません。", MsgBoxStyle.OkOnly, "該当者")
         End If
     End Sub

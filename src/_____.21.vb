@@ -1254,8 +1254,7 @@ txt差引支給額10 _
                 Next iii
             End If
         Else
-            ' This message appears for 30 or fewer people, or more than 40, and also when no one
-            ' is registered.
+            ' This message appears for 30 or fewer people, and also when no one is registered.
             MsgBox("31～40の範囲に該当する人はいません。", MsgBoxStyle.OkOnly, "該当者")
 
         End If

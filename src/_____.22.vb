@@ -917,8 +917,7 @@ Partial Public Class 賞与一覧表
             End If
 
         Else
-            ' Shown when twenty or fewer people are registered, and also when there are more than
-            ' thirty.
+            ' Shown when twenty or fewer people are registered.
             MsgBox("21～30の範囲に該当する人はいません。", , "該当者")
         End If
     End Sub

@@ -424,7 +424,7 @@ Partial Public Class 賞与一覧表
                 Next j2
             End If
         Else
-            ' Shown whenever the staff count is 50 or fewer, or more than 60.
+            ' Shown whenever the staff count is 50 or fewer.
             MsgBox("51～60の範囲に該当する人はいません。", vbOKOnly, "該当者")
         End If
     End Sub

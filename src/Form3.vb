@@ -49,16 +49,16 @@ Partial Public Class 賞与一覧表
         Dim wo1 As New DataTable
         d1.Fill(wo1)
 
-        ' Rows are read by position as the same person as the wo1 row with the same index. This
-        ' query sets no order.
-        Dim d4 As New OleDb.OleDbDataAdapter("SELECT * FROM 基本データ", Cnn)
+        ' Rows are read by position as the same person as the wo1 row with the same index, both in
+        ' number order.
+        Dim d4 As New OleDb.OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", Cnn)
         Dim kihon As New DataTable
         d4.Fill(kihon)
 
         ' The OLE DB provider binds "?" by position, and the parameter name is not used for
         ' matching. Only bonus rows whose 支給年月 equals 実施年月 exactly are returned, so "H26.6" and
         ' "H26.06" do not match each other.
-        Dim d3 As New OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", Cnn)
+        Dim d3 As New OleDb.OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", Cnn)
         d3.SelectCommand.Parameters.AddWithValue("@支給年月", 実施年月)
         Dim w3 As New DataTable
         d3.Fill(w3)

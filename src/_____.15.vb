@@ -95,10 +95,10 @@ Partial Public Class 賞与一覧表
         Dim da1 As New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号", cn)
         Dim dt1 As New DataTable
         da1.Fill(dt1)
-        Dim da2 As New OleDbDataAdapter("SELECT * FROM 基本データ", cn)
+        Dim da2 As New OleDbDataAdapter("SELECT * FROM 基本データ ORDER BY WoID", cn)
         Dim dt2 As New DataTable
         da2.Fill(dt2)
-        Dim da3 As New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=?;", cn)
+        Dim da3 As New OleDbDataAdapter("SELECT 賞与.*, サービス実施者.氏名 FROM 賞与 INNER JOIN サービス実施者 ON 賞与.WoID = サービス実施者.整理番号 WHERE 支給年月=? ORDER BY 賞与.WoID;", cn)
         da3.SelectCommand.Parameters.AddWithValue("@支給年月", 支給年月)
         Dim dt3 As New DataTable
         da3.Fill(dt3)

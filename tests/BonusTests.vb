@@ -206,19 +206,18 @@ Public Class BonusTests
 
     <Test>
     Public Sub 賞与の行が番号順に入っていなくてもページとEnterはその行の人の賞与の行を読む()
-        For i = 1 To 12
-            実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (?, ?, 'しゃいん')", i, "社員" & i)
-            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, 0)", i)
-            実行("INSERT INTO 給与 (WoID, 実施年月, 総支給額, 社会保険料控除額の合計) VALUES (?, ?, 300000, 45000)", i, 年 & 支給月)
-        Next
-        ' 賞与の行は 12 人目から 1 人目へと逆の順に入っている
+        社員12人と賞与の行を入れる()
+        ' 賞与の行は 12 人目から 1 人目へと逆の順に入れ直す
+        実行("DELETE FROM 賞与")
         For i = 12 To 1 Step -1
-            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, ?, 0, ?, 0, 0)", i, 支給年月, If(i = 11, 0, 1), i * 1000)
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (?, ?, 1, ?, 0, ?, 0, 0)", i, 支給年月, If(i = 1 Or i = 11, 0, 1), i * 1000)
         Next
-        PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = 今月
         Dim f = 賞与一覧表を開く()
         f.実施月.Text = 実施月
 
+        f.RadioButton1.PerformClick()
+        Pump()
+        CollectionAssert.AreEqual({False, True}, {f.chk雇用保険に加入1.Checked, f.chk雇用保険に加入2.Checked})
         f.RadioButton2.PerformClick()
         Pump()
 
@@ -233,14 +232,17 @@ Public Class BonusTests
     <Test>
     Public Sub 基本データが番号順に入っていなくてもページはその人の扶養家族数を出す()
         社員12人と賞与の行を入れる()
-        ' 基本データは 12 人目から 1 人目へと逆の順に入れ直し、11 人目だけ扶養 2 人
+        ' 基本データは 12 人目から 1 人目へと逆の順に入れ直し、1 人目は扶養 1 人、11 人目は 2 人
         実行("DELETE FROM 基本データ")
         For i = 12 To 1 Step -1
-            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, ?)", i, If(i = 11, 2, 0))
+            実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (?, ?)", i, If(i = 11, 2, If(i = 1, 1, 0)))
         Next
         Dim f = 賞与一覧表を開く()
         f.実施月.Text = 実施月
 
+        f.RadioButton1.PerformClick()
+        Pump()
+        Assert.AreEqual("1", f.txt扶養家族数1.Text)
         f.RadioButton2.PerformClick()
         Pump()
 

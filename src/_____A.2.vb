@@ -221,12 +221,12 @@ Partial Public Class 賞与の設定A
                 事務処理.Text = 事務処理査定.Text
 
                 実績ポイント計.Text = Val(勤務態度.Text) + Val(自己啓発.Text) + Val(顧客対応.Text) + Val(報連相.Text) + Val(事務処理.Text)
-                基本給比例賞与額合計.Text = Int(基本給総合計.Text) * 賞与の基本給比例率.Text
+                基本給比例賞与額合計.Text = Int(基本給総合計.Text) * Val(賞与の基本給比例率.Text)
                 賞与の実績給比率.Text = 1.00 - Val(賞与の基本給比例率.Text)
                 実績給比例賞与額合計.Text = Int(賞与予算額.Text) - Int(基本給比例賞与額合計.Text)
 
                 基本給比例賞与額.Text = Int(Int(基本給比例賞与額合計.Text) * Int(基本給.Text) / Int(基本給総合計.Text))
-                実績給比例賞与額.Text = Int(Int(実績給比例賞与額合計.Text) * Int(基本給比例賞与額.Text) / Int(基本給比例賞与額合計.Text))
+                実績給比例賞与額.Text = Int(Int(実績給比例賞与額合計.Text) * Int(基本給.Text) / Int(基本給総合計.Text))
                 賞与総額.Text = Int(基本給比例賞与額.Text) + Int(実績給比例賞与額.Text)
 
                 '   ----- カンマの挿入 -----
@@ -235,7 +235,7 @@ Partial Public Class 賞与の設定A
                 ' The figures formatted here come from the lines above, all truncated by Int. With
                 ' 基本給総合計 3,000,000, ratio 0.6, 賞与予算額 5,000,000 and 基本給 300,000, the pool is
                 ' 1,800,000 and the performance pool 3,200,000. That gives 180,000 from base pay,
-                ' Int(3,200,000 × 180,000 / 1,800,000) = 320,000 from performance, and a total of
+                ' Int(3,200,000 × 300,000 / 3,000,000) = 320,000 from performance, and a total of
                 ' 500,000.
                 i = 賞与総額.Text
                 j = 基本給比例賞与額合計.Text

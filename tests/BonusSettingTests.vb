@@ -78,6 +78,25 @@ Public Class BonusSettingTests
     End Sub
 
     <Test>
+    Public Sub 比例率が0なら賞与予算額をみな実績給比例分にし空なら落ちずに保存しない()
+        Dim f = 賞与の設定を開く()
+        f.勤務態度査定.Text = "5" : f.自己啓発査定.Text = "4" : f.顧客対応査定.Text = "3" : f.報連相査定.Text = "2" : f.事務処理査定.Text = "1"
+        f.賞与予算額.Text = "600000"
+        f.賞与の基本給比例率.Text = ""
+        Enterキー(f.賞与の基本給比例率)
+        Assert.AreEqual(0, 読む("SELECT * FROM 給与賞与シミュレーションA").Rows.Count)
+        Assert.AreEqual(1, Messages.Count)
+
+        f.賞与の基本給比例率.Text = "0"
+        Enterキー(f.賞与の基本給比例率)
+
+        ' 基本給比例分 300,000 × 0 = 0、実績給比例分 600,000 − 0 = 600,000 を基本給の割合 (1 人なのですべて) で
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=1 AND 支給年月=?", 支給年月)
+        CollectionAssert.AreEqual({0, 600000, 600000}, {CInt(dt(0)("基本給比例賞与額")), CInt(dt(0)("実績給比例賞与額")), CInt(dt(0)("賞与総額"))})
+        Assert.AreEqual(600000D, CDec(読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)(0)("賞与額")))
+    End Sub
+
+    <Test>
     Public Sub 帳票作成はファイルを書く()
         Dim f = 賞与の設定を開く()
         f.勤務態度査定.Text = "5"

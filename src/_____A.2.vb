@@ -62,8 +62,12 @@ Partial Public Class 賞与の設定A
                 End If
 
                 実績ポイント計.Text = Val(勤務態度.Text) + Val(自己啓発.Text) + Val(顧客対応.Text) + Val(報連相.Text) + Val(事務処理.Text)
+                基本給比例賞与額合計.Text = Int(基本給総合計.Text) * Val(賞与の基本給比例率.Text)
+                賞与の実績給比率.Text = 1.00 - Val(賞与の基本給比例率.Text)
+                実績給比例賞与額合計.Text = Int(賞与予算額.Text) - Int(基本給比例賞与額合計.Text)
 
                 基本給比例賞与額.Text = Int(Int(基本給比例賞与額合計.Text) * Int(基本給.Text) / Int(基本給総合計.Text))
+                実績給比例賞与額.Text = Int(Int(実績給比例賞与額合計.Text) * Int(基本給.Text) / Int(基本給総合計.Text))
                 賞与総額.Text = Int(基本給比例賞与額.Text) + Int(実績給比例賞与額.Text)
 
                 Dim myConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")

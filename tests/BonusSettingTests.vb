@@ -68,6 +68,23 @@ Public Class BonusSettingTests
     End Sub
 
     <Test>
+    Public Sub 保存済みの社員の比例率を変えてEnterを押すと基本給比例分と実績給比例分を新しい比例率で出し直して保存する()
+        Dim f = 賞与の設定を開く()
+        f.勤務態度査定.Text = "5" : f.自己啓発査定.Text = "4" : f.顧客対応査定.Text = "3" : f.報連相査定.Text = "2" : f.事務処理査定.Text = "1"
+        f.賞与予算額.Text = "600000"
+        f.賞与の基本給比例率.Text = "0.5"
+        Enterキー(f.賞与の基本給比例率)
+
+        f.賞与の基本給比例率.Text = "0.2"
+        Enterキー(f.賞与の基本給比例率)
+
+        ' 基本給比例分 300,000 × 0.2 = 60,000、実績給比例分 600,000 − 60,000 = 540,000
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=1 AND 支給年月=?", 支給年月)
+        CollectionAssert.AreEqual({0.2, 60000, 540000, 600000}, {CDbl(dt(0)("賞与の基本給比例率")), CDbl(dt(0)("基本給比例賞与額")), CDbl(dt(0)("実績給比例賞与額")), CDbl(dt(0)("賞与総額"))})
+        CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
     Public Sub 比例率が1以上なら知らせて保存しない()
         Dim f = 賞与の設定を開く()
         f.賞与の基本給比例率.Text = "1.2"

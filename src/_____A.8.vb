@@ -105,6 +105,14 @@ Partial Public Class 賞与の設定A
                 End If
             End If
             DataGridView1.Rows(Val(txtWoID.Text) - 1).Selected = True
+
+            ' The base-pay total cleared above is the sum over this period's saved rows, as Load
+            ' shows it; the ratio's Enter divides by it.
+            Dim 抽出命令6 As New OleDb.OleDbDataAdapter("SELECT SUM(基本給) AS 基本給合計 FROM 給与賞与シミュレーションA WHERE 支給年月=?", 接続1)
+            抽出命令6.SelectCommand.Parameters.AddWithValue("?", cbo支給年月.Text)
+            Dim データセット6 As New DataTable
+            抽出命令6.Fill(データセット6)
+            基本給総合計.Text = Val(データセット6(0).Item("基本給合計").ToString)
         Else
 
             ' Only the first row of each lookup is used; an ID with no staff or base-pay row (as

@@ -85,6 +85,24 @@ Public Class BonusSettingTests
     End Sub
 
     <Test>
+    Public Sub 保存済みの期に次へで進んだ社員の比例率でEnterを押すとその期の基本給の合計で出して保存する()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, 年齢, 月給) VALUES (2, '佐藤花子', 30, 300000)")
+        For Each w In {1, 2}
+            実行("INSERT INTO 給与賞与シミュレーションA (WoID, 支給年月, 年齢, 年齢給, 等級, 能力給, 基本給, 勤務態度査定, 自己啓発査定, 顧客対応査定, 報連相査定, 事務処理査定, 査定ポイント計, 賞与予算額, 賞与の基本給比例率) VALUES (?, ?, 40, 150000, 3, 150000, 300000, 1, 1, 1, 1, 1, 5, 1000000, 0.5)", w, 支給年月)
+        Next
+        Dim f = 賞与の設定を開く()
+        f.cmdNext.PerformClick()
+        Assert.AreEqual("佐藤花子", f.社員氏名.Text)
+
+        f.賞与の基本給比例率.Text = "0.4"
+        Enterキー(f.賞与の基本給比例率)
+
+        ' 基本給の合計 600,000 × 0.4 = 240,000 の半分 120,000、実績給比例分 (1,000,000 − 240,000) の半分 380,000
+        Dim dt = 読む("SELECT * FROM 給与賞与シミュレーションA WHERE WoID=2 AND 支給年月=?", 支給年月)
+        CollectionAssert.AreEqual({120000, 380000, 500000}, {CInt(dt(0)("基本給比例賞与額")), CInt(dt(0)("実績給比例賞与額")), CInt(dt(0)("賞与総額"))})
+    End Sub
+
+    <Test>
     Public Sub 比例率が1以上なら知らせて保存しない()
         Dim f = 賞与の設定を開く()
         f.賞与の基本給比例率.Text = "1.2"

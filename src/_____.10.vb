@@ -486,12 +486,11 @@ Partial Public Class 給与明細書
                New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" & _
                                     "Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        ' The row count of this table is used as the highest employee code, so 整理番号 is taken to
-        ' run 1 to N without gaps.
+        ' The next employee is the next stored 整理番号 in this table, so the numbers need not run
+        ' 1 to N without gaps.
         Dim 社員コードアダプタ As OleDbDataAdapter = _
                  New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号;", _
                                        接続)
-        ' Only Rows.Count is read from this table.
         Dim 社員コードテーブル As DataTable = New DataTable
         社員コードアダプタ.Fill(社員コードテーブル)
 
@@ -505,7 +504,8 @@ Partial Public Class 給与明細書
         ' This uses the code as advanced and clamped further down, so Table1 holds the record
         ' for the employee shown after the click. CInt throws if the text is not
         ' numeric.
-        Adapter1.SelectCommand.Parameters.AddWithValue("?", Math.Min(CInt(txt社員コード.Text) + 1, 社員コードテーブル.Rows.Count))
+        Dim 次の番号 As Object = 社員コードテーブル.Compute("Min(整理番号)", "整理番号 > " & CInt(txt社員コード.Text))
+        Adapter1.SelectCommand.Parameters.AddWithValue("?", Val(IIf(IsDBNull(次の番号), 社員コードテーブル.Compute("Max(整理番号)", ""), 次の番号).ToString))
 
         Dim Table1 As DataTable = New DataTable
         Adapter1.Fill(Table1)
@@ -540,23 +540,23 @@ Partial Public Class 給与明細書
         Dim 年末調整不足額2 As Decimal
         Dim 差引支給額2 As Decimal
 
-        ' Advances the code by one. Example: with 7 employees, code 7 becomes 8 and is then cut
-        ' back to 7 on the next line.
+        ' Advances the code to the next stored 整理番号. Example: with staff 1, 3 and 7, code 3
+        ' becomes 7, and code 7 finds none and stays 7 on the next line.
         Dim 社員コード As Integer
-        社員コード = CInt(txt社員コード.Text) + 1
+        社員コード = Val(次の番号.ToString)
 
-        ' The code is clamped only at the top. Nothing here stops a count of zero from setting the
+        ' The code is clamped only at the top. Nothing here stops an empty table from setting the
         ' code to 0, and in that case the loop below does not run.
-        If 社員コード > 社員コードテーブル.Rows.Count Then 社員コード = 社員コードテーブル.Rows.Count
+        If 社員コード = 0 Then 社員コード = Val(社員コードテーブル.Compute("Max(整理番号)", "").ToString)
         txt社員コード.Text = 社員コード
 
         Dim bangou As Integer
-        ' Only the pass where bangou + 1 equals the clamped code does any work. This is the same
-        ' as reading index code - 1 directly. A code above 10 has no list row and matches no pass.
+        ' Only the pass whose row holds the clamped code as 整理番号 does any work. An employee past
+        ' the tenth has no list row and matches no pass.
         For bangou = 0 To Math.Min(9, 社員コードテーブル.Rows.Count - 1)
 
             '次ボタンを押されたときの製作書の数だけループを回す
-            If CDbl(txt社員コード.Text) = bangou + 1 Then
+            If CDbl(txt社員コード.Text) = 社員コードテーブル.Rows(bangou)("整理番号") Then
 
                 '整数と少数でそれぞれ型が異なるためそれに合わせる
                 基本給2 = CDec(Int(基本給(bangou).Text))            'Int関数を入れることにより計算結果が小数点以下の場合小さい数にする
@@ -599,7 +599,7 @@ Partial Public Class 給与明細書
                 End If
                 ' This writes back the same code that was set after clamping, so the field keeps
                 ' the number of the employee now shown.
-                txt社員コード.Text = bangou + 1
+                txt社員コード.Text = 社員コードテーブル.Rows(bangou)("整理番号")
                 ' The name comes from the list form, while the affiliation code and month above
                 ' come from the database record.
                 txt氏名.Text = 氏名(bangou).Text

@@ -134,7 +134,7 @@ Partial Public Class 給与明細書
           "Provider=Microsoft.Jet.OLEDB.4.0;" & _
           "Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        ' The staff list is used only for its row count, which bounds the loop below.
+        ' The staff list bounds the loop below, and its first row is the employee this button moves to.
         da社員一覧 = New OleDb.OleDbDataAdapter( _
   "SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号;", cn)
         dt社員一覧 = New DataTable()
@@ -146,8 +146,8 @@ Partial Public Class 給与明細書
         da = New OleDb.OleDbDataAdapter( _
   "SELECT 給与.*, サービス実施者.氏名, サービス実施者.郵便番号, サービス実施者.住所, 給与.実施年月 FROM 給与 INNER JOIN サービス実施者 ON 給与.WoID = サービス実施者.整理番号 WHERE 給与.実施年月=? AND WoID=?", cn)
         da.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
-        ' The query is always for employee code 1, the record this button moves to.
-        da.SelectCommand.Parameters.AddWithValue("?", CDbl(1))
+        ' The query is for the lowest 整理番号, the record this button moves to.
+        da.SelectCommand.Parameters.AddWithValue("?", Val(dt社員一覧.Compute("Min(整理番号)", "").ToString))
 
         dt = New DataTable()
         da.Fill(dt) '取得したデータをデータテーブルに追加する
@@ -156,18 +156,18 @@ Partial Public Class 給与明細書
         'ひとまず最初のレコードに移動 
 
         i = CInt(txt社員コード.Text)
-        ' Forces the first record. With the code set to 1, only the pass with i = 0 can match in
-        ' the loop.
-        i = 1
+        ' Forces the first record. With the code set to the lowest 整理番号, only the pass with
+        ' i = 0 can match in the loop.
+        i = Val(dt社員一覧.Compute("Min(整理番号)", "").ToString)
 
 
         txt社員コード.Text = CStr(i)
 
         ' Any index above 9 would fall outside the ten-slot arrays. No such index is reached while
-        ' the code stays 1.
+        ' the code stays the lowest 整理番号.
         For i = 0 To dt社員一覧.Rows.Count() - 1
-            ' The text is converted to a number for this comparison, so "1" equals 1.
-            If txt社員コード.Text = (i + 1) Then
+            ' The text is converted to a number for this comparison with row i's 整理番号.
+            If txt社員コード.Text = dt社員一覧.Rows(i)("整理番号") Then
 
                 ' Int floors after converting the text, so "1234.7" gives 1234 and "-0.5" gives
                 ' -1. An empty box throws here.
@@ -209,7 +209,7 @@ Partial Public Class 給与明細書
                     txt所属コード.Text = ""
                 End If
                 ' Writes back the same code that matched, so later passes still do not match.
-                txt社員コード.Text = CStr(i + 1)
+                txt社員コード.Text = CStr(dt社員一覧.Rows(i)("整理番号"))
                 ' Me. names the slip's own box; the unqualified name is the array.
                 Me.txt氏名.Text = txt氏名(i).Text
                 ' "#,##0" groups thousands and rounds to whole yen: 1234567 shows as "1,234,567",

@@ -5,7 +5,7 @@ Partial Public Class 給与明細書
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Moves the slip to the final employee. It sets the employee code to the employee count,
+    ''' Moves the slip to the final employee. It sets the employee code to the highest 整理番号,
     ''' copies that employee's row from 月別給与一覧表 into the slip, and reads the pay month and
     ''' department from the 給与 table.
     ''' </summary>
@@ -499,7 +499,7 @@ Partial Public Class 給与明細書
         'データテーブル
 
         da1 = New OleDb.OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号;", cn)
-        ' This table holds all employees ordered by 整理番号, but only its row count is used below.
+        ' This table holds all employees ordered by 整理番号; its last row is the employee this button moves to.
         dt1 = New DataTable
         da1.Fill(dt1)
 
@@ -509,8 +509,8 @@ Partial Public Class 給与明細書
         ' OleDb ignores parameter names and binds each "?" by position, so the month must be added
         ' before the employee code to follow the WHERE clause.
         da2.SelectCommand.Parameters.AddWithValue("?", 登録.cbo実施年月.Text)
-        ' The query is for the last code, the one this button moves to.
-        da2.SelectCommand.Parameters.AddWithValue("?", dt1.Rows.Count)
+        ' The query is for the highest 整理番号, the employee this button moves to.
+        da2.SelectCommand.Parameters.AddWithValue("?", Val(dt1.Compute("Max(整理番号)", "").ToString))
 
 
         '読み込むレコードと、取り出す先(データテーブル)
@@ -522,11 +522,10 @@ Partial Public Class 給与明細書
 
         w_Int1 = txt社員コード.Text
 
-        ' Only the number of rows in dt1 is used, not the rows themselves. The last employee is
-        ' taken to be code N and list row N, where N is the row count. With 7 employees the code
-        ' becomes 7 and list row 7 (index 6) is shown. An empty table sets the code to 0, no pass
+        ' The last employee is the highest 整理番号, shown from the list row at its place in dt1, so
+        ' the numbers need not run 1 to the row count. An empty table sets the code to 0, no pass
         ' of the loop matches, and the slip keeps its previous contents.
-        w_Int1 = dt1.Rows.Count
+        w_Int1 = Val(dt1.Compute("Max(整理番号)", "").ToString)
         txt社員コード.Text = w_Int1
 
         ' These hold the amounts as Decimal so each can be formatted with ToString. The numbering
@@ -561,11 +560,11 @@ Partial Public Class 給与明細書
         Dim W_Kikan27 As Decimal
 
         For i = 0 To Math.Min(9, dt1.Rows.Count - 1)
-            ' Option Strict is off, so the text is converted to a number before this comparison,
-            ' and "7" matches i = 6. The code was just set to the row count, so only the final
+            ' Option Strict is off, so the text is converted to a number before this comparison
+            ' with row i's 整理番号. The code was just set to the highest one, so only the final
             ' pass matches. That i also indexes the ten-slot arrays, so the loop stops at the tenth;
             ' with more than ten employees no pass matches and the slip keeps what it showed.
-            If txt社員コード.Text = i + 1 Then
+            If txt社員コード.Text = dt1.Rows(i)("整理番号") Then
                 ' Int converts the text to Double and rounds down, so blank text raises
                 ' InvalidCastException, "1234.6" becomes 1234, and "-0.5" becomes -1. Any one
                 ' field failing stops the whole slip from being filled.
@@ -613,7 +612,7 @@ Partial Public Class 給与明細書
                 Else
                     txt所属コード.Text = ""
                 End If
-                txt社員コード.Text = i + 1
+                txt社員コード.Text = dt1.Rows(i)("整理番号")
                 txt氏名.Text = ary氏名(i).Text
                 ' The backslash shows as the yen sign in Japanese fonts. "#,##0" groups thousands
                 ' and drops decimals, so 215000 gives "\ 215,000" and -3200 gives "\ -3,200".

@@ -574,7 +574,7 @@ Partial Public Class 給与明細書
         'OleDbConnectionオブジェクトをインスタンス化する
         Sqlcon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
 
-        ' The rows are sorted by 整理番号, but only their count is used below.
+        ' The rows are sorted by 整理番号; the previous employee is the stored number before the shown one.
         Dsyain = New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号;", Sqlcon)
 
         Dtyain = New DataTable
@@ -587,27 +587,26 @@ Partial Public Class 給与明細書
         Dsyouyo.SelectCommand.Parameters.AddWithValue("@実施年月", 登録.cbo実施年月.Text)
         ' CInt throws InvalidCastException when the code box is blank or non-numeric, before any
         ' payslip field has changed.
-        Dsyouyo.SelectCommand.Parameters.AddWithValue("@WoID", CInt(txt社員コード.Text) - 1)
+        Dsyouyo.SelectCommand.Parameters.AddWithValue("@WoID", Val(Dtyain.Compute("Max(整理番号)", "整理番号 < " & CInt(txt社員コード.Text)).ToString))
         Dtyouyo = New DataTable
         Dsyouyo.Fill(Dtyouyo)
 
-        ' Moves to the previous employee by lowering the code by one. From code 1 this gives 0,
-        ' which the loop below never matches. Writing the Integer back to Text relies on implicit
-        ' conversion.
-        i = CInt(txt社員コード.Text)                          '現在表示している社員番号から１を引く
-        i -= 1
+        ' Moves to the previous employee, the stored 整理番号 before the shown one. From the first
+        ' this gives 0, which the loop below never matches. Writing the Integer back to Text relies
+        ' on implicit conversion.
+        i = CInt(txt社員コード.Text)                          '現在表示している社員番号の前の番号を求める
+        i = Val(Dtyain.Compute("Max(整理番号)", "整理番号 < " & i).ToString)
         txt社員コード.Text = i                                'テキストボックスに代入する
 
 
-        ' The employee table is read only for its row count. The control arrays hold ten slots, so
-        ' the loop stops at slot 9 and a code above 10 matches no pass.
+        ' The control arrays hold ten slots, so the loop stops at slot 9 and an employee past the
+        ' tenth matches no pass.
         For i = 0 To Math.Min(9, Dtyain.Rows.Count - 1)               '社員リストを読み込む
 
-            ' Employees are matched by position, not by 整理番号. Slot i is taken as employee code
-            ' i+1, so codes must run 1, 2, 3… in the same order as the list slots. When the code
-            ' reaches 0, no slot matches, and every payslip field keeps the values it already
-            ' showed.
-            If CDbl(txt社員コード.Text) = i + 1 Then         '社員コードが一致する場合
+            ' Slot i holds the employee of row i of the staff table, in 整理番号 order, as the list
+            ' fills its slots. When the code reaches 0, no slot matches, and every payslip field
+            ' keeps the values it already showed.
+            If CDbl(txt社員コード.Text) = Dtyain.Rows(i)("整理番号") Then         '社員コードが一致する場合
 
                 ' Int parses the text as a number and rounds down, e.g. "1234.7" gives 1234 and
                 ' "-0.5" gives -1. Blank or non-numeric text throws InvalidCastException and stops
@@ -652,7 +651,7 @@ Partial Public Class 給与明細書
                     txt所属コード.Text = ""
                 End If
                 ' Writes back the same code already set after the decrement.
-                txt社員コード.Text = i + 1
+                txt社員コード.Text = Dtyain.Rows(i)("整理番号")
                 txt氏名.Text = arr氏名(i).Text
 
                 ' The "\ " prefix is shown as the yen sign by Japanese fonts. "#,##0" groups

@@ -66,6 +66,22 @@ Public Class PayslipTests
     End Sub
 
     <Test>
+    Public Sub 整理番号が飛んでいても移動するとその番号の社員と所属コードを出す()
+        社員(1, "山田太郎", "H24.04")
+        社員(3, "鈴木一郎", "H24.04")
+        実行("UPDATE 給与 SET 所属コード=WoID * 11 WHERE 実施年月='H24.04'")
+        選ぶ("H24.04", 1)
+        Dim 明細 = 明細を開く()
+
+        For Each 移動 In {明細.cmdLast, 明細.cmdPrevious, 明細.cmdNext, 明細.cmdFirst}
+            移動.PerformClick()
+            Pump()
+            Dim 表示 = 明細.txt社員コード.Text & " " & 明細.txt氏名.Text & " " & 明細.txt所属コード.Text
+            Assert.AreEqual(If(移動 Is 明細.cmdLast Or 移動 Is 明細.cmdNext, "3 鈴木一郎 33", "1 山田太郎 11"), 表示, 移動.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub 帳票作成で明細の金額をファイルに書く()
         社員(1, "山田太郎", "H24.04")
         計算済み(1)

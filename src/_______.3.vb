@@ -220,11 +220,10 @@ Partial Module 月別給与一覧表表示
                 Dim dt3 As New System.Data.DataTable()
                 Adapt3.Fill(dt3)
 
-                ' Only one 基本データ row is read, for the number typed on the 登録 form, and that same
-                ' row feeds every row of the loop below. A row with that WOID must exist, because
-                ' DtMain(0) needs it.
+                ' Every 基本データ row is read, and each row of the loop below takes the one of its own
+                ' WoID, which must exist.
                 Dim AdaptMain As New System.Data.OleDb.OleDbDataAdapter( _
-    "SELECT 基本データ.* FROM 基本データ WHERE WOID=" & Val(登録.txt実施者整理番号.Text), myConnection)
+    "SELECT 基本データ.* FROM 基本データ", myConnection)
 
                 'データセットの作成とデータセットへのデータ抽出
                 Dim DtMain As New System.Data.DataTable()
@@ -233,7 +232,7 @@ Partial Module 月別給与一覧表表示
                 'データアダプタの生成
                 'SELECT文の設定
                 Dim Adapt4 As New System.Data.OleDb.OleDbDataAdapter( _
-                    "SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(DtMain(0)("健康保険標準報酬月額").ToString), myConnection)
+                    "SELECT * FROM 健康保険料額表", myConnection)
 
                 'データセットの作成とデータセットへのデータ抽出
                 Dim Dt4 As New System.Data.DataTable()
@@ -242,29 +241,30 @@ Partial Module 月別給与一覧表表示
                 'データアダプタの生成
                 'SELECT文の設定
                 Dim Adapt5 As New System.Data.OleDb.OleDbDataAdapter( _
-                    "SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(DtMain(0)("厚生年金保険標準報酬月額").ToString), myConnection)
+                    "SELECT * FROM 厚生年金保険料額表", myConnection)
 
                 'データセットの作成とデータセットへのデータ抽出
                 Dim Dt5 As New System.Data.DataTable()
                 Adapt5.Fill(Dt5)
                 For i = 20 To Math.Min(29, dt.Rows.Count - 1)
+                    Dim 基本 As DataRow = DtMain.Select("WoID=" & Val(dt(i)("WoID").ToString))(0)
 
 
                     ' The rate table is read only for a positive standard monthly amount, so a
                     ' zero amount needs no matching 健康保険料額表 row. A positive amount must match a
                     ' row exactly.
-                    If Val(DtMain(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        txt健康保険料(i - 20).Text = Dt4(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
+                        txt健康保険料(i - 20).Text = Dt4.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         txt健康保険料(i - 20).Text = 0
                     End If
                     ' The care premium is the standard monthly amount × 10 / 1000, so 300,000
                     ' gives 3,000. An empty amount gives 0 through Val.
-                    txt介護保険料(i - 20).Text = IIf(IsDBNull(DtMain(0)("健康保険標準報酬月額").ToString), 0, Val(DtMain(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    txt介護保険料(i - 20).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
                     ' The same rule applies as for health insurance: a positive amount must have
                     ' an exact row in 厚生年金保険料額表.
-                    If Val(DtMain(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        txt厚生年金保険料(i - 20).Text = Dt5(0)("被保険者負担額").ToString
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        txt厚生年金保険料(i - 20).Text = Dt5.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else
                         txt厚生年金保険料(i - 20).Text = 0
                     End If

@@ -172,34 +172,32 @@ Partial Module 月別給与一覧表表示
                 Dim dt4 As New DataTable()
                 da4.Fill(dt4)
                 Dim da2 As New OleDb.OleDbDataAdapter _
-                         ("SELECT 基本データ.* FROM 基本データ" _
-                          & " WHERE WOID=?", cn)
-                ' Only row 0 of dt2 is read below, so the standard monthly remuneration of this
-                ' one 整理番号 feeds the premiums of every row in the loop. A missing 基本データ row makes
-                ' the row-0 index fail on the next query.
-                da2.SelectCommand.Parameters.AddWithValue("WOID", Val(登録.txt実施者整理番号.Text))
+                         ("SELECT 基本データ.* FROM 基本データ", cn)
+                ' Each row of the loop below takes the standard monthly remuneration of the dt2 row of
+                ' its own WoID, which must exist.
                 Dim dt2 As New DataTable()
                 da2.Fill(dt2)
-                ' The remuneration goes through Val, so only a number reaches the SQL text. It
-                ' must match a 標準報酬月額 in the table exactly. With no match, dt7 is empty, and the
-                ' premium line below fails whenever the remuneration is above zero.
-                Dim da7 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString), cn)
+                ' The remuneration goes through Val into the Select text. It must match a 標準報酬月額 in
+                ' the table exactly. With no match, the premium line below fails whenever the
+                ' remuneration is above zero.
+                Dim da7 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", cn)
                 Dim dt7 As New DataTable()
                 da7.Fill(dt7)
-                Dim da8 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(dt2.AsEnumerable()(0).Item("厚生年金保険標準報酬月額").ToString), cn)
+                Dim da8 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", cn)
                 Dim dt8 As New DataTable()
                 da8.Fill(dt8)
                 For WOID = &H1E To Math.Min(&H27, dt1.Rows.Count - 1)
+                    Dim 基本 As DataRow = dt2.Select("WoID=" & Val(dt1(WOID)("WoID").ToString))(0)
                     ' The health premium is the employee's share for an insured person who is not
                     ' a category-2 insured for nursing care. A remuneration of zero or less sets
                     ' it to 0 without reading dt7.
-                    If Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString) > 0 Then vbosinnen_健康保険料(WOID - &H1E).Text = dt7.AsEnumerable()(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString Else vbosinnen_健康保険料(WOID - &H1E).Text = 0
+                    If Val(基本.Item("健康保険標準報酬月額").ToString) > 0 Then vbosinnen_健康保険料(WOID - &H1E).Text = dt7.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString Else vbosinnen_健康保険料(WOID - &H1E).Text = 0
                     ' The nursing-care premium is 10/1000 of the health insurance standard monthly
                     ' remuneration. For example, 300,000 gives 3,000, and 123,456 gives 1,234.56,
                     ' which is only rounded when it is formatted for display. An empty
                     ' remuneration gives 0 through Val.
-                    vbosinnen_介護保険料(WOID - &H1E).Text = (IIf(IsDBNull(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString), 0, Val(dt2.AsEnumerable()(0).Item("健康保険標準報酬月額").ToString)) * 10) / 1000
-                    If Val(dt2.AsEnumerable()(0).Item("厚生年金保険標準報酬月額").ToString) > 0 Then vbosinnen_厚生年金保険料(WOID - &H1E).Text = dt8.AsEnumerable()(0).Item("被保険者負担額").ToString Else vbosinnen_厚生年金保険料(WOID - &H1E).Text = 0
+                    vbosinnen_介護保険料(WOID - &H1E).Text = (IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    If Val(基本.Item("厚生年金保険標準報酬月額").ToString) > 0 Then vbosinnen_厚生年金保険料(WOID - &H1E).Text = dt8.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0).Item("被保険者負担額").ToString Else vbosinnen_厚生年金保険料(WOID - &H1E).Text = 0
                     ' This recomputes the total now that every part is known. Int fails on empty
                     ' text, so the base pay, overtime, business and perfect-attendance boxes must
                     ' already hold numbers here.

@@ -534,38 +534,37 @@ Partial Module 月別給与一覧表表示
                 adp.SelectCommand.Parameters.AddWithValue("?", Val(登録.txt実施者整理番号.Text))
                 Dim ds2 As New DataTable
                 adp.Fill(ds2)
-                Dim adp2 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ WHERE WOID=?", cn)
-                adp2.SelectCommand.Parameters.AddWithValue("?", Val(登録.txt実施者整理番号.Text))
+                Dim adp2 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ", cn)
                 Dim ds21 As New DataTable
-                ' ds21(0) below needs at least one 基本データ row for this WOID; an empty result makes
-                ' the first ds21(0) throw.
+                ' The loop below needs a 基本データ row for each pay row's WoID; a missing one makes its
+                ' Select(…)(0) throw.
                 adp2.Fill(ds21)
-                ' The remuneration goes into the SQL text through Val, so only numeric text
-                ' reaches the query. When it is 0, the query still runs, but ds3(0) is read only
-                ' when the amount is above 0.
-                Dim adp3 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(ds21(0).Item("健康保険標準報酬月額").ToString), cn)
+                ' The remuneration goes into the Select text through Val, so only numeric text
+                ' reaches it. The rate row is read only when the amount is above 0.
+                Dim adp3 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", cn)
                 Dim ds3 As New DataTable
                 adp3.Fill(ds3)
-                ' This works the same way as the health insurance lookup: ds4(0) is read only when
+                ' This works the same way as the health insurance lookup: its row is read only when
                 ' the pension remuneration is above 0, and then a matching table row must exist.
-                Dim adp4 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(ds21(0).Item("厚生年金保険標準報酬月額").ToString), cn)
+                Dim adp4 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", cn)
                 Dim ds4 As New DataTable
                 adp4.Fill(ds4)
                 For i As Integer = 60 To Math.Min(69, ds.Rows.Count - 1)
+                    Dim 基本 As DataRow = ds21.Select("WoID=" & Val(ds(i)("WoID").ToString))(0)
                     ' Health insurance comes from the table column for insured persons not liable
                     ' for care insurance, because the care premium is worked out separately on its
                     ' own line.
-                    If Val(ds21(0).Item("健康保険標準報酬月額").ToString) > 0 Then
-                        arrayHealthInsuranceUnpaid(i - 60).Text = ds3(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    If Val(基本.Item("健康保険標準報酬月額").ToString) > 0 Then
+                        arrayHealthInsuranceUnpaid(i - 60).Text = ds3.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0).Item("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         arrayHealthInsuranceUnpaid(i - 60).Text = CStr(0)
                     End If
                     ' The care premium is 10/1000 of the health standard remuneration, for example
                     ' 300,000 gives 3,000. The result is not rounded here, so 58,850 gives 588.5,
                     ' which the display formatting later rounds.
-                    arraycareInsurance(i - 60).Text = IIf(IsDBNull(ds21(0).Item("健康保険標準報酬月額").ToString), 0, Val(ds21(0).Item("健康保険標準報酬月額").ToString)) * 10 / 1000
-                    If Val(ds21(0).Item("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        arrayWelfarePension(i - 60).Text = ds4(0).Item("被保険者負担額").ToString
+                    arraycareInsurance(i - 60).Text = IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    If Val(基本.Item("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        arrayWelfarePension(i - 60).Text = ds4.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0).Item("被保険者負担額").ToString
                     Else
                         arrayWelfarePension(i - 60).Text = CStr(0)
                     End If

@@ -141,46 +141,43 @@ Partial Module 月別給与一覧表表示
                     End If
                 Next
 
-                ' Both lookups key on the single number in 登録.txt実施者整理番号. The loop below therefore
-                ' writes the same health, care and pension amounts into every row.
+                ' The サービス実施者 lookup keys on the number in 登録.txt実施者整理番号. The loop below takes the
+                ' health, care and pension amounts of each row's own 基本データ row.
                 Dim da_サービス実施者_個人 As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 WHERE 整理番号=?", myconnection)
                 da_サービス実施者_個人.SelectCommand.Parameters.AddWithValue("?", Val(登録.txt実施者整理番号.Text))
                 Dim dt_サービス実施者_個人 As New DataTable
                 da_サービス実施者_個人.Fill(dt_サービス実施者_個人)
 
-                Dim da_基本データ_個人 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ" _
-                    & " WHERE WOID=?", myconnection)
-                da_基本データ_個人.SelectCommand.Parameters.AddWithValue("?", Val(登録.txt実施者整理番号.Text))
+                Dim da_基本データ_個人 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ", myconnection)
                 Dim dt_基本データ_個人 As New DataTable
                 da_基本データ_個人.Fill(dt_基本データ_個人)
 
-                ' At least one 基本データ row must exist for that number, or (0) throws. Val always
-                ' yields a number, so a numeric literal is spliced into the SQL.
-                Dim da_健康保険料額表 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" _
-                    & Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString), myconnection)
+                ' A 基本データ row must exist for each row's WoID, or (0) throws. Val always yields a
+                ' number, so a numeric literal is spliced into the Select text.
+                Dim da_健康保険料額表 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", myconnection)
                 Dim dt_健康保険料額表 As New DataTable
                 da_健康保険料額表.Fill(dt_健康保険料額表)
 
-                Dim da_厚生年金保険料額表 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" _
-                    & Val(dt_基本データ_個人(0)("厚生年金保険標準報酬月額").ToString), myconnection)
+                Dim da_厚生年金保険料額表 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", myconnection)
                 Dim dt_厚生年金保険料額表 As New DataTable
                 da_厚生年金保険料額表.Fill(dt_厚生年金保険料額表)
 
                 For i的 = 70 To Math.Min(79, dt_給与.Rows.Count - 1)
+                    Dim 基本 As DataRow = dt_基本データ_個人.Select("WoID=" & Val(dt_給与(i的)("WoID").ToString))(0)
                     ' A zero or empty standard monthly amount gives a premium of 0 and skips
                     ' reading the rate table. A positive amount with no matching table row throws
                     ' at (0).
-                    If Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        ary_健康保険料(i的 - 70).Text = dt_健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
+                        ary_健康保険料(i的 - 70).Text = dt_健康保険料額表.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         ary_健康保険料(i的 - 70).Text = 0
                     End If
                     ' Care premium is 10/1000 of the health standard monthly amount: 300000 gives
                     ' 3000. A fraction is left in place here and is only rounded when the box is
                     ' formatted.
-                    ary_介護保険料(i的 - 70).Text = IIf(IsDBNull(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString), 0, Val(dt_基本データ_個人(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
-                    If Val(dt_基本データ_個人(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        ary_厚生年金保険料(i的 - 70).Text = dt_厚生年金保険料額表(0)("被保険者負担額").ToString
+                    ary_介護保険料(i的 - 70).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        ary_厚生年金保険料(i的 - 70).Text = dt_厚生年金保険料額表.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else
                         ary_厚生年金保険料(i的 - 70).Text = 0
                     End If

@@ -155,42 +155,41 @@ Partial Module 月別給与一覧表表示
 
                 '基本データテーブル
                 Dim rAdapter10 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter( _
-                        "SELECT 基本データ.* FROM 基本データ WHERE WOID=?", Connection)
-                ' The employee's basic data is found by WOID using the same registration number as
-                ' the query above. Rows(0) below needs at least one match.
-                rAdapter10.SelectCommand.Parameters.AddWithValue("@WOID", Val(登録.txt実施者整理番号.Text))
+                        "SELECT 基本データ.* FROM 基本データ", Connection)
+                ' Each row's basic data is found below by the WoID of its pay row, which needs a match.
                 Dim rTable10 As New DataTable
                 rAdapter10.Fill(rTable10)
 
                 '健康保険料額表
                 Dim rAdapter4 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter( _
-            "SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString), Connection)
+            "SELECT * FROM 健康保険料額表", Connection)
                 Dim rTable4 As New DataTable
                 rAdapter4.Fill(rTable4)
 
                 '厚生年金保険料額表
                 Dim rAdapter5 As System.Data.OleDb.OleDbDataAdapter = New System.Data.OleDb.OleDbDataAdapter( _
-            "SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(rTable10.Rows(0)("厚生年金保険標準報酬月額").ToString), Connection)
+            "SELECT * FROM 厚生年金保険料額表", Connection)
                 Dim rTable5 As New DataTable
                 rAdapter5.Fill(rTable5)
 
                 For i = 80 To Math.Min(89, mTable.Rows.Count - 1)
-                    ' Rows(0) of the premium table is read only when the remuneration is above
+                    Dim 基本 As DataRow = rTable10.Select("WoID=" & Val(mTable(i)("WoID").ToString))(0)
+                    ' The premium table's row is read only when the remuneration is above
                     ' zero, so a zero grade never needs a matching row.
-                    If Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString) > 0 Then
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
                         ' This is the health premium share for an insured person outside
                         ' care-insurance category 2. The care premium is added separately just
                         ' below.
-                        txt健康保険料(i - 80).Text = rTable4.Rows(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                        txt健康保険料(i - 80).Text = rTable4.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         txt健康保険料(i - 80).Text = 0
                     End If
                     ' The care premium is the health-insurance standard monthly remuneration * 10
                     ' / 1000, so 300000 gives 3000. Val of an empty field gives 0, so a missing
                     ' remuneration gives a premium of 0.
-                    txt介護保険料(i - 80).Text = (IIf(IsDBNull(rTable10.Rows(0)("健康保険標準報酬月額").ToString), 0, Val(rTable10.Rows(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
-                    If Val(rTable10.Rows(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        txt厚生年金保険料(i - 80).Text = rTable5.Rows(0)("被保険者負担額").ToString
+                    txt介護保険料(i - 80).Text = (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        txt厚生年金保険料(i - 80).Text = rTable5.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else
                         txt厚生年金保険料(i - 80).Text = 0
                     End If

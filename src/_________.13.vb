@@ -136,48 +136,46 @@ Partial Module 月別給与一覧表表示
 
                 Next
 
-                ' The employee lookup uses the number on the registration form, not each row's own
-                ' number. The premiums below are therefore the same on every row of the page.
-                ' Index (0) on these tables requires at least one matching record.
+                ' The サービス実施者 lookup uses the number on the registration form. The premiums below
+                ' take each row's own 基本データ row, found by its WoID, which must exist.
                 Dim da日給基本給 As New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 WHERE 整理番号 = ?", DB)
                 da日給基本給.SelectCommand.Parameters.AddWithValue("整理番号", Val(登録.txt実施者整理番号.Text))
                 Dim dt日給基本給 As New DataTable
                 da日給基本給.Fill(dt日給基本給)
 
-                Dim dao基本文書 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ " & _
-                                                            "WHERE WOID = ?", DB)
-                dao基本文書.SelectCommand.Parameters.AddWithValue("WOID", Val(登録.txt実施者整理番号.Text))
+                Dim dao基本文書 As New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ", DB)
                 Dim dt基本文書 As New DataTable
                 dao基本文書.Fill(dt基本文書)
 
-                ' The amount from Val is numeric, so it is concatenated into the SQL without
+                ' The amount from Val is numeric, so it is concatenated into the Select text without
                 ' quotes. The premium tables are read only when that amount is above zero, and
                 ' that amount must then exist as a 標準報酬月額 row.
-                Dim da健康保険料 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(dt基本文書(0)("健康保険標準報酬月額").ToString), DB)
+                Dim da健康保険料 As New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", DB)
 
                 Dim dt健康保険料額表 As New DataTable
                 da健康保険料.Fill(dt健康保険料額表)
 
-                Dim da厚生年金 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(dt基本文書(0)("厚生年金保険標準報酬月額").ToString), DB)
+                Dim da厚生年金 As New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", DB)
 
                 Dim dt厚生年金 As New DataTable
                 da厚生年金.Fill(dt厚生年金)
 
                 For i = 90 To Math.Min(99, dt給与.Rows.Count - 1)
+                    Dim 基本 As DataRow = dt基本文書.Select("WoID=" & Val(dt給与(i)("WoID").ToString))(0)
 
                     ' The health premium is the employee share from the rate-table row for the
                     ' standard monthly amount. When that amount is zero or blank, the premium is
                     ' 0.
-                    If Val(dt基本文書(0)("健康保険標準報酬月額").ToString) > 0 Then txt健康保険料(i - 90).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString Else txt健康保険料(i - 90).Text = 0
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then txt健康保険料(i - 90).Text = dt健康保険料額表.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString Else txt健康保険料(i - 90).Text = 0
 
                     ' The care premium is 1% of the health-insurance standard monthly amount. For
                     ' example, 300,000 × 10 / 1000 = 3,000.
-                    txt介護保険料(i - 90).Text = IIf(IsDBNull(dt基本文書(0)("健康保険標準報酬月額").ToString) = True, 0, Val(dt基本文書(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    txt介護保険料(i - 90).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString) = True, 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
 
 
                     ' The pension premium is the insured person's share for the pension standard
                     ' monthly amount. When that amount is zero or blank, the premium is 0.
-                    If Val(dt基本文書(0)("厚生年金保険標準報酬月額").ToString) > 0 Then txt厚生年金保険料(i - 90).Text = dt厚生年金(0)("被保険者負担額").ToString Else txt厚生年金保険料(i - 90).Text = 0
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then txt厚生年金保険料(i - 90).Text = dt厚生年金.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString Else txt厚生年金保険料(i - 90).Text = 0
 
                     ' The gross is recalculated after the premiums so that every total below uses
                     ' the same pass. The order is gross, then non-taxable sum, total pay,

@@ -145,27 +145,23 @@ Partial Module 月別給与一覧表表示
                     End If
                 Next
 
-                ' The lookups below run once, for the number in 登録.txt実施者整理番号. The loop that
-                ' follows writes those same insurance amounts into every row.
+                ' 基本データ and the two rate tables are read whole. The loop that follows takes each row's
+                ' standard monthly amounts from the 基本データ row of that row's WoID.
                 Dim DA_sinnryousyo As New System.Data.OleDb.OleDbDataAdapter( _
                    "SELECT * FROM サービス実施者 " & "WHERE 整理番号=?", CN)
                 DA_sinnryousyo.SelectCommand.Parameters.AddWithValue("整理番号", Val(登録.txt実施者整理番号.Text))
                 Dim DT_sinnryousyo As New DataTable()
                 DA_sinnryousyo.Fill(DT_sinnryousyo)
                 Dim DA_kihondata As New System.Data.OleDb.OleDbDataAdapter( _
-                   "SELECT 基本データ.* FROM 基本データ " & "WHERE WOID=?", CN)
-                DA_kihondata.SelectCommand.Parameters.AddWithValue("WOID", Val(登録.txt実施者整理番号.Text))
+                   "SELECT 基本データ.* FROM 基本データ", CN)
                 Dim DT_kihondata As New DataTable()
                 DA_kihondata.Fill(DT_kihondata)
                 Dim DA_kenkou As New System.Data.OleDb.OleDbDataAdapter( _
-                   "SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=?", CN)
-                ' This needs at least one 基本データ row for that number, or indexing row 0 throws.
-                DA_kenkou.SelectCommand.Parameters.AddWithValue("標準報酬月額", Val(DT_kihondata(0)("健康保険標準報酬月額").ToString))
+                   "SELECT * FROM 健康保険料額表", CN)
                 Dim DT_kenkou As New DataTable()
                 DA_kenkou.Fill(DT_kenkou)
                 Dim DA_kousei As New System.Data.OleDb.OleDbDataAdapter( _
-                   "SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=?", CN)
-                DA_kousei.SelectCommand.Parameters.AddWithValue("標準報酬月額", Val(DT_kihondata(0)("厚生年金保険標準報酬月額").ToString))
+                   "SELECT * FROM 厚生年金保険料額表", CN)
                 Dim DT_kousei As New DataTable()
                 DA_kousei.Fill(DT_kousei)
 
@@ -176,23 +172,24 @@ Partial Module 月別給与一覧表表示
                 ' and 100000 gives 5105, which becomes 5110. Net pay is gross pay minus total
                 ' deductions, plus the tax refund, minus the year-end shortfall.
                 For NumOfRow1 = 10 To Math.Min(19, DT_kyuyo.Rows.Count - 1)
+                    Dim 基本 As DataRow = DT_kihondata.Select("WoID=" & Val(DT_kyuyo(NumOfRow1)("WoID").ToString))(0)
 
-                    ' Row 0 of the rate table is read only when a standard monthly amount is set.
+                    ' The rate-table row of the amount is read only when a standard monthly amount is set.
                     ' The health figure is the employee share for someone not in the nursing-care
                     ' category. Nursing care is the standard monthly amount × 10 / 1000, so 300000
                     ' gives 3000.
-                    If Val(DT_kihondata(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        健康保険料1(NumOfRow1 - 10).Text = DT_kenkou(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
+                        健康保険料1(NumOfRow1 - 10).Text = DT_kenkou.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         健康保険料1(NumOfRow1 - 10).Text = 0
                     End If
 
-                    介護保険料1(NumOfRow1 - 10).Text = IIf(IsDBNull(DT_kihondata(0)("健康保険標準報酬月額").ToString), 0, Val(DT_kihondata(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料1(NumOfRow1 - 10).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
 
                     ' Same guard as for health insurance. With no pension grade, the pension table
                     ' is never indexed and 0 is shown.
-                    If Val(DT_kihondata(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        厚生年金保険料1(NumOfRow1 - 10).Text = DT_kousei(0)("被保険者負担額").ToString
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        厚生年金保険料1(NumOfRow1 - 10).Text = DT_kousei.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else
                         厚生年金保険料1(NumOfRow1 - 10).Text = 0
                     End If

@@ -574,34 +574,32 @@ Partial Module 月別給与一覧表表示
                 'サービス実施者のデータを取り出す
                 Dim データセットアダプタ10 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 WHERE 整理番号=?", データ接続)
                 データセットアダプタ10.SelectCommand.Parameters.AddWithValue("@整理番号", Val(登録.txt実施者整理番号.Text))
-                ' Premium rates come from the single person whose number is on 登録, not from each
-                ' pay row, so every row on this page gets the same health, care and pension
-                ' amounts.
+                ' Premium rates come from the 基本データ row of each pay row's WoID, read in the loop
+                ' below.
                 Dim データテーブル4 As DataTable = New DataTable
                 データセットアダプタ10.Fill(データテーブル4)
 
                 '基本データを取り出す
-                Dim データセットアダプタ11 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ WHERE WOID=?", データ接続)
-                データセットアダプタ11.SelectCommand.Parameters.AddWithValue("@WOID", Val(登録.txt実施者整理番号.Text))
-                ' 基本データ must have a row for this WOID, because row (0) is read unconditionally in
-                ' the lines below. An empty result makes the index fail.
+                Dim データセットアダプタ11 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ", データ接続)
+                ' 基本データ must have a row for each pay row's WoID, because that row is read
+                ' unconditionally in the loop below. A missing row makes the index fail.
                 Dim データテーブル8 As DataTable = New DataTable
                 データセットアダプタ11.Fill(データテーブル8)
 
 
-                ' The standard monthly amount is concatenated as a number from Val, so a blank or
-                ' non-numeric value becomes 0. In that case the query matches no row, and the rate
+                ' The standard monthly amount is put into the Select text as a number from Val, so a
+                ' blank or non-numeric value becomes 0. In that case no row matches, and the rate
                 ' table is only indexed when the amount is above zero.
                 Dim データセットアダプタ9 As OleDb.OleDbDataAdapter
-                データセットアダプタ9 = New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(データテーブル8(0)("健康保険標準報酬月額").ToString), データ接続)
+                データセットアダプタ9 = New OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", データ接続)
 
                 Dim データテーブル11 As DataTable = New DataTable
                 データセットアダプタ9.Fill(データテーブル11)
 
 
                 ' As with the health table, this table is only indexed when the pension standard
-                ' amount is above zero. A positive amount with no matching row makes row (0) fail.
-                Dim データセットアダプタ12 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(データテーブル8(0)("厚生年金保険標準報酬月額").ToString), データ接続)
+                ' amount is above zero. A positive amount with no matching row makes (0) fail.
+                Dim データセットアダプタ12 As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", データ接続)
                 Dim データテーブル9 As DataTable = New DataTable
                 データセットアダプタ12.Fill(データテーブル9)
 
@@ -611,22 +609,23 @@ Partial Module 月別給与一覧表表示
                 ' so a column read from a null field (empty text) makes the conversion fail,
                 ' unlike Val, which treats it as 0.
                 For i = 40 To Math.Min(49, データテーブル1.Rows.Count - 1)
+                    Dim 基本 As DataRow = データテーブル8.Select("WoID=" & Val(データテーブル1(i)("WoID").ToString))(0)
 
                     '【　健康保険料　】
                     '健康保険料に値がある場合＞０　挿入する
-                    If Val(データテーブル8(0)("健康保険標準報酬月額").ToString) > 0 Then
-                        健康保険料(i - 40).Text = データテーブル11(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                    If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
+                        健康保険料(i - 40).Text = データテーブル11.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         健康保険料(i - 40).Text = 0
                     End If
 
                     '【　介護保険料　】
-                    介護保険料(i - 40).Text = IIf(IsDBNull(データテーブル8(0)("健康保険標準報酬月額").ToString), 0, Val(データテーブル8(0)("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料(i - 40).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
 
                     '【　厚生年金保険料　】
                     '厚生年金保険料に値がある場合＞０　挿入する
-                    If Val(データテーブル8(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                        厚生年金保険料(i - 40).Text = データテーブル9(0)("被保険者負担額").ToString
+                    If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                        厚生年金保険料(i - 40).Text = データテーブル9.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else
                         厚生年金保険料(i - 40).Text = 0
                     End If

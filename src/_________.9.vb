@@ -570,25 +570,24 @@ Partial Module 月別給与一覧表表示
             daサービス実施者実施者.Fill(dtサービス実施者実施者)
 
             'データアダプタを生成する
-            Dim da基本情報 As New System.Data.OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ WHERE WOID=?", cn)
-            ' The insurance steps below read row 0 of this table, so a 基本データ row must exist for
-            ' the number entered on 登録. That one row supplies the standard monthly amounts for
-            ' every row on the page.
-            da基本情報.SelectCommand.Parameters.AddWithValue("@WOID", Val(登録.txt実施者整理番号.Text))
+            Dim da基本情報 As New System.Data.OleDb.OleDbDataAdapter("SELECT 基本データ.* FROM 基本データ", cn)
+            ' The insurance steps below read the row of each pay row's WoID from this table, so a
+            ' 基本データ row must exist for every person on the page. It supplies that row's standard
+            ' monthly amounts.
             'データテーブルを生成する
             Dim dt基本情報 As New DataTable
             'データアダプタの内容をデータテーブルにFillする
             da基本情報.Fill(dt基本情報)
 
             'データアダプタを生成する
-            Dim da健康保険料額表 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表 WHERE 標準報酬月額=" & Val(dt基本情報(0)("健康保険標準報酬月額").ToString), cn)
+            Dim da健康保険料額表 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 健康保険料額表", cn)
             'データテーブルを生成する
             Dim dt健康保険料額表 As New DataTable
             'データアダプタの内容をデータテーブルにFillする
             da健康保険料額表.Fill(dt健康保険料額表)
 
             'データアダプタを生成する
-            Dim da厚生年金保険料額表 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表 WHERE 標準報酬月額=" & Val(dt基本情報(0)("厚生年金保険標準報酬月額").ToString), cn)
+            Dim da厚生年金保険料額表 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM 厚生年金保険料額表", cn)
             'データテーブルを生成する
             Dim dt厚生年金保険料額表 As New DataTable
             'データアダプタの内容をデータテーブルにFillする
@@ -598,19 +597,20 @@ Partial Module 月別給与一覧表表示
             ' them back as text. Withholding tax, on the line computing 源泉所得税, uses six bands of
             ' the taxable amount:
             For i = 50 To Math.Min(59, dt給与.Rows.Count - 1)
+                Dim 基本 As DataRow = dt基本情報.Select("WoID=" & Val(dt給与(i)("WoID").ToString))(0)
                 ' The rate table is indexed only when the standard monthly amount is positive. A
                 ' zero or blank amount gives a fee of 0 and leaves the possibly empty table
                 ' untouched.
-                If Val(dt基本情報(0)("健康保険標準報酬月額").ToString) > 0 Then
-                    配列健康保険料(i - 50).Text = dt健康保険料額表(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
+                If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
+                    配列健康保険料(i - 50).Text = dt健康保険料額表.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                 Else
                     配列健康保険料(i - 50).Text = 0
                 End If
-                配列介護保険料(i - 50).Text = (IIf(IsDBNull(dt基本情報(0)("健康保険標準報酬月額").ToString), 0, Val(dt基本情報(0)("健康保険標準報酬月額").ToString)) * 10) / 1000
+                配列介護保険料(i - 50).Text = (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000
                 ' Same guard for the pension table: a zero or blank standard monthly amount gives
                 ' 0 without reading the table.
-                If Val(dt基本情報(0)("厚生年金保険標準報酬月額").ToString) > 0 Then
-                    配列厚生年金保険料(i - 50).Text = dt厚生年金保険料額表(0)("被保険者負担額").ToString
+                If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
+                    配列厚生年金保険料(i - 50).Text = dt厚生年金保険料額表.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                 Else
                     配列厚生年金保険料(i - 50).Text = 0
                 End If

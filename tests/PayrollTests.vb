@@ -170,6 +170,27 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 月別給与一覧表の二ページ目からも保険料は各行の人の標準報酬月額で決まる()
+        For 番号 = 1 To 22
+            社員(番号, "社員" & 番号, "H24.04")
+        Next
+        実行("UPDATE 基本データ SET 健康保険標準報酬月額=200000, 厚生年金保険標準報酬月額=200000 WHERE WoID IN (12, 22)")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+
+        ' 標準報酬月額 200,000 の本人負担は 健康保険 9,970、厚生年金 16,766 (300,000 の 1 行目とは違う)
+        With 画面.月別給与一覧表
+            For Each ページ In {.RadioButton2, .RadioButton3}
+                ページ.Checked = True
+                Assert.AreEqual("9,970 16,766", .txt健康保険料2.Text & " " & .txt厚生年金保険料2.Text, ページ.Name)
+                Assert.AreNotEqual(.txt健康保険料1.Text, .txt健康保険料2.Text, ページ.Name)
+            Next
+        End With
+    End Sub
+
+    <Test>
     Public Sub 管理者パスワードで保護を押した画面だけが入力できるようになり残業が保存される()
         社員(1, "山田太郎", "H24.04")
         実行("UPDATE 給与 SET 残業単価=2000 WHERE WoID=1")

@@ -344,9 +344,8 @@ Partial Public Class 登録
             Dim ds As DataTable = New DataTable
             da.Fill(ds)
             Dim kk As Integer
-            ' The assignment converts the text to Integer, so text that is not a number raises an
-            ' exception here.
-            kk = txt実施者整理番号.Text
+            ' Val reads an empty or non-numeric box as 0, so the move goes to the first stored number.
+            kk = Val(txt実施者整理番号.Text)
             kk = Val(ds.Compute("Min(整理番号)", "整理番号 > " & kk).ToString)
             ' Advancing goes to the next stored 整理番号, so the numbers need not run 1 to the count.
             ' Past the last record it stays on the last. If the table is empty, the number becomes 0.

@@ -40,9 +40,8 @@ Partial Public Class 登録
 
 			da.Fill(dt)
 
-			' Assigning the text to an Integer needs the box to hold a number. Empty or
-			' non-numeric text throws before the row count is read.
-			Dim 算出 As Integer = txt実施者整理番号.Text
+			' Val reads an empty or non-numeric box as 0, so the move goes on whatever the box holds.
+			Dim 算出 As Integer = Val(txt実施者整理番号.Text)
 
 			算出 = Val(dt.Compute("Max(整理番号)", "").ToString)
 			' After moving to the last record, the displayed number is the highest stored 整理番号
@@ -156,7 +155,7 @@ Partial Public Class 登録
 
 			da.Fill(dt)
 
-			Dim 算出 As Integer = txt実施者整理番号.Text
+			Dim 算出 As Integer = Val(txt実施者整理番号.Text)
 
 			算出 = Val(dt.Compute("Max(整理番号)", "整理番号 < " & 算出).ToString)
 
@@ -263,7 +262,7 @@ Partial Public Class 登録
 
 			da.Fill(dt)
 
-			Dim 算出 As Integer = txt実施者整理番号.Text
+			Dim 算出 As Integer = Val(txt実施者整理番号.Text)
 
 			' The first record is the lowest stored 整理番号; with no staff the number is 1.
 			算出 = IIf(dt.Rows.Count > 0, dt.Compute("Min(整理番号)", ""), 1)

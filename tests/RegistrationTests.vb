@@ -104,6 +104,23 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 整理番号の欄を空にしても移動すると登録済みのスタッフを表示する()
+        Dim f = 登録を開く()
+        f.TabControl1.SelectedIndex = 1
+        Pump()
+        スタッフを登録(f, 1, "山田花子", "250000")
+        スタッフを登録(f, 3, "鈴木一郎", "210000")
+
+        ' 空の欄は番号がないものとして読む: 次へ・前へは最初の人へ、最後は最後の人へ
+        For Each 移動 In {f.cmdFirst, f.cmdNext, f.cmdPrevious, f.cmdLast}
+            f.txt実施者整理番号.Text = ""
+            移動.PerformClick()
+            Dim 表示 = f.txt実施者整理番号.Text & " " & f.txt実施者氏名.Text
+            Assert.AreEqual(If(移動 Is f.cmdLast, "3 鈴木一郎", "1 山田花子"), 表示, 移動.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub 続けて入力したスタッフはそれぞれの行になり登録後はその人の給与を表示する()
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1

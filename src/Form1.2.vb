@@ -204,10 +204,14 @@ Partial Public Class 登録
         'データアダプタを使ってデータセットから取得
         myAdapter.Fill(myTable)
 
-        ' myTable(0) needs at least one matching ZIPJIS row. The area code is right-aligned to 5
-        ' characters: "045" becomes "  045", "0467" becomes " 0467", and "04992" is kept as it is.
-        ' Any other length gives an empty string.
-        txt事業所連絡先.Text = IIf(Len(myTable(0).Item("SIGAI").ToString) = 5, myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 4, " " & myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 3, "  " & myTable(0).Item("SIGAI").ToString, "")))
+        ' A code that no ZIPJIS row holds leaves the contact box as it is and says so. The area code
+        ' is right-aligned to 5 characters: "045" becomes "  045", "0467" becomes " 0467", and
+        ' "04992" is kept as it is. Any other length gives an empty string.
+        If myTable.Rows.Count > 0 Then
+            txt事業所連絡先.Text = IIf(Len(myTable(0).Item("SIGAI").ToString) = 5, myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 4, " " & myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 3, "  " & myTable(0).Item("SIGAI").ToString, "")))
+        Else
+            MsgBox("「郵便番号」に該当する市外局番がありません", vbOKOnly, "確認")
+        End If
 
         sr.Close()
 
@@ -328,7 +332,11 @@ Partial Public Class 登録
         'データアダプタを使ってデータセットから取得
         myAdapter.Fill(myTable)
 
-        txt介護支援事業者連絡先.Text = IIf(Len(myTable(0).Item("SIGAI").ToString) = 5, myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 4, " " & myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 3, "  " & myTable(0).Item("SIGAI").ToString, "")))
+        If myTable.Rows.Count > 0 Then
+            txt介護支援事業者連絡先.Text = IIf(Len(myTable(0).Item("SIGAI").ToString) = 5, myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 4, " " & myTable(0).Item("SIGAI").ToString, IIf(Len(myTable(0).Item("SIGAI").ToString) = 3, "  " & myTable(0).Item("SIGAI").ToString, "")))
+        Else
+            MsgBox("「郵便番号」に該当する市外局番がありません", vbOKOnly, "確認")
+        End If
 
         sr.Close()
 
@@ -451,9 +459,13 @@ Partial Public Class 登録
 
         ' Unlike the other two handlers, the area code is wrapped as "(code)-" with no padding.
         ' The same prefix goes into the FAX box.
-        txt実施者連絡先.Text = "(" & myTable(0).Item("SIGAI").ToString & ")-"
+        If myTable.Rows.Count > 0 Then
+            txt実施者連絡先.Text = "(" & myTable(0).Item("SIGAI").ToString & ")-"
 
-        txtFAX.Text = "(" & myTable(0).Item("SIGAI").ToString & ")-"
+            txtFAX.Text = "(" & myTable(0).Item("SIGAI").ToString & ")-"
+        Else
+            MsgBox("「郵便番号」に該当する市外局番がありません", vbOKOnly, "確認")
+        End If
         txt携帯電話番号.Text = "090"
 
         sr.Close()

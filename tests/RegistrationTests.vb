@@ -291,6 +291,38 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 市外局番の表にない郵便番号は住所だけを入れて知らせる()
+        ' 郵便局のデータにはあるが、市外局番の表 ZIPJIS にはない郵便番号
+        Dim 元 = Environment.CurrentDirectory
+        Environment.CurrentDirectory = PayrollAccountingTrial.My.MySettings.Default.DataFolder
+        Try
+            Directory.CreateDirectory("C:/Windows/temp")
+            File.Delete("C:\Windows\temp\Zip.txt")
+            File.WriteAllText("C:\Windows\temp\temp1.csv",
+                "47201,""900  "",""9000001"",""ｵｷﾅﾜｹﾝ"",""ﾅﾊｼ"",""ﾐﾅﾄﾏﾁ"",""沖縄県"",""那覇市"",""港町""" & vbCrLf,
+                System.Text.Encoding.GetEncoding("Shift_JIS"))
+
+            Dim f = 登録を開く()
+            Dim 連絡先 = {f.txt事業所連絡先.Text, f.txt介護支援事業者連絡先.Text, f.txt実施者連絡先.Text}
+            f.txt郵便番号.Text = "9000001"
+            f.btn郵便番号変換.PerformClick()
+            f.txt介護支援事業者郵便番号.Text = "9000001"
+            f.btn介護支援事業者郵便番号変換.PerformClick()
+            f.TabControl1.SelectedIndex = 1
+            Pump()
+            f.txt実施者郵便番号.Text = "9000001"
+            f.btnサービス実施者郵便番号変換.PerformClick()
+            Pump()
+
+            Assert.AreEqual({"那覇市港町", "那覇市港町", "那覇市港町"}, {f.txt所在地.Text, f.txt介護支援事業者住所.Text, f.txt実施者住所.Text})
+            Assert.AreEqual(連絡先, {f.txt事業所連絡先.Text, f.txt介護支援事業者連絡先.Text, f.txt実施者連絡先.Text})
+            Assert.AreEqual(3, Messages.Where(Function(m) m = "「郵便番号」に該当する市外局番がありません").Count())
+        Finally
+            Environment.CurrentDirectory = 元
+        End Try
+    End Sub
+
+    <Test>
     Public Sub 所在地を番地まで入れるとその市区の級地区分になる()
         Dim f = 登録を開く()
         For Each s In {"東京都千代田区丸の内1-1-1,特別区", "大阪府大阪狭山市狭山1-2384-1,甲地", "大阪府泉大津市東雲町9-12,特甲地", "埼玉県狭山市入間川1-23-5,乙地"}

@@ -99,6 +99,7 @@ Module 厚生年金
             Dim Frm基本 As 基本データ = 基本データ
 
             Dr基本 = Frm基本.給与計算体験版DBDataSet.基本データ.New基本データRow
+            Dr基本.WoID = Val(Frm基本.txt整理番号.Text)
 
             Try
 
@@ -226,8 +227,8 @@ Module 厚生年金
                 End If
 
                 ' The row must be added before Update runs. Update only sends rows in the Added or
-                ' Modified state, so this row is written as an INSERT. Only the band column is set
-                ' on the new row here.
+                ' Modified state, so this row is written as an INSERT. Only WoID and the band
+                ' column are set on the new row here.
                 Frm基本.給与計算体験版DBDataSet.基本データ.Add基本データRow(Dr基本)
                 Frm基本.基本データTableAdapter.Update(Frm基本.給与計算体験版DBDataSet.基本データ)
 
@@ -497,6 +498,7 @@ Module 厚生年金
             Dim Frm基本 As 基本データ = 基本データ
 
             Dr基本 = Frm基本.給与計算体験版DBDataSet.基本データ.New基本データRow
+            Dr基本.WoID = Val(Frm基本.txt整理番号.Text)
 
             Try
 
@@ -623,8 +625,8 @@ Module 厚生年金
                     Dr基本.厚生年金保険標準報酬日額 = 20670
                 End If
 
-                ' The row is added before Update so that it is sent as an INSERT. Only the daily
-                ' column is set on it.
+                ' The row is added before Update so that it is sent as an INSERT. Only WoID and the
+                ' daily column are set on it.
                 Frm基本.給与計算体験版DBDataSet.基本データ.Add基本データRow(Dr基本)
                 Frm基本.基本データTableAdapter.Update(Frm基本.給与計算体験版DBDataSet.基本データ)
 

@@ -112,8 +112,9 @@ Module 健康保険
                 Dim row As 給与計算体験版DBDataSet.基本データRow
 
                 ' New基本データRow only creates a detached row. It becomes part of the table when
-                ' Add基本データRow runs after the band is set, and only 健康保険標準報酬月額 is set on it here.
+                ' Add基本データRow runs after the band is set, and only WoID and 健康保険標準報酬月額 are set on it here.
                 row = 基本データ.給与計算体験版DBDataSet.基本データ.New基本データRow()
+                row.WoID = Val(基本データ.txt整理番号.Text)
 
                 ' If adding or saving the row throws, the message is shown with the 基本データ form's
                 ' caption as its title. The method then ends without trying the UPDATE path.
@@ -660,6 +661,7 @@ Module 健康保険
                 Dim row As 給与計算体験版DBDataSet.基本データRow
 
                 row = 基本データ.給与計算体験版DBDataSet.基本データ.New基本データRow()
+                row.WoID = Val(基本データ.txt整理番号.Text)
 
                 Try
                     If i < 63000 Then
@@ -1198,13 +1200,14 @@ Module 健康保険
             i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString))
         End If
 
-        ' An empty 基本データ table leads to adding a new row with only 健康保険標準報酬日額 set here. Any row in
+        ' An empty 基本データ table leads to adding a new row with only WoID and 健康保険標準報酬日額 set here. Any row in
         ' the table leads to the UPDATE path keyed on the WoID from the form.
         If dt3.Rows.Count = 0 Then
 
             Dim row As 給与計算体験版DBDataSet.基本データRow
 
             row = 基本データ.給与計算体験版DBDataSet.基本データ.New基本データRow()
+            row.WoID = Val(基本データ.txt整理番号.Text)
 
             Try
                 ' The lower bound is included and the upper bound excluded, so 62999 stores 1930

@@ -43,8 +43,8 @@ Module 厚生年金
         Dim Ds給与本人8月_1 As New DataTable
         Adp給与本人8月_1.Fill(Ds給与本人8月_1)
 
-        ' Every row of 基本データ is loaded with no filter. Only its row count is used below, to choose
-        ' between the insert path and the UPDATE path.
+        ' Every row of 基本データ is loaded with no filter. Whether it holds this WoID is used below, to
+        ' choose between the insert path and the UPDATE path.
         Dim Adp基本 As New OleDb.OleDbDataAdapter("SELECT * FROM " & _
                                             "基本データ",
                                             OLECN給与計算)
@@ -90,10 +90,9 @@ Module 厚生年金
         End If
 
 
-        ' The insert path runs only when 基本データ has no rows at all, not when this employee's row is
-        ' missing. In every other case the UPDATE path runs, and it changes nothing if no row has
-        ' this WoID.
-        If Ds基本.Rows.Count = 0 Then
+        ' The insert path runs when 基本データ has no row for this employee's WoID. Otherwise the UPDATE
+        ' path runs on that row.
+        If Ds基本.Select("WoID = " & Val(基本データ.txt整理番号.Text)).Length = 0 Then
             ' 基本データ here is the form's default instance. The new row therefore goes into the
             ' DataSet already held by that form and is saved through that form's table adapter.
             Dim Frm基本 As 基本データ = 基本データ
@@ -492,9 +491,9 @@ Module 厚生年金
         End If
 
 
-        ' A new row is added only when the table is completely empty. Otherwise the UPDATE path
-        ' runs, keyed by this employee's WoID.
-        If Ds基本.Rows.Count = 0 Then
+        ' A new row is added when the table has no row for this employee's WoID. Otherwise the
+        ' UPDATE path runs, keyed by that WoID.
+        If Ds基本.Select("WoID = " & Val(基本データ.txt整理番号.Text)).Length = 0 Then
             Dim Frm基本 As 基本データ = 基本データ
 
             Dr基本 = Frm基本.給与計算体験版DBDataSet.基本データ.New基本データRow

@@ -52,8 +52,8 @@ Module 健康保険
             Dim dt6 As DataTable = New DataTable()
             da6.Fill(dt6)
 
-            ' The whole 基本データ table is loaded here only so its row count can decide between insert
-            ' and update below.
+            ' The whole 基本データ table is loaded here only so that whether it holds this WoID can decide
+            ' between insert and update below.
             Dim da3 As OleDbDataAdapter = New OleDbDataAdapter( _
 "SELECT * FROM 基本データ", cn)
             Dim dt3 As DataTable = New DataTable()
@@ -101,10 +101,9 @@ Module 健康保険
                 i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString))
             End If
 
-            ' The choice between inserting and updating depends on whether the whole 基本データ table
-            ' is empty, not on whether a row exists for this WoID. Any existing row in the table
-            ' sends the code to the UPDATE path.
-            If dt3.Rows.Count = 0 Then
+            ' The choice between inserting and updating depends on whether a row exists for this
+            ' WoID. A row of this WoID sends the code to the UPDATE path.
+            If dt3.Select("WoID = " & Val(基本データ.txt整理番号.Text)).Length = 0 Then
 
                 ' The typed row comes from the DataSet held by the 基本データ form. The insert
                 ' therefore goes through that form's DataSet and TableAdapter, not through the
@@ -654,9 +653,9 @@ Module 健康保険
                 i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("基本給及び諸手当の合計").ToString))
             End If
 
-            ' As above, an empty 基本データ table leads to adding a new row, and any row at all leads
-            ' to the UPDATE path keyed on the form's WoID.
-            If dt3.Rows.Count = 0 Then
+            ' As above, no 基本データ row for the form's WoID leads to adding a new row, and a row of
+            ' that WoID leads to the UPDATE path keyed on it.
+            If dt3.Select("WoID = " & Val(基本データ.txt整理番号.Text)).Length = 0 Then
 
                 Dim row As 給与計算体験版DBDataSet.基本データRow
 
@@ -1200,9 +1199,9 @@ Module 健康保険
             i = Int(Val(dt6.AsEnumerable.ElementAtOrDefault(0)("総支給額").ToString))
         End If
 
-        ' An empty 基本データ table leads to adding a new row with only WoID and 健康保険標準報酬日額 set here. Any row in
-        ' the table leads to the UPDATE path keyed on the WoID from the form.
-        If dt3.Rows.Count = 0 Then
+        ' No 基本データ row for the form's WoID leads to adding a new row with only WoID and 健康保険標準報酬日額 set
+        ' here. A row of that WoID leads to the UPDATE path keyed on it.
+        If dt3.Select("WoID = " & Val(基本データ.txt整理番号.Text)).Length = 0 Then
 
             Dim row As 給与計算体験版DBDataSet.基本データRow
 

@@ -65,7 +65,7 @@ Partial Public Class 基本データ一覧表
             MsgBox("11～20の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
             ' This clears all seventeen columns of the row, so no figures from an earlier range
             ' remain.
-            For i As Integer = 10 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i As Integer = 0 To 9
                 shimei(i).Text = ""
                 whouryou(i).Text = ""
                 jikyuu(i).Text = ""
@@ -125,7 +125,7 @@ Partial Public Class 基本データ一覧表
             RefreshData(20)
         Else
             MsgBox("21～30の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
-            For i As Integer = 20 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i As Integer = 0 To 9
                 shimei(i).Text = ""
                 whouryou(i).Text = ""
                 jikyuu(i).Text = ""
@@ -184,7 +184,7 @@ Partial Public Class 基本データ一覧表
             RefreshData(30)
         Else
             MsgBox("31～40の範囲に該当する「サービス実施者」はいません。", MsgBoxStyle.OkOnly, "該当者")
-            For i As Integer = 30 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i As Integer = 0 To 9
                 shimei(i).Text = ""
                 whouryou(i).Text = ""
                 jikyuu(i).Text = ""

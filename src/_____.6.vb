@@ -55,11 +55,11 @@ Partial Public Class 基本データ一覧表
         If 給与計算DBDataSet.サービス実施者.Rows.Count > 40 Then
             RefreshData(40)
         Else
-            ' The notice appears whenever the dataset holds 10 staff or fewer, before any fields
+            ' The notice appears whenever the dataset holds 40 staff or fewer, before any fields
             ' are cleared.
             MsgBox("41～50の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            ' This branch clears all seventeen columns.
-            For idx = 40 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            ' This branch clears all seventeen columns of the ten rows shown.
+            For idx = 0 To 9
                 flagArray(idx).Text = ""
                 array1(idx).Text = ""
                 array2(idx).Text = ""
@@ -86,7 +86,7 @@ Partial Public Class 基本データ一覧表
 
 
     ''' <summary>
-    ''' Same steps as RadioButton5_MouseDown, but for staff numbered 51 to 60, so the loop starts at
+    ''' Same steps as RadioButton5_MouseDown, but for staff numbered 51 to 60, so the page starts at
     ''' 50. A change to one handler needs the same change in the others.
     ''' </summary>
     Private Sub RadioButton6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RadioButton6.MouseDown
@@ -123,7 +123,7 @@ Partial Public Class 基本データ一覧表
         Else
             ' Same notice as the other handlers, with only the range text changed.
             MsgBox("51～60の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            For idx = 50 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For idx = 0 To 9
                 flagArray(idx).Text = ""
                 array1(idx).Text = ""
                 array2(idx).Text = ""
@@ -147,7 +147,7 @@ Partial Public Class 基本データ一覧表
 
 
     ''' <summary>
-    ''' Same steps as RadioButton5_MouseDown, but for staff numbered 61 to 70, so the loop starts at
+    ''' Same steps as RadioButton5_MouseDown, but for staff numbered 61 to 70, so the page starts at
     ''' 60.
     ''' </summary>
     Private Sub RadioButton7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RadioButton7.MouseDown
@@ -182,7 +182,7 @@ Partial Public Class 基本データ一覧表
             RefreshData(60)
         Else
             MsgBox("61～70の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            For idx = 60 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For idx = 0 To 9
                 flagArray(idx).Text = ""
                 array1(idx).Text = ""
                 array2(idx).Text = ""

@@ -48,7 +48,7 @@ Partial Public Class 基本データ一覧表
             ' Reached when 70 or fewer workers are loaded. This branch clears all seventeen
             ' columns.
             MsgBox("71～80の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            For i = 70 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i = 0 To 9
                 textboxes氏名(i).Text = ""
                 textboxesイ(i).Text = ""
                 textboxesロ(i).Text = ""
@@ -71,7 +71,7 @@ Partial Public Class 基本データ一覧表
     End Sub
 
     ''' <summary>
-    ''' Same steps as page 8, for workers 81 to 90. Only the loop start and the message differ, so a
+    ''' Same steps as page 8, for workers 81 to 90. Only the page start and the message differ, so a
     ''' change made in one handler has to be copied into the other two.
     ''' </summary>
     Private Sub RadioButton9_MouseDown(sender As Object, e As MouseEventArgs) Handles RadioButton9.MouseDown
@@ -108,7 +108,7 @@ Partial Public Class 基本データ一覧表
             ' Shown before the fields are cleared, so the old values stay visible until the
             ' message box is closed.
             MsgBox("81～90の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            For i = 80 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i = 0 To 9
                 textboxes氏名(i).Text = ""
                 textboxesイ(i).Text = ""
                 textboxesロ(i).Text = ""
@@ -131,7 +131,7 @@ Partial Public Class 基本データ一覧表
     End Sub
 
     ''' <summary>
-    ''' Same steps as page 8, for workers 91 to 100. Only the loop start and the message differ.
+    ''' Same steps as page 8, for workers 91 to 100. Only the page start and the message differ.
     ''' </summary>
     Private Sub RadioButton10_MouseDown(sender As Object, e As MouseEventArgs) Handles RadioButton10.MouseDown
         'TextBoxに入力する
@@ -167,7 +167,7 @@ Partial Public Class 基本データ一覧表
             ' Shown before the fields are cleared, so the old values stay visible until the
             ' message box is closed.
             MsgBox("91～100の範囲に該当する「サービス実施者」はいません。", , "該当者")
-            For i = 90 To 給与計算DBDataSet.サービス実施者.Rows.Count - 1
+            For i = 0 To 9
                 textboxes氏名(i).Text = ""
                 textboxesイ(i).Text = ""
                 textboxesロ(i).Text = ""

@@ -320,9 +320,9 @@ Partial Public Class 登録
             da.Fill(ds)
             If ds.Rows.Count > 0 Then
                 ' The grid row index is taken as 整理番号 - 1, so numbers are expected to run 1, 2, 3…
-                ' in grid order. A gap, or a value of 0, points at another row or outside the
-                ' grid.
-                If 介護支援事業者DataGridView.Rows(0).Cells(0).Selected = True And 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = True Then
+                ' in grid order. A gap points at another row or outside the grid; an empty box (0)
+                ' selects no row.
+                If 介護支援事業者DataGridView.Rows(0).Cells(0).Selected = True And Val(txt介護支援事業者整理番号.Text) - 1 >= 0 AndAlso 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = True Then
                     介護支援事業者DataGridView.Rows(0).Cells(0).Selected = False
                     介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = False
                 End If
@@ -336,7 +336,7 @@ Partial Public Class 登録
                 If Val(txt介護支援事業者整理番号.Text) >= 2 Then
                     If 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 2).Selected = True Then 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 2).Selected = False
                 End If
-                介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = True
+                If Val(txt介護支援事業者整理番号.Text) - 1 >= 0 Then 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = True
             End If
         Else
             Dim cn1 As OleDbConnection = New OleDbConnection("Provider= Microsoft.Jet.OLEDB.4.0;Data Source= C:\給与計算体験版\給与計算体験版DB.mdb")

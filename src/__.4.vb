@@ -20,7 +20,7 @@ Partial Public Class 登録
 
 				介護支援事業者DataGridView.Rows(0).Selected = False
 
-				介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = False
+				If Val(txt介護支援事業者整理番号.Text) - 1 >= 0 Then 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = False
 
 			  ' The old selection is cleared before moving, so only the target row stays
 			  ' highlighted.
@@ -240,7 +240,7 @@ Partial Public Class 登録
 
 				介護支援事業者DataGridView.Rows(0).Cells(0).Selected = False
 
-				介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = False
+				If Val(txt介護支援事業者整理番号.Text) - 1 >= 0 Then 介護支援事業者DataGridView.Rows(Val(txt介護支援事業者整理番号.Text) - 1).Selected = False
 
 			  ' After moving to the first record, row 0 is selected and the second-to-last grid
 			  ' row is cleared.

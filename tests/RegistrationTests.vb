@@ -121,6 +121,23 @@ Public Class RegistrationTests
     End Sub
 
     <Test>
+    Public Sub 介護支援事業者の整理番号の欄を空にしても移動ボタンで止まらない()
+        Dim f = 登録を開く()
+        f.txt事業所番号.Text = "1470000001"
+        f.txt事業所名.Text = "ケア横浜"
+        f.txt介護支援事業所番号.Text = "1470000002"
+        f.txt介護支援事業所名.Text = "支援センター高島"
+        f.cmd登録.PerformClick()
+        Pump()
+
+        For Each 移動 In {f.cmdFirst, f.cmdNext, f.cmdPrevious, f.cmdLast}
+            f.txt介護支援事業者整理番号.Text = ""
+            Assert.DoesNotThrow(Sub() 移動.PerformClick(), 移動.Name)
+            Assert.AreEqual("支援センター高島", f.txt介護支援事業所名.Text, 移動.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub 続けて入力したスタッフはそれぞれの行になり登録後はその人の給与を表示する()
         Dim f = 登録を開く()
         f.TabControl1.SelectedIndex = 1

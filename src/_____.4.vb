@@ -7,17 +7,17 @@ Partial Public Class 基本データ
         Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
         Dim da As New OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者", conn)
         Dim dt As New DataTable
-        ' Fill opens and closes the connection itself; the table is loaded only so its row count
-        ' can bound the record number.
+        ' Fill opens and closes the connection itself; the table is loaded only so its stored
+        ' numbers can bound the record number.
         da.Fill(dt)
 
-        ' CInt throws if the field is empty or not numeric.
-        Dim n As Integer = CInt(txt整理番号.Text)
-        n += 1
-        ' The row count is treated as the highest 整理番号. With 5 rows, Next from 5 stays at 5. An
-        ' empty table gives 0.
-        If n > dt.Rows.Count Then
-            n = dt.Rows.Count
+        ' Val reads an empty or non-numeric box as 0, so the move goes to the first stored number.
+        Dim n As Integer = Val(txt整理番号.Text)
+        n = Val(dt.Compute("Min(整理番号)", "整理番号 > " & n).ToString)
+        ' Next goes to the next stored 整理番号, so the numbers need not run 1 to the count. Past the
+        ' last it stays on the last. An empty table gives 0.
+        If n = 0 Then
+            n = Val(dt.Compute("Max(整理番号)", "").ToString)
         End If
 
         txt整理番号.Text = CStr(n)
@@ -40,11 +40,12 @@ Partial Public Class 基本データ
         Dim dt As New DataTable
         da.Fill(dt)
 
-        Dim n As Integer = CInt(txt整理番号.Text)
-        n -= 1
-        ' Record numbers start at 1, so Previous from 1 stays at 1.
+        Dim n As Integer = Val(txt整理番号.Text)
+        n = Val(dt.Compute("Max(整理番号)", "整理番号 < " & n).ToString)
+        ' Previous goes to the stored 整理番号 before; from the first it stays on the first, and with
+        ' no staff the number is 1.
         If n < 1 Then
-            n = 1
+            n = IIf(dt.Rows.Count > 0, dt.Compute("Min(整理番号)", ""), 1)
         End If
 
         txt整理番号.Text = CStr(n)
@@ -66,7 +67,8 @@ Partial Public Class 基本データ
         da.Fill(dt)
 
         Dim n As Integer
-        n = 1
+        ' The first record is the lowest stored 整理番号; with no staff the number is 1.
+        n = IIf(dt.Rows.Count > 0, dt.Compute("Min(整理番号)", ""), 1)
 
         txt整理番号.Text = CStr(n)
 
@@ -87,8 +89,8 @@ Partial Public Class 基本データ
         da.Fill(dt)
 
         Dim n As Integer
-        ' An empty table sets the number to 0.
-        n = dt.Rows.Count
+        ' The last record is the highest stored 整理番号. An empty table sets the number to 0.
+        n = Val(dt.Compute("Max(整理番号)", "").ToString)
 
         txt整理番号.Text = CStr(n)
 

@@ -252,9 +252,9 @@ Partial Public Class 過不足金額一覧
         Dim DT1 As New DataTable()
 
         Sql1.Fill(DT1)
-        ' Box p is paired with row p of this table. The boxes were filled in 整理番号 order, but this
-        ' query has no ORDER BY.
-        Dim Sql2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者", OleCon1)
+        ' Box p is paired with row p of this table. The boxes were filled in 整理番号 order, and so
+        ' are these rows.
+        Dim Sql2 As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM サービス実施者 ORDER BY 整理番号", OleCon1)
         Dim DT20 As New DataTable()
         Sql2.Fill(DT20)
 

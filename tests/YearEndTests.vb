@@ -94,6 +94,9 @@ Public Class YearEndTests
         Dim f = OpenForm(Of 集計表)()
         Assert.That({f.txt上期給料等支給額.Text, f.txt下期給料等支給額.Text}, [Is].EqualTo({"\200,000", "\300,000"}))
         Assert.That(f.txt人数合計.Text, [Is].EqualTo(Val(f.txt上期人数合計.Text) + Val(f.txt下期人数合計.Text) & "人"))
+        ' 人数はその年の給与の行 (1 月と 12 月) と (6～10 月なら 7 月の) 賞与の人数
+        Dim 賞与人数 = If(Month(Now) >= 6 And Month(Now) <= 10, 1, 0)
+        Assert.That(f.txt上期人数合計.Text, [Is].EqualTo(2 + 賞与人数 & "人"))
     End Sub
 
     <Test>

@@ -265,9 +265,9 @@ Partial Public Class 集計表
             txt下期給料等支給額.Text = Val(dt12(0).Item("給与の合計").ToString) + Val(dt13(0).Item("給与の合計").ToString) + Val(dt14(0).Item("給与の合計").ToString) + Val(dt1(0).Item("給与の合計").ToString) + Val(dt2(0).Item("給与の合計").ToString) + Val(dt3(0).Item("給与の合計").ToString)
             txt下期給料等税額.Text = Val(dt12(0).Item("源泉所得税の合計").ToString) + Val(dt13(0).Item("源泉所得税の合計").ToString) + Val(dt14(0).Item("源泉所得税の合計").ToString) + Val(dt1(0).Item("源泉所得税の合計").ToString) + Val(dt2(0).Item("源泉所得税の合計").ToString) + Val(dt3(0).Item("源泉所得税の合計").ToString) + Val(dt12(0).Item("住民税第1回目の合計").ToString) + Val(dt13(0).Item("住民税第1回目の合計").ToString) + Val(dt14(0).Item("住民税第1回目の合計").ToString) + Val(dt1(0).Item("住民税第1回目の合計").ToString) + Val(dt2(0).Item("住民税第1回目の合計").ToString) + Val(dt3(0).Item("住民税第1回目の合計").ToString) + Val(dt12(0).Item("住民税第2回目以降の合計").ToString) + Val(dt13(0).Item("住民税第2回目以降の合計").ToString) + Val(dt14(0).Item("住民税第2回目以降の合計").ToString) + Val(dt1(0).Item("住民税第2回目以降の合計").ToString) + Val(dt2(0).Item("住民税第2回目以降の合計").ToString) + Val(dt3(0).Item("住民税第2回目以降の合計").ToString)
 
-            ' In this branch the second-half pay total comes from dt6 and dt5, not from the six
-            ' monthly sums shown above it.
-            txt下期支給額合計.Text = Val(dt6(0).Item("給与の合計").ToString) + Val(dt5.Rows(0).Item("賞与額の合計").ToString)
+            ' The second-half total is the six monthly sums shown above it plus the bonus, as in
+            ' the other branch.
+            txt下期支給額合計.Text = Val(txt下期給料等支給額.Text) + Val(dt5.Rows(0).Item("賞与額の合計").ToString)
             txt下期賞与支給額.Text = dt5.Rows(0).Item("賞与額の合計").ToString
             txt下期賞与税額.Text = dt5(0).Item("所得税").ToString
 

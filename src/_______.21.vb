@@ -161,10 +161,10 @@ Partial Public Class 過不足金額一覧
 
                 If CDbl(tb1_2(I - 90).Text) < 0 Then
                     ' Int converts the text to a number and drops the fraction toward negative
-                    ' infinity. "1234.6" gives 1234 and "-10.5" gives -11. The difference keeps
-                    ' its sign here and is added to the unpaid amount; the box being written is
-                    ' not read, so a second click gives the same amount.
-                    tb2(I - 90).Text = Int(tb1_2(I - 90).Text) + Int(IIf(tb3(I - 90).Text = "", 0, tb3(I - 90).Text))
+                    ' infinity. "1234.6" gives 1234 and "-10.5" gives -11. As on the other pages,
+                    ' the excess is refunded: "-500" with the unpaid box at "0" or empty gives 500.
+                    ' The box being written is not read, so a second click gives the same amount.
+                    tb2(I - 90).Text = -Int(tb1_2(I - 90).Text) + Int(IIf(tb3(I - 90).Text = "", 0, tb3(I - 90).Text))
                     ' Both boxes copy the tb2 value just computed, so these lines must follow that
                     ' assignment.
                     tb4(I - 90).Text = tb2(I - 90).Text

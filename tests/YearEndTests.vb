@@ -153,6 +153,15 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 九十人を超えると九十一人目からは十ページ目に出て超過額は正の額で還付する()
+        Dim f = 過不足のページ(91, Function(m) m.RadioButton10)
+        Dim 源泉 = Global.PayrollAccountingTrial.My.MyProject.Forms.源泉徴収簿一覧
+        Assert.That(f.txt氏名1.Text, [Is].EqualTo("社員91"))
+        Assert.That(CDbl(f.txt差引還付する金額1.Text), [Is].EqualTo(-CDbl(源泉.txt_20_1.Text)).And.GreaterThan(0))
+        Assert.That(CDbl(f.txt本年中に還付する金額1.Text), [Is].EqualTo(CDbl(f.txt差引還付する金額1.Text)))
+    End Sub
+
+    <Test>
     Public Sub 過不足金額一覧の帳票はその月の給与がなければ作らずメッセージを出す()
         Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
         手順(Function(m) m.pnl過不足一覧)

@@ -242,8 +242,8 @@ Partial Public Class 過不足金額一覧
 
     ''' <summary>
     ''' The save has two modes. When 過不足金額 is empty, it inserts one row per employee through the
-    ''' typed adapter. Otherwise it updates each employee's existing row matched by WoID. Row p of
-    ''' サービス実施者 is paired with box p.
+    ''' typed adapter. Otherwise it updates each employee's row matched by WoID, or inserts one for
+    ''' an employee who has none yet. Row p of サービス実施者 is paired with box p.
     ''' </summary>
     Private Sub 保存()
         Dim OleCon1 As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\給与計算体験版\給与計算体験版DB.mdb")
@@ -365,8 +365,8 @@ Partial Public Class 過不足金額一覧
 
 
         ' The insert path runs only when the table holds no rows at all. If only some employees
-        ' have a row, the update path is taken, and employees without a row are left unchanged by
-        ' their UPDATE.
+        ' have a row, the update path is taken, and an employee whose UPDATE finds no row gets one
+        ' inserted there.
         If DT1.Rows.Count = 0 Then
             ' The box arrays have indices 0 to 9, so only the first ten employees are saved.
             For p As Integer = 0 To Math.Min(9, DT20.Rows.Count - 1)
@@ -433,7 +433,12 @@ Partial Public Class 過不足金額一覧
                         command.Parameters.AddWithValue("?", DT20(p).Item("整理番号"))
 
 
-                        command.ExecuteNonQuery()
+                        If command.ExecuteNonQuery() = 0 Then
+                            ' No row yet for this employee (added after the first save): the same
+                            ' values, in the same order, go into a new row.
+                            command.CommandText = "INSERT INTO 過不足金額 (差引超過額または不足額, 最後の給与から税額に充当する金額, 未払い給与から税額に充当する金額, 差引還付する金額, 最後の給与から徴収する金額, 翌年に繰越して徴収する金額, 本年中に還付する金額, WoID) VALUES (?, ?, ?, ?, ?, ?, ?, ?)"
+                            command.ExecuteNonQuery()
+                        End If
 
                     Catch ex As Exception
                         ' A failed update shows a message and the loop goes on to the next

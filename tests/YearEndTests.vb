@@ -192,6 +192,26 @@ Public Class YearEndTests
     End Sub
 
     <Test>
+    Public Sub 一度保存した後に加わった社員の額も閉じると保存される()
+        For n = 1 To 2
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (" & n & ", '社員" & n & "')")
+            実行("INSERT INTO 給与 (WoID, 実施年月, 基本給及び諸手当の合計, 総支給額, 源泉所得税) VALUES (" & n & ", '" & Nencho.対象年 & ".12', 300000, 300000, 6000)")
+        Next
+        ' 1 人目の行は 2 人目が加わる前に保存したもの
+        実行("INSERT INTO 過不足金額 (WoID, 本年中に還付する金額) VALUES (1, 0)")
+        Global.PayrollAccountingTrial.My.MyProject.Forms.登録.cbo実施年月.Text = Nencho.年 & ".12"
+        手順(Function(m) m.pnl過不足一覧)
+        Dim f = OpenForm(Of 過不足金額一覧)()
+        Assert.That(f.txt氏名2.Text, [Is].EqualTo("社員2"))
+        f.txt本年中に還付する金額2.Text = "555"
+        f.cmd閉じる.PerformClick()
+        Pump()
+        Dim dt = 読む("SELECT 本年中に還付する金額 FROM 過不足金額 WHERE WoID = 2")
+        Assert.That(dt.Rows.Count, [Is].EqualTo(1))
+        Assert.That(CInt(dt(0)(0)), [Is].EqualTo(555))
+    End Sub
+
+    <Test>
     Public Sub 給与計算関連が開いていても手順から開いた給与データ入力は閉じると手順に戻る()
         一人分の給与()
         Global.PayrollAccountingTrial.My.MyProject.Forms.給与計算関連.Show()

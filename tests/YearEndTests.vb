@@ -94,9 +94,9 @@ Public Class YearEndTests
         Dim f = OpenForm(Of 集計表)()
         Assert.That({f.txt上期給料等支給額.Text, f.txt下期給料等支給額.Text}, [Is].EqualTo({"\200,000", "\300,000"}))
         Assert.That(f.txt人数合計.Text, [Is].EqualTo(Val(f.txt上期人数合計.Text) + Val(f.txt下期人数合計.Text) & "人"))
-        ' 人数はその年の給与の行 (1 月と 12 月) と賞与の人数、下期の合計は 12 月の給与と (6～10 月なら 7 月の) 賞与
+        ' 人数はその年に給与のある人 (1 月と 12 月の一人) と賞与の人数、下期の合計は 12 月の給与と (6～10 月なら 7 月の) 賞与
         Dim 賞与人数 = If(Month(Now) >= 6 And Month(Now) <= 10, 1, 0)
-        Assert.That(f.txt上期人数合計.Text, [Is].EqualTo(2 + 賞与人数 & "人"))
+        Assert.That(f.txt上期人数合計.Text, [Is].EqualTo(1 + 賞与人数 & "人"))
         Assert.That(f.txt下期支給額合計.Text, [Is].EqualTo("\" & (300000 + 100000 * 賞与人数).ToString("#,##0")))
     End Sub
 

@@ -36,15 +36,20 @@ Public Class RegistrationTests
         Return f
     End Function
 
-    <Test>
-    Public Sub 事業者とスタッフを登録すると開き直しても表示される()
-        Dim f = 登録を開く()
+    ''' <summary>事業者と介護支援事業者を登録する</summary>
+    Private Sub 事業者を登録(ByVal f As PayrollAccountingTrial.登録)
         f.txt事業所番号.Text = "1470000001"
         f.txt事業所名.Text = "ケア横浜"
         f.txt介護支援事業所番号.Text = "1470000002"
         f.txt介護支援事業所名.Text = "支援センター高島"
         f.cmd登録.PerformClick()
         Pump()
+    End Sub
+
+    <Test>
+    Public Sub 事業者とスタッフを登録すると開き直しても表示される()
+        Dim f = 登録を開く()
+        事業者を登録(f)
         CollectionAssert.Contains(Messages, "新規登録しました。")
 
         f.TabControl1.SelectedIndex = 1
@@ -123,12 +128,7 @@ Public Class RegistrationTests
     <Test>
     Public Sub 介護支援事業者の整理番号の欄を空にしても移動ボタンで止まらない()
         Dim f = 登録を開く()
-        f.txt事業所番号.Text = "1470000001"
-        f.txt事業所名.Text = "ケア横浜"
-        f.txt介護支援事業所番号.Text = "1470000002"
-        f.txt介護支援事業所名.Text = "支援センター高島"
-        f.cmd登録.PerformClick()
-        Pump()
+        事業者を登録(f)
 
         For Each 移動 In {f.cmdFirst, f.cmdNext, f.cmdPrevious, f.cmdLast}
             f.txt介護支援事業者整理番号.Text = ""

@@ -499,7 +499,8 @@ Partial Public Class 給与明細書
         'データテーブル
 
         da1 = New OleDb.OleDbDataAdapter("SELECT サービス実施者.* FROM サービス実施者 ORDER BY 整理番号;", cn)
-        ' This table holds all employees ordered by 整理番号; its last row is the employee this button moves to.
+        ' This table holds all employees ordered by 整理番号; its last row is the employee this
+        ' button moves to.
         dt1 = New DataTable
         da1.Fill(dt1)
 

@@ -259,8 +259,9 @@ Partial Module 月別給与一覧表表示
                         txt健康保険料(i - 20).Text = 0
                     End If
                     ' The care premium is the standard monthly amount × 10 / 1000, so 300,000
-                    ' gives 3,000. An empty amount gives 0 through Val.
-                    txt介護保険料(i - 20).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    ' gives 3,000. An empty amount gives 0 through Val. A row whose
+                    ' 介護保険40歳以上65歳未満に該当 is not set pays none, as on page 1.
+                    txt介護保険料(i - 20).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000)
                     ' The same rule applies as for health insurance: a positive amount must have
                     ' an exact row in 厚生年金保険料額表.
                     If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then

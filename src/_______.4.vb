@@ -195,8 +195,9 @@ Partial Module 月別給与一覧表表示
                     ' The nursing-care premium is 10/1000 of the health insurance standard monthly
                     ' remuneration. For example, 300,000 gives 3,000, and 123,456 gives 1,234.56,
                     ' which is only rounded when it is formatted for display. An empty
-                    ' remuneration gives 0 through Val.
-                    vbosinnen_介護保険料(WOID - &H1E).Text = (IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    ' remuneration gives 0 through Val. A row whose 介護保険40歳以上65歳未満に該当 is
+                    ' not set pays none, as on page 1.
+                    vbosinnen_介護保険料(WOID - &H1E).Text = IIf(基本.Item("介護保険40歳以上65歳未満に該当") <> True, 0, (IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10) / 1000)
                     If Val(基本.Item("厚生年金保険標準報酬月額").ToString) > 0 Then vbosinnen_厚生年金保険料(WOID - &H1E).Text = dt8.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0).Item("被保険者負担額").ToString Else vbosinnen_厚生年金保険料(WOID - &H1E).Text = 0
                     ' This recomputes the total now that every part is known. Int fails on empty
                     ' text, so the base pay, overtime, business and perfect-attendance boxes must

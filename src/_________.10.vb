@@ -561,8 +561,9 @@ Partial Module 月別給与一覧表表示
                     End If
                     ' The care premium is 10/1000 of the health standard remuneration, for example
                     ' 300,000 gives 3,000. The result is not rounded here, so 58,850 gives 588.5,
-                    ' which the display formatting later rounds.
-                    arraycareInsurance(i - 60).Text = IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    ' which the display formatting later rounds. A row whose 介護保険40歳以上65歳未満に該当
+                    ' is not set pays none, as on page 1.
+                    arraycareInsurance(i - 60).Text = IIf(基本.Item("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本.Item("健康保険標準報酬月額").ToString), 0, Val(基本.Item("健康保険標準報酬月額").ToString)) * 10 / 1000)
                     If Val(基本.Item("厚生年金保険標準報酬月額").ToString) > 0 Then
                         arrayWelfarePension(i - 60).Text = ds4.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0).Item("被保険者負担額").ToString
                     Else

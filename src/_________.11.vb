@@ -174,8 +174,8 @@ Partial Module 月別給与一覧表表示
                     End If
                     ' Care premium is 10/1000 of the health standard monthly amount: 300000 gives
                     ' 3000. A fraction is left in place here and is only rounded when the box is
-                    ' formatted.
-                    ary_介護保険料(i的 - 70).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    ' formatted. A row whose 介護保険40歳以上65歳未満に該当 is not set pays none, as on page 1.
+                    ary_介護保険料(i的 - 70).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000)
                     If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
                         ary_厚生年金保険料(i的 - 70).Text = dt_厚生年金保険料額表.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else

@@ -186,8 +186,9 @@ Partial Module 月別給与一覧表表示
                     End If
                     ' The care premium is the health-insurance standard monthly remuneration * 10
                     ' / 1000, so 300000 gives 3000. Val of an empty field gives 0, so a missing
-                    ' remuneration gives a premium of 0.
-                    txt介護保険料(i - 80).Text = (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000
+                    ' remuneration gives a premium of 0, as does a row whose 介護保険40歳以上65歳未満に該当
+                    ' is not set, as on page 1.
+                    txt介護保険料(i - 80).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000)
                     If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then
                         txt厚生年金保険料(i - 80).Text = rTable5.Select("標準報酬月額=" & Val(基本("厚生年金保険標準報酬月額").ToString))(0)("被保険者負担額").ToString
                     Else

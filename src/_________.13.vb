@@ -169,8 +169,9 @@ Partial Module 月別給与一覧表表示
                     If Val(基本("健康保険標準報酬月額").ToString) > 0 Then txt健康保険料(i - 90).Text = dt健康保険料額表.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString Else txt健康保険料(i - 90).Text = 0
 
                     ' The care premium is 1% of the health-insurance standard monthly amount. For
-                    ' example, 300,000 × 10 / 1000 = 3,000.
-                    txt介護保険料(i - 90).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString) = True, 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    ' example, 300,000 × 10 / 1000 = 3,000. A row whose 介護保険40歳以上65歳未満に該当 is not
+                    ' set pays none, as on page 1.
+                    txt介護保険料(i - 90).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本("健康保険標準報酬月額").ToString) = True, 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000)
 
 
                     ' The pension premium is the insured person's share for the pension standard

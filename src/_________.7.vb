@@ -177,14 +177,14 @@ Partial Module 月別給与一覧表表示
                     ' The rate-table row of the amount is read only when a standard monthly amount is set.
                     ' The health figure is the employee share for someone not in the nursing-care
                     ' category. Nursing care is the standard monthly amount × 10 / 1000, so 300000
-                    ' gives 3000.
+                    ' gives 3000, for a row whose 介護保険40歳以上65歳未満に該当 is set; other rows pay none.
                     If Val(基本("健康保険標準報酬月額").ToString) > 0 Then
                         健康保険料1(NumOfRow1 - 10).Text = DT_kenkou.Select("標準報酬月額=" & Val(基本("健康保険標準報酬月額").ToString))(0)("介護保険第2号被保険者非該当被保険者負担分").ToString
                     Else
                         健康保険料1(NumOfRow1 - 10).Text = 0
                     End If
 
-                    介護保険料1(NumOfRow1 - 10).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料1(NumOfRow1 - 10).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000)
 
                     ' Same guard as for health insurance. With no pension grade, the pension table
                     ' is never indexed and 0 is shown.

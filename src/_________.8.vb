@@ -620,7 +620,7 @@ Partial Module 月別給与一覧表表示
                     End If
 
                     '【　介護保険料　】
-                    介護保険料(i - 40).Text = IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000
+                    介護保険料(i - 40).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10 / 1000)
 
                     '【　厚生年金保険料　】
                     '厚生年金保険料に値がある場合＞０　挿入する
@@ -744,7 +744,8 @@ Partial Module 月別給与一覧表表示
                     integer20 = 健康保険料(i - 40).Text
                     ' The care premium is the health standard amount times 10/1000, for example
                     ' 280,000 becomes 2,800. A standard amount that is not a multiple of 100
-                    ' leaves a fraction, which is rounded only on display.
+                    ' leaves a fraction, which is rounded only on display. A row whose
+                    ' 介護保険40歳以上65歳未満に該当 is not set has 0.
                     integer21 = 介護保険料(i - 40).Text
                     integer22 = 厚生年金保険料(i - 40).Text
                     integer23 = 雇用保険料(i - 40).Text

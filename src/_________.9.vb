@@ -305,7 +305,8 @@ Partial Module 月別給与一覧表表示
         配列健康保険料(8) = 月別給与一覧表.txt健康保険料9
         配列健康保険料(9) = 月別給与一覧表.txt健康保険料10
         ' Care insurance is 10/1000 of the health insurance standard monthly amount and is not
-        ' rounded here. Example: 284,000 gives 2,840.
+        ' rounded here. Example: 284,000 gives 2,840. A row whose 介護保険40歳以上65歳未満に該当 is
+        ' not set pays none, as on page 1.
         Dim 配列介護保険料(9) As TextBox
         配列介護保険料(0) = 月別給与一覧表.txt介護保険料1
         配列介護保険料(1) = 月別給与一覧表.txt介護保険料2
@@ -606,7 +607,7 @@ Partial Module 月別給与一覧表表示
                 Else
                     配列健康保険料(i - 50).Text = 0
                 End If
-                配列介護保険料(i - 50).Text = (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000
+                配列介護保険料(i - 50).Text = IIf(基本("介護保険40歳以上65歳未満に該当") <> True, 0, (IIf(IsDBNull(基本("健康保険標準報酬月額").ToString), 0, Val(基本("健康保険標準報酬月額").ToString)) * 10) / 1000)
                 ' Same guard for the pension table: a zero or blank standard monthly amount gives
                 ' 0 without reading the table.
                 If Val(基本("厚生年金保険標準報酬月額").ToString) > 0 Then

@@ -474,8 +474,8 @@ Partial Module 月別給与一覧表表示
                     arrayPositionAllowance(i - 60).Text = ds(i).Item("役職手当").ToString
                     arrayTax(i - 60).Text = ds(i).Item("課税分交通費").ToString
                     ' This sum includes the perfect-attendance and position allowances. The second
-                    ' loop overwrites this box with its own shorter sum, and that is the figure
-                    ' used for tax and shown on screen.
+                    ' loop overwrites this box with its own sum of the same allowances, and that is
+                    ' the figure used for tax and shown on screen.
                     arrayBaseAndAllowance(i - 60).Text = Val(arrayBase(i - 60).Text) +
                           Int(arrayOverTimeAllowance(i - 60).Text) +
                           Val(arrayBonus(i - 60).Text) +
@@ -569,11 +569,11 @@ Partial Module 月別給与一覧表表示
                     Else
                         arrayWelfarePension(i - 60).Text = CStr(0)
                     End If
-                    ' Taxable pay is recomputed from base, overtime, bonus, family, business and
-                    ' taxable commuting pay; the perfect-attendance and position allowances are
-                    ' not part of this sum. Int throws on empty text, so the base and
+                    ' Taxable pay is recomputed from base, overtime, bonus, family, business,
+                    ' perfect-attendance, position and taxable commuting pay, as on the other
+                    ' pages. Int throws on empty text, so the base and
                     ' business-allowance boxes must hold numbers, unlike the Val terms.
-                    arrayBaseAndAllowance(i - 60).Text = Int(arrayBase(i - 60).Text) + Int(arrayOverTimeAllowance(i - 60).Text) + Val(arrayBonus(i - 60).Text) + Val(arrayFamilyAllowance(i - 60).Text) + Int(arrayBusinessAllowance(i - 60).Text) + Val(arrayTax(i - 60).Text)
+                    arrayBaseAndAllowance(i - 60).Text = Int(arrayBase(i - 60).Text) + Int(arrayOverTimeAllowance(i - 60).Text) + Val(arrayBonus(i - 60).Text) + Val(arrayFamilyAllowance(i - 60).Text) + Int(arrayBusinessAllowance(i - 60).Text) + Val(arrayPerfectAttendanceAllowance(i - 60).Text) + Val(arrayPositionAllowance(i - 60).Text) + Val(arrayTax(i - 60).Text)
                     arrayDeductionALL2(i - 60).Text = Val(arrayNonTaxablePaidOvertimeAllowance(i - 60).Text) + Val(arrayNonTaxablePaidOthersAllowance(i - 60).Text)
                     ' Total pay is taxable pay plus non-taxable pay, for example 250,000 + 12,340
                     ' = 262,340.

@@ -195,9 +195,9 @@ Partial Module 月別給与一覧表表示
                         txt厚生年金保険料(i - 80).Text = 0
                     End If
                     ' This recomputation replaces the total from the first loop, so the figure
-                    ' shown is this one. It adds base pay, overtime, bonus, family, duty and
-                    ' taxable commuting allowances only.
-                    txt基本給及び諸手当の合計(i - 80).Text = Int(txt基本給(i - 80).Text) + Int(txt時間外手当(i - 80).Text) + Val(txt賞与(i - 80).Text) + Val(txt家族手当(i - 80).Text) + Val(txt業務手当(i - 80).Text) + Val(txt課税分交通費(i - 80).Text)
+                    ' shown is this one. It adds base pay, overtime, bonus, family, duty,
+                    ' perfect-attendance, position and taxable commuting allowances.
+                    txt基本給及び諸手当の合計(i - 80).Text = Int(txt基本給(i - 80).Text) + Int(txt時間外手当(i - 80).Text) + Val(txt賞与(i - 80).Text) + Val(txt家族手当(i - 80).Text) + Val(txt業務手当(i - 80).Text) + Val(txt皆勤手当(i - 80).Text) + Val(txt役職手当(i - 80).Text) + Val(txt課税分交通費(i - 80).Text)
                     txt非課税分賃金の合計(i - 80).Text = Val(txt非課税分交通費(i - 80).Text) + Val(txtその他の非課税分(i - 80).Text)
                     ' Total pay is the taxable total plus the non-taxable total.
                     txt総支給額(i - 80).Text = Int(txt基本給及び諸手当の合計(i - 80).Text) + Val(txt非課税分賃金の合計(i - 80).Text)

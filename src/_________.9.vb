@@ -615,7 +615,7 @@ Partial Module 月別給与一覧表表示
                 Else
                     配列厚生年金保険料(i - 50).Text = 0
                 End If
-                配列基本給及び諸手当の合計(i - 50).Text = Int(配列基本給(i - 50).Text) + Int(配列時間外手当(i - 50).Text) + Val(配列賞与(i - 50).Text) + Val(配列家族手当(i - 50).Text) + Int(配列業務手当(i - 50).Text) + Val(配列課税分交通費(i - 50).Text)
+                配列基本給及び諸手当の合計(i - 50).Text = Int(配列基本給(i - 50).Text) + Int(配列時間外手当(i - 50).Text) + Val(配列賞与(i - 50).Text) + Val(配列家族手当(i - 50).Text) + Int(配列業務手当(i - 50).Text) + Val(配列皆勤手当(i - 50).Text) + Val(配列役職手当(i - 50).Text) + Val(配列課税分交通費(i - 50).Text)
                 配列非課税分賃金の合計(i - 50).Text = Val(配列非課税分交通費(i - 50).Text) + Val(配列その他の非課税分(i - 50).Text)
                 配列総支給額(i - 50).Text = Int(配列基本給及び諸手当の合計(i - 50).Text) + Val(配列非課税分賃金の合計(i - 50).Text)
                 配列雇用保険料(i - 50).Text = Int(配列基本給及び諸手当の合計(i - 50).Text) * Val(dt雇用保険料率(0)("労働者負担").ToString) / 1000

@@ -191,6 +191,27 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 月別給与一覧表の二ページ目からも介護保険は各行の人の該当で決まり皆勤手当と役職手当も合計に入る()
+        For 番号 = 1 To 92
+            社員(番号, "社員" & 番号, "H24.04")
+        Next
+        ' 各ページの 2 行目の人だけが介護保険に該当し、皆勤手当 10,000 と役職手当 5,000 がある
+        実行("UPDATE 基本データ SET 介護保険40歳以上65歳未満に該当=1 WHERE WoID % 10 = 2 AND WoID > 10")
+        実行("UPDATE 給与 SET 皆勤手当=10000, 役職手当=5000 WHERE 実施年月='H24.04' AND WoID % 10 = 2 AND WoID > 10")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+
+        With 画面.月別給与一覧表
+            For Each ページ In {.RadioButton2, .RadioButton3, .RadioButton4, .RadioButton5, .RadioButton6, .RadioButton7, .RadioButton8, .RadioButton9, .RadioButton10}
+                ページ.Checked = True
+                Assert.AreEqual("0 3,000 315,000", .txt介護保険料1.Text & " " & .txt介護保険料2.Text & " " & .txt基本給及び諸手当の合計2.Text, ページ.Name)
+            Next
+        End With
+    End Sub
+
+    <Test>
     Public Sub 管理者パスワードで保護を押した画面だけが入力できるようになり残業が保存される()
         社員(1, "山田太郎", "H24.04")
         実行("UPDATE 給与 SET 残業単価=2000 WHERE WoID=1")

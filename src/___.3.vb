@@ -144,7 +144,7 @@ Partial Public Class 集計表
         da13.Fill(dt5)
 
         Dim da14 As New OleDb.OleDbDataAdapter(
-            "SELECT COUNT(WoID) As 給与人数, SUM(給与の合計) As 給与の合計 FROM (SELECT WoID, SUM(基本給及び諸手当の合計) As 給与の合計 FROM 給与 WHERE 実施年月 LIKE ? GROUP BY WoID)", cn)
+            "SELECT COUNT(WoID) As 給与人数 FROM (SELECT DISTINCT WoID FROM 給与 WHERE 実施年月 LIKE ?)", cn)
         ' The stored keys carry the month, such as "H24.01", so the year's rows are those that
         ' start with the year key and a dot. Each person paid in the year is counted once.
         da14.SelectCommand.Parameters.AddWithValue("実施年月", 日付 & ".%")

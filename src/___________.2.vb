@@ -576,10 +576,14 @@ Partial Public Class 保険料控除申告書データ
         Dim di As Decimal
         Dim dn As Decimal
 
+        ' The checked page's first row: 0 for RadioButton1, 40 for RadioButton5. Only the rows that
+        ' page filled are formatted; a box it left keeps another page's text, "40,000" already.
+        Dim 先頭 As Integer = 10 * Array.FindIndex({RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9, RadioButton10}, Function(r) r.Checked)
+
         ' This pass reads back the text the fill just wrote rather than dt, so it must run after
         ' the fill loops. "#,##0" adds group separators and drops decimals by rounding, so 1234567
         ' shows as "1,234,567" and 1500.6 as "1,501". Empty boxes show "0".
-        For i As Integer = 0 To Math.Min(9, dt.Rows.Count - 1)
+        For i As Integer = 0 To Math.Min(9, dt.Rows.Count - 1 - 先頭)
 
             ' Every box is read before any is rewritten. Val stops at the first comma, so reading
             ' an already formatted "1,234" would yield 1. The derived totals above are summed from

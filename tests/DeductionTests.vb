@@ -54,6 +54,24 @@ Public Class DeductionTests
     End Sub
 
     <Test>
+    Public Sub 十一人いて二ページ目を押しても一ページ目の金額は縮まず登録しても元のまま()
+        For n = 2 To 11
+            実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (?, ?)", n, "人" & n)
+        Next
+        実行("INSERT INTO 保険料控除申告書 (WoID, ト) VALUES (1, 40000)")
+        Nencho.Click(Forms.年末調整の事務手順.pnl保険料控除申請)
+        Pump()
+        Dim f = OpenForm(Of 保険料控除申告書データ)()
+        f.RadioButton2.PerformClick()
+        Pump()
+        Answers.Enqueue("Yes")
+        f.cmd登録.PerformClick()
+        Pump()
+        Assert.That(f.txtト1.Text, [Is].EqualTo("40,000"))
+        Assert.That(CInt(読む("SELECT ト FROM 保険料控除申告書 WHERE WoID = 1")(0)(0)), [Is].EqualTo(40000))
+    End Sub
+
+    <Test>
     Public Sub 配偶者の合計所得金額は所得の種類ごとの合計になり開き直すと氏名が出て更新は欄ごとの人の行に入る()
         実行("INSERT INTO サービス実施者 (整理番号, 氏名) VALUES (2, '鈴木一郎')")
         Nencho.Click(Forms.年末調整の事務手順.pnl配偶者特別控除)

@@ -214,14 +214,8 @@ Public Class BonusSettingTests
         Assert.AreEqual("", f.社員氏名.Text)
     End Sub
 
-    <Test>
-    Public Sub 個人別賞与一覧表の保存は表示した期の賞与だけに書き前の期の行は変えない()
-        Dim 前の期 As String = "H" & (Year(Now) - 1990) & ".12"
-        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
-        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
-        For Each 期 In {前の期, 支給年月}
-            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, ?, 0, 0, 0, 0)", 期, If(期 = 前の期, 0, 1))
-        Next
+    ''' <summary>賞与計算から個人別賞与一覧表を開き、最初の社員を出す</summary>
+    Private Function 個人別賞与一覧表を開く() As PayrollAccountingTrial.個人別賞与一覧表
         With PayrollAccountingTrial.My.MyProject.Forms
             .登録.cbo実施年月.Text = 今月
             .賞与計算.Show()
@@ -231,6 +225,18 @@ Public Class BonusSettingTests
         Dim f = OpenForm(Of PayrollAccountingTrial.個人別賞与一覧表)()
         f.cmdFirst.PerformClick()
         Pump()
+        Return f
+    End Function
+
+    <Test>
+    Public Sub 個人別賞与一覧表の保存は表示した期の賞与だけに書き前の期の行は変えない()
+        Dim 前の期 As String = "H" & (Year(Now) - 1990) & ".12"
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
+        For Each 期 In {前の期, 支給年月}
+            実行("INSERT INTO 賞与 (WoID, 支給年月, 健康保険厚生年金の加入, 介護保険40歳以上65歳未満に該当, 雇用保険の加入, 扶養家族数, その他の非課税分, 健康保険料, 介護保険料) VALUES (1, ?, 1, 0, ?, 0, 0, 0, 0)", 期, If(期 = 前の期, 0, 1))
+        Next
+        Dim f = 個人別賞与一覧表を開く()
         ' 加入の印は 4 組目の欄から書く
         f.chk雇用保険に加入4.Checked = True
 
@@ -239,5 +245,24 @@ Public Class BonusSettingTests
 
         Assert.AreEqual(False, 読む("SELECT 雇用保険の加入 FROM 賞与 WHERE 支給年月=?", 前の期)(0)(0))
         Assert.AreEqual(True, 読む("SELECT 雇用保険の加入 FROM 賞与 WHERE 支給年月=?", 支給年月)(0)(0))
+    End Sub
+
+    <Test>
+    Public Sub 個人別賞与一覧表で賞与額を空にして保存すると金額を保存し表示した桁区切りの金額と所得税率も保つ()
+        実行("INSERT INTO サービス実施者 (整理番号, 氏名, よみ) VALUES (1, '山田太郎', 'やまだたろう')")
+        実行("INSERT INTO 基本データ (WoID, 扶養家族数) VALUES (1, 0)")
+        実行("INSERT INTO 賞与 (WoID, 支給年月, 扶養家族数, 前月の課税対象額, 所得税率, 賞与額, 賞与及び諸手当の合計, その他の非課税分, 総支給額, 健康保険料, 介護保険料, 差引支給額) VALUES (1, ?, 0, 0, 10.21, 300000, 300000, 0, 300000, 9150, 0, 290850)", 支給年月)
+        Dim f = 個人別賞与一覧表を開く()
+        ' 行は今期の欄 (7 月分は 2、12 月分は 4) に出る
+        Dim 欄 = Function(名前 As String) f.Controls.Find(名前 & If(支給年月.EndsWith(".07"), "2", "4"), True)(0)
+        欄("txt賞与額").Text = ""
+        欄("txt総支給額").Text = "250000"
+
+        f.cmd保存.PerformClick()
+        Pump()
+
+        ' 空の賞与額は 0 で健康保険料も 0、差引支給額は表示の "290,850"、所得税率は表示の 10.21
+        Dim r = 読む("SELECT * FROM 賞与 WHERE WoID=1 AND 支給年月=?", 支給年月)(0)
+        CollectionAssert.AreEqual({0, 0, 250000, 290850, 10.21}, {CDbl(r("賞与額")), CDbl(r("健康保険料")), CDbl(r("総支給額")), CDbl(r("差引支給額")), CDbl(r("所得税率"))})
     End Sub
 End Class

@@ -152,6 +152,20 @@ Public Class PayrollTests
     End Sub
 
     <Test>
+    Public Sub 雇用保険料率の行がなくても月別給与一覧表は保険料を0として出す()
+        社員(1, "山田太郎", "H24.04")
+        実行("DELETE FROM 雇用保険料率")
+        選ぶ("H24.04", 1)
+        画面.給与計算関連.Show()
+        画面.給与計算関連.Button6.PerformClick()
+        Pump()
+
+        With 画面.月別給与一覧表
+            Assert.AreEqual("山田太郎 300,000 0 0", .txt氏名1.Text & " " & .txt基本給1.Text & " " & .txt健康保険料1.Text & " " & .txt厚生年金保険料1.Text)
+        End With
+    End Sub
+
+    <Test>
     Public Sub 月別給与一覧表の三ページ目も総控除額を合計する()
         For 番号 = 1 To 21
             社員(番号, "社員" & 番号, "H24.04")
